@@ -1,0 +1,979 @@
+Option Strict Off
+Option Explicit On
+
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("dsCadAceiteEspelhamentoAutomatico"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
+Partial Public Class dsCadAceiteEspelhamentoAutomatico
+    Inherits Global.System.Data.DataSet
+    
+    Private tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid As Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridDataTable
+    
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context, false)
+        If (Me.IsBinarySerialized(info, context) = true) Then
+            Me.InitVars(false)
+            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
+            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+            Return
+        End If
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
+        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            If (Not (ds.Tables("Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid")) Is Nothing) Then
+                MyBase.Tables.Add(New Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridDataTable(ds.Tables("Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+        End If
+        Me.GetSerializationData(info, context)
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid() As Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridDataTable
+        Get
+            Return Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.BrowsableAttribute(true),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+        Get
+            Return MyBase.Tables
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As dsCadAceiteEspelhamentoAutomatico = CType(MyBase.Clone,dsCadAceiteEspelhamentoAutomatico)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Me.Reset
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXml(reader)
+            If (Not (ds.Tables("Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid")) Is Nothing) Then
+                MyBase.Tables.Add(New Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridDataTable(ds.Tables("Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXml(reader)
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid = CType(MyBase.Tables("Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid"),Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid) Is Nothing) Then
+                Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.InitVars
+            End If
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Sub InitClass()
+        Me.DataSetName = "dsCadAceiteEspelhamentoAutomatico"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/dsCadAceiteEspelhamentoAutomatico.xsd"
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid = New Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridDataTable()
+        MyBase.Tables.Add(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As dsCadAceiteEspelhamentoAutomatico = New dsCadAceiteEspelhamentoAutomatico()
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+        any.Namespace = ds.Namespace
+        sequence.Items.Add(any)
+        type.Particle = sequence
+        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+        If xs.Contains(dsSchema.TargetNamespace) Then
+            Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Try 
+                Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                dsSchema.Write(s1)
+                Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                Do While schemas.MoveNext
+                    schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                    s2.SetLength(0)
+                    schema.Write(s2)
+                    If (s1.Length = s2.Length) Then
+                        s1.Position = 0
+                        s2.Position = 0
+                        
+                        Do While ((s1.Position <> s1.Length)  _
+                                    AndAlso (s1.ReadByte = s2.ReadByte))
+                            
+                            
+                        Loop
+                        If (s1.Position = s1.Length) Then
+                            Return type
+                        End If
+                    End If
+                    
+                Loop
+            Finally
+                If (Not (s1) Is Nothing) Then
+                    s1.Close
+                End If
+                If (Not (s2) Is Nothing) Then
+                    s2.Close
+                End If
+            End Try
+        End If
+        xs.Add(dsSchema)
+        Return type
+    End Function
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRowChangeEventHandler(ByVal sender As Object, ByVal e As Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRowChangeEvent)
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow)
+        
+        Private columnGR_ASsoc As Global.System.Data.DataColumn
+        
+        Private columnTodosClientes As Global.System.Data.DataColumn
+        
+        Private columnStatusPadrao As Global.System.Data.DataColumn
+        
+        Private columnGrupo As Global.System.Data.DataColumn
+        
+        Private columnDataCriacao As Global.System.Data.DataColumn
+        
+        Private columnDuracao As Global.System.Data.DataColumn
+        
+        Private columnDataInicio As Global.System.Data.DataColumn
+        
+        Private columnDataFim As Global.System.Data.DataColumn
+        
+        Private columnAtivo As Global.System.Data.DataColumn
+        
+        Private columnCriadoPor As Global.System.Data.DataColumn
+        
+        Private columnIPOrigem As Global.System.Data.DataColumn
+        
+        Private columnidSistema As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property GR_ASsocColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGR_ASsoc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property TodosClientesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTodosClientes
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StatusPadraoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStatusPadrao
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property GrupoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGrupo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DataCriacaoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDataCriacao
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DuracaoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDuracao
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DataInicioColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDataInicio
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DataFimColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDataFim
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AtivoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAtivo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CriadoPorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCriadoPor
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property IPOrigemColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIPOrigem
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property idSistemaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnidSistema
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow
+            Get
+                Return CType(Me.Rows(index),Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRowChanging As Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRowChanged As Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRowDeleting As Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRowDeleted As Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AddQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow(ByVal row As Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow(ByVal GR_ASsoc As String, ByVal TodosClientes As String, ByVal StatusPadrao As String, ByVal Grupo As String, ByVal DataCriacao As Date, ByVal Duracao As String, ByVal DataInicio As Date, ByVal DataFim As String, ByVal Ativo As String, ByVal CriadoPor As String, ByVal IPOrigem As String) As Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow
+            Dim rowQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow As Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow = CType(Me.NewRow,Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow)
+            Dim columnValuesArray() As Object = New Object() {GR_ASsoc, TodosClientes, StatusPadrao, Grupo, DataCriacao, Duracao, DataInicio, DataFim, Ativo, CriadoPor, IPOrigem, Nothing}
+            rowQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow)
+            Return rowQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function FindByidSistema(ByVal idSistema As Integer) As Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow
+            Return CType(Me.Rows.Find(New Object() {idSistema}),Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridDataTable = CType(MyBase.Clone,Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnGR_ASsoc = MyBase.Columns("GR_ASsoc")
+            Me.columnTodosClientes = MyBase.Columns("TodosClientes")
+            Me.columnStatusPadrao = MyBase.Columns("StatusPadrao")
+            Me.columnGrupo = MyBase.Columns("Grupo")
+            Me.columnDataCriacao = MyBase.Columns("DataCriacao")
+            Me.columnDuracao = MyBase.Columns("Duracao")
+            Me.columnDataInicio = MyBase.Columns("DataInicio")
+            Me.columnDataFim = MyBase.Columns("DataFim")
+            Me.columnAtivo = MyBase.Columns("Ativo")
+            Me.columnCriadoPor = MyBase.Columns("CriadoPor")
+            Me.columnIPOrigem = MyBase.Columns("IPOrigem")
+            Me.columnidSistema = MyBase.Columns("idSistema")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnGR_ASsoc = New Global.System.Data.DataColumn("GR_ASsoc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGR_ASsoc)
+            Me.columnTodosClientes = New Global.System.Data.DataColumn("TodosClientes", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTodosClientes)
+            Me.columnStatusPadrao = New Global.System.Data.DataColumn("StatusPadrao", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStatusPadrao)
+            Me.columnGrupo = New Global.System.Data.DataColumn("Grupo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGrupo)
+            Me.columnDataCriacao = New Global.System.Data.DataColumn("DataCriacao", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDataCriacao)
+            Me.columnDuracao = New Global.System.Data.DataColumn("Duracao", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDuracao)
+            Me.columnDataInicio = New Global.System.Data.DataColumn("DataInicio", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDataInicio)
+            Me.columnDataFim = New Global.System.Data.DataColumn("DataFim", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDataFim)
+            Me.columnAtivo = New Global.System.Data.DataColumn("Ativo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAtivo)
+            Me.columnCriadoPor = New Global.System.Data.DataColumn("CriadoPor", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCriadoPor)
+            Me.columnIPOrigem = New Global.System.Data.DataColumn("IPOrigem", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIPOrigem)
+            Me.columnidSistema = New Global.System.Data.DataColumn("idSistema", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnidSistema)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidSistema}, true))
+            Me.columnGR_ASsoc.AllowDBNull = false
+            Me.columnGR_ASsoc.MaxLength = 100
+            Me.columnTodosClientes.ReadOnly = true
+            Me.columnTodosClientes.MaxLength = 3
+            Me.columnStatusPadrao.ReadOnly = true
+            Me.columnStatusPadrao.MaxLength = 100
+            Me.columnGrupo.ReadOnly = true
+            Me.columnGrupo.MaxLength = 250
+            Me.columnDataCriacao.AllowDBNull = false
+            Me.columnDuracao.ReadOnly = true
+            Me.columnDuracao.MaxLength = 10
+            Me.columnDataInicio.AllowDBNull = false
+            Me.columnDataFim.ReadOnly = true
+            Me.columnDataFim.MaxLength = 21
+            Me.columnAtivo.ReadOnly = true
+            Me.columnAtivo.MaxLength = 3
+            Me.columnCriadoPor.AllowDBNull = false
+            Me.columnCriadoPor.MaxLength = 50
+            Me.columnIPOrigem.AllowDBNull = false
+            Me.columnIPOrigem.MaxLength = 20
+            Me.columnidSistema.AutoIncrement = true
+            Me.columnidSistema.AutoIncrementSeed = -1
+            Me.columnidSistema.AutoIncrementStep = -1
+            Me.columnidSistema.AllowDBNull = false
+            Me.columnidSistema.ReadOnly = true
+            Me.columnidSistema.Unique = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow() As Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow
+            Return CType(Me.NewRow,Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRowChangedEvent) Is Nothing) Then
+                RaiseEvent Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRowChanged(Me, New Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRowChangeEvent(CType(e.Row,Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRowChangingEvent) Is Nothing) Then
+                RaiseEvent Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRowChanging(Me, New Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRowChangeEvent(CType(e.Row,Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRowDeletedEvent) Is Nothing) Then
+                RaiseEvent Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRowDeleted(Me, New Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRowChangeEvent(CType(e.Row,Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRowDeletingEvent) Is Nothing) Then
+                RaiseEvent Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRowDeleting(Me, New Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRowChangeEvent(CType(e.Row,Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub RemoveQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow(ByVal row As Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As dsCadAceiteEspelhamentoAutomatico = New dsCadAceiteEspelhamentoAutomatico()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid As Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid = CType(Me.Table,Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property GR_ASsoc() As String
+            Get
+                Return CType(Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.GR_ASsocColumn),String)
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.GR_ASsocColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TodosClientes() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.TodosClientesColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TodosClientes' in table 'Qry_Dalredex_Cadastro_AceiteEspelhamen"& _ 
+                            "toAutomatico_RetornaGrid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.TodosClientesColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property StatusPadrao() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.StatusPadraoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'StatusPadrao' in table 'Qry_Dalredex_Cadastro_AceiteEspelhamentoA"& _ 
+                            "utomatico_RetornaGrid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.StatusPadraoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Grupo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.GrupoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Grupo' in table 'Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatic"& _ 
+                            "o_RetornaGrid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.GrupoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DataCriacao() As Date
+            Get
+                Return CType(Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.DataCriacaoColumn),Date)
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.DataCriacaoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Duracao() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.DuracaoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Duracao' in table 'Qry_Dalredex_Cadastro_AceiteEspelhamentoAutoma"& _ 
+                            "tico_RetornaGrid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.DuracaoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DataInicio() As Date
+            Get
+                Return CType(Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.DataInicioColumn),Date)
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.DataInicioColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DataFim() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.DataFimColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DataFim' in table 'Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomat"& _ 
+                            "ico_RetornaGrid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.DataFimColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Ativo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.AtivoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ativo' in table 'Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomati"& _ 
+                            "co_RetornaGrid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.AtivoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CriadoPor() As String
+            Get
+                Return CType(Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.CriadoPorColumn),String)
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.CriadoPorColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property IPOrigem() As String
+            Get
+                Return CType(Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.IPOrigemColumn),String)
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.IPOrigemColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property idSistema() As Integer
+            Get
+                Return CType(Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.idSistemaColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.idSistemaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsTodosClientesNull() As Boolean
+            Return Me.IsNull(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.TodosClientesColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetTodosClientesNull()
+            Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.TodosClientesColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsStatusPadraoNull() As Boolean
+            Return Me.IsNull(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.StatusPadraoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetStatusPadraoNull()
+            Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.StatusPadraoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsGrupoNull() As Boolean
+            Return Me.IsNull(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.GrupoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetGrupoNull()
+            Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.GrupoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsDuracaoNull() As Boolean
+            Return Me.IsNull(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.DuracaoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetDuracaoNull()
+            Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.DuracaoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsDataFimNull() As Boolean
+            Return Me.IsNull(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.DataFimColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetDataFimNull()
+            Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.DataFimColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAtivoNull() As Boolean
+            Return Me.IsNull(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.AtivoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAtivoNull()
+            Me(Me.tableQry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid.AtivoColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Class Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New(ByVal row As Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Row() As Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+End Class

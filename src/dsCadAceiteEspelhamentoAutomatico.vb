@@ -1,0 +1,2 @@
+Partial Class dsCadAceiteEspelhamentoAutomatico
+End Class

@@ -1,0 +1,6 @@
+Partial Class dsCadEspelhamentoAutomatico
+	
+	Partial Class Qry_Dalredex_Cadastro_EspelhamentoAutomatico_RetornaGridDataTable
+	End Class
+	
+End Class

@@ -1,0 +1,1206 @@
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("dsCadLogradouroGridPrincipal"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
+Partial Public Class dsCadLogradouroGridPrincipal
+    Inherits Global.System.Data.DataSet
+    
+    Private tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid As Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridDataTable
+    
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context, false)
+        If (Me.IsBinarySerialized(info, context) = true) Then
+            Me.InitVars(false)
+            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
+            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+            Return
+        End If
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
+        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            If (Not (ds.Tables("Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid")) Is Nothing) Then
+                MyBase.Tables.Add(New Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridDataTable(ds.Tables("Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+        End If
+        Me.GetSerializationData(info, context)
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid() As Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridDataTable
+        Get
+            Return Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.BrowsableAttribute(true),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+        Get
+            Return MyBase.Tables
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As dsCadLogradouroGridPrincipal = CType(MyBase.Clone,dsCadLogradouroGridPrincipal)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Me.Reset
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXml(reader)
+            If (Not (ds.Tables("Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid")) Is Nothing) Then
+                MyBase.Tables.Add(New Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridDataTable(ds.Tables("Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXml(reader)
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid = CType(MyBase.Tables("Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid"),Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid) Is Nothing) Then
+                Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.InitVars
+            End If
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Sub InitClass()
+        Me.DataSetName = "dsCadLogradouroGridPrincipal"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/dsCadLogradouroGridPrincipal.xsd"
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid = New Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridDataTable()
+        MyBase.Tables.Add(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As dsCadLogradouroGridPrincipal = New dsCadLogradouroGridPrincipal()
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+        any.Namespace = ds.Namespace
+        sequence.Items.Add(any)
+        type.Particle = sequence
+        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+        If xs.Contains(dsSchema.TargetNamespace) Then
+            Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Try 
+                Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                dsSchema.Write(s1)
+                Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                Do While schemas.MoveNext
+                    schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                    s2.SetLength(0)
+                    schema.Write(s2)
+                    If (s1.Length = s2.Length) Then
+                        s1.Position = 0
+                        s2.Position = 0
+                        
+                        Do While ((s1.Position <> s1.Length)  _
+                                    AndAlso (s1.ReadByte = s2.ReadByte))
+                            
+                            
+                        Loop
+                        If (s1.Position = s1.Length) Then
+                            Return type
+                        End If
+                    End If
+                    
+                Loop
+            Finally
+                If (Not (s1) Is Nothing) Then
+                    s1.Close
+                End If
+                If (Not (s2) Is Nothing) Then
+                    s2.Close
+                End If
+            End Try
+        End If
+        xs.Add(dsSchema)
+        Return type
+    End Function
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRowChangeEventHandler(ByVal sender As Object, ByVal e As Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRowChangeEvent)
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Public Class Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow)
+        
+        Private columnCliente As Global.System.Data.DataColumn
+        
+        Private columnDescrição As Global.System.Data.DataColumn
+        
+        Private columnLogradouro As Global.System.Data.DataColumn
+        
+        Private columnAo_Entrar As Global.System.Data.DataColumn
+        
+        Private columnAo_Sair As Global.System.Data.DataColumn
+        
+        Private columnGerar_Alerta As Global.System.Data.DataColumn
+        
+        Private columnDuração As Global.System.Data.DataColumn
+        
+        Private columnData_de_Fim As Global.System.Data.DataColumn
+        
+        Private columnUF As Global.System.Data.DataColumn
+        
+        Private columnCidade As Global.System.Data.DataColumn
+        
+        Private columnBairro As Global.System.Data.DataColumn
+        
+        Private columnEndereço As Global.System.Data.DataColumn
+        
+        Private columnEmail As Global.System.Data.DataColumn
+        
+        Private columnidSistema As Global.System.Data.DataColumn
+        
+        Private columnData_Alteração As Global.System.Data.DataColumn
+        
+        Private columnAlterado_Por As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ClienteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCliente
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DescriçãoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescrição
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LogradouroColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLogradouro
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Ao_EntrarColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAo_Entrar
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Ao_SairColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAo_Sair
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Gerar_AlertaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGerar_Alerta
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DuraçãoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDuração
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Data_de_FimColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnData_de_Fim
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property UFColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUF
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CidadeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCidade
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BairroColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBairro
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EndereçoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEndereço
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EmailColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEmail
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property idSistemaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnidSistema
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Data_AlteraçãoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnData_Alteração
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Alterado_PorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlterado_Por
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow
+            Get
+                Return CType(Me.Rows(index),Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRowChanging As Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRowChanged As Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRowDeleting As Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRowDeleted As Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AddQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow(ByVal row As Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow(ByVal Cliente As String, ByVal Descrição As String, ByVal Logradouro As String, ByVal Ao_Entrar As String, ByVal Ao_Sair As String, ByVal Gerar_Alerta As String, ByVal Duração As String, ByVal Data_de_Fim As String, ByVal UF As String, ByVal Cidade As String, ByVal Bairro As String, ByVal Endereço As String, ByVal Email As String, ByVal idSistema As Long, ByVal Data_Alteração As String, ByVal Alterado_Por As String) As Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow
+            Dim rowQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow As Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow = CType(Me.NewRow,Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow)
+            Dim columnValuesArray() As Object = New Object() {Cliente, Descrição, Logradouro, Ao_Entrar, Ao_Sair, Gerar_Alerta, Duração, Data_de_Fim, UF, Cidade, Bairro, Endereço, Email, idSistema, Data_Alteração, Alterado_Por}
+            rowQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow)
+            Return rowQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function FindByidSistema(ByVal idSistema As Long) As Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow
+            Return CType(Me.Rows.Find(New Object() {idSistema}),Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridDataTable = CType(MyBase.Clone,Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnCliente = MyBase.Columns("Cliente")
+            Me.columnDescrição = MyBase.Columns("Descrição")
+            Me.columnLogradouro = MyBase.Columns("Logradouro")
+            Me.columnAo_Entrar = MyBase.Columns("Ao Entrar")
+            Me.columnAo_Sair = MyBase.Columns("Ao Sair")
+            Me.columnGerar_Alerta = MyBase.Columns("Gerar Alerta")
+            Me.columnDuração = MyBase.Columns("Duração")
+            Me.columnData_de_Fim = MyBase.Columns("Data de Fim")
+            Me.columnUF = MyBase.Columns("UF")
+            Me.columnCidade = MyBase.Columns("Cidade")
+            Me.columnBairro = MyBase.Columns("Bairro")
+            Me.columnEndereço = MyBase.Columns("Endereço")
+            Me.columnEmail = MyBase.Columns("Email")
+            Me.columnidSistema = MyBase.Columns("idSistema")
+            Me.columnData_Alteração = MyBase.Columns("Data Alteração")
+            Me.columnAlterado_Por = MyBase.Columns("Alterado Por")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnCliente = New Global.System.Data.DataColumn("Cliente", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCliente)
+            Me.columnDescrição = New Global.System.Data.DataColumn("Descrição", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescrição)
+            Me.columnLogradouro = New Global.System.Data.DataColumn("Logradouro", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogradouro)
+            Me.columnAo_Entrar = New Global.System.Data.DataColumn("Ao Entrar", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAo_Entrar)
+            Me.columnAo_Sair = New Global.System.Data.DataColumn("Ao Sair", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAo_Sair)
+            Me.columnGerar_Alerta = New Global.System.Data.DataColumn("Gerar Alerta", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGerar_Alerta)
+            Me.columnDuração = New Global.System.Data.DataColumn("Duração", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDuração)
+            Me.columnData_de_Fim = New Global.System.Data.DataColumn("Data de Fim", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnData_de_Fim)
+            Me.columnUF = New Global.System.Data.DataColumn("UF", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUF)
+            Me.columnCidade = New Global.System.Data.DataColumn("Cidade", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCidade)
+            Me.columnBairro = New Global.System.Data.DataColumn("Bairro", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBairro)
+            Me.columnEndereço = New Global.System.Data.DataColumn("Endereço", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEndereço)
+            Me.columnEmail = New Global.System.Data.DataColumn("Email", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEmail)
+            Me.columnidSistema = New Global.System.Data.DataColumn("idSistema", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnidSistema)
+            Me.columnData_Alteração = New Global.System.Data.DataColumn("Data Alteração", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnData_Alteração)
+            Me.columnAlterado_Por = New Global.System.Data.DataColumn("Alterado Por", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlterado_Por)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidSistema}, true))
+            Me.columnCliente.ReadOnly = true
+            Me.columnCliente.MaxLength = 100
+            Me.columnDescrição.AllowDBNull = false
+            Me.columnDescrição.MaxLength = 50
+            Me.columnLogradouro.ReadOnly = true
+            Me.columnLogradouro.MaxLength = 161
+            Me.columnAo_Entrar.ReadOnly = true
+            Me.columnAo_Entrar.MaxLength = 3
+            Me.columnAo_Sair.ReadOnly = true
+            Me.columnAo_Sair.MaxLength = 3
+            Me.columnGerar_Alerta.ReadOnly = true
+            Me.columnGerar_Alerta.MaxLength = 32
+            Me.columnDuração.ReadOnly = true
+            Me.columnDuração.MaxLength = 10
+            Me.columnData_de_Fim.ReadOnly = true
+            Me.columnData_de_Fim.MaxLength = 21
+            Me.columnUF.ReadOnly = true
+            Me.columnUF.MaxLength = 3
+            Me.columnCidade.ReadOnly = true
+            Me.columnCidade.MaxLength = 3
+            Me.columnBairro.ReadOnly = true
+            Me.columnBairro.MaxLength = 3
+            Me.columnEndereço.ReadOnly = true
+            Me.columnEndereço.MaxLength = 3
+            Me.columnEmail.ReadOnly = true
+            Me.columnEmail.MaxLength = 8000
+            Me.columnidSistema.AllowDBNull = false
+            Me.columnidSistema.Unique = true
+            Me.columnData_Alteração.ReadOnly = true
+            Me.columnData_Alteração.MaxLength = 21
+            Me.columnAlterado_Por.ReadOnly = true
+            Me.columnAlterado_Por.MaxLength = 50
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow() As Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow
+            Return CType(Me.NewRow,Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRowChanged(Me, New Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRowChangeEvent(CType(e.Row,Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRowChanging(Me, New Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRowChangeEvent(CType(e.Row,Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRowDeleted(Me, New Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRowChangeEvent(CType(e.Row,Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRowDeleting(Me, New Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRowChangeEvent(CType(e.Row,Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub RemoveQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow(ByVal row As Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As dsCadLogradouroGridPrincipal = New dsCadLogradouroGridPrincipal()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid As Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid = CType(Me.Table,Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Cliente() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.ClienteColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cliente' in table 'Qry_Dalredex_Cadastro_Cerca_Logradouro_Reto"& _ 
+                            "rnaGrid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.ClienteColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Descrição() As String
+            Get
+                Return CType(Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.DescriçãoColumn),String)
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.DescriçãoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Logradouro() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.LogradouroColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Logradouro' in table 'Qry_Dalredex_Cadastro_Cerca_Logradouro_"& _ 
+                            "RetornaGrid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.LogradouroColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Ao_Entrar() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.Ao_EntrarColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ao Entrar' in table 'Qry_Dalredex_Cadastro_Cerca_Logradouro_Ret"& _ 
+                            "ornaGrid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.Ao_EntrarColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Ao_Sair() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.Ao_SairColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ao Sair' in table 'Qry_Dalredex_Cadastro_Cerca_Logradouro_Retor"& _ 
+                            "naGrid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.Ao_SairColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Gerar_Alerta() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.Gerar_AlertaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Gerar Alerta' in table 'Qry_Dalredex_Cadastro_Cerca_Logradouro_"& _ 
+                            "RetornaGrid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.Gerar_AlertaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Duração() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.DuraçãoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Duração' in table 'Qry_Dalredex_Cadastro_Cerca_Logradouro_Ret"& _ 
+                            "ornaGrid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.DuraçãoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Data_de_Fim() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.Data_de_FimColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Data de Fim' in table 'Qry_Dalredex_Cadastro_Cerca_Logradouro"& _ 
+                            "_RetornaGrid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.Data_de_FimColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property UF() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.UFColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UF' in table 'Qry_Dalredex_Cadastro_Cerca_Logradouro_Retorna"& _ 
+                            "Grid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.UFColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Cidade() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.CidadeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cidade' in table 'Qry_Dalredex_Cadastro_Cerca_Logradouro_Reto"& _ 
+                            "rnaGrid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.CidadeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Bairro() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.BairroColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Bairro' in table 'Qry_Dalredex_Cadastro_Cerca_Logradouro_Retor"& _ 
+                            "naGrid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.BairroColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Endereço() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.EndereçoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Endereço' in table 'Qry_Dalredex_Cadastro_Cerca_Logradouro_Ret"& _ 
+                            "ornaGrid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.EndereçoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Email() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.EmailColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Email' in table 'Qry_Dalredex_Cadastro_Cerca_Logradouro_Retorn"& _ 
+                            "aGrid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.EmailColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property idSistema() As Long
+            Get
+                Return CType(Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.idSistemaColumn),Long)
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.idSistemaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Data_Alteração() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.Data_AlteraçãoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Data Alteração' in table 'Qry_Dalredex_Cadastro_Cerca_Logradou"& _ 
+                            "ro_RetornaGrid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.Data_AlteraçãoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Alterado_Por() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.Alterado_PorColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Alterado Por' in table 'Qry_Dalredex_Cadastro_Cerca_Logradouro_"& _ 
+                            "RetornaGrid' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.Alterado_PorColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsClienteNull() As Boolean
+            Return Me.IsNull(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.ClienteColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetClienteNull()
+            Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.ClienteColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsLogradouroNull() As Boolean
+            Return Me.IsNull(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.LogradouroColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetLogradouroNull()
+            Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.LogradouroColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAo_EntrarNull() As Boolean
+            Return Me.IsNull(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.Ao_EntrarColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAo_EntrarNull()
+            Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.Ao_EntrarColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAo_SairNull() As Boolean
+            Return Me.IsNull(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.Ao_SairColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAo_SairNull()
+            Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.Ao_SairColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsGerar_AlertaNull() As Boolean
+            Return Me.IsNull(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.Gerar_AlertaColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetGerar_AlertaNull()
+            Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.Gerar_AlertaColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsDuraçãoNull() As Boolean
+            Return Me.IsNull(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.DuraçãoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetDuraçãoNull()
+            Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.DuraçãoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsData_de_FimNull() As Boolean
+            Return Me.IsNull(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.Data_de_FimColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetData_de_FimNull()
+            Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.Data_de_FimColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsUFNull() As Boolean
+            Return Me.IsNull(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.UFColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetUFNull()
+            Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.UFColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsCidadeNull() As Boolean
+            Return Me.IsNull(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.CidadeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetCidadeNull()
+            Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.CidadeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsBairroNull() As Boolean
+            Return Me.IsNull(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.BairroColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetBairroNull()
+            Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.BairroColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsEndereçoNull() As Boolean
+            Return Me.IsNull(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.EndereçoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetEndereçoNull()
+            Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.EndereçoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsEmailNull() As Boolean
+            Return Me.IsNull(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.EmailColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetEmailNull()
+            Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.EmailColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsData_AlteraçãoNull() As Boolean
+            Return Me.IsNull(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.Data_AlteraçãoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetData_AlteraçãoNull()
+            Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.Data_AlteraçãoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAlterado_PorNull() As Boolean
+            Return Me.IsNull(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.Alterado_PorColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAlterado_PorNull()
+            Me(Me.tableQry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid.Alterado_PorColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Class Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New(ByVal row As Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Row() As Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGridRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+End Class

@@ -1,0 +1,2 @@
+Partial Class dsCadLogradouroGridPrincipal
+End Class

@@ -1,0 +1,2 @@
+Partial Class dsOperTelemetriaGPSRetornaVeiculos
+End Class

@@ -1,0 +1,2 @@
+Partial Class dsOprRetornaVeiculoUltimaPosicao
+End Class

@@ -1,0 +1,2 @@
+Partial Class dsOprRetornaVeiculosPGR
+End Class

@@ -1,0 +1,498 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmAlertasVeiculosSemMotorista
+    Inherits Dalredex.frmMatrizCadastro
+
+    'Descartar substituições de formulário para limpar a lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Exigido pelo Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'OBSERVAÇÃO: o procedimento a seguir é exigido pelo Windows Form Designer
+    'Pode ser modificado usando o Windows Form Designer.  
+    'Não o modifique usando o editor de códigos.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmAlertasVeiculosSemMotorista))
+        Me.DsCadAlertaVeiculosSemMotorista = New Dalredex.dsCadAlertaVeiculosSemMotorista()
+        Me.QryDalredexCadastroAlertaVeiculoSemMotoristaRetornaGridBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.Qry_Dalredex_Cadastro_Alerta_VeiculoSemMotorista_RetornaGridTableAdapter = New Dalredex.dsCadAlertaVeiculosSemMotoristaTableAdapters.Qry_Dalredex_Cadastro_Alerta_VeiculoSemMotorista_RetornaGridTableAdapter()
+        Me.pnlSemUso = New DevExpress.XtraEditors.PanelControl()
+        Me.pnlSeparador = New System.Windows.Forms.Panel()
+        Me.pnlDadoCadastro = New DevExpress.XtraEditors.PanelControl()
+        Me.cmbGerarAlerta = New DevExpress.XtraEditors.GridLookUpEdit()
+        Me.GridView3 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.cmbDuracao = New DevExpress.XtraEditors.GridLookUpEdit()
+        Me.GridView2 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.lblDuracao = New System.Windows.Forms.Label()
+        Me.dtFim = New DevExpress.XtraEditors.DateEdit()
+        Me.lblGeraAlerta = New System.Windows.Forms.Label()
+        Me.lblDataFim = New System.Windows.Forms.Label()
+        Me.lblEmail = New System.Windows.Forms.Label()
+        Me.txtEmail = New DevExpress.XtraEditors.MemoEdit()
+        Me.lblCliente = New System.Windows.Forms.Label()
+        Me.cmbCliente = New DevExpress.XtraEditors.GridLookUpEdit()
+        Me.GridLookUpEdit1View = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.colCliente = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colGerarAlerta = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colDuração = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colDatadeFim = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn1 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colidSistema = New DevExpress.XtraGrid.Columns.GridColumn()
+        CType(Me.tabCadastro, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.tabCadastro.SuspendLayout()
+        Me.tabGrid.SuspendLayout()
+        CType(Me.pnlContainerDados, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.pnlContainerDados.SuspendLayout()
+        CType(Me.grpDadosCadastro, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.grpDadosCadastro.SuspendLayout()
+        CType(Me.grdCadastro, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.grdRegistro, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnEditar, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnExcluir, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DsCadAlertaVeiculosSemMotorista, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.QryDalredexCadastroAlertaVeiculoSemMotoristaRetornaGridBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.pnlSemUso, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.pnlDadoCadastro, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.pnlDadoCadastro.SuspendLayout()
+        CType(Me.cmbGerarAlerta.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cmbDuracao.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dtFim.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dtFim.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtEmail.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cmbCliente.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridLookUpEdit1View, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'tabCadastro
+        '
+        Me.tabCadastro.Appearance.BackColor = System.Drawing.SystemColors.Control
+        Me.tabCadastro.Appearance.Options.UseBackColor = True
+        Me.tabCadastro.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.tabCadastro.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.tabCadastro.SelectedTabPage = Me.tabGrid
+        '
+        'tabGrid
+        '
+        Me.tabGrid.Appearance.PageClient.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(102, Byte), Integer))
+        Me.tabGrid.Appearance.PageClient.Options.UseBackColor = True
+        '
+        'ttpMatrizCadastro
+        '
+        Me.ttpMatrizCadastro.SetToolTip(Me.pnlLogo, "Clique aqui para acessar o site da calraNix")
+        Me.ttpMatrizCadastro.SetToolTip(Me.pnlLogo2, "Clique aqui para acessar o site da calraNix")
+        '
+        'cmdAtualizar
+        '
+        Me.cmdAtualizar.ImageOptions.Image = CType(resources.GetObject("cmdAtualizar.ImageOptions.Image"), System.Drawing.Image)
+        '
+        'cmdNovoRegistro
+        '
+        Me.cmdNovoRegistro.ImageOptions.Image = CType(resources.GetObject("cmdNovoRegistro.ImageOptions.Image"), System.Drawing.Image)
+        '
+        'pnlContainerDados
+        '
+        Me.pnlContainerDados.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.pnlContainerDados.Controls.Add(Me.pnlSemUso)
+        Me.pnlContainerDados.Controls.Add(Me.pnlSeparador)
+        Me.pnlContainerDados.Controls.Add(Me.pnlDadoCadastro)
+        Me.pnlContainerDados.LookAndFeel.SkinName = "Office 2010 Silver"
+        Me.pnlContainerDados.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.pnlContainerDados.Padding = New System.Windows.Forms.Padding(0)
+        Me.pnlContainerDados.Size = New System.Drawing.Size(964, 563)
+        '
+        'grpDadosCadastro
+        '
+        Me.grpDadosCadastro.Appearance.BackColor = System.Drawing.Color.FromArgb(CType(CType(233, Byte), Integer), CType(CType(237, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.grpDadosCadastro.Appearance.Options.UseBackColor = True
+        Me.grpDadosCadastro.LookAndFeel.SkinName = "Office 2010 Silver"
+        Me.grpDadosCadastro.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.grpDadosCadastro.Size = New System.Drawing.Size(976, 623)
+        Me.grpDadosCadastro.Text = "Cadastro de Alerta de Veículos sem Motorista"
+        '
+        'grdCadastro
+        '
+        Me.grdCadastro.DataSource = Me.QryDalredexCadastroAlertaVeiculoSemMotoristaRetornaGridBindingSource
+        Me.grdCadastro.LookAndFeel.SkinName = "Office 2010 Silver"
+        Me.grdCadastro.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.grdCadastro.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.btnEditar, Me.btnExcluir})
+        '
+        'grdRegistro
+        '
+        Me.grdRegistro.Appearance.Empty.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.grdRegistro.Appearance.Empty.Options.UseBackColor = True
+        Me.grdRegistro.Appearance.EvenRow.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.grdRegistro.Appearance.EvenRow.Options.UseBackColor = True
+        Me.grdRegistro.Appearance.FocusedCell.BackColor = System.Drawing.Color.FromArgb(CType(CType(207, Byte), Integer), CType(CType(222, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.grdRegistro.Appearance.FocusedCell.Options.UseBackColor = True
+        Me.grdRegistro.Appearance.FocusedRow.BackColor = System.Drawing.Color.FromArgb(CType(CType(207, Byte), Integer), CType(CType(222, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.grdRegistro.Appearance.FocusedRow.Options.UseBackColor = True
+        Me.grdRegistro.Appearance.FooterPanel.Options.UseTextOptions = True
+        Me.grdRegistro.Appearance.FooterPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.grdRegistro.Appearance.GroupPanel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
+        Me.grdRegistro.Appearance.GroupPanel.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.grdRegistro.Appearance.GroupPanel.Options.UseFont = True
+        Me.grdRegistro.Appearance.GroupPanel.Options.UseForeColor = True
+        Me.grdRegistro.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
+        Me.grdRegistro.Appearance.HeaderPanel.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.grdRegistro.Appearance.HeaderPanel.Options.UseFont = True
+        Me.grdRegistro.Appearance.HeaderPanel.Options.UseForeColor = True
+        Me.grdRegistro.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.grdRegistro.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.grdRegistro.Appearance.HideSelectionRow.BackColor = System.Drawing.Color.FromArgb(CType(CType(207, Byte), Integer), CType(CType(222, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.grdRegistro.Appearance.HideSelectionRow.Options.UseBackColor = True
+        Me.grdRegistro.Appearance.SelectedRow.BackColor = System.Drawing.Color.FromArgb(CType(CType(207, Byte), Integer), CType(CType(222, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.grdRegistro.Appearance.SelectedRow.Options.UseBackColor = True
+        Me.grdRegistro.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colCliente, Me.colGerarAlerta, Me.colDuração, Me.colDatadeFim, Me.GridColumn1, Me.colidSistema})
+        Me.grdRegistro.OptionsBehavior.AutoExpandAllGroups = True
+        Me.grdRegistro.OptionsBehavior.ReadOnly = True
+        Me.grdRegistro.OptionsCustomization.AllowFilter = False
+        Me.grdRegistro.OptionsCustomization.AllowQuickHideColumns = False
+        Me.grdRegistro.OptionsFilter.AllowAutoFilterConditionChange = DevExpress.Utils.DefaultBoolean.[False]
+        Me.grdRegistro.OptionsMenu.EnableColumnMenu = False
+        Me.grdRegistro.OptionsMenu.EnableFooterMenu = False
+        Me.grdRegistro.OptionsMenu.EnableGroupPanelMenu = False
+        Me.grdRegistro.OptionsPrint.AutoWidth = False
+        Me.grdRegistro.OptionsPrint.PrintFooter = False
+        Me.grdRegistro.OptionsView.EnableAppearanceEvenRow = True
+        Me.grdRegistro.OptionsView.ShowAutoFilterRow = True
+        Me.grdRegistro.OptionsView.ShowFooter = True
+        Me.grdRegistro.OptionsView.ShowGroupedColumns = True
+        Me.grdRegistro.OptionsView.ShowIndicator = False
+        '
+        'btnEditar
+        '
+        Me.btnEditar.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
+        Me.btnEditar.LookAndFeel.UseDefaultLookAndFeel = False
+        '
+        'btnExcluir
+        '
+        Me.btnExcluir.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
+        Me.btnExcluir.LookAndFeel.UseDefaultLookAndFeel = False
+        '
+        'cmdCopiarCadastro
+        '
+        Me.cmdCopiarCadastro.ImageOptions.Image = CType(resources.GetObject("cmdCopiarCadastro.ImageOptions.Image"), System.Drawing.Image)
+        '
+        'DsCadAlertaVeiculosSemMotorista
+        '
+        Me.DsCadAlertaVeiculosSemMotorista.DataSetName = "dsCadAlertaVeiculosSemMotorista"
+        Me.DsCadAlertaVeiculosSemMotorista.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'QryDalredexCadastroAlertaVeiculoSemMotoristaRetornaGridBindingSource
+        '
+        Me.QryDalredexCadastroAlertaVeiculoSemMotoristaRetornaGridBindingSource.DataMember = "Qry_Dalredex_Cadastro_Alerta_VeiculoSemMotorista_RetornaGrid"
+        Me.QryDalredexCadastroAlertaVeiculoSemMotoristaRetornaGridBindingSource.DataSource = Me.DsCadAlertaVeiculosSemMotorista
+        '
+        'Qry_Dalredex_Cadastro_Alerta_VeiculoSemMotorista_RetornaGridTableAdapter
+        '
+        Me.Qry_Dalredex_Cadastro_Alerta_VeiculoSemMotorista_RetornaGridTableAdapter.ClearBeforeFill = True
+        '
+        'pnlSemUso
+        '
+        Me.pnlSemUso.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.HotFlat
+        Me.pnlSemUso.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.pnlSemUso.Location = New System.Drawing.Point(284, 0)
+        Me.pnlSemUso.LookAndFeel.SkinName = "Office 2010 Silver"
+        Me.pnlSemUso.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.pnlSemUso.Name = "pnlSemUso"
+        Me.pnlSemUso.Size = New System.Drawing.Size(680, 563)
+        Me.pnlSemUso.TabIndex = 63
+        '
+        'pnlSeparador
+        '
+        Me.pnlSeparador.Dock = System.Windows.Forms.DockStyle.Left
+        Me.pnlSeparador.Location = New System.Drawing.Point(280, 0)
+        Me.pnlSeparador.Name = "pnlSeparador"
+        Me.pnlSeparador.Size = New System.Drawing.Size(4, 563)
+        Me.pnlSeparador.TabIndex = 62
+        '
+        'pnlDadoCadastro
+        '
+        Me.pnlDadoCadastro.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.HotFlat
+        Me.pnlDadoCadastro.Controls.Add(Me.cmbGerarAlerta)
+        Me.pnlDadoCadastro.Controls.Add(Me.cmbDuracao)
+        Me.pnlDadoCadastro.Controls.Add(Me.lblDuracao)
+        Me.pnlDadoCadastro.Controls.Add(Me.dtFim)
+        Me.pnlDadoCadastro.Controls.Add(Me.lblGeraAlerta)
+        Me.pnlDadoCadastro.Controls.Add(Me.lblDataFim)
+        Me.pnlDadoCadastro.Controls.Add(Me.lblEmail)
+        Me.pnlDadoCadastro.Controls.Add(Me.txtEmail)
+        Me.pnlDadoCadastro.Controls.Add(Me.lblCliente)
+        Me.pnlDadoCadastro.Controls.Add(Me.cmbCliente)
+        Me.pnlDadoCadastro.Dock = System.Windows.Forms.DockStyle.Left
+        Me.pnlDadoCadastro.Location = New System.Drawing.Point(0, 0)
+        Me.pnlDadoCadastro.LookAndFeel.SkinName = "Office 2010 Silver"
+        Me.pnlDadoCadastro.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.pnlDadoCadastro.Name = "pnlDadoCadastro"
+        Me.pnlDadoCadastro.Size = New System.Drawing.Size(280, 563)
+        Me.pnlDadoCadastro.TabIndex = 61
+        '
+        'cmbGerarAlerta
+        '
+        Me.cmbGerarAlerta.EditValue = "A"
+        Me.cmbGerarAlerta.EnterMoveNextControl = True
+        Me.cmbGerarAlerta.Location = New System.Drawing.Point(8, 220)
+        Me.cmbGerarAlerta.Name = "cmbGerarAlerta"
+        Me.cmbGerarAlerta.Properties.Appearance.BackColor = System.Drawing.Color.FromArgb(CType(CType(207, Byte), Integer), CType(CType(222, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.cmbGerarAlerta.Properties.Appearance.Options.UseBackColor = True
+        Me.cmbGerarAlerta.Properties.AppearanceFocused.BorderColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(102, Byte), Integer))
+        Me.cmbGerarAlerta.Properties.AppearanceFocused.Options.UseBorderColor = True
+        Me.cmbGerarAlerta.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.HotFlat
+        Me.cmbGerarAlerta.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.cmbGerarAlerta.Properties.LookAndFeel.SkinName = "Office 2010 Silver"
+        Me.cmbGerarAlerta.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.cmbGerarAlerta.Properties.NullText = "-"
+        Me.cmbGerarAlerta.Properties.PopupView = Me.GridView3
+        Me.cmbGerarAlerta.Size = New System.Drawing.Size(264, 22)
+        Me.cmbGerarAlerta.TabIndex = 9
+        '
+        'GridView3
+        '
+        Me.GridView3.FocusRectStyle = DevExpress.XtraGrid.Views.Grid.DrawFocusRectStyle.RowFocus
+        Me.GridView3.Name = "GridView3"
+        Me.GridView3.OptionsSelection.EnableAppearanceFocusedCell = False
+        Me.GridView3.OptionsView.ShowGroupPanel = False
+        '
+        'cmbDuracao
+        '
+        Me.cmbDuracao.EnterMoveNextControl = True
+        Me.cmbDuracao.Location = New System.Drawing.Point(8, 172)
+        Me.cmbDuracao.Name = "cmbDuracao"
+        Me.cmbDuracao.Properties.Appearance.BackColor = System.Drawing.Color.FromArgb(CType(CType(207, Byte), Integer), CType(CType(222, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.cmbDuracao.Properties.Appearance.Options.UseBackColor = True
+        Me.cmbDuracao.Properties.AppearanceFocused.BorderColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(102, Byte), Integer))
+        Me.cmbDuracao.Properties.AppearanceFocused.Options.UseBorderColor = True
+        Me.cmbDuracao.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.HotFlat
+        Me.cmbDuracao.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.cmbDuracao.Properties.LookAndFeel.SkinName = "Office 2010 Silver"
+        Me.cmbDuracao.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.cmbDuracao.Properties.NullText = "-"
+        Me.cmbDuracao.Properties.PopupView = Me.GridView2
+        Me.cmbDuracao.Size = New System.Drawing.Size(128, 22)
+        Me.cmbDuracao.TabIndex = 5
+        '
+        'GridView2
+        '
+        Me.GridView2.FocusRectStyle = DevExpress.XtraGrid.Views.Grid.DrawFocusRectStyle.RowFocus
+        Me.GridView2.Name = "GridView2"
+        Me.GridView2.OptionsSelection.EnableAppearanceFocusedCell = False
+        Me.GridView2.OptionsView.ShowGroupPanel = False
+        '
+        'lblDuracao
+        '
+        Me.lblDuracao.Location = New System.Drawing.Point(8, 152)
+        Me.lblDuracao.Name = "lblDuracao"
+        Me.lblDuracao.Size = New System.Drawing.Size(100, 14)
+        Me.lblDuracao.TabIndex = 4
+        Me.lblDuracao.Text = "Duração"
+        Me.lblDuracao.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'dtFim
+        '
+        Me.dtFim.EditValue = Nothing
+        Me.dtFim.EnterMoveNextControl = True
+        Me.dtFim.Location = New System.Drawing.Point(144, 172)
+        Me.dtFim.Name = "dtFim"
+        Me.dtFim.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.dtFim.Properties.AppearanceFocused.BorderColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(102, Byte), Integer))
+        Me.dtFim.Properties.AppearanceFocused.Options.UseBorderColor = True
+        Me.dtFim.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.HotFlat
+        Me.dtFim.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.dtFim.Properties.CalendarTimeEditing = DevExpress.Utils.DefaultBoolean.[True]
+        Me.dtFim.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.dtFim.Properties.CalendarView = DevExpress.XtraEditors.Repository.CalendarView.Classic
+        Me.dtFim.Properties.DisplayFormat.FormatString = "dd/MM/yyyy HH:mm:ss"
+        Me.dtFim.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        Me.dtFim.Properties.EditFormat.FormatString = "dd/MM/yyyy HH:mm:ss"
+        Me.dtFim.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        Me.dtFim.Properties.LookAndFeel.SkinName = "Office 2010 Silver"
+        Me.dtFim.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.dtFim.Properties.Mask.EditMask = ""
+        Me.dtFim.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.HideTextEditor
+        Me.dtFim.Properties.VistaDisplayMode = DevExpress.Utils.DefaultBoolean.[True]
+        Me.dtFim.Size = New System.Drawing.Size(128, 22)
+        Me.dtFim.TabIndex = 7
+        '
+        'lblGeraAlerta
+        '
+        Me.lblGeraAlerta.Location = New System.Drawing.Point(8, 200)
+        Me.lblGeraAlerta.Name = "lblGeraAlerta"
+        Me.lblGeraAlerta.Size = New System.Drawing.Size(100, 14)
+        Me.lblGeraAlerta.TabIndex = 8
+        Me.lblGeraAlerta.Text = "Gerar Alerta"
+        Me.lblGeraAlerta.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'lblDataFim
+        '
+        Me.lblDataFim.Location = New System.Drawing.Point(144, 152)
+        Me.lblDataFim.Name = "lblDataFim"
+        Me.lblDataFim.Size = New System.Drawing.Size(100, 14)
+        Me.lblDataFim.TabIndex = 6
+        Me.lblDataFim.Text = "Data de Fim"
+        Me.lblDataFim.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'lblEmail
+        '
+        Me.lblEmail.Location = New System.Drawing.Point(8, 56)
+        Me.lblEmail.Name = "lblEmail"
+        Me.lblEmail.Size = New System.Drawing.Size(148, 14)
+        Me.lblEmail.TabIndex = 2
+        Me.lblEmail.Text = "Enviar E-mail de Alerta Para"
+        Me.lblEmail.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'txtEmail
+        '
+        Me.txtEmail.EnterMoveNextControl = True
+        Me.txtEmail.Location = New System.Drawing.Point(8, 76)
+        Me.txtEmail.Name = "txtEmail"
+        Me.txtEmail.Properties.AppearanceFocused.BorderColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(102, Byte), Integer))
+        Me.txtEmail.Properties.AppearanceFocused.Options.UseBorderColor = True
+        Me.txtEmail.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.HotFlat
+        Me.txtEmail.Properties.LookAndFeel.SkinName = "Office 2010 Silver"
+        Me.txtEmail.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.txtEmail.Properties.MaxLength = 100
+        Me.txtEmail.Size = New System.Drawing.Size(264, 70)
+        Me.txtEmail.TabIndex = 3
+        '
+        'lblCliente
+        '
+        Me.lblCliente.Location = New System.Drawing.Point(8, 8)
+        Me.lblCliente.Name = "lblCliente"
+        Me.lblCliente.Size = New System.Drawing.Size(100, 14)
+        Me.lblCliente.TabIndex = 0
+        Me.lblCliente.Text = "Cliente"
+        Me.lblCliente.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'cmbCliente
+        '
+        Me.cmbCliente.EnterMoveNextControl = True
+        Me.cmbCliente.Location = New System.Drawing.Point(8, 28)
+        Me.cmbCliente.Name = "cmbCliente"
+        Me.cmbCliente.Properties.AppearanceFocused.BorderColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(102, Byte), Integer))
+        Me.cmbCliente.Properties.AppearanceFocused.Options.UseBorderColor = True
+        Me.cmbCliente.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.HotFlat
+        Me.cmbCliente.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.cmbCliente.Properties.LookAndFeel.SkinName = "Office 2010 Silver"
+        Me.cmbCliente.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.cmbCliente.Properties.NullText = "-"
+        Me.cmbCliente.Properties.PopupView = Me.GridLookUpEdit1View
+        Me.cmbCliente.Size = New System.Drawing.Size(264, 22)
+        Me.cmbCliente.TabIndex = 1
+        '
+        'GridLookUpEdit1View
+        '
+        Me.GridLookUpEdit1View.FocusRectStyle = DevExpress.XtraGrid.Views.Grid.DrawFocusRectStyle.RowFocus
+        Me.GridLookUpEdit1View.Name = "GridLookUpEdit1View"
+        Me.GridLookUpEdit1View.OptionsSelection.EnableAppearanceFocusedCell = False
+        Me.GridLookUpEdit1View.OptionsView.ShowGroupPanel = False
+        '
+        'colCliente
+        '
+        Me.colCliente.FieldName = "Cliente"
+        Me.colCliente.Name = "colCliente"
+        Me.colCliente.Visible = True
+        Me.colCliente.VisibleIndex = 2
+        '
+        'colGerarAlerta
+        '
+        Me.colGerarAlerta.FieldName = "Gerar Alerta"
+        Me.colGerarAlerta.Name = "colGerarAlerta"
+        Me.colGerarAlerta.Visible = True
+        Me.colGerarAlerta.VisibleIndex = 3
+        '
+        'colDuração
+        '
+        Me.colDuração.FieldName = "Duração"
+        Me.colDuração.Name = "colDuração"
+        Me.colDuração.Visible = True
+        Me.colDuração.VisibleIndex = 4
+        '
+        'colDatadeFim
+        '
+        Me.colDatadeFim.FieldName = "Data de Fim"
+        Me.colDatadeFim.Name = "colDatadeFim"
+        Me.colDatadeFim.Visible = True
+        Me.colDatadeFim.VisibleIndex = 5
+        '
+        'GridColumn1
+        '
+        Me.GridColumn1.FieldName = "E-mail"
+        Me.GridColumn1.Name = "GridColumn1"
+        Me.GridColumn1.Visible = True
+        Me.GridColumn1.VisibleIndex = 6
+        '
+        'colidSistema
+        '
+        Me.colidSistema.FieldName = "idSistema"
+        Me.colidSistema.Name = "colidSistema"
+        '
+        'frmAlertasVeiculosSemMotorista
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.ClientSize = New System.Drawing.Size(984, 685)
+        Me.Name = "frmAlertasVeiculosSemMotorista"
+        Me.Text = "Cadastro de Alerta de Veículos sem Motorista"
+        CType(Me.tabCadastro, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.tabCadastro.ResumeLayout(False)
+        Me.tabGrid.ResumeLayout(False)
+        CType(Me.pnlContainerDados, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.pnlContainerDados.ResumeLayout(False)
+        CType(Me.grpDadosCadastro, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.grpDadosCadastro.ResumeLayout(False)
+        CType(Me.grdCadastro, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grdRegistro, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnEditar, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnExcluir, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DsCadAlertaVeiculosSemMotorista, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.QryDalredexCadastroAlertaVeiculoSemMotoristaRetornaGridBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.pnlSemUso, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.pnlDadoCadastro, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.pnlDadoCadastro.ResumeLayout(False)
+        CType(Me.cmbGerarAlerta.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cmbDuracao.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtFim.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtFim.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtEmail.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cmbCliente.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridLookUpEdit1View, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents QryDalredexCadastroAlertaVeiculoSemMotoristaRetornaGridBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DsCadAlertaVeiculosSemMotorista As Dalredex.dsCadAlertaVeiculosSemMotorista
+    Friend WithEvents Qry_Dalredex_Cadastro_Alerta_VeiculoSemMotorista_RetornaGridTableAdapter As Dalredex.dsCadAlertaVeiculosSemMotoristaTableAdapters.Qry_Dalredex_Cadastro_Alerta_VeiculoSemMotorista_RetornaGridTableAdapter
+    Friend WithEvents pnlSemUso As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents pnlSeparador As System.Windows.Forms.Panel
+    Friend WithEvents pnlDadoCadastro As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents lblEmail As System.Windows.Forms.Label
+    Friend WithEvents txtEmail As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents lblCliente As System.Windows.Forms.Label
+    Friend WithEvents cmbCliente As DevExpress.XtraEditors.GridLookUpEdit
+    Friend WithEvents GridLookUpEdit1View As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colCliente As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colGerarAlerta As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDuração As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDatadeFim As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colidSistema As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cmbGerarAlerta As DevExpress.XtraEditors.GridLookUpEdit
+    Friend WithEvents GridView3 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents cmbDuracao As DevExpress.XtraEditors.GridLookUpEdit
+    Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents lblDuracao As System.Windows.Forms.Label
+    Friend WithEvents dtFim As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblGeraAlerta As System.Windows.Forms.Label
+    Friend WithEvents lblDataFim As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' Adds no members; its behaviour is inherited from frmMatrizConsulta.
+''' </summary>
+Public Class frmAuditoriaAlerta
+
+End Class

@@ -1,0 +1,7 @@
+''' <summary>
+''' All grid, filter and refresh behaviour comes from frmMatrizConsulta.
+''' </summary>
+Public Class frmComandoPendente
+    Inherits frmMatrizConsulta
+
+End Class

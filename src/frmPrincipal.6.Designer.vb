@@ -1,0 +1,66 @@
+Partial Class frmPrincipal
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pnlMapa As Panel
+    Public WithEvents wbMapaPrincipal As WebBrowser
+    Friend WithEvents tabPainel As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents picMensagem As PictureBox
+    Friend WithEvents picAlerta As PictureBox
+    Friend WithEvents bgwGrid As System.ComponentModel.BackgroundWorker
+    Friend WithEvents bgwAlerta_Mensagem As System.ComponentModel.BackgroundWorker
+    Friend WithEvents bgwSomSistema As System.ComponentModel.BackgroundWorker
+    Friend WithEvents bgwVerificaUsuarioLogado As System.ComponentModel.BackgroundWorker
+    Friend WithEvents TelemetriaGPSToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents pnlMostraInfo As DevExpress.XtraEditors.PanelControl
+
+    Friend WithEvents chkMostraInfo As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents tabDashboard As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents tabPrivivio As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents QryDalredexDashBoardPrivivioRetornaStatusVeiculosBindingSource As BindingSource
+    Friend WithEvents DsHomeDashboardPrivivio As Dalredex.dsHomeDashboardPrivivio
+    Friend WithEvents Qry_Dalredex_DashBoard_Privivio_RetornaStatusVeiculosTableAdapter As Dalredex.dsHomeDashboardPrivivioTableAdapters.Qry_Dalredex_DashBoard_Privivio_RetornaStatusVeiculosTableAdapter
+    Friend WithEvents bgwDashboardPrivivio As System.ComponentModel.BackgroundWorker
+    Friend WithEvents colTipo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents pnlGridsStatusDashBoardPrivivio As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents pnlDashboardTotalStatusPrivivio As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents pnlDetalheDashboardPrivivio As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents pnlDashboardPrivivioFiltroVeiculo As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents lblMostrarVeiculos As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkDashBoardPrivivioTodosVeiculos As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkDashboardPrivivioVeiculosAtivos As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents pnlDashboardTotaisPrivivio As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents pnlSeparador As Panel
+    Friend WithEvents pnlDashboardTotalVeiculosPrivivio As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents lblParado As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblInativo As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblEmMovimento As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents pnlDashboardLegendaPrivivio As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents lblFaixa2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblFaixa1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents pnlFaixa2 As Panel
+    Friend WithEvents pnlFaixa1 As Panel
+    Friend WithEvents pnlTabControlDashboardPrivivio As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents pnlFundoTabControlDashboardPrivivio As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents tabDashBoardPrivivio As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents tabDashboardPrivivioViewMapa As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tabDashboardPrivivioViewGrid As DevExpress.XtraTab.XtraTabPage
+    Public WithEvents cmbDashboardPrivivioFiltroStatus As DevExpress.XtraEditors.GridLookUpEdit
+    Friend WithEvents PanelBordaGridPrivivio As DevExpress.XtraEditors.PanelControl
+    Public WithEvents grdPrivivio As DevExpress.XtraGrid.GridControl
+    Public WithEvents grdViewPrivivio As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colBateria As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colFrota1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPlaca1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colStatus1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTempo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDestino As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colLocalização As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colFlagCor As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colLatitude As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colLongitude As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTempoOriginal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTempoFaixa1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTempoFaixa2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTempoSemComunicacao As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colidVeiculo As DevExpress.XtraGrid.Columns.GridColumn
+End Class

@@ -1,0 +1,120 @@
+Imports System.ComponentModel
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class frmUltimaPosicao
+    Inherits Dalredex.frmMatrizConsulta
+
+    'Form overrides dispose to clean up the component list.
+    <DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Dim resources As ComponentResourceManager = New ComponentResourceManager(GetType(frmUltimaPosicao))
+        CType(Me.grdConsulta, ISupportInitialize).BeginInit()
+        CType(Me.grdRegistro, ISupportInitialize).BeginInit()
+        CType(Me.pnlFiltro, ISupportInitialize).BeginInit()
+        Me.pnlFiltro.SuspendLayout()
+        CType(Me.cmbPersonalizado1.Properties, ISupportInitialize).BeginInit()
+        CType(Me.cmbPersonalizado2.Properties, ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'grdConsulta
+        '
+        Me.grdConsulta.LookAndFeel.SkinName = "Office 2010 Silver"
+        Me.grdConsulta.LookAndFeel.UseDefaultLookAndFeel = False
+        '
+        'grdRegistro
+        '
+        Me.grdRegistro.Appearance.Empty.BackColor = Color.WhiteSmoke
+        Me.grdRegistro.Appearance.Empty.Options.UseBackColor = True
+        Me.grdRegistro.Appearance.EvenRow.BackColor = Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.grdRegistro.Appearance.EvenRow.Options.UseBackColor = True
+        Me.grdRegistro.Appearance.FocusedCell.BackColor = Color.FromArgb(CType(CType(207, Byte), Integer), CType(CType(222, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.grdRegistro.Appearance.FocusedCell.Options.UseBackColor = True
+        Me.grdRegistro.Appearance.FocusedRow.BackColor = Color.FromArgb(CType(CType(207, Byte), Integer), CType(CType(222, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.grdRegistro.Appearance.FocusedRow.Options.UseBackColor = True
+        Me.grdRegistro.Appearance.FooterPanel.Options.UseTextOptions = True
+        Me.grdRegistro.Appearance.FooterPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
+        Me.grdRegistro.Appearance.GroupPanel.Font = New Font("Tahoma", 8.0!, FontStyle.Bold)
+        Me.grdRegistro.Appearance.GroupPanel.ForeColor = Color.MidnightBlue
+        Me.grdRegistro.Appearance.GroupPanel.Options.UseFont = True
+        Me.grdRegistro.Appearance.GroupPanel.Options.UseForeColor = True
+        Me.grdRegistro.Appearance.HeaderPanel.Font = New Font("Tahoma", 8.0!, FontStyle.Bold)
+        Me.grdRegistro.Appearance.HeaderPanel.ForeColor = Color.MidnightBlue
+        Me.grdRegistro.Appearance.HeaderPanel.Options.UseFont = True
+        Me.grdRegistro.Appearance.HeaderPanel.Options.UseForeColor = True
+        Me.grdRegistro.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.grdRegistro.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.grdRegistro.Appearance.HideSelectionRow.BackColor = Color.FromArgb(CType(CType(207, Byte), Integer), CType(CType(222, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.grdRegistro.Appearance.HideSelectionRow.Options.UseBackColor = True
+        Me.grdRegistro.Appearance.SelectedRow.BackColor = Color.FromArgb(CType(CType(207, Byte), Integer), CType(CType(222, Byte), Integer), CType(CType(241, Byte), Integer))
+        Me.grdRegistro.Appearance.SelectedRow.Options.UseBackColor = True
+        Me.grdRegistro.OptionsBehavior.AutoExpandAllGroups = True
+        Me.grdRegistro.OptionsBehavior.Editable = False
+        Me.grdRegistro.OptionsBehavior.ReadOnly = True
+        Me.grdRegistro.OptionsCustomization.AllowFilter = False
+        Me.grdRegistro.OptionsCustomization.AllowQuickHideColumns = False
+        Me.grdRegistro.OptionsFilter.AllowAutoFilterConditionChange = DevExpress.Utils.DefaultBoolean.[False]
+        Me.grdRegistro.OptionsMenu.EnableColumnMenu = False
+        Me.grdRegistro.OptionsMenu.EnableFooterMenu = False
+        Me.grdRegistro.OptionsMenu.EnableGroupPanelMenu = False
+        Me.grdRegistro.OptionsPrint.AutoWidth = False
+        Me.grdRegistro.OptionsPrint.PrintFooter = False
+        Me.grdRegistro.OptionsView.EnableAppearanceEvenRow = True
+        Me.grdRegistro.OptionsView.ShowAutoFilterRow = True
+        Me.grdRegistro.OptionsView.ShowFooter = True
+        Me.grdRegistro.OptionsView.ShowGroupedColumns = True
+        Me.grdRegistro.OptionsView.ShowIndicator = False
+        '
+        'cmdAtualizar
+        '
+        Me.cmdAtualizar.ImageOptions.Image = CType(resources.GetObject("cmdAtualizar.ImageOptions.Image"), Image)
+        '
+        'pnlFiltro
+        '
+        Me.pnlFiltro.LookAndFeel.SkinName = "Office 2010 Silver"
+        Me.pnlFiltro.LookAndFeel.UseDefaultLookAndFeel = False
+        '
+        'cmbPersonalizado1
+        '
+        Me.cmbPersonalizado1.Properties.AppearanceFocused.BorderColor = Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(102, Byte), Integer))
+        Me.cmbPersonalizado1.Properties.AppearanceFocused.Options.UseBorderColor = True
+        Me.cmbPersonalizado1.Properties.LookAndFeel.SkinName = "Office 2010 Silver"
+        Me.cmbPersonalizado1.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        '
+        'cmbPersonalizado2
+        '
+        Me.cmbPersonalizado2.Properties.AppearanceFocused.BorderColor = Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(102, Byte), Integer))
+        Me.cmbPersonalizado2.Properties.AppearanceFocused.Options.UseBorderColor = True
+        Me.cmbPersonalizado2.Properties.LookAndFeel.SkinName = "Office 2010 Silver"
+        Me.cmbPersonalizado2.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        '
+        'frmUltimaPosicao
+        '
+        Me.AutoScaleDimensions = New SizeF(6.0!, 13.0!)
+        Me.ClientSize = New Size(984, 685)
+        Me.Name = "frmUltimaPosicao"
+        Me.Text = "Consulta de Ultima Posição dos Veículos"
+        CType(Me.grdConsulta, ISupportInitialize).EndInit()
+        CType(Me.grdRegistro, ISupportInitialize).EndInit()
+        CType(Me.pnlFiltro, ISupportInitialize).EndInit()
+        Me.pnlFiltro.ResumeLayout(False)
+        CType(Me.cmbPersonalizado1.Properties, ISupportInitialize).EndInit()
+        CType(Me.cmbPersonalizado2.Properties, ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class
