@@ -457,8 +457,31 @@ Namespace My
                 Return CType(Me("_3SConnectionStringOriginal"),String)
             End Get
         End Property
+       
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://www.telemetria.example/command_manager/command_manager.asmx")>  _
+        Public ReadOnly Property UrlCommandManager() As String
+            Get
+                Return CType(Me("UrlCommandManager"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
 Namespace My
+    
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+    Friend Module MySettingsProperty
+        
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+        Friend ReadOnly Property Settings() As Global.Dalredex.My.MySettings
+            Get
+                Return Global.Dalredex.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
+

@@ -196,7 +196,7 @@ Namespace command_manager
         ''' </summary>
         Public Sub New()
             MyBase.New
-            Me.Url = "https://www.telemetria.example/command_manager/command_manager.asmx"
+            Me.Url = My.Settings.UrlCommandManager
             ' For an address on the local machine, the logged-on Windows user's credentials are
             ' switched on automatically. They are marked as not chosen by the caller, so a later
             ' move to a remote address can switch them off again.

@@ -1,0 +1,124 @@
+Imports System.Data.SqlClient
+Imports System.Reflection
+
+''' <summary>
+''' Opens the program's screens the way the program does, behind the licence check: the login answer of the
+''' Command_Manager stand-in fills the fields of module Main that frmLogin.EfetuaLogin fills (the stand-in always
+''' refuses the licence seat, so the test starts after that refusal), then Sub Main's steps run and frmPrincipal opens.
+''' Message boxes the code shows are closed and their texts recorded.
+''' </summary>
+Public Module Programa
+
+    Public ReadOnly Mensagens As New List(Of String)
+    Public Respostas As New Queue(Of DialogResult)
+    Private WithEvents tmrCaixas As New Timer With {.Interval = 50}
+    Private principal As frmPrincipal
+
+    ''' <summary>Sets what a successful login of this user sets (frmLogin.EfetuaLogin).</summary>
+    Public Sub EntraComo(strUsuario As String, strSenha As String)
+        Dim objCommandManager As New command_manager.Command_Manager
+        Dim xmlLogin As New System.Xml.XmlDocument
+        xmlLogin.LoadXml(objCommandManager.ValidaLoginSWDalredex(strUsuario, strSenha))
+        Dim no = Function(campo As String) xmlLogin.SelectSingleNode("Usuario/tbUsuario/" & campo)
+        idOrganizacao = no("idOrganizacao").InnerText
+        idCliente = If(no("idCliente") Is Nothing, "", no("idCliente").InnerText)
+        idGrupoUsuario = If(no("idGrupo") Is Nothing, "", no("idGrupo").InnerText)
+        idUsuario = no("idUsuario").InnerText
+        Usuario = strUsuario : SenhaUsuario = strSenha
+        NomeUsuario = no("Nome").InnerText
+        FlagAdm = no("FlagAdministrador").InnerText
+        FlagUsuarioInterno = CBool(no("FlagUsuarioInterno").InnerText)
+        strConexao = no("DadosConexao").InnerText
+        My.Settings.SetUserOverride("_3SConnectionString", strConexao)
+        CapturaMensagens()
+    End Sub
+
+    ''' <summary>From now on, message boxes are answered (Respostas, else OK) and their "caption|text" recorded.</summary>
+    Public Sub CapturaMensagens()
+        tmrCaixas.Start()
+    End Sub
+
+    ''' <summary>Sub Main's steps after the login, then frmPrincipal shown (not modal).</summary>
+    Public Function AbrePrincipal(Optional strUsuario As String = "admin", Optional strSenha As String = "admin") As frmPrincipal
+        If principal IsNot Nothing AndAlso Not principal.IsDisposed Then Return principal
+        EntraComo(strUsuario, strSenha)
+        ControleAcesso("Efetuou Login", strIPExterno, idUsuario)
+        SetarProxy()
+        VerificaAtualizacaoVersaoSistema()
+        VerificaUsuarioLogado(idUsuario, Now, 1, True)
+        strCaminhoMapas = RetornaCaminhoMapas()
+        principal = New frmPrincipal
+        principal.Show()
+        Espera(500)
+        Return principal
+    End Function
+
+    ''' <summary>Clicks the main menu item named strItem; while the screen it opens is shown, runs verificar on it.</summary>
+    Public Sub AbreMenu(Of T As Form)(strItem As String, verificar As Action(Of T))
+        Dim item = CType(AbrePrincipal().mnuPrincipal.Items.Find(strItem, True)(0), ToolStripMenuItem)
+        AoAbrir(Of T)(Sub() item.PerformClick(), verificar)
+    End Sub
+
+    ''' <summary>Runs acionar; the first form of type T that opens (modal or not) is handed to verificar, then closed.</summary>
+    Public Sub AoAbrir(Of T As Form)(acionar As Action, verificar As Action(Of T))
+        Dim erro As Exception = Nothing, feito As Boolean = False
+        Dim tmr As New Timer With {.Interval = 100}
+        AddHandler tmr.Tick, Sub()
+                                 Dim frm = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                                 If frm Is Nothing OrElse feito Then Return
+                                 feito = True : tmr.Stop()
+                                 Espera(300)
+                                 Try
+                                     verificar(frm)
+                                 Catch ex As Exception
+                                     erro = ex
+                                 End Try
+                                 frm.Close()
+                             End Sub
+        tmr.Start()
+        acionar()
+        Dim limite = Now.AddSeconds(30)
+        Do While Not feito AndAlso Now < limite
+            Espera(50)
+        Loop
+        tmr.Stop() : tmr.Dispose()
+        If erro IsNot Nothing Then Throw New Exception(erro.Message, erro)
+        If Not feito Then Throw New TimeoutException("A tela " & GetType(T).Name & " não abriu.")
+    End Sub
+
+    ''' <summary>Lets the message loop run for ms milliseconds.</summary>
+    Public Sub Espera(ms As Integer)
+        Dim limite = Now.AddMilliseconds(ms)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop While Now < limite
+    End Sub
+
+    ''' <summary>Runs SQL on the stand-in database as the trackers' server or a test would.</summary>
+    Public Function Consulta(strSQL As String, ParamArray valores() As Object) As DataTable
+        Using conn As New SqlConnection(strConexao), cmd As New SqlCommand(strSQL, conn)
+            For i = 0 To valores.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, valores(i))
+            Next
+            Dim dt As New DataTable
+            Using da As New SqlDataAdapter(cmd)
+                da.Fill(dt)
+            End Using
+            Return dt
+        End Using
+    End Function
+
+    ' Mono shows MessageBox as a form of its own: record its text and answer it.
+    Private Sub tmrCaixas_Tick(sender As Object, e As EventArgs) Handles tmrCaixas.Tick
+        For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList
+            If frm.GetType.Name = "MessageBoxForm" AndAlso frm.Visible Then
+                Dim campo = frm.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                Mensagens.Add(frm.Text & "|" & If(campo Is Nothing, "", CStr(campo.GetValue(frm))))
+                frm.DialogResult = If(Respostas.Count > 0, Respostas.Dequeue, DialogResult.OK)
+                frm.Close()
+            End If
+        Next
+    End Sub
+
+End Module
