@@ -221,6 +221,8 @@ Namespace DevExpress.XtraBars.Alerter
 
             mClose.Text = "x"
             mClose.Size = New Size(20, 20)
+            mClose.Padding = Padding.Empty
+            mClose.Font = New Font(Font.FontFamily, 6.5F)
             mClose.Location = New Point(Width - 22, 2)
             AddHandler mClose.Click, Sub(s, e) Close()
             Controls.Add(mClose)

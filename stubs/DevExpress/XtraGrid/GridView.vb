@@ -1292,6 +1292,15 @@ Namespace DevExpress.XtraGrid.Views.Grid
             InvalidateFooter()
         End Sub
 
+        ''' <summary>The shown column with the lowest display index.</summary>
+        Private Shared Function FirstShownColumn(g As DataGridView) As DataGridViewColumn
+            Dim first As DataGridViewColumn = Nothing
+            For Each dc As DataGridViewColumn In g.Columns
+                If dc.Visible AndAlso (first Is Nothing OrElse dc.DisplayIndex < first.DisplayIndex) Then first = dc
+            Next
+            Return first
+        End Function
+
         Private Function FirstFocusableColumn(g As DataGridView) As Integer
             For Each dc As DataGridViewColumn In g.Columns
                 If dc.Name <> SelectorName AndAlso dc.Visible Then Return dc.Index
@@ -1414,20 +1423,32 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If mBuilding OrElse e.RowIndex < 0 Then Return
             Dim g As DataGridView = CType(sender, DataGridView)
             Dim h As Integer = HandleAtGridRow(e.RowIndex)
+            If h = GridControl.AutoFilterRowHandle AndAlso e.ColumnIndex >= 0 AndAlso g.Columns(e.ColumnIndex).Name = SelectorName Then
+                e.PaintBackground(e.ClipBounds, False)
+                e.Paint(e.ClipBounds, DataGridViewPaintParts.Border)
+                e.Handled = True
+                Return
+            End If
             If h = GridControl.AutoFilterRowHandle OrElse h = GridControl.InvalidRowHandle Then Return
             If h < 0 Then
-                ' group row: the first shown cell paints the whole row
+                ' group row: every cell paints its slice of the row-wide band (box and text drawn from the row's left)
                 If e.ColumnIndex < 0 Then Return
                 e.Handled = True
-                Dim first As DataGridViewColumn = g.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
-                If first Is Nothing OrElse e.ColumnIndex <> first.Index Then Return
                 Dim grp As GroupNode = GetGroup(h)
                 If grp Is Nothing Then Return
-                Dim rowRect As New Rectangle(e.CellBounds.X, e.CellBounds.Y, g.ClientSize.Width - e.CellBounds.X, e.CellBounds.Height)
+                Dim first As DataGridViewColumn = FirstShownColumn(g)
+                Dim rowLeft As Integer = If(g.RowHeadersVisible, g.RowHeadersWidth, 0)
+                If first IsNot Nothing Then
+                    Dim fr As Rectangle = g.GetColumnDisplayRectangle(first.Index, False)
+                    If fr.Width > 0 Then rowLeft = fr.X
+                End If
+                Dim rowRect As New Rectangle(rowLeft, e.CellBounds.Y, Math.Max(g.ClientSize.Width - rowLeft, 1), e.CellBounds.Height)
+                Dim saved As Region = e.Graphics.Clip
+                e.Graphics.SetClip(e.CellBounds)
                 Using b As New SolidBrush(Color.Gainsboro)
-                    e.Graphics.FillRectangle(b, rowRect)
+                    e.Graphics.FillRectangle(b, e.CellBounds)
                 End Using
-                e.Graphics.DrawLine(Pens.Silver, rowRect.Left, rowRect.Bottom - 1, rowRect.Right, rowRect.Bottom - 1)
+                e.Graphics.DrawLine(Pens.Silver, e.CellBounds.Left, rowRect.Bottom - 1, e.CellBounds.Right, rowRect.Bottom - 1)
                 Dim indent As Integer = rowRect.X + 4 + grp.Level * 14
                 Dim box As New Rectangle(indent, rowRect.Y + (rowRect.Height - 9) \ 2, 9, 9)
                 e.Graphics.FillRectangle(Brushes.White, box)
@@ -1438,6 +1459,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Using f As New Font(g.Font, FontStyle.Bold)
                     TextRenderer.DrawText(e.Graphics, GroupText(grp), f, textRect, Color.Black, TextFormatFlags.VerticalCenter Or TextFormatFlags.Left Or TextFormatFlags.EndEllipsis)
                 End Using
+                e.Graphics.Clip = saved
                 Return
             End If
             If e.ColumnIndex < 0 Then Return
@@ -1628,7 +1650,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If col IsNot Nothing Then mFocusedColumn = col
             If e.Button = MouseButtons.Left Then
                 If h < 0 Then
-                    If e.ColumnIndex >= 0 AndAlso e.X < 24 + GetGroup(h).Level * 14 AndAlso g.Columns(e.ColumnIndex) Is g.Columns.GetFirstColumn(DataGridViewElementStates.Visible) Then
+                    If e.ColumnIndex >= 0 AndAlso e.X < 24 + GetGroup(h).Level * 14 AndAlso g.Columns(e.ColumnIndex) Is FirstShownColumn(g) Then
                         SetRowExpanded(h, Not GetRowExpanded(h))
                     ElseIf e.ColumnIndex >= 0 AndAlso g.Columns(e.ColumnIndex).Name = SelectorName Then
                         SetSelected(h, Not IsRowSelected(h))
