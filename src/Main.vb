@@ -1105,7 +1105,7 @@ Module Main
         RetornaIPExterno = ""
 
         Try
-            Dim RS As New Command_Manager
+            Dim RS As New command_manager.Command_Manager
             RS.Proxy = RetornaProxy()
             Try
                 RetornaIPExterno = RS.RetornaIPExterno

@@ -53,4 +53,13 @@ Public Class QuantidadeAlerta
             _blnRemover = value
         End Set
     End Property
+
+    ''' <summary>
+    ''' Key the lists are searched by; it is the same text as Descricao.
+    ''' </summary>
+    Public ReadOnly Property ID As String
+        Get
+            Return _strDescricao
+        End Get
+    End Property
 End Class

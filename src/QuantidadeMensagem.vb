@@ -53,4 +53,13 @@ Public Class QuantidadeMensagem
             _blnRemover = value
         End Set
     End Property
+
+    ''' <summary>
+    ''' Key the lists are searched by; it is the same text as Mensagem.
+    ''' </summary>
+    Public ReadOnly Property ID As String
+        Get
+            Return _strMensagem
+        End Get
+    End Property
 End Class

@@ -686,3 +686,63 @@ Public Class dsCadAceiteEspelhamentoAutomatico_Cliente
         End Property
     End Class
 End Class
+
+Namespace dsCadAceiteEspelhamentoAutomatico_ClienteTableAdapters
+    
+    '''<summary>
+    '''Runs the stored procedure Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridClientes and fills its DataTable.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridClientesTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _clearBeforeFill As Boolean
+        
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        Public Overridable Overloads Function Fill(ByVal dataTable As Global.Dalredex.dsCadAceiteEspelhamentoAutomatico_Cliente.Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridClientesDataTable, ByVal idAceiteEspelhamentoAutomatico As Integer) As Integer
+            Dim command As Global.System.Data.SqlClient.SqlCommand = New Global.System.Data.SqlClient.SqlCommand("Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridClientes")
+            command.CommandType = Global.System.Data.CommandType.StoredProcedure
+            command.Parameters.AddWithValue("@idAceiteEspelhamentoAutomatico", idAceiteEspelhamentoAutomatico)
+            Return Me.ExecutaFill(command, dataTable)
+        End Function
+        
+        '''<summary>
+        '''Runs the command on the connection the program holds after login (Main.strConexao when the
+        '''setting has not been set).
+        '''</summary>
+        Private Function ExecutaFill(ByVal command As Global.System.Data.SqlClient.SqlCommand, ByVal dataTable As Global.System.Data.DataTable) As Integer
+            Dim strConexao As String = Global.Dalredex.My.MySettings.Default._3SConnectionString
+            If String.IsNullOrEmpty(strConexao) Then
+                strConexao = Global.Dalredex.Main.strConexao
+            End If
+            For Each parameter As Global.System.Data.SqlClient.SqlParameter In command.Parameters
+                If parameter.Value Is Nothing Then
+                    parameter.Value = Global.System.DBNull.Value
+                End If
+            Next
+            Using connection As New Global.System.Data.SqlClient.SqlConnection(strConexao)
+                command.Connection = connection
+                Using adapter As New Global.System.Data.SqlClient.SqlDataAdapter(command)
+                    If (Me.ClearBeforeFill = true) Then
+                        dataTable.Clear
+                    End If
+                    Return adapter.Fill(dataTable)
+                End Using
+            End Using
+        End Function
+    End Class
+End Namespace

@@ -963,3 +963,65 @@ Partial Public Class dsCadEspelhamentoAutomatico
         End Property
     End Class
 End Class
+
+Namespace dsCadEspelhamentoAutomaticoTableAdapters
+    
+    '''<summary>
+    '''Runs the stored procedure Qry_Dalredex_Cadastro_EspelhamentoAutomatico_RetornaGrid and fills its DataTable.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class Qry_Dalredex_Cadastro_EspelhamentoAutomatico_RetornaGridTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _clearBeforeFill As Boolean
+        
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        Public Overridable Overloads Function Fill(ByVal dataTable As Global.Dalredex.dsCadEspelhamentoAutomatico.Qry_Dalredex_Cadastro_EspelhamentoAutomatico_RetornaGridDataTable, ByVal idOrganizacao As Long, ByVal idUsuario As Long, ByVal idRegistro As Integer) As Integer
+            Dim command As Global.System.Data.SqlClient.SqlCommand = New Global.System.Data.SqlClient.SqlCommand("Qry_Dalredex_Cadastro_EspelhamentoAutomatico_RetornaGrid")
+            command.CommandType = Global.System.Data.CommandType.StoredProcedure
+            command.Parameters.AddWithValue("@idOrganizacao", idOrganizacao)
+            command.Parameters.AddWithValue("@idUsuario", idUsuario)
+            command.Parameters.AddWithValue("@idRegistro", idRegistro)
+            Return Me.ExecutaFill(command, dataTable)
+        End Function
+        
+        '''<summary>
+        '''Runs the command on the connection the program holds after login (Main.strConexao when the
+        '''setting has not been set).
+        '''</summary>
+        Private Function ExecutaFill(ByVal command As Global.System.Data.SqlClient.SqlCommand, ByVal dataTable As Global.System.Data.DataTable) As Integer
+            Dim strConexao As String = Global.Dalredex.My.MySettings.Default._3SConnectionString
+            If String.IsNullOrEmpty(strConexao) Then
+                strConexao = Global.Dalredex.Main.strConexao
+            End If
+            For Each parameter As Global.System.Data.SqlClient.SqlParameter In command.Parameters
+                If parameter.Value Is Nothing Then
+                    parameter.Value = Global.System.DBNull.Value
+                End If
+            Next
+            Using connection As New Global.System.Data.SqlClient.SqlConnection(strConexao)
+                command.Connection = connection
+                Using adapter As New Global.System.Data.SqlClient.SqlDataAdapter(command)
+                    If (Me.ClearBeforeFill = true) Then
+                        dataTable.Clear
+                    End If
+                    Return adapter.Fill(dataTable)
+                End Using
+            End Using
+        End Function
+    End Class
+End Namespace

@@ -1831,3 +1831,31 @@ Partial Public Class dsHomeDashboardPrivivio
         End Property
     End Class
 End Class
+
+Namespace dsHomeDashboardPrivivioTableAdapters
+    
+    '''<summary>
+    '''Runs the stored procedure Qry_Dalredex_DashBoard_Privivio_RetornaStatusVeiculos and fills its DataTable.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class Qry_Dalredex_DashBoard_Privivio_RetornaStatusVeiculosTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _clearBeforeFill As Boolean
+        
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+    End Class
+End Namespace

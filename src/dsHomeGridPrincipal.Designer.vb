@@ -1586,3 +1586,77 @@ Public Class dsHomeGridPrincipal
         End Property
     End Class
 End Class
+
+Namespace dsHomeGridPrincipalTableAdapters
+    
+    '''<summary>
+    '''Runs the stored procedure Qry_Dalredex_Home_GridPrincipal and fills its DataTable.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class Qry_Dalredex_Home_GridPrincipalTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _clearBeforeFill As Boolean
+        
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        Public Overridable Overloads Function Fill(ByVal dataTable As Global.Dalredex.dsHomeGridPrincipal.Qry_Dalredex_Home_GridPrincipalDataTable, ByVal idUsuario As Long, ByVal FlagUsuarioInterno As Boolean, ByVal RaioPOI As Integer, ByVal CategoriaPOI As String, ByVal FiltroCliente As String, ByVal FiltroFrota As String, ByVal FiltroPlaca As String, ByVal FiltroStatus As String, ByVal FiltroProduto As String, ByVal idOrganizacao As Long, ByVal FaixaComunicacao1 As Integer, ByVal FaixaComunicacao2 As Integer, ByVal FaixaComunicacao3 As Integer, ByVal FaixaComunicacao4 As Integer, ByVal VeiculosAlerta As Boolean) As Integer
+            Dim command As Global.System.Data.SqlClient.SqlCommand = New Global.System.Data.SqlClient.SqlCommand("Qry_Dalredex_Home_GridPrincipal")
+            command.CommandType = Global.System.Data.CommandType.StoredProcedure
+            command.Parameters.AddWithValue("@idUsuario", idUsuario)
+            command.Parameters.AddWithValue("@FlagUsuarioInterno", FlagUsuarioInterno)
+            command.Parameters.AddWithValue("@RaioPOI", RaioPOI)
+            command.Parameters.AddWithValue("@CategoriaPOI", CategoriaPOI)
+            command.Parameters.AddWithValue("@FiltroCliente", FiltroCliente)
+            command.Parameters.AddWithValue("@FiltroFrota", FiltroFrota)
+            command.Parameters.AddWithValue("@FiltroPlaca", FiltroPlaca)
+            command.Parameters.AddWithValue("@FiltroStatus", FiltroStatus)
+            command.Parameters.AddWithValue("@FiltroProduto", FiltroProduto)
+            command.Parameters.AddWithValue("@idOrganizacao", idOrganizacao)
+            command.Parameters.AddWithValue("@FaixaComunicacao1", FaixaComunicacao1)
+            command.Parameters.AddWithValue("@FaixaComunicacao2", FaixaComunicacao2)
+            command.Parameters.AddWithValue("@FaixaComunicacao3", FaixaComunicacao3)
+            command.Parameters.AddWithValue("@FaixaComunicacao4", FaixaComunicacao4)
+            command.Parameters.AddWithValue("@VeiculosAlerta", VeiculosAlerta)
+            Return Me.ExecutaFill(command, dataTable)
+        End Function
+        
+        '''<summary>
+        '''Runs the command on the connection the program holds after login (Main.strConexao when the
+        '''setting has not been set).
+        '''</summary>
+        Private Function ExecutaFill(ByVal command As Global.System.Data.SqlClient.SqlCommand, ByVal dataTable As Global.System.Data.DataTable) As Integer
+            Dim strConexao As String = Global.Dalredex.My.MySettings.Default._3SConnectionString
+            If String.IsNullOrEmpty(strConexao) Then
+                strConexao = Global.Dalredex.Main.strConexao
+            End If
+            For Each parameter As Global.System.Data.SqlClient.SqlParameter In command.Parameters
+                If parameter.Value Is Nothing Then
+                    parameter.Value = Global.System.DBNull.Value
+                End If
+            Next
+            Using connection As New Global.System.Data.SqlClient.SqlConnection(strConexao)
+                command.Connection = connection
+                Using adapter As New Global.System.Data.SqlClient.SqlDataAdapter(command)
+                    If (Me.ClearBeforeFill = true) Then
+                        dataTable.Clear
+                    End If
+                    Return adapter.Fill(dataTable)
+                End Using
+            End Using
+        End Function
+    End Class
+End Namespace

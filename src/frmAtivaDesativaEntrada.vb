@@ -205,6 +205,7 @@ Public Class frmAtivaDesativaEntrada
             ' Any maker other than "Virtec" gets the not-supported message.
             Select Case vDadosEquipamento.strFabricante
                 Case "Virtec"
+                    strRetorno = CommandWS.EnviaConfiguracaoEntrada(Usuario, strSenha, vDadosEquipamento.strIdEquipamento, cmbFormaEnvio.EditValue.ToString)
                     ' Only the Virtec branch sends. strRetorno still holds the empty string it was
                     ' given above, so the success text has to match exactly for the success
                     ' message to show.

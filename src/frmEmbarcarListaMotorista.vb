@@ -98,7 +98,7 @@ Public Class frmEmbarcarListaMotorista
         If SelectedRowHandles.Count > 0 Then
 
             If MessageBox.Show("Deseja embarcar os itens da Lista de Motorista nos veículos selecionados?", "Embarcar Lista de Motorista", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
-                Dim objCommandManager As New Command_Manager
+                Dim objCommandManager As New command_manager.Command_Manager
                 Dim result As String = ""
 
                 Dim strUsuario As String = Dalredex.Main.SenhaUsuario

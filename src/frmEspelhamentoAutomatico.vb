@@ -65,7 +65,7 @@ Public Class frmEspelhamentoAutomatico
 
     Public Overrides Sub ExcluirRegistro()
         ' vbDefaultButton2 makes "No" the default answer, so pressing Enter does not delete.
-        If MessageBox.Show("Deseja excluir o espelhamento automático para '" & grdRegistro.GetFocusedDataRow.Item("GR_Assoc").ToString & "'?", "Excluir Espelhamento Automático", MessageBoxButtons.YesNo, MessageBoxIcon.Question, vbDefaultButton2) = DialogResult.Yes Then
+        If MessageBox.Show("Deseja excluir o espelhamento automático para '" & grdRegistro.GetFocusedDataRow.Item("GR_Assoc").ToString & "'?", "Excluir Espelhamento Automático", MessageBoxButtons.YesNo, MessageBoxIcon.Question, CType(vbDefaultButton2, MessageBoxDefaultButton)) = DialogResult.Yes Then
             Try
                 Using objConn As New System.Data.SqlClient.SqlConnection(Main.strConexao)
                     objConn.Open()

@@ -13,7 +13,7 @@ Namespace command_manager
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
         '''<remarks/>
-        Public Sub AtivaCercaRotaVeiculoAsync(ByVal Usuario As String, ByVal Senha As String, ByVal idEquipamento As String, ByVal idPrioridade As String, ByVal arrIndiceCercaRota() As String, ByVal arridCerca() As String, ByVal userState As Object)
+        Public Overloads Sub AtivaCercaRotaVeiculoAsync(ByVal Usuario As String, ByVal Senha As String, ByVal idEquipamento As String, ByVal idPrioridade As String, ByVal arrIndiceCercaRota() As String, ByVal arridCerca() As String, ByVal userState As Object)
             ' The completion delegate is created on the first asynchronous call and reused after
             ' that. Every later call to this operation goes to the same handler without allocating
             ' a new delegate.
