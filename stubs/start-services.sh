@@ -13,7 +13,10 @@ wait_port() {
   echo "nothing answers on port $1; see $logs" >&2; return 1
 }
 
-bash "$here/SqlServer/mariadb.sh"
+# DALREDEX_NO_RELOAD=1 keeps the database as it is when MariaDB already answers.
+if [ "${DALREDEX_NO_RELOAD:-}" != 1 ] || ! answers 3306; then
+  bash "$here/SqlServer/mariadb.sh"
+fi
 
 dotnet build "$here/SqlServer" -c Release -v q -nologo >"$logs/build-sqlserver.log"
 dotnet build "$here/CommandManager" -c Release -v q -nologo >"$logs/build-commandmanager.log"

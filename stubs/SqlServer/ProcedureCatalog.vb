@@ -20,6 +20,7 @@ Public Class ProcedureCatalog
     Private Shared procs As New Dictionary(Of String, ProcInfo)(StringComparer.OrdinalIgnoreCase)
 
     Public Shared Function Find(ByVal conn As MySqlConnection, ByVal schema As String, ByVal name As String) As ProcInfo
+        If name.Length > 64 Then name = name.Substring(0, 64) ' MariaDB names stop at 64 characters
         Dim key As String = schema & "." & name
         SyncLock gate
             If procs.ContainsKey(key) Then Return procs(key)

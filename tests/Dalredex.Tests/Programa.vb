@@ -14,6 +14,11 @@ Public Module Programa
     Private WithEvents tmrCaixas As New Timer With {.Interval = 50}
     Private principal As frmPrincipal
 
+    ' The tests point the program's Command_Manager address (an application setting) at the stand-in on this machine.
+    Sub New()
+        Global.Dalredex.My.MySettings.Default("UrlCommandManager") = "http://127.0.0.1:5080/command_manager.asmx"
+    End Sub
+
     ''' <summary>Sets what a successful login of this user sets (frmLogin.EfetuaLogin).</summary>
     Public Sub EntraComo(strUsuario As String, strSenha As String)
         Dim objCommandManager As New command_manager.Command_Manager
@@ -29,7 +34,7 @@ Public Module Programa
         FlagAdm = no("FlagAdministrador").InnerText
         FlagUsuarioInterno = CBool(no("FlagUsuarioInterno").InnerText)
         strConexao = no("DadosConexao").InnerText
-        My.Settings.SetUserOverride("_3SConnectionString", strConexao)
+        Global.Dalredex.My.MySettings.Default.SetUserOverride("_3SConnectionString", strConexao)
         CapturaMensagens()
     End Sub
 

@@ -1,0 +1,639 @@
+Imports System.Reflection
+
+''' <summary>
+''' The Operação menu (issue 11): each screen opened from its menu item of frmPrincipal behind the
+''' licence check, against the SQL Server and Command_Manager stand-ins. Logged in as admin
+''' (organisation 1, client 1: vehicles 1 to 4; vehicle 1 has a keypad and no financial pending,
+''' vehicle 2 has a financial pending).
+''' </summary>
+Public Class OperacaoTests
+
+    ' ---------------------------------------------------------------------------------------------
+    ' Helpers
+    ' ---------------------------------------------------------------------------------------------
+
+    ''' <summary>Lets the message loop run until the condition holds (or the time runs out).</summary>
+    Private Shared Function Ate(condicao As Func(Of Boolean), Optional ms As Integer = 15000) As Boolean
+        Dim limite = Now.AddMilliseconds(ms)
+        Do Until condicao()
+            If Now > limite Then Return False
+            Programa.Espera(50)
+        Loop
+        Return True
+    End Function
+
+    Private Shared Function Valor(strSQL As String, ParamArray valores() As Object) As Object
+        Dim dt = Programa.Consulta(strSQL, valores)
+        If dt.Rows.Count = 0 Then Return Nothing
+        Return dt.Rows(0)(0)
+    End Function
+
+    Private Shared Function UltimoComando() As Long
+        Return CLng(If(Valor("SELECT IFNULL(MAX(idOutboxStatus), 0) FROM Comunicacao.tbOutboxStatus"), 0))
+    End Function
+
+    ''' <summary>The commands the stand-in recorded after idDepois: "NomeComando|NumSerie".</summary>
+    Private Shared Function ComandosDepois(idDepois As Long) As List(Of String)
+        Dim dt = Programa.Consulta("SELECT NomeComando, NumSerie FROM Comunicacao.tbOutboxStatus WHERE idOutboxStatus > @p0 ORDER BY idOutboxStatus", idDepois)
+        Return dt.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString & "|" & r(1).ToString).ToList
+    End Function
+
+    ''' <summary>The Placa column of the pending-commands list (Consulta 'Comandos Pendentes').</summary>
+    Private Shared Function PendentesComPlaca(strCategoria As String, strPlaca As String) As Boolean
+        Dim dt = Programa.Consulta("EXEC Qry_Dalredex_Consulta_RetornaComunicacaoEnvioVeiculos @p0, @p1", CLng(idUsuario), strCategoria)
+        Return dt.Rows.Cast(Of DataRow).Any(Function(r) r("Placa").ToString = strPlaca)
+    End Function
+
+    Private Shared Function Linha(view As DevExpress.XtraGrid.Views.Grid.GridView, strCampo As String, objValor As Object) As Integer
+        For i = 0 To view.RowCount - 1
+            If view.GetRowCellValue(i, strCampo) IsNot Nothing AndAlso view.GetRowCellValue(i, strCampo).ToString = objValor.ToString Then Return i
+        Next
+        Return -1
+    End Function
+
+    ''' <summary>Presses the button of an in-cell button editor, as a click on it in the grid does.</summary>
+    Private Shared Sub PressionaBotao(item As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)
+        Dim metodo = GetType(DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit).GetMethod("RaiseButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance)
+        metodo.Invoke(item, New Object() {item, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(If(item.Buttons.Count > 0, item.Buttons(0), Nothing))})
+    End Sub
+
+    Private Shared Sub Inicia()
+        Programa.AbrePrincipal()
+        Programa.Mensagens.Clear()
+        Programa.Respostas.Clear()
+    End Sub
+
+    Private Shared Function Mensagem(strInicio As String) As Boolean
+        Return Programa.Mensagens.Any(Function(m) m.StartsWith(strInicio))
+    End Function
+
+    ' ---------------------------------------------------------------------------------------------
+    ' One test per job
+    ' ---------------------------------------------------------------------------------------------
+
+    <Fact>
+    Public Sub EfetuarLogoffPerguntaAntesDeTrocarDeUsuario()
+        Inicia()
+        Programa.Respostas.Enqueue(DialogResult.No)
+        Dim principal = Programa.AbrePrincipal()
+        CType(principal.mnuPrincipal.Items.Find("Ope_Efetuar_Logoff", True)(0), ToolStripMenuItem).PerformClick()
+        Programa.Espera(300)
+        Assert.Contains("Trocar Usuário|Deseja efetuar a troca do usuário Administrador?", Programa.Mensagens)
+        Assert.True(principal.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub EnviarComandoChegaAoCommandManagerEAosPendentes()
+        Inicia()
+        Dim idAntes = UltimoComando()
+        Programa.AbreMenu(Of frmEnvioComando)("Ope_Enviar_Comando",
+            Sub(frm)
+                Assert.True(Ate(Function() frm.cmdEnviar.Enabled AndAlso frm.cmbSaida.EditValue IsNot Nothing), "o veículo não carregou")
+                Assert.Equal(1L, CLng(frm.cmbVeiculo.EditValue))
+                Assert.True(frm.grdViewAtuador.RowCount > 0)
+                frm.cmdDesligar.Checked = True
+                frm.cmdEnviar.PerformClick()
+                Programa.Espera(300)
+            End Sub)
+        Assert.Contains("Comando Enviado|Comando enviado com sucesso!", Programa.Mensagens)
+        Assert.Contains(ComandosDepois(idAntes), Function(c) c.StartsWith("EnviaComandoQuanta|100001"))
+        Assert.True(PendentesComPlaca("Comando", "ABC1D23"))
+    End Sub
+
+    <Fact>
+    Public Sub EnviarMensagemChegaAoCommandManager()
+        Inicia()
+        Dim idAntes = UltimoComando()
+        Programa.AbreMenu(Of frmEnvioMensagem)("Ope_Enviar_Mensagem",
+            Sub(frm)
+                Assert.True(Ate(Function() frm.cmdEnviar.Enabled), "o veículo não carregou")
+                frm.txtMensagem.Text = "Passar na base"
+                frm.cmdEnviar.PerformClick()
+                Programa.Espera(300)
+            End Sub)
+        Assert.Contains("Comando Enviado|Mensagem Enviada com Sucesso!", Programa.Mensagens)
+        Assert.Contains(ComandosDepois(idAntes), Function(c) c.StartsWith("EnviaDadosFormularios|100001"))
+        Assert.True(PendentesComPlaca("Mensagem", "ABC1D23"))
+    End Sub
+
+    <Fact>
+    Public Sub ComandoLoteAgendaBloqueioELista()
+        Inicia()
+        Programa.Consulta("UPDATE tbComandoLote SET FakeDelete = 1")
+        Programa.AbreMenu(Of frmComandoLote)("Ope_Comando_Lote",
+            Sub(frm)
+                frm.cmdNovoRegistro.PerformClick()
+                Assert.True(Ate(Function() frm.grdViewVeiculoCadComandoAgendado.RowCount > 0), "veículos sem comando não carregaram")
+                frm.cmbComando.EditValue = CLng(Valor("SELECT idConteudoAuxiliar FROM tbConteudoAuxiliar WHERE NomeLista = 'ComandoLote' AND ItemLista = 'Bloqueio Agendado'"))
+                frm.dtAgendBloqueio.DateTime = Now.AddHours(2)
+                frm.grdViewVeiculoCadComandoAgendado.SelectRow(Linha(frm.grdViewVeiculoCadComandoAgendado, "idVeiculo", 3))
+                frm.cmdSalvar.PerformClick()
+                Assert.True(Ate(Function() Linha(frm.grdRegistro, "Placa", "GHI7J89") >= 0), "o comando não apareceu na lista")
+                Assert.Equal("Bloqueio Agendado", frm.grdRegistro.GetRowCellValue(Linha(frm.grdRegistro, "Placa", "GHI7J89"), "Comando").ToString)
+
+                ' Deleting it takes it off the list
+                frm.grdRegistro.FocusedRowHandle = Linha(frm.grdRegistro, "Placa", "GHI7J89")
+                Programa.Respostas.Enqueue(DialogResult.Yes)
+                frm.ExcluirRegistro()
+                Assert.True(Ate(Function() Linha(frm.grdRegistro, "Placa", "GHI7J89") < 0), "o comando excluído continua na lista")
+            End Sub)
+        Assert.Contains("Salvar Comando em Lote|Registro cadastrado com sucesso.", Programa.Mensagens)
+        Assert.Contains("Excluir Comando em Lote|Registro excluído com sucesso.", Programa.Mensagens)
+    End Sub
+
+    <Fact>
+    Public Sub AssociarMotoristaListaEDesfazAAssociacao()
+        Inicia()
+        Programa.AbreMenu(Of frmAssociarMotoristaVeiculo)("Ope_Associar_Motorista",
+            Sub(frm)
+                frm.cmbVeiculo.EditValue = 2L
+                frm.cmbMotoristas.EditValue = 2L
+                Programa.Respostas.Enqueue(DialogResult.Yes)
+                frm.btnSalvar.PerformClick()
+                Assert.True(Ate(Function() Linha(frm.grdRegistro, "Motorista", "Pedro Oliveira") >= 0), "a associação não apareceu")
+                Dim i = Linha(frm.grdRegistro, "Motorista", "Pedro Oliveira")
+                Assert.StartsWith("DEF4G56", frm.grdRegistro.GetRowCellValue(i, "Veículo").ToString)
+
+                frm.grdRegistro.FocusedRowHandle = i
+                Programa.Respostas.Enqueue(DialogResult.Yes)
+                PressionaBotao(frm.btnCancelar)
+                Assert.True(Ate(Function() Linha(frm.grdRegistro, "Motorista", "Pedro Oliveira") < 0), "a associação cancelada continua na lista")
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SolicitarPosicaoChegaAoCommandManagerEAosPendentes()
+        Inicia()
+        Dim idAntes = UltimoComando()
+        Programa.AbreMenu(Of frmSolicitacaoPosicao)("Ope_Solicitar_Posicao",
+            Sub(frm)
+                Assert.True(Ate(Function() frm.cmdEnviar.Enabled), "o veículo não carregou")
+                frm.cmdEnviar.PerformClick()
+                Programa.Espera(300)
+            End Sub)
+        Assert.Contains("Solicitação Enviada|Solicitação enviada com sucesso!", Programa.Mensagens)
+        Assert.Contains(ComandosDepois(idAntes), Function(c) c.StartsWith("SolicitaPosicao|100001"))
+        Assert.True(PendentesComPlaca("SolicitacaoPosicao", "ABC1D23"))
+    End Sub
+
+    <Fact>
+    Public Sub SolicitarRevisaoMarcaOVeiculo()
+        Inicia()
+        Try
+            Programa.AbreMenu(Of frmRevisaoManutencaoVeiculos)("Ope_Solicitar_Revisao",
+                Sub(frm)
+                    Assert.True(Ate(Function() Linha(frm.grdRegistro, "idVeiculo", 3) >= 0), "a lista não carregou")
+                    frm.grdRegistro.FocusedRowHandle = Linha(frm.grdRegistro, "idVeiculo", 3)
+                    Programa.Respostas.Enqueue(DialogResult.Yes)
+                    PressionaBotao(frm.btnRevisao)
+                    Assert.True(Ate(Function() frm.grdRegistro.GetRowCellValue(Linha(frm.grdRegistro, "idVeiculo", 3), "Status").ToString = "Revisão Solicitada"))
+                End Sub)
+            Assert.Contains("Solicitação de Revisão|Solicitação efetuada com sucesso!", Programa.Mensagens)
+        Finally
+            Programa.Consulta("DELETE FROM tbRevisaoManutencaoVeiculo WHERE idVeiculo = 3")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub InformarManutencaoMudaOStatusDoVeiculo()
+        Inicia()
+        Try
+            Programa.AbreMenu(Of frmRevisaoManutencaoVeiculos)("Ope_Informar_Manutencao",
+                Sub(frm)
+                    Assert.Equal("Informar Manutenção do Veículo", frm.Text)
+                    Assert.True(Ate(Function() Linha(frm.grdRegistro, "idVeiculo", 3) >= 0), "a lista não carregou")
+                    frm.grdRegistro.FocusedRowHandle = Linha(frm.grdRegistro, "idVeiculo", 3)
+                    Programa.Respostas.Enqueue(DialogResult.Yes)
+                    PressionaBotao(frm.btnManutencao)
+                    Assert.True(Ate(Function() frm.grdRegistro.GetRowCellValue(Linha(frm.grdRegistro, "idVeiculo", 3), "Status").ToString = "Em Manutenção"))
+                End Sub)
+            Assert.Contains("Informação de Manutenção|Informação registrada com sucesso!", Programa.Mensagens)
+            Assert.Equal("Manutenção", Valor("SELECT s.Status FROM tbVeiculo v JOIN tbStatusVeiculo s ON s.idStatusVeiculo = v.idStatusVeiculo WHERE v.idVeiculo = 3").ToString)
+        Finally
+            Programa.Consulta("DELETE FROM tbRevisaoManutencaoVeiculo WHERE idVeiculo = 3")
+            Programa.Consulta("UPDATE tbVeiculo SET idStatusVeiculo = 1 WHERE idVeiculo = 3")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AtivarDesativarEntradaEnviaParaEquipamentoVirtec()
+        Inicia()
+        Dim idAntes = UltimoComando()
+        Try
+            CriaVeiculo(1102, "VT-200", "Virtec")
+            Programa.AbreMenu(Of frmAtivaDesativaEntrada)("Ope_Ativar_Desativar_Alerta_Veiculo",
+                Sub(frm)
+                    Assert.True(Ate(Function() frm.cmbVeiculo.EditValue IsNot Nothing), "os veículos não carregaram")
+                    frm.cmbVeiculo.EditValue = 1102L
+                    Assert.True(Ate(Function() frm.cmdEnviar.Enabled AndAlso frm.grdViewSensor.RowCount > 0), "as entradas do veículo não carregaram")
+                    frm.cmdEnviar.PerformClick()
+                    Programa.Espera(300)
+                End Sub)
+            Assert.Contains("Comando Enviado|Comando de Ativação/Desativação de Entradas Enviado ao Gateway com Sucesso!", Programa.Mensagens)
+            Assert.Contains(ComandosDepois(idAntes), Function(c) c.StartsWith("EnviaConfiguracaoEntrada|TST1102"))
+        Finally
+            RemoveVeiculo(1102)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub InserirObservacaoGravaNoVeiculo()
+        Inicia()
+        Dim strTexto = "Observação de teste " & Now.Ticks
+        Programa.AbreMenu(Of frmInserirObservacao)("Ope_Inserir_Observacao_Veiculo_Grid",
+            Sub(frm)
+                frm.cmbVeiculo.EditValue = 1L
+                frm.txtObservacao.Text = strTexto
+                frm.cmdSalvar.PerformClick()
+                Programa.Espera(300)
+            End Sub)
+        Assert.Contains("Inserir Observação|Registro cadastrado com sucesso.", Programa.Mensagens)
+        Assert.Equal(strTexto, Valor("SELECT Observacao FROM tbVeiculo WHERE idVeiculo = 1").ToString)
+        Assert.Equal("VEÍCULO - GRID PRINCIPAL", Valor("SELECT Origem FROM tbObservacaoVeiculo WHERE idVeiculo = 1 AND Observacao = @p0", strTexto).ToString)
+    End Sub
+
+    <Fact>
+    Public Sub GerarContraSenhaMostraASequenciaDeIgnicao()
+        Inicia()
+        Dim idAntes = UltimoComando()
+        Try
+            CriaVeiculo(1101, "LMU 800", "CalAmp")
+            Programa.AbreMenu(Of frmContraSenha)("Ope_Gerar_Contra_Senha",
+                Sub(frm)
+                    Assert.True(Ate(Function() frm.cmbVeiculo.EditValue IsNot Nothing), "os veículos não carregaram")
+                    frm.cmbVeiculo.EditValue = 1101L
+                    Assert.True(frm.cmdGerarContraSenha.Enabled)
+                    frm.txtSenha.Text = "A7K"
+                    frm.cmdGerarContraSenha.PerformClick()
+                    Programa.Espera(300)
+                    Assert.Matches("^\d\d - \d\d - \d\d$", frm.txtContraSenhaImobilizador.Text)
+                    Assert.True(frm.pnlContraSenha.Visible)
+                End Sub)
+            Assert.Contains(ComandosDepois(idAntes), Function(c) c.StartsWith("GeraContraSenha|TST1101"))
+        Finally
+            RemoveVeiculo(1101)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SolicitarEspelhamentoECancelarASolicitacao()
+        Inicia()
+        Try
+            Programa.AbreMenu(Of frmSolicitarEspelhamento)("Ope_Solicitar_Espelhamento",
+                Sub(frm)
+                    Assert.True(Ate(Function() Linha(frm.grdRegistro, "idVeiculo", 3) >= 0), "os veículos não carregaram")
+                    frm.cmbGR_Associacao.EditValue = 1L
+                    frm.cmdAtualizar.PerformClick()
+                    Programa.Espera(500)
+                    frm.grdRegistro.SelectRow(Linha(frm.grdRegistro, "idVeiculo", 3))
+                    Programa.Respostas.Enqueue(DialogResult.Yes)
+                    frm.btnEspelhar.PerformClick()
+                    Assert.True(Ate(Function() frm.grdRegistro.GetRowCellValue(Linha(frm.grdRegistro, "idVeiculo", 3), "Status").ToString = "Solicitado"), "a solicitação não apareceu")
+
+                    frm.grdRegistro.FocusedRowHandle = Linha(frm.grdRegistro, "idVeiculo", 3)
+                    PressionaBotao(frm.btnCancelar)
+                    Assert.True(Ate(Function() frm.grdRegistro.GetRowCellValue(Linha(frm.grdRegistro, "idVeiculo", 3), "Status").ToString = ""), "a solicitação cancelada continua")
+                End Sub)
+        Finally
+            Programa.Consulta("DELETE FROM tbVeiculoGerenciadoraRiscoSeguradora WHERE idVeiculo = 3")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AceitarEEncerrarEspelhamento()
+        Inicia()
+        Try
+            Programa.Consulta("DELETE FROM tbVeiculoGerenciadoraRiscoSeguradora WHERE idVeiculo = 3")
+            Programa.Consulta("INSERT INTO tbVeiculoGerenciadoraRiscoSeguradora (idVeiculo, idGerenciadoraRisco, Status, DataSolicitacao, idUsuarioSolicitacao) VALUES (3, 2, 'Solicitado', NOW(), 1)")
+            Programa.AbreMenu(Of frmAceitarRecusarEncerrarEspelhamento)("Ope_Aceitar_Espelhamento",
+                Sub(frm)
+                    Assert.True(Ate(Function() Linha(frm.grdRegistro, "Placa", "GHI7J89") >= 0), "a solicitação não apareceu")
+                    frm.grdRegistro.SelectRow(Linha(frm.grdRegistro, "Placa", "GHI7J89"))
+                    Programa.Respostas.Enqueue(DialogResult.Yes)
+                    frm.btnAceitar.PerformClick()
+                    Assert.True(Ate(Function() Linha(frm.grdRegistro, "Placa", "GHI7J89") < 0), "a solicitação aceita continua pendente")
+                End Sub)
+            Programa.AbreMenu(Of frmAceitarRecusarEncerrarEspelhamento)("Ope_Encerrar_Espelhamento",
+                Sub(frm)
+                    Assert.True(Ate(Function() Linha(frm.grdRegistro, "Placa", "GHI7J89") >= 0), "o espelhamento aceito não apareceu")
+                    frm.grdRegistro.SelectRow(Linha(frm.grdRegistro, "Placa", "GHI7J89"))
+                    Programa.Respostas.Enqueue(DialogResult.Yes)
+                    frm.btnEncerrar.PerformClick()
+                    Assert.True(Ate(Function() Linha(frm.grdRegistro, "Placa", "GHI7J89") < 0), "o espelhamento encerrado continua")
+                End Sub)
+            Assert.Equal("Encerrado", Valor("SELECT Status FROM tbVeiculoGerenciadoraRiscoSeguradora WHERE idVeiculo = 3").ToString)
+        Finally
+            Programa.Consulta("DELETE FROM tbVeiculoGerenciadoraRiscoSeguradora WHERE idVeiculo = 3")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TrocarGrupoMensagemListaOsFormulariosEEnvia()
+        Inicia()
+        Dim idAntes = UltimoComando()
+        Programa.AbreMenu(Of frmTrocaGrupoFormulario)("Ope_Trocar_Grupo_Mensagem",
+            Sub(frm)
+                Assert.True(Ate(Function() frm.cmdEnviar.Enabled AndAlso frm.grdViewAtuador.RowCount > 0), "os formulários do grupo não carregaram")
+                Assert.Equal(5, frm.grdViewAtuador.RowCount)
+                frm.cmdEnviar.PerformClick()
+                Programa.Espera(300)
+            End Sub)
+        Assert.Contains("Troca de Grupo de Mensagem|Troca de grupo de mensagem enviada com sucesso", Programa.Mensagens)
+        Assert.Contains(ComandosDepois(idAntes), Function(c) c.StartsWith("AlteraGrupoFormularios|100001"))
+    End Sub
+
+    <Fact>
+    Public Sub EmbarcarMacrosEnviaOGrupoEListaAsMacros()
+        Inicia()
+        Dim idAntes = UltimoComando()
+        Programa.AbreMenu(Of frmEmbarcarMacros)("Ope_Embarcar_Macros",
+            Sub(frm)
+                Assert.True(Ate(Function() Linha(frm.grdVeiculos, "idVeiculo", 1) >= 0), "os veículos não carregaram")
+                frm.grdVeiculos.SelectRow(Linha(frm.grdVeiculos, "idVeiculo", 1))
+                Programa.Respostas.Enqueue(DialogResult.Yes)
+                frm.cmdEmbarcar.PerformClick()
+                Programa.Espera(300)
+                Dim linhas = frm.lstMensagens.Items.Cast(Of Object).Select(Function(o) o.ToString).ToList
+                Assert.Contains(linhas, Function(l) l.Contains("Macro 05 de 5 Embarcada"))
+            End Sub)
+        Assert.Contains("Embarcar Macros|Macros embarcadas com sucesso!", Programa.Mensagens)
+        Assert.Contains(ComandosDepois(idAntes), Function(c) c.StartsWith("EnviaFormulariosGrupo|100001"))
+        Assert.Equal(5L, CLng(Valor("SELECT COUNT(*) FROM tbEquipamentoFormulario WHERE idEquipamento = 1 AND idGrupo = 2")))
+        Assert.Equal("Macro Embarcada", Valor("SELECT Mensagem FROM tbLogEmbarqueMacros WHERE idVeiculo = 1 ORDER BY idLogEmbarqueMacros DESC LIMIT 1").ToString)
+    End Sub
+
+    <Fact>
+    Public Sub ExibirPontosDeInteresseColocaOsPOIsNoMapa()
+        Inicia()
+        Dim principal = Programa.AbrePrincipal()
+        Dim item = CType(principal.mnuPrincipal.Items.Find("Ope_Exibir_Ponto_Interesse", True)(0), ToolStripMenuItem)
+        Dim qtdAntes = principal.wvMapaPrincipal.ExecutedScripts.Count
+        item.Checked = False
+        item.PerformClick()
+        If Not item.Checked Then item.PerformClick()
+        Assert.True(Ate(Function() principal.wvMapaPrincipal.ExecutedScripts.Skip(qtdAntes).Any(Function(s) s.StartsWith("IncluirPOIs(") AndAlso s.Contains("Base Central São Paulo"))),
+                    "os pontos de interesse não foram ao mapa")
+        item.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub LogoffUsuarioEncerraASessaoSelecionada()
+        Inicia()
+        Try
+            Programa.Consulta("DELETE FROM tbUsuarioLogado WHERE idUsuario = 3")
+            Programa.Consulta("INSERT INTO tbUsuarioLogado (idUsuario, idModuloSistema, DataLogin, DataOperacao, Status, ChaveAutenticacao) VALUES (3, 20150325164100, NOW(), NOW(), 1, 'abc')")
+            Programa.AbreMenu(Of frmLogoffUsuario)("Ope_Logoff_Usuario",
+                Sub(frm)
+                    Assert.True(Ate(Function() Linha(frm.grdRegistro, "idUsuario", 3) >= 0), "a sessão não apareceu")
+                    frm.grdRegistro.SelectRow(Linha(frm.grdRegistro, "idUsuario", 3))
+                    Programa.Respostas.Enqueue(DialogResult.Yes)
+                    frm.cmdDerrubar.PerformClick()
+                    Programa.Espera(300)
+                    frm.cmdAtualizar.PerformClick()
+                    Assert.True(Ate(Function() Linha(frm.grdRegistro, "idUsuario", 3) >= 0 AndAlso frm.grdRegistro.GetRowCellValue(Linha(frm.grdRegistro, "idUsuario", 3), "Status").ToString = "Encerrando"))
+                End Sub)
+            Assert.Contains("Encerrar Acessos de Usuários Online|Solicitação de encerramento enviada com sucesso!", Programa.Mensagens)
+            Assert.Equal("99999", Valor("SELECT ChaveAutenticacao FROM tbUsuarioLogado WHERE idUsuario = 3").ToString)
+        Finally
+            Programa.Consulta("DELETE FROM tbUsuarioLogado WHERE idUsuario = 3")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CancelarMonitoramentoDedicadoTiraOVeiculoDaLista()
+        Inicia()
+        Try
+            Programa.Consulta("INSERT INTO tbVeiculoMonitoramentoDedicado (idVeiculo, idUsuario, FlagMonitorarIgnicao) VALUES (3, 1, 1)")
+            Programa.Consulta("UPDATE tbVeiculo SET FlagMonitoramentoDedicado = 1 WHERE idVeiculo = 3")
+            Programa.AbreMenu(Of frmCancelarMonitoramentoDedicado)("Oper_Cancelr_Monit_Dedic",
+                Sub(frm)
+                    Assert.True(Ate(Function() Linha(frm.grdRegistro, "idVeiculo", 3) >= 0), "o monitoramento não apareceu")
+                    Assert.Equal("Sim", frm.grdRegistro.GetRowCellValue(Linha(frm.grdRegistro, "idVeiculo", 3), "MonitorarIgn").ToString)
+                    frm.grdRegistro.SelectRow(Linha(frm.grdRegistro, "idVeiculo", 3))
+                    Programa.Respostas.Enqueue(DialogResult.Yes)
+                    frm.cmdEmbarcar.PerformClick()
+                    Assert.True(Ate(Function() Linha(frm.grdRegistro, "idVeiculo", 3) < 0), "o monitoramento cancelado continua na lista")
+                End Sub)
+            Assert.Contains("Monitoramento Dedicado|Monitoramento dedicado cancelado para os veículos selecionados.", Programa.Mensagens)
+            Assert.Equal(0L, CLng(Valor("SELECT FlagMonitoramentoDedicado FROM tbVeiculo WHERE idVeiculo = 3")))
+        Finally
+            Programa.Consulta("DELETE FROM tbVeiculoMonitoramentoDedicado WHERE idVeiculo = 3")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EmbarcarItensPGREnviaCercasELista()
+        Inicia()
+        Try
+            CriaVeiculo(1103, "LMU 800", "CalAmp")
+            Programa.Consulta("DELETE FROM tbPGR WHERE Nome = 'PGR de Teste'")
+            Programa.Consulta("INSERT INTO tbPGR (idOrganizacao, idCliente, Nome, TempMin, TempMax) VALUES (1, 1, 'PGR de Teste', -5, 8)")
+            Dim idPGR = CLng(Valor("SELECT idPGR FROM tbPGR WHERE Nome = 'PGR de Teste'"))
+            Programa.Consulta("INSERT INTO tbPGRVeiculo (idPGR, idVeiculo) VALUES (@p0, 1103)", idPGR)
+            Programa.AbreMenu(Of frmEmbarcarItensPGR)("Ope_Embarcar_Itens_PGR",
+                Sub(frm)
+                    frm.cmbPGR.EditValue = idPGR
+                    Assert.True(Ate(Function() Linha(frm.grdRegistro, "idVeiculo", 1103) >= 0), "os veículos do PGR não carregaram")
+                    frm.chkCerca.Checked = True
+                    frm.grdRegistro.SelectRow(Linha(frm.grdRegistro, "idVeiculo", 1103))
+                    Programa.Respostas.Enqueue(DialogResult.Yes)
+                    frm.cmdEmbarcar.PerformClick()
+                    Programa.Espera(300)
+                    frm.cmdAtualizar.PerformClick()
+                    Assert.True(Ate(Function() frm.grdRegistro.GetRowCellValue(Linha(frm.grdRegistro, "idVeiculo", 1103), "Embarque de Cercas").ToString = "Pendente"))
+                End Sub)
+            Assert.True(Mensagem("Embarcar Itens PGR|Cercas enviadas para embarque."))
+        Finally
+            Programa.Consulta("DELETE FROM tbEmbarqueCercaAlvoLote WHERE idVeiculo = 1103")
+            Programa.Consulta("DELETE FROM tbPGRVeiculo WHERE idVeiculo = 1103")
+            Programa.Consulta("DELETE FROM tbPGR WHERE Nome = 'PGR de Teste'")
+            RemoveVeiculo(1103)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EmbarcarListaMotoristaEnviaOsIButtons()
+        Inicia()
+        Dim idAntes = UltimoComando()
+        Try
+            CriaVeiculo(1104, "ST300H", "Suntech")
+            Programa.Consulta("DELETE FROM tbListaMotorista WHERE Nome = 'Lista de Teste'")
+            Programa.Consulta("INSERT INTO tbListaMotorista (idOrganizacao, idCliente, Nome) VALUES (1, 1, 'Lista de Teste')")
+            Dim idLista = CLng(Valor("SELECT idListaMotorista FROM tbListaMotorista WHERE Nome = 'Lista de Teste'"))
+            Programa.Consulta("INSERT INTO tbListaMotoristaMotorista (idListaMotorista, idMotorista) VALUES (@p0, 1), (@p0, 2)", idLista)
+            Programa.Consulta("INSERT INTO tbListaMotoristaVeiculo (idListaMotorista, idVeiculo) VALUES (@p0, 1104)", idLista)
+            Programa.AbreMenu(Of frmEmbarcarListaMotorista)("Ope_Embarcar_ListaMotorista",
+                Sub(frm)
+                    frm.cmbListaMotorista.EditValue = idLista
+                    Assert.True(Ate(Function() Linha(frm.grdRegistro, "idVeiculo", 1104) >= 0), "os veículos da lista não carregaram")
+                    frm.chkIbutton.Checked = True
+                    frm.chkCartaoRFID.Checked = False
+                    frm.grdRegistro.SelectRow(Linha(frm.grdRegistro, "idVeiculo", 1104))
+                    Programa.Respostas.Enqueue(DialogResult.Yes)
+                    frm.cmdEmbarcar.PerformClick()
+                    Programa.Espera(300)
+                End Sub)
+            Assert.Contains("Embarcar Lista de Motorista|Lista de iButtons Enviada ao Gateway com Sucesso!", Programa.Mensagens)
+            Assert.Equal({"LimpaConfiguracaoIButtonSuntech|TST1104", "EnviaConfiguracaoIButtonSuntech|TST1104"}, ComandosDepois(idAntes).ToArray)
+            Assert.Contains("01A2B3C4D5000012;01A2B3C4D5000013", Valor("SELECT Parametros FROM Comunicacao.tbOutboxStatus WHERE NomeComando = 'EnviaConfiguracaoIButtonSuntech' ORDER BY idOutboxStatus DESC LIMIT 1").ToString)
+        Finally
+            Programa.Consulta("DELETE FROM tbListaMotorista WHERE Nome = 'Lista de Teste'")
+            Programa.Consulta("DELETE FROM tbListaMotoristaVeiculo WHERE idVeiculo = 1104")
+            RemoveVeiculo(1104)
+        End Try
+    End Sub
+
+    ' ---------------------------------------------------------------------------------------------
+    ' Rules and error paths the jobs rest on
+    ' ---------------------------------------------------------------------------------------------
+
+    ''' <summary>A vehicle with a financial pending blocks a user who isn't internal, before any command.</summary>
+    <Fact>
+    Public Sub PendenciaFinanceiraBloqueiaUsuarioExterno()
+        Inicia()
+        Dim idAntes = UltimoComando()
+        Programa.AbreMenu(Of frmTrocaGrupoFormulario)("Ope_Trocar_Grupo_Mensagem",
+            Sub(frm)
+                Assert.True(Ate(Function() frm.cmbVeiculo.EditValue IsNot Nothing))
+                frm.cmbVeiculo.EditValue = 2L
+                Programa.Espera(300)
+                Assert.False(frm.cmdEnviar.Enabled)
+            End Sub)
+        Assert.Contains("Pendência Financeira|Este veículo possui pendência financeira e o acesso a esta função foi desabilitado.", Programa.Mensagens)
+        Assert.Empty(ComandosDepois(idAntes))
+    End Sub
+
+    ''' <summary>Required fields: the code's message, and nothing saved or sent.</summary>
+    <Fact>
+    Public Sub CamposObrigatoriosNaoGravamNemEnviam()
+        Inicia()
+        Dim idAntes = UltimoComando()
+        Programa.AbreMenu(Of frmEnvioMensagem)("Ope_Enviar_Mensagem",
+            Sub(frm)
+                Assert.True(Ate(Function() frm.cmdEnviar.Enabled))
+                frm.txtMensagem.Text = ""
+                frm.cmdEnviar.PerformClick()
+                Assert.Equal("O campo MENSAGEM não pode estar em branco!", frm.txtMensagem.ErrorText)
+            End Sub)
+        Dim qtdObs = CLng(Valor("SELECT COUNT(*) FROM tbObservacaoVeiculo"))
+        Programa.AbreMenu(Of frmInserirObservacao)("Ope_Inserir_Observacao_Veiculo_Grid",
+            Sub(frm)
+                frm.cmbVeiculo.EditValue = 1L
+                frm.txtObservacao.Text = ""
+                frm.cmdSalvar.PerformClick()
+                Assert.Equal("O campo OBSERVAÇÃO não pode estar em branco!", frm.txtObservacao.ErrorText)
+            End Sub)
+        Programa.AbreMenu(Of frmContraSenha)("Ope_Gerar_Contra_Senha",
+            Sub(frm)
+                Assert.True(Ate(Function() frm.cmbVeiculo.EditValue IsNot Nothing))
+                frm.txtSenha.Text = ""
+                frm.cmdGerarContraSenha.PerformClick()
+                Assert.Equal("O campo SENHA não pode estar em branco!", frm.txtSenha.ErrorText)
+            End Sub)
+        Assert.Equal(qtdObs, CLng(Valor("SELECT COUNT(*) FROM tbObservacaoVeiculo")))
+        Assert.Empty(ComandosDepois(idAntes))
+        Assert.Empty(Programa.Mensagens)
+    End Sub
+
+    ''' <summary>Batch commands: a past block time and an empty vehicle selection save nothing.</summary>
+    <Fact>
+    Public Sub ComandoLoteRecusaDataPassadaESemVeiculo()
+        Inicia()
+        Dim qtd = CLng(Valor("SELECT COUNT(*) FROM tbComandoLote"))
+        Programa.AbreMenu(Of frmComandoLote)("Ope_Comando_Lote",
+            Sub(frm)
+                frm.cmdNovoRegistro.PerformClick()
+                Assert.True(Ate(Function() frm.grdViewVeiculoCadComandoAgendado.RowCount > 0))
+                frm.cmbComando.EditValue = CLng(Valor("SELECT idConteudoAuxiliar FROM tbConteudoAuxiliar WHERE NomeLista = 'ComandoLote' AND ItemLista = 'Bloqueio Agendado'"))
+                frm.dtAgendBloqueio.DateTime = Now.AddHours(-1)
+                frm.grdViewVeiculoCadComandoAgendado.SelectRow(0)
+                frm.cmdSalvar.PerformClick()
+                Assert.Equal("O campo BLOQUEAR APÓS deve conter uma data superior a data atual!", frm.dtAgendBloqueio.ErrorText)
+
+                frm.dtAgendBloqueio.DateTime = Now.AddHours(1)
+                frm.grdViewVeiculoCadComandoAgendado.ClearSelection()
+                frm.cmdSalvar.PerformClick()
+                Programa.Espera(200)
+            End Sub)
+        Assert.Equal({"Erro ao Salvar Comando em Lote|É necessário selecionar pelo menos 1 veículo!"}, Programa.Mensagens.ToArray)
+        Assert.Equal(qtd, CLng(Valor("SELECT COUNT(*) FROM tbComandoLote")))
+    End Sub
+
+    ''' <summary>Equipment without support: frmAtivaDesativaEntrada answers "not supported" and sends nothing.</summary>
+    <Fact>
+    Public Sub AtivarDesativarEntradaRecusaEquipamentoSemSuporte()
+        Inicia()
+        Dim idAntes = UltimoComando()
+        Programa.AbreMenu(Of frmAtivaDesativaEntrada)("Ope_Ativar_Desativar_Alerta_Veiculo",
+            Sub(frm)
+                Assert.True(Ate(Function() frm.cmdEnviar.Enabled AndAlso CLng(frm.cmbVeiculo.EditValue) = 1L), "o veículo 1 não carregou")
+                frm.cmdEnviar.PerformClick()
+                Programa.Espera(300)
+            End Sub)
+        Assert.Contains("Recurso Não Suportado|O equipamento instalado no veículo não possui suporte a este recurso.", Programa.Mensagens)
+        Assert.Empty(ComandosDepois(idAntes))
+    End Sub
+
+    ''' <summary>Screens that act on grid selections say so when nothing is selected.</summary>
+    <Fact>
+    Public Sub SemSelecaoNaoHaAcao()
+        Inicia()
+        Programa.AbreMenu(Of frmLogoffUsuario)("Ope_Logoff_Usuario",
+            Sub(frm)
+                Programa.Espera(500)
+                frm.grdRegistro.ClearSelection()
+                frm.cmdDerrubar.PerformClick()
+            End Sub)
+        Programa.AbreMenu(Of frmSolicitarEspelhamento)("Ope_Solicitar_Espelhamento",
+            Sub(frm)
+                Programa.Espera(500)
+                frm.grdRegistro.ClearSelection()
+                frm.btnEspelhar.PerformClick()
+            End Sub)
+        Programa.AbreMenu(Of frmCancelarMonitoramentoDedicado)("Oper_Cancelr_Monit_Dedic",
+            Sub(frm)
+                Programa.Espera(500)
+                frm.grdRegistro.ClearSelection()
+                frm.cmdEmbarcar.PerformClick()
+            End Sub)
+        Assert.Contains("Encerrar Acessos de Usuários Online|Não há usuários selecionados. Por favor verifique e tente novamente.", Programa.Mensagens)
+        Assert.Contains("Selecionar Veículos|Por favor, selecione um ou mais veículos para solicitar o espelhamento", Programa.Mensagens)
+        Assert.Contains("Cancelar Monitoramento Dedicado|Não há veículos selecionados. Por favor verifique e tente novamente.", Programa.Mensagens)
+    End Sub
+
+    ''' <summary>Embarcar Telemetria GPS: the list loads; a row whose equipment isn't an S300 Plus gets the code's warning.</summary>
+    <Fact>
+    Public Sub EmbarcarTelemetriaRecusaModeloIncompativel()
+        Inicia()
+        Programa.AbreMenu(Of frmEmbarcarTelemetriaGPS)("Ope_Embarcar_TelemetriaGPS",
+            Sub(frm)
+                Assert.True(Ate(Function() frm.grdRegistro.RowCount > 0), "a lista não carregou")
+                Dim i = Enumerable.Range(0, frm.grdRegistro.RowCount).First(Function(r) frm.grdRegistro.GetRowCellValue(r, "Modelo").ToString <> "S300 Plus")
+                frm.grdRegistro.FocusedRowHandle = i
+                Dim campo = GetType(DevExpress.XtraGrid.Views.Grid.GridView).GetField("RowClickEvent", BindingFlags.NonPublic Or BindingFlags.Instance)
+                CType(campo.GetValue(frm.grdRegistro), [Delegate]).DynamicInvoke(frm.grdRegistro, Nothing)
+            End Sub)
+        Assert.Contains("Embarcar Telemetria|O veículo não possui um equipamento compatível com estes recursos!", Programa.Mensagens)
+    End Sub
+
+    ' ---------------------------------------------------------------------------------------------
+    ' Vehicles with the equipment models some screens need (client 1, plates TSTnnnn)
+    ' ---------------------------------------------------------------------------------------------
+
+    Private Shared Sub CriaVeiculo(id As Integer, strModelo As String, strFabricante As String)
+        RemoveVeiculo(id)
+        Programa.Consulta("INSERT INTO tbEquipamento (idEquipamento, idOrganizacao, NumSerie, Modelo, Fabricante, SenhaEmbarcada, HabilitaContraSenha, HabilitaTeclado) VALUES (@p0, 1, @p1, @p2, @p3, '999', 1, 0)",
+                          id, "TST" & id, strModelo, strFabricante)
+        Programa.Consulta("INSERT INTO tbVeiculo (idVeiculo, idCliente, idEquipamento, Frota, Placa, PendenciaFinanceira) VALUES (@p0, 1, @p0, @p1, @p1, 0)", id, "TST" & id)
+        Programa.Consulta("INSERT INTO tbUltimaPosicao (idVeiculo, idEquipamento, Data, DataGPS, Latitude, Longitude, TipoTransmissao) VALUES (@p0, @p0, NOW(), NOW(), -23.5, -46.6, 'GPRS')", id)
+        Programa.Consulta("INSERT INTO tbSensorVeiculo (idVeiculo, idCategoriaSensor, Nome, Tipo, Valor) VALUES (@p0, 1, 'Ignição', 'Entrada', 1)", id)
+    End Sub
+
+    Private Shared Sub RemoveVeiculo(id As Integer)
+        Programa.Consulta("DELETE FROM tbSensorVeiculo WHERE idVeiculo = @p0", id)
+        Programa.Consulta("DELETE FROM tbUltimaPosicao WHERE idVeiculo = @p0", id)
+        Programa.Consulta("DELETE FROM tbVeiculo WHERE idVeiculo = @p0", id)
+        Programa.Consulta("DELETE FROM tbEquipamento WHERE idEquipamento = @p0", id)
+    End Sub
+
+End Class
