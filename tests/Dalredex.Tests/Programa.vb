@@ -60,9 +60,19 @@ Public Module Programa
 
     ''' <summary>Clicks the main menu item named strItem; while the screen it opens is shown, runs verificar on it.</summary>
     Public Sub AbreMenu(Of T As Form)(strItem As String, verificar As Action(Of T))
-        Dim item = CType(AbrePrincipal().mnuPrincipal.Items.Find(strItem, True)(0), ToolStripMenuItem)
+        Dim item = ItemMenu(AbrePrincipal().mnuPrincipal.Items, strItem)
         AoAbrir(Of T)(Sub() item.PerformClick(), verificar)
     End Sub
+
+    ''' <summary>The menu item named strItem at any depth (Mono's Items.Find does not look into drop-downs).</summary>
+    Public Function ItemMenu(itens As ToolStripItemCollection, strItem As String) As ToolStripMenuItem
+        For Each it In itens.OfType(Of ToolStripMenuItem)()
+            If it.Name = strItem Then Return it
+            Dim achado = ItemMenu(it.DropDownItems, strItem)
+            If achado IsNot Nothing Then Return achado
+        Next
+        Return Nothing
+    End Function
 
     ''' <summary>Runs acionar; the first form of type T that opens (modal or not) is handed to verificar, then closed.</summary>
     Public Sub AoAbrir(Of T As Form)(acionar As Action, verificar As Action(Of T))
