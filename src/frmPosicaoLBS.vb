@@ -68,7 +68,7 @@ Public Class frmPosicaoLBS
     ''' <summary>
     ''' Endereço do serviço de geolocalização
     ''' </summary>
-    Dim strURL As String = "https://www.googleapis.com/geolocation/v1/geolocate?key=YOUR_API_KEY"
+    Dim strURL As String = My.Settings.UrlGeolocalizacao
 
     Private Sub frmPosicaoLBS_Load(sender As Object, e As EventArgs) Handles MyBase.Load
     End Sub

@@ -466,6 +466,15 @@ Namespace My
                 Return CType(Me("UrlCommandManager"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://www.googleapis.com/geolocation/v1/geolocate?key=YOUR_API_KEY")>  _
+        Public ReadOnly Property UrlGeolocalizacao() As String
+            Get
+                Return CType(Me("UrlGeolocalizacao"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

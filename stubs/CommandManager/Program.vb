@@ -36,6 +36,14 @@ Module Program
                 strCorpo = objLeitor.ReadToEnd()
             End Using
 
+            ' The geolocation stand-in (frmPosicaoLBS) shares this listener and answers JSON.
+            If objContexto.Request.Url.AbsolutePath.EndsWith(Geolocalizacao.Caminho, StringComparison.OrdinalIgnoreCase) Then
+                strResposta = Geolocalizacao.Responde(strCorpo, intStatus)
+                Console.WriteLine(Format(Now, "dd/MM/yyyy HH:mm:ss") & " geolocate -> " & intStatus)
+                Responde(objContexto, intStatus, "application/json; charset=utf-8", strResposta)
+                Return
+            End If
+
             Dim objPedido As PedidoSoap = Nothing
             Try
                 objPedido = PedidoSoap.Le(strCorpo)
@@ -66,10 +74,16 @@ Module Program
             Console.WriteLine(Format(Now, "dd/MM/yyyy HH:mm:ss") & " erro: " & ex.ToString())
         End Try
 
+        Responde(objContexto, intStatus, "text/xml; charset=utf-8", strResposta)
+
+    End Sub
+
+    Private Sub Responde(objContexto As HttpListenerContext, intStatus As Integer, strTipo As String, strResposta As String)
+
         Try
             Dim arrBytes As Byte() = Text.Encoding.UTF8.GetBytes(strResposta)
             objContexto.Response.StatusCode = intStatus
-            objContexto.Response.ContentType = "text/xml; charset=utf-8"
+            objContexto.Response.ContentType = strTipo
             objContexto.Response.ContentLength64 = arrBytes.Length
             objContexto.Response.OutputStream.Write(arrBytes, 0, arrBytes.Length)
             objContexto.Response.OutputStream.Close()

@@ -21,6 +21,10 @@ Public Module Programa
 
     ''' <summary>Sets what a successful login of this user sets (frmLogin.EfetuaLogin).</summary>
     Public Sub EntraComo(strUsuario As String, strSenha As String)
+        ' One program runs for one user: another user's main window closes first.
+        If principal IsNot Nothing AndAlso Not principal.IsDisposed AndAlso Usuario <> strUsuario Then
+            principal.Close() : principal.Dispose()
+        End If
         Dim objCommandManager As New command_manager.Command_Manager
         Dim xmlLogin As New System.Xml.XmlDocument
         xmlLogin.LoadXml(objCommandManager.ValidaLoginSWDalredex(strUsuario, strSenha))
@@ -35,6 +39,9 @@ Public Module Programa
         FlagUsuarioInterno = CBool(no("FlagUsuarioInterno").InnerText)
         strConexao = no("DadosConexao").InnerText
         Global.Dalredex.My.MySettings.Default.SetUserOverride("_3SConnectionString", strConexao)
+        ' A new run of the program: the user's previous run ended as Sub Main ends it.
+        ChaveAutenticacao = Nothing
+        EncerraAcessoUsuario()
         CapturaMensagens()
     End Sub
 
@@ -45,7 +52,7 @@ Public Module Programa
 
     ''' <summary>Sub Main's steps after the login, then frmPrincipal shown (not modal).</summary>
     Public Function AbrePrincipal(Optional strUsuario As String = "admin", Optional strSenha As String = "admin") As frmPrincipal
-        If principal IsNot Nothing AndAlso Not principal.IsDisposed Then Return principal
+        If principal IsNot Nothing AndAlso Not principal.IsDisposed AndAlso Usuario = strUsuario Then Return principal
         EntraComo(strUsuario, strSenha)
         ControleAcesso("Efetuou Login", strIPExterno, idUsuario)
         SetarProxy()
