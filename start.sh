@@ -7,7 +7,8 @@ export LANG=pt_BR.UTF-8 LC_ALL=pt_BR.UTF-8 MONO_IOMAP=all
 dotnet build "$root/src" -v q -nologo
 bash "$root/stubs/start-services.sh"
 out="$root/src/bin/Debug/net48"
-sed -i 's|<value>https\?://[^<]*command_manager.asmx</value>|<value>http://127.0.0.1:5080/command_manager.asmx</value>|' "$out/Dalredex.exe.config"
+sed -i -e 's|<value>https\?://[^<]*command_manager.asmx</value>|<value>http://127.0.0.1:5080/command_manager.asmx</value>|' \
+  -e 's|<value>https\?://[^<]*/geolocation/v1/geolocate|<value>http://127.0.0.1:5080/geolocation/v1/geolocate|' "$out/Dalredex.exe.config"
 if [ -n "${DISPLAY:-}" ]; then
   exec mono "$out/Dalredex.exe" "$@"
 else

@@ -220,6 +220,7 @@ ProximaLinha:
         Dim strIdTipoVeiculo As String = "0"
 
         Try
+            If Not ValidaDados() Then Return False
 
             ' Types 2 and 3 save with vehicle type "0". Every other type needs a chosen vehicle
             ' type.

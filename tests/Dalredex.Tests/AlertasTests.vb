@@ -702,7 +702,6 @@ Public Class AlertasTests
 
     <Fact>
     Public Sub BarraLateral_PosicaoLBS_UsuarioInterno()
-        Global.Dalredex.My.MySettings.Default("UrlGeolocalizacao") = "http://127.0.0.1:5080/geolocation/v1/geolocate?key=YOUR_API_KEY"
         Dim idEvento = NovoAlerta(6, Unico("Alerta LBS"), 1)
         AbreAlertaInterno(6, idEvento, Sub(ev)
                                            Assert.True(ev.navPosicaoLBS.Visible)   ' the last position has the cell (MCC)

@@ -14,9 +14,10 @@ Public Module Programa
     Private WithEvents tmrCaixas As New Timer With {.Interval = 50}
     Private principal As frmPrincipal
 
-    ' The tests point the program's Command_Manager address (an application setting) at the stand-in on this machine.
+    ' The tests point the program's Command_Manager and geolocation addresses (application settings) at the stand-in on this machine.
     Sub New()
         Global.Dalredex.My.MySettings.Default("UrlCommandManager") = "http://127.0.0.1:5080/command_manager.asmx"
+        Global.Dalredex.My.MySettings.Default("UrlGeolocalizacao") = "http://127.0.0.1:5080/geolocation/v1/geolocate?key=YOUR_API_KEY"
     End Sub
 
     ''' <summary>Sets what a successful login of this user sets (frmLogin.EfetuaLogin).</summary>

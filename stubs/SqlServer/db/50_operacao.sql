@@ -200,7 +200,7 @@ CREATE PROCEDURE Qry_Dalredex_Evento_RetornaVeiculoUltimaPosicao(IN p_idVeiculo 
 BEGIN
     SELECT up.Data, up.DataGPS, LEAST(up.Velocidade, 255) AS `Km/h`, up.Satelites AS `Satélites`, up.Sinal,
            CONCAT_WS(' - ', up.Endereco, CONCAT_WS('/', up.Cidade, up.UF)) AS `Endereço`,
-           up.Latitude, up.Longitude, up.idUltimaPosicao
+           up.Latitude, up.Longitude, up.idUltimaPosicao, up.MCC, up.MNC, up.LAC, up.CellId AS CellID
     FROM tbUltimaPosicao up
     WHERE up.idVeiculo = p_idVeiculo;
 END $$
@@ -209,7 +209,7 @@ END $$
 DROP PROCEDURE IF EXISTS Qry_Dalredex_Consulta_RetornaVeiculosUltimoEstadoSensor $$
 CREATE PROCEDURE Qry_Dalredex_Consulta_RetornaVeiculosUltimoEstadoSensor(IN p_idUsuario BIGINT, IN p_idVeiculo BIGINT, IN p_FlagTipo TINYINT)
 BEGIN
-    SELECT c.Nome AS Cliente, v.Frota, v.Placa, s.Data, LEAST(IFNULL(up.Velocidade, 0), 255) AS `Km/h`,
+    SELECT c.Nome AS Cliente, st.Status, v.Frota, v.Placa, s.Data, LEAST(IFNULL(up.Velocidade, 0), 255) AS `Km/h`,
            s.Tipo, s.Nome,
            CASE WHEN s.Valor = 1 THEN cs.AcaoLigar ELSE cs.AcaoDesligar END AS Estado,
            s.Valor
@@ -218,6 +218,7 @@ BEGIN
     JOIN tbCliente c ON c.idCliente = v.idCliente
     LEFT JOIN tbCategoriaSensor cs ON cs.idCategoriaSensor = s.idCategoriaSensor
     LEFT JOIN tbUltimaPosicao up ON up.idVeiculo = v.idVeiculo
+    LEFT JOIN tbStatusVeiculo st ON st.idStatusVeiculo = v.idStatusVeiculo
     WHERE s.FlagAtivo = 1
       AND (p_idVeiculo IS NULL OR s.idVeiculo = p_idVeiculo)
       AND (p_FlagTipo IS NULL OR s.Tipo = IF(p_FlagTipo = 1, 'Saída', 'Entrada'))
