@@ -7,5 +7,5 @@ export LANG=pt_BR.UTF-8 LC_ALL=pt_BR.UTF-8 MONO_IOMAP=all
 dotnet build "$root/tests/Dalredex.Tests" -v q -nologo
 bash "$root/stubs/start-services.sh"
 runner="$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48)/xunit.console.exe"
-xvfb-run -a -s "-screen 0 1280x1024x24" \
+timeout 3600 xvfb-run -a -s "-screen 0 1280x1024x24" \
   mono "$runner" "$root/tests/Dalredex.Tests/bin/Debug/net48/Dalredex.Tests.dll" -parallel none -noshadow "$@"

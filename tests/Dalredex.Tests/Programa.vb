@@ -89,6 +89,9 @@ Public Module Programa
         AddHandler tmr.Tick, Sub()
                                  Dim frm = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
                                  If frm Is Nothing OrElse feito Then Return
+                                 ' Not while the screen's own Load/Shown handlers (which pump messages) are still running.
+                                 Dim strPilha = New Diagnostics.StackTrace().ToString
+                                 If strPilha.Contains("OnShown") OrElse strPilha.Contains("OnLoad") Then Return
                                  feito = True : tmr.Stop()
                                  Espera(300)
                                  Try
@@ -96,7 +99,8 @@ Public Module Programa
                                  Catch ex As Exception
                                      erro = ex
                                  End Try
-                                 frm.Close()
+                                 ' Close hangs Mono (UnmapWindow) for some screens under Xvfb; Dispose ends a ShowDialog too.
+                                 frm.Dispose()
                              End Sub
         tmr.Start()
         acionar()
@@ -132,9 +136,22 @@ Public Module Programa
         End Using
     End Function
 
-    ' Mono shows MessageBox as a form of its own: record its text and answer it.
+    Private ReadOnly abertas As New Dictionary(Of Form, Date)
+
+    ' Mono shows MessageBox as a form of its own: record its text and answer it. A screen left open for
+    ' two minutes is recorded and disposed, so that a test that waits on it fails instead of hanging.
     Private Sub tmrCaixas_Tick(sender As Object, e As EventArgs) Handles tmrCaixas.Tick
+        For Each frm In abertas.Keys.Where(Function(f) f.IsDisposed).ToList
+            abertas.Remove(frm)
+        Next
         For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList
+            If Not abertas.ContainsKey(frm) Then abertas(frm) = Now
+            If frm IsNot principal AndAlso frm.Visible AndAlso Now.Subtract(abertas(frm)).TotalMinutes > 2 Then
+                Mensagens.Add("TELA ESQUECIDA|" & frm.GetType.Name)
+                abertas.Remove(frm)
+                frm.Dispose()
+                Continue For
+            End If
             If frm.GetType.Name = "MessageBoxForm" AndAlso frm.Visible Then
                 Dim campo = frm.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Mensagens.Add(frm.Text & "|" & If(campo Is Nothing, "", CStr(campo.GetValue(frm))))
