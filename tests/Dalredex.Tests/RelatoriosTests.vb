@@ -806,7 +806,6 @@ Public Class RelatoriosTests
                     Programa.Espera(100)
                     Assert.Contains(id.ToString, Coluna(frm, "IdAgendamentoRelatorio"))
                     frm.grdRegistro.ClearSelection()
-                    IO.File.AppendAllText("/tmp/t13.txt", "sel=" & frm.grdRegistro.GetSelectedRows.Length & " multi=" & frm.grdRegistro.OptionsSelection.MultiSelect & vbLf)
                     frm.cmdVisualizar.PerformClick()
                     Assert.Contains("Erro ao Salvar Visualizar Relatório.|Favor Selecionar pelo menos 1 Relatório.", Programa.Mensagens)
                     frm.grdRegistro.SelectRow(Coluna(frm, "IdAgendamentoRelatorio").IndexOf(id.ToString))
