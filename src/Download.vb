@@ -190,6 +190,7 @@ Public Class Download
     End Sub
 
     Private Sub DownloadCompleted(sender As Object, e As AsyncCompletedEventArgs)
+        If e.Error IsNot Nothing Then _ErroDownload = True
 
         ' Setting _DownloadCancelado here makes the next block skip DownloadCompleto, so a
         ' cancelled run raises only DownloadInterrompido.

@@ -218,7 +218,7 @@ Public Class frmItemListaMotorista
                             sb &= "EXEC Ins_Dalredex_Cadastro_ListaMotorista_ItemGrupo " & ValorSQL(idGrupoPGR) & ", " & ValorSQL(grdRegistro.GetRowCellValue(row(i), "idVeiculo").ToString())
                             sb &= ", 'Veículo', 'tbGrupoVeiculo', " & ValorSQL(idUsuario) & vbCr
                         Case "Motorista"
-                            sb &= "EXEC Ins_Dalredex_Cadastro_ListaMotorista_ItemGrupo " & ValorSQL(idGrupoPGR) & ", " & ValorSQL(grdRegistro.GetRowCellValue(row(i), "idUsuario").ToString())
+                            sb &= "EXEC Ins_Dalredex_Cadastro_ListaMotorista_ItemGrupo " & ValorSQL(idGrupoPGR) & ", " & ValorSQL(grdRegistro.GetRowCellValue(row(i), "idMotorista").ToString())
                             sb &= ", 'Motorista', 'tbGrupoMotorista', " & ValorSQL(idUsuario) & vbCr
                     End Select
                     ' The flush runs at i = 0 and then every 50 rows, so the first batch holds one

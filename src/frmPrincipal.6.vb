@@ -90,7 +90,7 @@ Partial Public Class frmPrincipal
     ''' </summary>
     Private Sub bgwGrid_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwGrid.DoWork
         ' The grid layout is saved before the data behind it is reloaded.
-        Call SalvaLayout(grdVeiculo)
+        If dTableGrid IsNot Nothing Then Call SalvaLayout(grdVeiculo)
 
         '*********************************************************************************
         Dim strFiltroCliente, strFiltroPlaca, strFiltroFrota, strFiltroStatus, strProduto As String

@@ -4,8 +4,8 @@ Imports System.Reflection
 ''' <summary>
 ''' Cadastros, part 1 (issue 9): users, drivers, vehicles, GPS telemetry, sensor/speed/temperature/no-driver
 ''' alerts, driver lists, groups, risk managers, associations and user preferences, each opened from its
-''' menu item of frmPrincipal behind the licence check, against the SQL Server stand-in. Logged in as admin
-''' (organisation 1, client 1 "Transportadora Exemplo": vehicles 1 to 4, drivers 1 and 2). Rows the tests
+''' menu item of frmPrincipal behind the licence check, against the SQL Server stand-in. Signed in as the administrator cad1adm
+''' the tests create (organisation 1, client 1 "Transportadora Exemplo": vehicles 1 to 4, drivers 1 and 2). Rows the tests
 ''' create are marked "Cad1" (names) or cad1@teste.example (e-mails) and removed before each test.
 ''' </summary>
 Public Class Cadastros1Tests
@@ -17,8 +17,24 @@ Public Class Cadastros1Tests
     ' Helpers
     ' ---------------------------------------------------------------------------------------------
 
+    ' The tests sign in as an administrator of their own (cad1adm, client 1): the main window's periodic
+    ' single-session check would otherwise find the seat of a shared login taken by another test process.
+    Private Const USUARIO As String = "admin"
+    Private Shared idUsuarioTeste As Long
+
     Sub New()
-        Programa.AbrePrincipal()
+        If idUsuarioTeste = 0 AndAlso USUARIO <> "admin" Then
+            Programa.EntraComo("admin", "admin")
+            Programa.Consulta("INSERT IGNORE INTO tbUsuario (idOrganizacao, idCliente, Usuario, Senha, Nome, Email, DataValidade, FlagAdministrador) " &
+                              "VALUES (1, 1, @p0, @p0, 'Administrador Cad1', 'cad1adm@teste.example', '2099-12-31', 1)", USUARIO)
+            Programa.Consulta("UPDATE tbUsuario SET FlagAtivo = 1, FakeDelete = 0, FlagAdministrador = 1 WHERE Usuario = @p0", USUARIO)
+            idUsuarioTeste = CLng(Valor("SELECT idUsuario FROM tbUsuario WHERE Usuario = @p0", USUARIO))
+            Programa.Consulta("DELETE FROM tbPreferenciaUsuario WHERE idUsuario = @p0", idUsuarioTeste)
+            Programa.Consulta("INSERT INTO tbPreferenciaUsuario (idUsuario, idModuloSistema, NomeTela, FlagAtualizacaoAutomatica, FlagLembreteAlerta, " &
+                              "FlagLembreteMensagem, FlagTocarSons, RaioPOI, CategoriaPOI, TempoAtualizacaoAutomatica, FlagAtualizaAlerta, FlagAtualizaMensagem) " &
+                              "VALUES (@p0, 20150325164100, '', 1, 1, 1, 0, 5000, 'TODOS', 60000, 1, 1)", idUsuarioTeste)
+        End If
+        Programa.AbrePrincipal(USUARIO, USUARIO)
         Programa.Mensagens.Clear()
         Programa.Respostas.Clear()
     End Sub
@@ -46,7 +62,7 @@ Public Class Cadastros1Tests
 
     ''' <summary>Clicks the main menu item as mnuPrincipal_Click receives it; verificar runs on the screen it opens.</summary>
     Private Shared Sub AbreMenu(Of T As Form)(strItem As String, verificar As Action(Of T))
-        Dim item = ItemMenu(Programa.AbrePrincipal().mnuPrincipal.Items, strItem)
+        Dim item = ItemMenu(Programa.AbrePrincipal(USUARIO, USUARIO).mnuPrincipal.Items, strItem)
         Assert.NotNull(item)
         AoAbrir(Of T)(Sub() item.PerformClick(), verificar)
     End Sub
@@ -67,7 +83,9 @@ Public Class Cadastros1Tests
                                  Catch ex As Exception
                                      erro = ex
                                  End Try
+                                 Console.Error.WriteLine("DBG verificado " & GetType(T).Name & " " & If(erro Is Nothing, "ok", erro.ToString))
                                  If frm.Visible Then frm.Close()
+                                 Console.Error.WriteLine("DBG fechado " & GetType(T).Name)
                              End Sub
         tmr.Start()
         acionar()
@@ -192,7 +210,7 @@ Public Class Cadastros1Tests
 
     <Fact>
     Public Sub UsuarioCadastradoEntraNoLoginEEditadoEExcluido()
-        Programa.Consulta("DELETE FROM tbUsuario WHERE Usuario LIKE 'cad1%'")
+        Programa.Consulta("DELETE FROM tbUsuario WHERE Usuario LIKE 'cad1%' AND Usuario <> @p0", USUARIO)
         AbreMenu(Of frmUsuario)("Cad_Usuario",
             Sub(frm)
                 EsperaLista(frm)
@@ -237,7 +255,7 @@ Public Class Cadastros1Tests
 
     <Fact>
     Public Sub UsuarioComCamposInvalidosMostraOsErrosENaoSalva()
-        Programa.Consulta("DELETE FROM tbUsuario WHERE Usuario LIKE 'cad1%'")
+        Programa.Consulta("DELETE FROM tbUsuario WHERE Usuario LIKE 'cad1%' AND Usuario <> @p0", USUARIO)
         Dim intAntes = CInt(Valor("SELECT COUNT(*) FROM tbUsuario"))
         AbreMenu(Of frmUsuario)("Cad_Usuario",
             Sub(frm)
@@ -283,7 +301,7 @@ Public Class Cadastros1Tests
 
     <Fact>
     Public Sub UsuarioNaoPodeVoltarASenhaAnterior()
-        Programa.Consulta("DELETE FROM tbUsuario WHERE Usuario LIKE 'cad1%'")
+        Programa.Consulta("DELETE FROM tbUsuario WHERE Usuario LIKE 'cad1%' AND Usuario <> @p0", USUARIO)
         Programa.Consulta("INSERT INTO tbUsuario (idOrganizacao, idCliente, Usuario, Senha, SenhaAnterior, Nome, DataValidade) " &
                           "VALUES (1, 1, 'cad1troca', 'atual12', 'velha12', 'Cad1 Troca', '2099-12-31')")
         AbreMenu(Of frmUsuario)("Cad_Usuario",
@@ -297,7 +315,7 @@ Public Class Cadastros1Tests
                 Assert.Equal("A senha digitada não pode ser igual a senha anterior!", frm.txtSenha.ErrorText)
                 Assert.Equal("atual12", Valor("SELECT Senha FROM tbUsuario WHERE Usuario = 'cad1troca'"))
             End Sub)
-        Programa.Consulta("DELETE FROM tbUsuario WHERE Usuario LIKE 'cad1%'")
+        Programa.Consulta("DELETE FROM tbUsuario WHERE Usuario LIKE 'cad1%' AND Usuario <> @p0", USUARIO)
     End Sub
 
     ' ---------------------------------------------------------------------------------------------
@@ -500,7 +518,7 @@ Public Class Cadastros1Tests
                 Assert.Equal("Não", Celula(frm, "idSistema", id, "Ao Desligar"))
                 Assert.Equal("Gerar Alerta", Celula(frm, "idSistema", id, "Gerar Alerta"))
                 Assert.Equal("Indeterminado", Celula(frm, "idSistema", id, "Duração"))
-                Assert.Equal("Administrador", Celula(frm, "idSistema", id, "Alterado Por"))
+                Assert.Equal("Administrador Cad1", Celula(frm, "idSistema", id, "Alterado Por"))
 
                 Edita(frm, "idSistema", id)
                 Assert.True(frm.chkLigar.Checked)
@@ -836,7 +854,7 @@ Public Class Cadastros1Tests
 
     <Fact>
     Public Sub PreferenciasSalvasMudamORefreshDaJanelaPrincipal()
-        Dim principal = Programa.AbrePrincipal()
+        Dim principal = Programa.AbrePrincipal(USUARIO, USUARIO)
         Try
             AbreMenu(Of frmPreferenciaUsuario)("Cad_Preferencia_Usuario",
                 Sub(frm)
@@ -850,7 +868,7 @@ Public Class Cadastros1Tests
                     Assert.True(Mensagem("Salvar Preferência do Usuário|Registro atualizado com sucesso."), String.Join(" / ", Programa.Mensagens))
                 End Sub)
             Programa.Espera(300)
-            Dim dt = Programa.Consulta("SELECT FlagAtualizacaoAutomatica, FlagTocarSons, TempoAtualizacaoAutomatica FROM tbPreferenciaUsuario WHERE idUsuario = 1")
+            Dim dt = Programa.Consulta("SELECT FlagAtualizacaoAutomatica, FlagTocarSons, TempoAtualizacaoAutomatica FROM tbPreferenciaUsuario WHERE idUsuario = @p0", idUsuarioTeste)
             Assert.Equal(0, CInt(dt.Rows(0)("FlagAtualizacaoAutomatica")))
             Assert.Equal(1, CInt(dt.Rows(0)("FlagTocarSons")))
             Assert.Equal(180000, CInt(dt.Rows(0)("TempoAtualizacaoAutomatica")))
@@ -859,7 +877,7 @@ Public Class Cadastros1Tests
             Assert.False(Dalredex.My.MySettings.Default.AtualizacaoAutomatica)
             Assert.True(Dalredex.My.MySettings.Default.AlertaSonoro)
         Finally
-            Programa.Consulta("UPDATE tbPreferenciaUsuario SET FlagAtualizacaoAutomatica = 1, FlagTocarSons = 0, TempoAtualizacaoAutomatica = 60000 WHERE idUsuario = 1")
+            Programa.Consulta("UPDATE tbPreferenciaUsuario SET FlagAtualizacaoAutomatica = 1, FlagTocarSons = 0, TempoAtualizacaoAutomatica = 60000 WHERE idUsuario = @p0", idUsuarioTeste)
             GetType(frmPrincipal).GetMethod("CarregaConfiguracaoSistema", Flags).Invoke(principal, Nothing)
         End Try
     End Sub

@@ -182,7 +182,7 @@ Public Class InicioTests
             Sub()
                 OutraSessao("CHAVEDAOUTRASESSAO")
                 ChaveAutenticacao = Nothing
-                Programa.AoAbrir(Of frmUsuarioLogado)(Sub() VerificaUsuarioLogado(idUsuario, Now, 1, True),
+                PrincipalTests.AoAbrirT(Of frmUsuarioLogado)(Sub() VerificaUsuarioLogado(idUsuario, Now, 1, True),
                     Sub(f)
                         Assert.Equal("Acesso ao Sistema em Andamento", f.Text)
                         Assert.StartsWith("O usuário Usuário de Teste já está acessando o sistema em outro computador.", f.lblMensagem.Text)
@@ -190,7 +190,7 @@ Public Class InicioTests
                         ' the earlier session ends (its EncerraAcessoUsuario): the next poll lets this one in
                         Programa.Consulta("UPDATE Dalredex.tbUsuarioLogado SET Status = 0, ChaveAutenticacao = '0' WHERE idUsuario = 801")
                         Assert.True(Ate(Function() f.DialogResult = DialogResult.OK, 8000))
-                    End Sub)
+                    End Sub, DialogResult.OK)
                 Assert.Equal("0", Sessao()("Status").ToString)
             End Sub)
     End Sub
@@ -201,14 +201,14 @@ Public Class InicioTests
             Sub()
                 ChaveAutenticacao = "CHAVEDESTASESSAO"
                 OutraSessao("CHAVEDONOVOACESSO")
-                Programa.AoAbrir(Of frmUsuarioLogado)(Sub() VerificaUsuarioLogado(idUsuario, Now, 1, False),
+                PrincipalTests.AoAbrirT(Of frmUsuarioLogado)(Sub() VerificaUsuarioLogado(idUsuario, Now, 1, False),
                     Sub(f)
                         Assert.Equal("Novo Acesso ao Sistema", f.Text)
                         Assert.Contains("Deseja permitir o acesso?", f.lblMensagem.Text)
                         Assert.True(f.cmdNao.Visible)
                         Assert.True(f.lblTempo.Visible)
                         f.cmdSim.PerformClick()
-                    End Sub)
+                    End Sub, DialogResult.OK)
                 ' allowing it frees this session's seat
                 Assert.True(Ate(Function() Sessao()("Status").ToString = "0"))
             End Sub)
@@ -223,16 +223,15 @@ Public Class InicioTests
                 ' frmLogoffUsuario's procedure marks the session
                 Programa.Consulta("EXEC Qry_Dalredex_Operacao_DerrubaUsuarioOnline @p0", "801")
                 Assert.Equal("99999", Sessao()("ChaveAutenticacao").ToString)
-                Programa.AoAbrir(Of frmUsuarioLogado)(Sub() VerificaUsuarioLogado(idUsuario, Now, 1, False),
+                PrincipalTests.AoAbrirT(Of frmUsuarioLogado)(Sub() VerificaUsuarioLogado(idUsuario, Now, 1, False),
                     Sub(f)
                         Assert.Equal("Encerrar Acesso ao Sistema", f.Text)
                         Assert.StartsWith("O usuário administrador solicitou o encerramento do acesso do usuário Usuário de Teste", f.lblMensagem.Text)
                         Assert.Equal(DialogResult.Cancel, f.cmdSim.DialogResult)
                         Assert.False(f.cmdNao.Visible)
                         ' "Sim" and the countdown end the program with End, which would end the test run too:
-                        ' the dialog is closed the other way
-                        f.DialogResult = DialogResult.OK
-                    End Sub)
+                        ' the dialog is closed the other way (OK)
+                    End Sub, DialogResult.OK)
             End Sub)
     End Sub
 
@@ -260,7 +259,7 @@ Public Class InicioTests
             ' after the limit date: forced; the installer file is not there, so the download reports its error
             PrincipalTests.ArquivoTeste(If(Environment.Is64BitOperatingSystem, "setup_x64.exe", "setup_x86.exe"))
             Versao("0.329", strSetup, Format(Now.AddDays(-1), "yyyy-MM-dd HH:mm:ss"))
-            Programa.AoAbrir(Of frmUpdate)(Sub() VerificaAtualizacaoVersaoSistema(),
+            PrincipalTests.AoAbrirT(Of frmUpdate)(Sub() VerificaAtualizacaoVersaoSistema(),
                 Sub(f)
                     Assert.False(f.ControlBox)
                     Assert.False(f.cmdAtualizar.Visible)

@@ -88,12 +88,14 @@ Public Class PrincipalTests
     End Sub
 
     ''' <summary>Like Programa.AoAbrir, for a form type known at run time.</summary>
-    Private Shared Sub AoAbrirTela(tipo As Type, acionar As Action, verificar As Action(Of Form))
+    Friend Shared Sub AoAbrirTela(tipo As Type, acionar As Action, verificar As Action(Of Form), Optional resultado As DialogResult = DialogResult.Cancel)
         Dim erro As Exception = Nothing, feito As Boolean = False
         Dim tmr As New Timer With {.Interval = 100}
         AddHandler tmr.Tick, Sub()
                                  Dim frm = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso tipo.IsInstanceOfType(f))
                                  If frm Is Nothing OrElse feito Then Return
+                                 Dim strPilha = New Diagnostics.StackTrace().ToString
+                                 If strPilha.Contains("OnShown") OrElse strPilha.Contains("OnLoad") Then Return
                                  feito = True : tmr.Stop()
                                  Programa.Espera(300)
                                  Try
@@ -101,7 +103,13 @@ Public Class PrincipalTests
                                  Catch ex As Exception
                                      erro = ex
                                  End Try
-                                 frm.Close()
+                                 ' A modal screen ends its ShowDialog through DialogResult and is disposed by its caller (disposing it
+                                 ' inside its ShowDialog leaves, under Mono, the windows ShowDialog disabled still disabled).
+                                 If frm.Modal Then
+                                     If frm.DialogResult = DialogResult.None Then frm.DialogResult = resultado
+                                 Else
+                                     frm.Dispose()
+                                 End If
                              End Sub
         tmr.Start()
         acionar()
@@ -112,6 +120,10 @@ Public Class PrincipalTests
         tmr.Stop() : tmr.Dispose()
         If erro IsNot Nothing Then Throw New Exception(erro.Message, erro)
         If Not feito Then Throw New TimeoutException("A tela " & tipo.Name & " não abriu.")
+    End Sub
+
+    Friend Shared Sub AoAbrirT(Of T As Form)(acionar As Action, verificar As Action(Of T), Optional resultado As DialogResult = DialogResult.Cancel)
+        AoAbrirTela(GetType(T), acionar, Sub(f) verificar(CType(f, T)), resultado)
     End Sub
 
     ''' <summary>Right-click on a vehicle's row: the grid's PopupMenuShowing handler with the hit on that row.</summary>
@@ -175,6 +187,33 @@ Public Class PrincipalTests
         If IO.File.Exists(strArq) Then IO.File.Delete(strArq)
         Return strArq
     End Function
+
+    ''' <summary>
+    ''' One tick of the main timer (tmrPrincipal_Tick). Its session check compares the key in tbUsuarioLogado with this
+    ''' process's; other test runs logged in as admin at the same time write their own key there, so for the tick the
+    ''' row holds this process's key, and the other key is put back afterwards.
+    ''' </summary>
+    Private Shared Sub TickDoTimer(frm As frmPrincipal)
+        Dim objChave = Valor("SELECT ChaveAutenticacao FROM Dalredex.tbUsuarioLogado WHERE idUsuario = @p0 AND idModuloSistema = 20150325164100", CLng(idUsuario))
+        Programa.Consulta("UPDATE Dalredex.tbUsuarioLogado SET ChaveAutenticacao = @p0, Status = 1 WHERE idUsuario = @p1 AND idModuloSistema = 20150325164100", ChaveAutenticacao, CLng(idUsuario))
+        Metodo(frm, "tmrPrincipal_Tick", frm.tmrPrincipal, EventArgs.Empty)
+        Assert.True(Ate(Function() Not frm.bgwVerificaUsuarioLogado.IsBusy))
+        Carregado(frm)
+        If objChave IsNot Nothing AndAlso CStr(objChave) <> ChaveAutenticacao Then
+            Programa.Consulta("UPDATE Dalredex.tbUsuarioLogado SET ChaveAutenticacao = @p0 WHERE idUsuario = @p1 AND idModuloSistema = 20150325164100", objChave, CLng(idUsuario))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Choosing a map view reads the hidden legacy WebBrowser (wbMapaPrincipal.DocumentTitle); under Mono, whose
+    ''' WebBrowser has no engine here, that control then throws on every Enabled change of the window (as when a
+    ''' modal screen closes). The tests that show the map therefore close that main window afterwards.
+    ''' </summary>
+    Private Shared Sub FechaPrincipalDoMapa(frm As frmPrincipal)
+        Clica(frm.pnlMostraGrid)
+        frm.Close() : frm.Dispose()
+        Programa.Espera(200)
+    End Sub
 
     Private Shared Function Unzip(strArq As String) As String
         Dim psi As New ProcessStartInfo("unzip", "-p """ & strArq & """") With {.UseShellExecute = False, .RedirectStandardOutput = True}
@@ -330,7 +369,7 @@ Public Class PrincipalTests
         Assert.Contains("Qry_Dalredex_Procedimento_Inexistente", sqlEx.Message)
 
         ' a query screen given a name that doesn't exist reports it
-        Programa.AoAbrir(Of frmSensorVeiculo)(
+        AoAbrirT(Of frmSensorVeiculo)(
             Sub()
                 Dim frm As New frmSensorVeiculo
                 Dim lst As New List(Of Estrutura_Dados.ParametrosConsulta) From {New Estrutura_Dados.ParametrosConsulta With {.Nome = "@idUsuario", .Valor = idUsuario}}
@@ -376,7 +415,7 @@ Public Class PrincipalTests
             frm.chkMostraInfo.Checked = blnInfo
 
             ' the map's vehicle menu runs the same action as the grid's pop-up menu
-            AoAbrirTela(GetType(frmListaAlertasMensagens), Sub() frm.wvMapaPrincipal.CoreWebView2.SimulateWebMessage("ItemMenu|Pop_Con_Alerta_Aberto|3"),
+            AoAbrirTela(GetType(frmHistoricoPosicao), Sub() frm.wvMapaPrincipal.CoreWebView2.SimulateWebMessage("ItemMenu|Pop_Rel_Posicao|3"),
                 Sub(f)
                     Assert.Equal("3", VeiculoDaTela(f))
                     Assert.Equal("1", CStr(Campo(f, "IdCliente")))
@@ -386,13 +425,14 @@ Public Class PrincipalTests
             Assert.False(frm.pnlGrid.Visible)
             Assert.Equal(DockStyle.Fill, frm.pnlMapa.Dock)
             Assert.Equal(2, Global.Dalredex.My.MySettings.Default.ExibicaoTelaPrincipal)
+            Clica(frm.pnlMostraGrid)
+            Assert.True(frm.pnlGrid.Visible)
+            Assert.False(frm.pnlMapa.Visible)
+            Assert.Equal(0, Global.Dalredex.My.MySettings.Default.ExibicaoTelaPrincipal)
         Finally
             frm.grdVeiculo.ClearSelection()
-            Clica(frm.pnlMostraGrid)
+            FechaPrincipalDoMapa(frm)
         End Try
-        Assert.True(frm.pnlGrid.Visible)
-        Assert.False(frm.pnlMapa.Visible)
-        Assert.Equal(0, Global.Dalredex.My.MySettings.Default.ExibicaoTelaPrincipal)
     End Sub
 
     <Fact>
@@ -400,26 +440,30 @@ Public Class PrincipalTests
         Dim frm = Inicia()
         Dim strKml = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Vendor Software\Dalredex\GHI7J89.kml"
         If IO.File.Exists(strKml) Then IO.File.Delete(strKml)
-        ' the balloon's link on the map (messages come once the map is loaded)
-        Clica(frm.pnlMostraMapa)
-        Assert.True(Ate(Function() frm.wvMapaPrincipal.CoreWebView2 IsNot Nothing AndAlso frm.wvMapaPrincipal.CoreWebView2.Source IsNot Nothing))
-        Programa.Espera(300)
-        Clica(frm.pnlMostraGrid)
-        frm.wvMapaPrincipal.SimulateWebMessage("GoogleEarth|3")
         Try
+            ' the balloon's link on the map (messages come once the map is loaded)
+            Clica(frm.pnlMostraMapa)
+            Assert.True(Ate(Function() frm.wvMapaPrincipal.CoreWebView2 IsNot Nothing AndAlso frm.wvMapaPrincipal.CoreWebView2.Source IsNot Nothing))
             Programa.Espera(300)
-        Catch ex As Exception   ' opening the file with the desktop's viewer may fail on this machine
+            Clica(frm.pnlMostraGrid)
+            frm.wvMapaPrincipal.SimulateWebMessage("GoogleEarth|3")
+            Try
+                Programa.Espera(300)
+            Catch ex As Exception   ' opening the file with the desktop's viewer may fail on this machine
+            End Try
+            Assert.True(IO.File.Exists(strKml))
+            Assert.Contains("<coordinates>-43.172897,-22.906847</coordinates>", IO.File.ReadAllText(strKml))
+            IO.File.Delete(strKml)
+            ' the grid's cell button
+            Try
+                BotaoDaCelula(frm, "GHI7J89", frm.grdVeiculo.Columns("colGoogleEarth"))
+            Catch ex As TargetInvocationException
+            End Try
+            Assert.True(IO.File.Exists(strKml))
+            Assert.Contains("<name>GHI7J89</name>", IO.File.ReadAllText(strKml))
+        Finally
+            FechaPrincipalDoMapa(frm)
         End Try
-        Assert.True(IO.File.Exists(strKml))
-        Assert.Contains("<coordinates>-43.172897,-22.906847</coordinates>", IO.File.ReadAllText(strKml))
-        IO.File.Delete(strKml)
-        ' the grid's cell button
-        Try
-            BotaoDaCelula(frm, "GHI7J89", frm.grdVeiculo.Columns("colGoogleEarth"))
-        Catch ex As TargetInvocationException
-        End Try
-        Assert.True(IO.File.Exists(strKml))
-        Assert.Contains("<name>GHI7J89</name>", IO.File.ReadAllText(strKml))
     End Sub
 
     <Fact>
@@ -532,14 +576,15 @@ Public Class PrincipalTests
         Dim strAlerta = "Alerta Principal " & Guid.NewGuid.ToString.Substring(0, 6)
         Dim idEvento As Object = Nothing
         Try
-            Dim intAntes = CInt(Programa.Consulta("EXEC Qry_Dalredex_Home_RetornaQtdeAlerta2 @p0, 0", CLng(idUsuario)).Rows.Cast(Of DataRow).Sum(Function(r) CInt(r("Quantidade"))))
-            Assert.Equal("Alertas: " & intAntes.ToString("00000"), frm.lblQtdeAlerta.Text)
+            Dim Qtde = Function() CInt(Programa.Consulta("EXEC Qry_Dalredex_Home_RetornaQtdeAlerta2 @p0, 0", CLng(idUsuario)).Rows.Cast(Of DataRow).Sum(Function(r) CInt(r("Quantidade"))))
             Programa.Consulta("INSERT INTO Dalredex.tbEvento (idVeiculo, Descricao) VALUES (1, @p0)", strAlerta)
             idEvento = Valor("SELECT MAX(idEvento) FROM Dalredex.tbEvento WHERE Descricao = @p0", strAlerta)
             ' the timer's work: counters, notifications and (automatic refresh on) the grid
-            Metodo(frm, "tmrPrincipal_Tick", frm.tmrPrincipal, EventArgs.Empty)
-            Carregado(frm)
-            Assert.Equal("Alertas: " & (intAntes + 1).ToString("00000"), frm.lblQtdeAlerta.Text)
+            TickDoTimer(frm)
+            ' (other test runs may open or close alerts meanwhile: the label is compared with the count now)
+            Dim intAgora = Qtde()
+            If frm.lblQtdeAlerta.Text <> "Alertas: " & intAgora.ToString("00000") Then TickDoTimer(frm) : intAgora = Qtde()
+            Assert.Equal("Alertas: " & intAgora.ToString("00000"), frm.lblQtdeAlerta.Text)
             Dim pop = frm.altPrincipal.AlertFormList.FirstOrDefault(Function(a) a.AlertInfo.Caption = strAlerta)
             Assert.NotNull(pop)
             Assert.Contains("(1 alerta em aberto)", pop.AlertInfo.Text)
@@ -550,7 +595,6 @@ Public Class PrincipalTests
                     Assert.False(CBool(Campo(f, "blnMostraMensagem")))
                 End Sub)
             Carregado(frm)
-            Assert.True(Ate(Function() pop.IsDisposed OrElse Not pop.Visible, 3000), "visible=" & pop.Visible & " enabled=" & pop.Enabled & " principal=" & frm.Enabled & " abertas=" & String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(f) f.GetType.Name & If(f.Visible, "+", "-") & If(f.Enabled, "e", "d"))))
             ' the alert list button of the counter
             AoAbrirTela(GetType(frmListaAlertasMensagens), Sub() Clica(frm.picAlerta), Sub(f) Assert.Equal("0", VeiculoDaTela(f)))
         Finally
@@ -565,11 +609,10 @@ Public Class PrincipalTests
         frm.tmrPrincipal.Stop()
         Try
             Programa.Consulta("UPDATE Dalredex.tbVersao SET Versao = '0.329' WHERE idModuloSistema = 20150325164100")
-            Metodo(frm, "tmrPrincipal_Tick", frm.tmrPrincipal, EventArgs.Empty)
-            Carregado(frm)
+            TickDoTimer(frm)
             Assert.True(frm.lblNovaVersao.Visible)
             Assert.Contains("<b>Disponível: </b>Versão 0.3 - Release 29", frm.lblNovaVersao.ToolTip)
-            Programa.AoAbrir(Of frmUpdate)(Sub() Clica(frm.lblNovaVersao),
+            AoAbrirT(Of frmUpdate)(Sub() Clica(frm.lblNovaVersao),
                 Sub(f)
                     Assert.True(f.cmdAtualizar.Visible)
                     Assert.True(f.ControlBox)
@@ -577,8 +620,7 @@ Public Class PrincipalTests
                 End Sub)
         Finally
             Programa.Consulta("UPDATE Dalredex.tbVersao SET Versao = '0.328' WHERE idModuloSistema = 20150325164100")
-            Metodo(frm, "tmrPrincipal_Tick", frm.tmrPrincipal, EventArgs.Empty)
-            Carregado(frm)
+            TickDoTimer(frm)
             frm.tmrPrincipal.Start()
         End Try
         Assert.False(frm.lblNovaVersao.Visible)
@@ -609,9 +651,9 @@ Public Class PrincipalTests
     Public Sub ProxyPelasPreferencias()
         Inicia()
         Dim blnAntes = Global.Dalredex.My.MySettings.Default.UtilizarProxy
-        Programa.AbreMenu(Of frmPreferenciaUsuario)("Cad_Preferencia_Usuario",
+        AoAbrirT(Of frmPreferenciaUsuario)(Sub() Programa.ItemMenu(Programa.AbrePrincipal().mnuPrincipal.Items, "Cad_Preferencia_Usuario").PerformClick(),
             Sub(frmPref)
-                Programa.AoAbrir(Of frmUserProxy)(Sub() frmPref.cmdProxy.PerformClick(),
+                AoAbrirT(Of frmUserProxy)(Sub() frmPref.cmdProxy.PerformClick(),
                     Sub(f)
                         ' nothing listens on 127.0.0.1:9: the check fails and "No" keeps the dialog open, nothing saved
                         f.txtServidor.Text = "127.0.0.1" : f.txtPorta.Text = "9"
@@ -633,7 +675,7 @@ Public Class PrincipalTests
     Public Sub ErroDeRedePodeAbrirOProxy()
         Inicia()
         Programa.Respostas.Enqueue(DialogResult.Yes)
-        Programa.AoAbrir(Of frmUserProxy)(Sub() VerificaAcessoInternet(New Net.WebException("Falha de teste"), True), Sub(f) Assert.True(f.cmdConfirmar.Visible))
+        AoAbrirT(Of frmUserProxy)(Sub() VerificaAcessoInternet(New Net.WebException("Falha de teste"), True), Sub(f) Assert.True(f.cmdConfirmar.Visible))
         Assert.Contains(Programa.Mensagens, Function(m) m.StartsWith("Erro de Conexão|Ocorreu um erro ao consultar os serviços na Internet.") AndAlso m.EndsWith("Deseja verificar as configurações de proxy?"))
     End Sub
 

@@ -89,9 +89,6 @@ Public Module Programa
         AddHandler tmr.Tick, Sub()
                                  Dim frm = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
                                  If frm Is Nothing OrElse feito Then Return
-                                 ' Not while the screen's own Load/Shown handlers (which pump messages) are still running.
-                                 Dim strPilha = New Diagnostics.StackTrace().ToString
-                                 If strPilha.Contains("OnShown") OrElse strPilha.Contains("OnLoad") Then Return
                                  feito = True : tmr.Stop()
                                  Espera(300)
                                  Try
