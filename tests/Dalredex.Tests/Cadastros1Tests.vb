@@ -19,11 +19,11 @@ Public Class Cadastros1Tests
 
     ' The tests sign in as an administrator of their own (cad1adm, client 1): the main window's periodic
     ' single-session check would otherwise find the seat of a shared login taken by another test process.
-    Private Const USUARIO As String = "admin"
+    Private Const USUARIO As String = "cad1adm"
     Private Shared idUsuarioTeste As Long
 
     Sub New()
-        If idUsuarioTeste = 0 AndAlso USUARIO <> "admin" Then
+        If idUsuarioTeste = 0 Then
             Programa.EntraComo("admin", "admin")
             Programa.Consulta("INSERT IGNORE INTO tbUsuario (idOrganizacao, idCliente, Usuario, Senha, Nome, Email, DataValidade, FlagAdministrador) " &
                               "VALUES (1, 1, @p0, @p0, 'Administrador Cad1', 'cad1adm@teste.example', '2099-12-31', 1)", USUARIO)
@@ -83,9 +83,9 @@ Public Class Cadastros1Tests
                                  Catch ex As Exception
                                      erro = ex
                                  End Try
-                                 Console.Error.WriteLine("DBG verificado " & GetType(T).Name & " " & If(erro Is Nothing, "ok", erro.ToString))
-                                 If frm.Visible Then frm.Close()
-                                 Console.Error.WriteLine("DBG fechado " & GetType(T).Name)
+                                 ' Close hangs Mono in UnmapWindow for these screens under Xvfb; disposing the screen
+                                 ' ends its ShowDialog as closing it would.
+                                 If Not frm.IsDisposed Then frm.Dispose()
                              End Sub
         tmr.Start()
         acionar()
@@ -173,6 +173,12 @@ Public Class Cadastros1Tests
         Programa.Espera(200)
     End Sub
 
+    ''' <summary>Clicks a button as the user does: it must be visible and enabled on the screen.</summary>
+    Private Shared Sub Clica(botao As Control)
+        Assert.True(botao.Visible AndAlso botao.Enabled, "o botão " & botao.Name & " não pode ser clicado")
+        CType(botao, Object).PerformClick()
+    End Sub
+
     ''' <summary>Ticks the rows of a check-box selection grid whose field has one of the values.</summary>
     Private Shared Sub Marca(view As DevExpress.XtraGrid.Views.Grid.GridView, strCampo As String, ParamArray valores() As String)
         For Each v In valores
@@ -194,8 +200,10 @@ Public Class Cadastros1Tests
 
     ''' <summary>The name the Command_Manager stand-in answers for a login, or Nothing when it refuses it.</summary>
     Private Shared Function NomeNoLogin(strUsuario As String, strSenha As String) As String
+        Dim strResposta = New command_manager.Command_Manager().ValidaLoginSWDalredex(strUsuario, strSenha)
+        If Not strResposta.StartsWith("<") Then Return Nothing ' "Erro: ..."
         Dim xml As New System.Xml.XmlDocument
-        xml.LoadXml(New command_manager.Command_Manager().ValidaLoginSWDalredex(strUsuario, strSenha))
+        xml.LoadXml(strResposta)
         Dim no = xml.SelectSingleNode("Usuario/tbUsuario/Nome")
         Return If(no Is Nothing, Nothing, no.InnerText)
     End Function
@@ -696,11 +704,13 @@ Public Class Cadastros1Tests
 
                 Edita(frm, "Nome", "Cad1 Lista")
                 Assert.Equal("Motoristas do turno", frm.txtDescricao.Text)
-                For Each par In {New With {.Tipo = "Motorista", .Botao = CType(frm.cmdIncluirMotorista, Control), .Campo = "Nome", .Valor = "Pedro Oliveira"},
-                                 New With {.Tipo = "Veículo", .Botao = CType(frm.cmdIncluirVeiculo, Control), .Campo = "Placa", .Valor = "JKL0M12"}}
+                For Each par In {New With {.Aba = frm.tabMotoristaGrupo, .Botao = CType(frm.cmdIncluirMotorista, Control), .Campo = "Nome", .Valor = "Pedro Oliveira"},
+                                 New With {.Aba = frm.tabVeiculoGrupo, .Botao = CType(frm.cmdIncluirVeiculo, Control), .Campo = "Placa", .Valor = "JKL0M12"}}
                     Dim p = par
+                    frm.tabItensPGR.SelectedTabPage = p.Aba
+                    Programa.Espera(100)
                     Programa.Respostas.Enqueue(DialogResult.Yes)
-                    AoAbrir(Of frmItemListaMotorista)(Sub() CType(p.Botao, Object).PerformClick(),
+                    AoAbrir(Of frmItemListaMotorista)(Sub() Clica(p.Botao),
                         Sub(item)
                             Assert.True(Ate(Function() Not item.bgwGrid.IsBusy AndAlso Not item.pgpProgresso.Visible))
                             Marca(item.grdRegistro, p.Campo, p.Valor)
@@ -715,15 +725,17 @@ Public Class Cadastros1Tests
                 Assert.True(Linha(frm.grdViewVeiculoGrupo, "Placa", "JKL0M12") >= 0)
 
                 ' the driver is taken out again
+                frm.tabItensPGR.SelectedTabPage = frm.tabMotoristaGrupo
+                Programa.Espera(100)
                 frm.grdViewUsuarioGrupo.SelectRow(Linha(frm.grdViewUsuarioGrupo, "idMotorista", "2"))
                 Programa.Respostas.Enqueue(DialogResult.Yes)
-                frm.cmdExcluirMotorista.PerformClick()
+                Clica(frm.cmdExcluirMotorista)
                 Programa.Espera(300)
                 Assert.True(Mensagem("Apagar Itens do Grupo|Itens excluídos com sucesso!"))
                 Assert.Equal(0L, CLng(Valor("SELECT COUNT(*) FROM tbListaMotoristaMotorista WHERE idListaMotorista = @p0 AND FakeDelete = 0", id)))
 
                 frm.cmdCancelar.PerformClick()
-                Programa.Espera(100)
+                frm.cmdAtualizar.PerformClick()
                 EsperaLista(frm)
                 Assert.Equal("1", Celula(frm, "Nome", "Cad1 Lista", "Veículos"))
                 Assert.Equal("0", Celula(frm, "Nome", "Cad1 Lista", "Motorista"))
@@ -751,11 +763,13 @@ Public Class Cadastros1Tests
 
                 Edita(frm, "Nome", "Cad1 Grupo")
                 Assert.True(frm.tsExtracaoAutomatica.IsOn)
-                For Each par In {New With {.Botao = CType(frm.cmdIncluirVeiculo, Control), .Campo = "Placa", .Valor = "GHI7J89"},
-                                 New With {.Botao = CType(frm.cmdIncluirUsuario, Control), .Campo = "Usuario", .Valor = "comum"}}
+                For Each par In {New With {.Aba = frm.tabVeiculoGrupo, .Botao = CType(frm.cmdIncluirVeiculo, Control), .Campo = "Placa", .Valor = "GHI7J89"},
+                                 New With {.Aba = frm.tabUsuarioGrupo, .Botao = CType(frm.cmdIncluirUsuario, Control), .Campo = "Usuario", .Valor = "comum"}}
                     Dim p = par
+                    frm.tabItensPGR.SelectedTabPage = p.Aba
+                    Programa.Espera(100)
                     Programa.Respostas.Enqueue(DialogResult.Yes)
-                    AoAbrir(Of frmItemGrupo)(Sub() CType(p.Botao, Object).PerformClick(),
+                    AoAbrir(Of frmItemGrupo)(Sub() Clica(p.Botao),
                         Sub(item)
                             Assert.True(Ate(Function() Not item.bgwGrid.IsBusy AndAlso Not item.pgpProgresso.Visible))
                             Marca(item.grdRegistro, p.Campo, p.Valor)
@@ -769,16 +783,18 @@ Public Class Cadastros1Tests
                 Assert.True(Linha(frm.grdViewVeiculoGrupo, "Placa", "GHI7J89") >= 0)
                 Assert.True(Linha(frm.grdViewUsuarioGrupo, "Usuario", "comum") >= 0)
 
+                frm.tabItensPGR.SelectedTabPage = frm.tabVeiculoGrupo
+                Programa.Espera(100)
                 frm.grdViewVeiculoGrupo.SelectRow(Linha(frm.grdViewVeiculoGrupo, "Placa", "GHI7J89"))
                 Programa.Respostas.Enqueue(DialogResult.Yes)
-                frm.cmdExcluirVeiculo.PerformClick()
+                Clica(frm.cmdExcluirVeiculo)
                 Programa.Espera(300)
                 Assert.True(Ate(Function() Not frm.bgwGridVeiculo.IsBusy))
                 Programa.Espera(200)
                 Assert.Equal(-1, Linha(frm.grdViewVeiculoGrupo, "Placa", "GHI7J89"))
 
                 frm.cmdCancelar.PerformClick()
-                Programa.Espera(100)
+                frm.cmdAtualizar.PerformClick()
                 EsperaLista(frm)
                 Assert.Equal("0", Celula(frm, "Nome", "Cad1 Grupo", "Veículos"))
                 Assert.Equal("1", Celula(frm, "Nome", "Cad1 Grupo", "Usuários"))
@@ -804,7 +820,7 @@ Public Class Cadastros1Tests
                 frm.cmdCancelar.PerformClick()
                 Edita(frm, "Nome", "Frota São Paulo")
                 Assert.True(Ate(Function() Not frm.bgwGridVeiculo.IsBusy))
-                frm.cmdExcluirVeiculo.PerformClick()
+                Clica(frm.cmdExcluirVeiculo)
                 Programa.Espera(200)
                 Assert.True(Mensagem("Apagar Itens do Grupo|Não há itens selecionados. Por favor verifique e tente novamente."))
             End Sub)
@@ -869,8 +885,8 @@ Public Class Cadastros1Tests
                 End Sub)
             Programa.Espera(300)
             Dim dt = Programa.Consulta("SELECT FlagAtualizacaoAutomatica, FlagTocarSons, TempoAtualizacaoAutomatica FROM tbPreferenciaUsuario WHERE idUsuario = @p0", idUsuarioTeste)
-            Assert.Equal(0, CInt(dt.Rows(0)("FlagAtualizacaoAutomatica")))
-            Assert.Equal(1, CInt(dt.Rows(0)("FlagTocarSons")))
+            Assert.False(CBool(dt.Rows(0)("FlagAtualizacaoAutomatica")))
+            Assert.True(CBool(dt.Rows(0)("FlagTocarSons")))
             Assert.Equal(180000, CInt(dt.Rows(0)("TempoAtualizacaoAutomatica")))
             ' CarregaConfiguracaoSistema read them back into the main window
             Assert.Equal(180000, principal.tmrPrincipal.Interval)

@@ -396,12 +396,12 @@ BEGIN
       FROM tbUsuario WHERE idUsuario = p_idUsuario;
 END$$
 
--- The menu items, checked where the user has the permission (administrators and internal users
+-- The menu items (areas with idPai 0), checked where the user has the permission (administrators and internal users
 -- see every item anyway)
 DROP PROCEDURE IF EXISTS Qry_Dalredex_Cadastro_Usuario_RetornaPermissoesUsuario$$
 CREATE PROCEDURE Qry_Dalredex_Cadastro_Usuario_RetornaPermissoesUsuario(p_idUsuario BIGINT)
 BEGIN
-    SELECT m.NomeExibicao AS `Permissões`, m.idMenuSistema, m.idPai,
+    SELECT m.NomeExibicao AS `Permissões`, m.idMenuSistema, COALESCE(m.idPai, 0) AS idPai,
            EXISTS (SELECT 1 FROM tbUsuarioMenuSistema um WHERE um.idUsuario = p_idUsuario AND um.idMenuSistema = m.idMenuSistema) AS Marcado
       FROM tbMenuSistema m
      WHERE m.FlagAtivo = 1 AND m.FlagSubMenu = 0 AND m.FlagUsuarioInterno = 0 AND m.FlagSeparador = 0
