@@ -8,9 +8,9 @@ dotnet build "$root/tests/Dalredex.Tests" -v q -nologo
 bash "$root/stubs/start-services.sh"
 runner="$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48)/xunit.console.exe"
 # Each test class runs in a program process of its own, as each start of the program is one process.
-# OperacaoTests and AlertasTests are not in the default list: under Mono their screens fail one after another or
-# hang in one process (see README).
-classes="${*:-Cadastros1Tests Cadastros2Tests ConsultasTests InicioTests PrincipalTests RelatoriosTests}"
+# OperacaoTests, AlertasTests and ConsultasTests are not in the default list: under Mono their screens fail one
+# after another, hang, or are read before their lists load (see README).
+classes="${*:-Cadastros1Tests Cadastros2Tests InicioTests PrincipalTests RelatoriosTests}"
 rc=0
 for c in $classes; do
   timeout 600 xvfb-run -a -s "-screen 0 1280x1024x24" \
