@@ -16,27 +16,6 @@ Public Class Cadastros2Tests
 
     Private Const COORDENADA As String = "Coordenada|(-23.5505, -46.6333)"
 
-    Private Shared Function Ate(condicao As Func(Of Boolean), Optional ms As Integer = 15000) As Boolean
-        Dim limite = Now.AddMilliseconds(ms)
-        Do Until condicao()
-            If Now > limite Then Return False
-            Programa.Espera(50)
-        Loop
-        Return True
-    End Function
-
-    ''' <summary>The menu item of frmPrincipal with this name, at any depth (Mono's Items.Find does not descend).</summary>
-    Private Shared Function ItemMenu(itens As ToolStripItemCollection, strNome As String) As ToolStripMenuItem
-        For Each it As ToolStripItem In itens
-            If it.Name = strNome Then Return CType(it, ToolStripMenuItem)
-            If TypeOf it Is ToolStripMenuItem Then
-                Dim achado = ItemMenu(CType(it, ToolStripMenuItem).DropDownItems, strNome)
-                If achado IsNot Nothing Then Return achado
-            End If
-        Next
-        Return Nothing
-    End Function
-
     ''' <summary>Clicks the main menu item as mnuPrincipal_Click receives it; verificar runs on the screen it opens.</summary>
     Private Shared Sub AbreMenu(Of T As Form)(strItem As String, verificar As Action(Of T))
         Dim item = ItemMenu(Programa.AbrePrincipal().mnuPrincipal.Items, strItem)

@@ -75,15 +75,6 @@ Public Class InicioTests
         Programa.Consulta("DELETE FROM Dalredex.tbUsuario WHERE idUsuario = 801")
     End Sub
 
-    Private Shared Function Ate(condicao As Func(Of Boolean), Optional ms As Integer = 15000) As Boolean
-        Dim limite = Now.AddMilliseconds(ms)
-        Do Until condicao()
-            If Now > limite Then Return False
-            Programa.Espera(50)
-        Loop
-        Return True
-    End Function
-
     Private Shared Function Sessao() As DataRow
         Dim dt = Programa.Consulta("SELECT Status, ChaveAutenticacao FROM Dalredex.tbUsuarioLogado WHERE idUsuario = 801")
         Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0))

@@ -13,15 +13,6 @@ Public Class OperacaoTests
     ' ---------------------------------------------------------------------------------------------
 
     ''' <summary>Lets the message loop run until the condition holds (or the time runs out).</summary>
-    Private Shared Function Ate(condicao As Func(Of Boolean), Optional ms As Integer = 15000) As Boolean
-        Dim limite = Now.AddMilliseconds(ms)
-        Do Until condicao()
-            If Now > limite Then Return False
-            Programa.Espera(50)
-        Loop
-        Return True
-    End Function
-
     Private Shared Function Valor(strSQL As String, ParamArray valores() As Object) As Object
         Dim dt = Programa.Consulta(strSQL, valores)
         If dt.Rows.Count = 0 Then Return Nothing

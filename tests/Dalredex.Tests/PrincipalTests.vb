@@ -11,15 +11,6 @@ Public Class PrincipalTests
 
     Private Const Campos As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase Or BindingFlags.DeclaredOnly
 
-    Private Shared Function Ate(condicao As Func(Of Boolean), Optional ms As Integer = 15000) As Boolean
-        Dim limite = Now.AddMilliseconds(ms)
-        Do Until condicao()
-            If Now > limite Then Return False
-            Programa.Espera(50)
-        Loop
-        Return True
-    End Function
-
     Private Shared Function Inicia(Optional strUsuario As String = "admin") As frmPrincipal
         Dim frm = Programa.AbrePrincipal(strUsuario, strUsuario)
         Carregado(frm)

@@ -110,6 +110,16 @@ Public Module Programa
         If Not feito Then Throw New TimeoutException("A tela " & GetType(T).Name & " não abriu.")
     End Sub
 
+    ''' <summary>Lets the message loop run until condicao holds; False when ms milliseconds pass first.</summary>
+    Public Function Ate(condicao As Func(Of Boolean), Optional ms As Integer = 15000) As Boolean
+        Dim limite = Now.AddMilliseconds(ms)
+        Do Until condicao()
+            If Now > limite Then Return False
+            Espera(50)
+        Loop
+        Return True
+    End Function
+
     ''' <summary>Lets the message loop run for ms milliseconds.</summary>
     Public Sub Espera(ms As Integer)
         Dim limite = Now.AddMilliseconds(ms)
