@@ -23,40 +23,6 @@ Public Class Cadastros2Tests
         AoAbrir(Of T)(Sub() item.PerformClick(), verificar)
     End Sub
 
-    ''' <summary>
-    ''' As Programa.AoAbrir, but verificar waits until the screen's Load and Shown handlers have returned
-    ''' (these screens pump messages inside Shown, in Atualizar, before the list is even asked for).
-    ''' </summary>
-    Private Shared Sub AoAbrir(Of T As Form)(acionar As Action, verificar As Action(Of T))
-        Dim erro As Exception = Nothing, feito As Boolean = False
-        Dim tmr As New Timer With {.Interval = 100}
-        AddHandler tmr.Tick, Sub()
-                                 Dim frm = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
-                                 If frm Is Nothing OrElse feito Then Return
-                                 Dim strPilha = New Diagnostics.StackTrace().ToString
-                                 If strPilha.Contains("OnShown") OrElse strPilha.Contains("OnLoad") Then Return
-                                 feito = True : tmr.Stop()
-                                 Programa.Espera(300)
-                                 Try
-                                     verificar(frm)
-                                 Catch ex As Exception
-                                     erro = ex
-                                 End Try
-                                 ' Close (and DialogResult) hang Mono in UnmapWindow for these screens under Xvfb; the
-                                 ' screen is disposed instead, which ends its ShowDialog as closing it would.
-                                 frm.Dispose()
-                             End Sub
-        tmr.Start()
-        acionar()
-        Dim limite = Now.AddSeconds(30)
-        Do While Not feito AndAlso Now < limite
-            Programa.Espera(50)
-        Loop
-        tmr.Stop() : tmr.Dispose()
-        If erro IsNot Nothing Then Throw New Exception(erro.Message, erro)
-        If Not feito Then Throw New TimeoutException("A tela " & GetType(T).Name & " não abriu.")
-    End Sub
-
     Private Shared Sub Inicia()
         Programa.AbrePrincipal()
         Programa.Mensagens.Clear()

@@ -173,7 +173,7 @@ Public Class InicioTests
             Sub()
                 OutraSessao("CHAVEDAOUTRASESSAO")
                 ChaveAutenticacao = Nothing
-                PrincipalTests.AoAbrirT(Of frmUsuarioLogado)(Sub() VerificaUsuarioLogado(idUsuario, Now, 1, True),
+                Programa.AoAbrir(Of frmUsuarioLogado)(Sub() VerificaUsuarioLogado(idUsuario, Now, 1, True),
                     Sub(f)
                         Assert.Equal("Acesso ao Sistema em Andamento", f.Text)
                         Assert.StartsWith("O usuário Usuário de Teste já está acessando o sistema em outro computador.", f.lblMensagem.Text)
@@ -192,7 +192,7 @@ Public Class InicioTests
             Sub()
                 ChaveAutenticacao = "CHAVEDESTASESSAO"
                 OutraSessao("CHAVEDONOVOACESSO")
-                PrincipalTests.AoAbrirT(Of frmUsuarioLogado)(Sub() VerificaUsuarioLogado(idUsuario, Now, 1, False),
+                Programa.AoAbrir(Of frmUsuarioLogado)(Sub() VerificaUsuarioLogado(idUsuario, Now, 1, False),
                     Sub(f)
                         Assert.Equal("Novo Acesso ao Sistema", f.Text)
                         Assert.Contains("Deseja permitir o acesso?", f.lblMensagem.Text)
@@ -214,7 +214,7 @@ Public Class InicioTests
                 ' frmLogoffUsuario's procedure marks the session
                 Programa.Consulta("EXEC Qry_Dalredex_Operacao_DerrubaUsuarioOnline @p0", "801")
                 Assert.Equal("99999", Sessao()("ChaveAutenticacao").ToString)
-                PrincipalTests.AoAbrirT(Of frmUsuarioLogado)(Sub() VerificaUsuarioLogado(idUsuario, Now, 1, False),
+                Programa.AoAbrir(Of frmUsuarioLogado)(Sub() VerificaUsuarioLogado(idUsuario, Now, 1, False),
                     Sub(f)
                         Assert.Equal("Encerrar Acesso ao Sistema", f.Text)
                         Assert.StartsWith("O usuário administrador solicitou o encerramento do acesso do usuário Usuário de Teste", f.lblMensagem.Text)
@@ -250,7 +250,7 @@ Public Class InicioTests
             ' after the limit date: forced; the installer file is not there, so the download reports its error
             PrincipalTests.ArquivoTeste(If(Environment.Is64BitOperatingSystem, "setup_x64.exe", "setup_x86.exe"))
             Versao("0.329", strSetup, Format(Now.AddDays(-1), "yyyy-MM-dd HH:mm:ss"))
-            PrincipalTests.AoAbrirT(Of frmUpdate)(Sub() VerificaAtualizacaoVersaoSistema(),
+            Programa.AoAbrir(Of frmUpdate)(Sub() VerificaAtualizacaoVersaoSistema(),
                 Sub(f)
                     Assert.False(f.ControlBox)
                     Assert.False(f.cmdAtualizar.Visible)

@@ -78,45 +78,6 @@ Public Class PrincipalTests
         obj.GetType.GetMethod(strNome, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(obj, args)
     End Sub
 
-    ''' <summary>Like Programa.AoAbrir, for a form type known at run time.</summary>
-    Friend Shared Sub AoAbrirTela(tipo As Type, acionar As Action, verificar As Action(Of Form), Optional resultado As DialogResult = DialogResult.Cancel)
-        Dim erro As Exception = Nothing, feito As Boolean = False
-        Dim tmr As New Timer With {.Interval = 100}
-        AddHandler tmr.Tick, Sub()
-                                 Dim frm = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso tipo.IsInstanceOfType(f))
-                                 If frm Is Nothing OrElse feito Then Return
-                                 Dim strPilha = New Diagnostics.StackTrace().ToString
-                                 If strPilha.Contains("OnShown") OrElse strPilha.Contains("OnLoad") Then Return
-                                 feito = True : tmr.Stop()
-                                 Programa.Espera(300)
-                                 Try
-                                     verificar(frm)
-                                 Catch ex As Exception
-                                     erro = ex
-                                 End Try
-                                 ' A modal screen ends its ShowDialog through DialogResult and is disposed by its caller (disposing it
-                                 ' inside its ShowDialog leaves, under Mono, the windows ShowDialog disabled still disabled).
-                                 If frm.Modal Then
-                                     If frm.DialogResult = DialogResult.None Then frm.DialogResult = resultado
-                                 Else
-                                     frm.Dispose()
-                                 End If
-                             End Sub
-        tmr.Start()
-        acionar()
-        Dim limite = Now.AddSeconds(30)
-        Do While Not feito AndAlso Now < limite
-            Programa.Espera(50)
-        Loop
-        tmr.Stop() : tmr.Dispose()
-        If erro IsNot Nothing Then Throw New Exception(erro.Message, erro)
-        If Not feito Then Throw New TimeoutException("A tela " & tipo.Name & " não abriu.")
-    End Sub
-
-    Friend Shared Sub AoAbrirT(Of T As Form)(acionar As Action, verificar As Action(Of T), Optional resultado As DialogResult = DialogResult.Cancel)
-        AoAbrirTela(GetType(T), acionar, Sub(f) verificar(CType(f, T)), resultado)
-    End Sub
-
     ''' <summary>Right-click on a vehicle's row: the grid's PopupMenuShowing handler with the hit on that row.</summary>
     Private Shared Function MenuDoVeiculo(frm As frmPrincipal, strPlaca As String) As DevExpress.XtraGrid.Menu.GridViewMenu
         Dim i = Linha(frm, strPlaca)
@@ -360,7 +321,7 @@ Public Class PrincipalTests
         Assert.Contains("Qry_Dalredex_Procedimento_Inexistente", sqlEx.Message)
 
         ' a query screen given a name that doesn't exist reports it
-        AoAbrirT(Of frmSensorVeiculo)(
+        AoAbrir(Of frmSensorVeiculo)(
             Sub()
                 Dim frm As New frmSensorVeiculo
                 Dim lst As New List(Of Estrutura_Dados.ParametrosConsulta) From {New Estrutura_Dados.ParametrosConsulta With {.Nome = "@idUsuario", .Valor = idUsuario}}
@@ -603,7 +564,7 @@ Public Class PrincipalTests
             TickDoTimer(frm)
             Assert.True(frm.lblNovaVersao.Visible)
             Assert.Contains("<b>Disponível: </b>Versão 0.3 - Release 29", frm.lblNovaVersao.ToolTip)
-            AoAbrirT(Of frmUpdate)(Sub() Clica(frm.lblNovaVersao),
+            AoAbrir(Of frmUpdate)(Sub() Clica(frm.lblNovaVersao),
                 Sub(f)
                     Assert.True(f.cmdAtualizar.Visible)
                     Assert.True(f.ControlBox)
@@ -642,9 +603,9 @@ Public Class PrincipalTests
     Public Sub ProxyPelasPreferencias()
         Inicia()
         Dim blnAntes = Global.Dalredex.My.MySettings.Default.UtilizarProxy
-        AoAbrirT(Of frmPreferenciaUsuario)(Sub() Programa.ItemMenu(Programa.AbrePrincipal().mnuPrincipal.Items, "Cad_Preferencia_Usuario").PerformClick(),
+        AoAbrir(Of frmPreferenciaUsuario)(Sub() Programa.ItemMenu(Programa.AbrePrincipal().mnuPrincipal.Items, "Cad_Preferencia_Usuario").PerformClick(),
             Sub(frmPref)
-                AoAbrirT(Of frmUserProxy)(Sub() frmPref.cmdProxy.PerformClick(),
+                AoAbrir(Of frmUserProxy)(Sub() frmPref.cmdProxy.PerformClick(),
                     Sub(f)
                         ' nothing listens on 127.0.0.1:9: the check fails and "No" keeps the dialog open, nothing saved
                         f.txtServidor.Text = "127.0.0.1" : f.txtPorta.Text = "9"
@@ -666,7 +627,7 @@ Public Class PrincipalTests
     Public Sub ErroDeRedePodeAbrirOProxy()
         Inicia()
         Programa.Respostas.Enqueue(DialogResult.Yes)
-        AoAbrirT(Of frmUserProxy)(Sub() VerificaAcessoInternet(New Net.WebException("Falha de teste"), True), Sub(f) Assert.True(f.cmdConfirmar.Visible))
+        AoAbrir(Of frmUserProxy)(Sub() VerificaAcessoInternet(New Net.WebException("Falha de teste"), True), Sub(f) Assert.True(f.cmdConfirmar.Visible))
         Assert.Contains(Programa.Mensagens, Function(m) m.StartsWith("Erro de Conexão|Ocorreu um erro ao consultar os serviços na Internet.") AndAlso m.EndsWith("Deseja verificar as configurações de proxy?"))
     End Sub
 

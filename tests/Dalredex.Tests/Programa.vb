@@ -82,13 +82,26 @@ Public Module Programa
         Return Nothing
     End Function
 
-    ''' <summary>Runs acionar; the first form of type T that opens (modal or not) is handed to verificar, then closed.</summary>
-    Public Sub AoAbrir(Of T As Form)(acionar As Action, verificar As Action(Of T))
-        Dim erro As Exception = Nothing, feito As Boolean = False
+    ''' <summary>Runs acionar; the first form of type T that opens (modal or not) is handed to verificar, then ended.</summary>
+    Public Sub AoAbrir(Of T As Form)(acionar As Action, verificar As Action(Of T), Optional resultado As DialogResult = DialogResult.Cancel)
+        AoAbrirTela(GetType(T), acionar, Sub(f) verificar(CType(f, T)), resultado)
+    End Sub
+
+    ''' <summary>
+    ''' Runs acionar; the first visible form of this type is handed to verificar once its own Load and Shown handlers
+    ''' have returned (some pump messages there before their lists are asked for), then ended: a modal screen through
+    ''' DialogResult, as its caller expects (disposing it inside its ShowDialog leaves, under Mono, the windows ShowDialog
+    ''' disabled still disabled); a frmMatrizCadastro screen and a screen that is not modal are disposed (their Close
+    ''' hangs Mono in XplatUIX11.UnmapWindow under Xvfb).
+    ''' </summary>
+    Public Sub AoAbrirTela(tipo As Type, acionar As Action, verificar As Action(Of Form), Optional resultado As DialogResult = DialogResult.Cancel)
+        Dim erro As Exception = Nothing, feito As Boolean = False, visto As Date = Date.MaxValue
         Dim tmr As New Timer With {.Interval = 100}
         AddHandler tmr.Tick, Sub()
-                                 Dim frm = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                                 Dim frm = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso tipo.IsInstanceOfType(f))
                                  If frm Is Nothing OrElse feito Then Return
+                                 If visto = Date.MaxValue Then visto = Now
+                                 If EmExecucao(frm) AndAlso Now < visto.AddSeconds(20) Then Return
                                  feito = True : tmr.Stop()
                                  Espera(300)
                                  Try
@@ -96,19 +109,40 @@ Public Module Programa
                                  Catch ex As Exception
                                      erro = ex
                                  End Try
-                                 ' Close hangs Mono (UnmapWindow) for some screens under Xvfb; Dispose ends a ShowDialog too.
-                                 frm.Dispose()
+                                 If frm.IsDisposed Then Return
+                                 If frm.Modal AndAlso Not TypeOf frm Is frmMatrizCadastro Then
+                                     If frm.DialogResult = DialogResult.None Then frm.DialogResult = resultado
+                                 Else
+                                     frm.Dispose()
+                                 End If
                              End Sub
         tmr.Start()
         acionar()
-        Dim limite = Now.AddSeconds(30)
+        Dim limite = Now.AddSeconds(60)
         Do While Not feito AndAlso Now < limite
             Espera(50)
         Loop
         tmr.Stop() : tmr.Dispose()
         If erro IsNot Nothing Then Throw New Exception(erro.Message, erro)
-        If Not feito Then Throw New TimeoutException("A tela " & GetType(T).Name & " não abriu.")
+        If Not feito Then Throw New TimeoutException("A tela " & tipo.Name & " não abriu.")
     End Sub
+
+    ''' <summary>True while a method of this screen's class (its Load or Shown handler, say) is still on the stack.</summary>
+    Private Function EmExecucao(frm As Form) As Boolean
+        Dim tipos As New List(Of Type)
+        Dim t = frm.GetType
+        Do While t IsNot Nothing AndAlso t.Assembly Is GetType(frmPrincipal).Assembly
+            tipos.Add(t) : t = t.BaseType
+        Loop
+        For Each q In New Diagnostics.StackTrace().GetFrames()
+            Dim d = q.GetMethod()?.DeclaringType
+            Do While d IsNot Nothing
+                If tipos.Contains(d) Then Return True
+                d = d.DeclaringType
+            Loop
+        Next
+        Return False
+    End Function
 
     ''' <summary>Lets the message loop run until condicao holds; False when ms milliseconds pass first.</summary>
     Public Function Ate(condicao As Func(Of Boolean), Optional ms As Integer = 15000) As Boolean
