@@ -3,7 +3,7 @@
 # the SQL Server and Command_Manager stand-ins, and the program pointed at the Command_Manager stand-in.
 set -euo pipefail
 root="$(cd "$(dirname "$0")" && pwd)"
-export LANG=pt_BR.UTF-8 LC_ALL=pt_BR.UTF-8 MONO_IOMAP=all
+export LANG=pt_BR.UTF-8 LC_ALL=pt_BR.UTF-8 MONO_IOMAP=all MONO_BROWSER_ENGINE=webkit
 dotnet build "$root/src" -v q -nologo
 bash "$root/stubs/start-services.sh"
 out="$root/src/bin/Debug/net48"

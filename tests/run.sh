@@ -3,14 +3,13 @@
 # with xunit.runner.console under Mono on Xvfb, in the pt-BR culture the program is written for.
 set -euo pipefail
 root="$(cd "$(dirname "$0")/.." && pwd)"
-export LANG=pt_BR.UTF-8 LC_ALL=pt_BR.UTF-8 MONO_IOMAP=all
+export LANG=pt_BR.UTF-8 LC_ALL=pt_BR.UTF-8 MONO_IOMAP=all MONO_BROWSER_ENGINE=webkit
 dotnet build "$root/tests/Dalredex.Tests" -v q -nologo
 bash "$root/stubs/start-services.sh"
 runner="$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48)/xunit.console.exe"
 # Each test class runs in a program process of its own, as each start of the program is one process.
-# OperacaoTests, AlertasTests and ConsultasTests are not in the default list: under Mono their screens fail one
-# after another, hang, or are read before their lists load (see README).
-classes="${*:-Cadastros1Tests Cadastros2Tests InicioTests PrincipalTests RelatoriosTests}"
+# OperacaoTests is not in the default list yet (see README).
+classes="${*:-AlertasTests Cadastros1Tests Cadastros2Tests ConsultasTests InicioTests PrincipalTests RelatoriosTests}"
 rc=0
 for c in $classes; do
   timeout 600 xvfb-run -a -s "-screen 0 1280x1024x24" \

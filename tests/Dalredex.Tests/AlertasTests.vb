@@ -52,48 +52,6 @@ Public Class AlertasTests
         Return strPrefixo & " " & Guid.NewGuid.ToString("N").Substring(0, 6)
     End Function
 
-    ''' <summary>
-    ''' As Programa.AoAbrir, but verificar runs only once pronto holds: the screens start loading from their Shown handler
-    ''' after a DoEvents, so a check run at the first Tick would sit inside that handler and hold the load back.
-    ''' </summary>
-    Private Shared Sub AoCarregar(Of T As Form)(acionar As Action, pronto As Func(Of T, Boolean), verificar As Action(Of T))
-        Dim erro As Exception = Nothing, feito As Boolean = False, rodando As Boolean = False
-        Dim tmr As New Timer With {.Interval = 100}
-        Dim limite = Now.AddSeconds(40)
-        AddHandler tmr.Tick, Sub()
-                                 If feito OrElse rodando Then Return
-                                 Dim frm = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
-                                 If frm Is Nothing OrElse (Not pronto(frm) AndAlso Now < limite) Then Return
-                                 rodando = True : tmr.Stop()
-                                 Programa.Espera(200)
-                                 Try
-                                     verificar(frm)
-                                 Catch ex As Exception
-                                     erro = ex
-                                 End Try
-                                 If Not frm.IsDisposed Then frm.Close()
-                                 feito = True
-                             End Sub
-        tmr.Start()
-        acionar()
-        Do While Not feito AndAlso Now < limite.AddSeconds(20)
-            Programa.Espera(50)
-        Loop
-        tmr.Stop() : tmr.Dispose()
-        If erro IsNot Nothing Then Throw New Exception(erro.Message, erro)
-        If Not feito Then Throw New TimeoutException("A tela " & GetType(T).Name & " não abriu.")
-    End Sub
-
-    Private Shared Function ListaPronta(frm As frmListaAlertasMensagens) As Boolean
-        Return frm.grdAlertasMensagens.DataSource IsNot Nothing AndAlso Not frm.bgwGrid.IsBusy AndAlso Not frm.bgwCombos.IsBusy AndAlso Not frm.pgpProgresso.Visible
-    End Function
-
-    Private Shared Function EventoPronto(frm As frmEventoMensagem) As Boolean
-        Return (frm.Text.StartsWith("Tratamento") OrElse frm.Text.StartsWith("Mensagem de Teclado")) AndAlso Not frm.pgpProgresso.Visible AndAlso
-               Not (frm.bgwDadosEvento.IsBusy OrElse frm.bgwPosicao.IsBusy OrElse frm.bgwVeiculo.IsBusy OrElse frm.bgwSensores.IsBusy OrElse
-                    frm.bgwAtuadores.IsBusy OrElse frm.bgwMensagem_Procedimento.IsBusy)
-    End Function
-
     ''' <summary>The user the test runs as (admin, or interno for the central's screens); the password is the same word.</summary>
     Private Shared strUsuarioTeste As String = "admin"
 
@@ -104,11 +62,10 @@ Public Class AlertasTests
     End Function
 
     ''' <summary>Runs an item of the vehicle grid's pop-up menu, as mnuPopUpClick does.</summary>
-    Private Shared Sub PopUp(Of T As Form)(strItem As String, idVeiculo As Integer, verificar As Action(Of T), Optional pronto As Func(Of T, Boolean) = Nothing)
+    Private Shared Sub PopUp(Of T As Form)(strItem As String, idVeiculo As Integer, verificar As Action(Of T))
         Dim frm = Principal()
         Dim metodo = GetType(frmPrincipal).GetMethod("ExecutaItemSubMenu", Flags)
-        If pronto Is Nothing Then pronto = Function(f) If(TypeOf f Is frmListaAlertasMensagens, ListaPronta(CType(CObj(f), frmListaAlertasMensagens)), True)
-        AoCarregar(Of T)(Sub() metodo.Invoke(frm, New Object() {strItem, Convert.ToString(Escalar("SELECT idCliente FROM tbVeiculo WHERE idVeiculo = @p0", idVeiculo)), idVeiculo.ToString}), pronto, verificar)
+        Programa.AoAbrir(Of T)(Sub() metodo.Invoke(frm, New Object() {strItem, Convert.ToString(Escalar("SELECT idCliente FROM tbVeiculo WHERE idVeiculo = @p0", idVeiculo)), idVeiculo.ToString}), verificar)
     End Sub
 
     ''' <summary>Clicks the alert (or message) counter of the main window after the counters were read again.</summary>
@@ -116,7 +73,7 @@ Public Class AlertasTests
         Dim frm = Principal()
         AtualizaContadores(frm)
         Dim metodo = GetType(frmPrincipal).GetMethod(If(blnMensagem, "picMensagem_Click", "picAlerta_Click"), Flags)
-        AoCarregar(Of frmListaAlertasMensagens)(Sub() metodo.Invoke(frm, New Object() {frm, EventArgs.Empty}), AddressOf ListaPronta, verificar)
+        Programa.AoAbrir(Of frmListaAlertasMensagens)(Sub() metodo.Invoke(frm, New Object() {frm, EventArgs.Empty}), verificar)
     End Sub
 
     ''' <summary>The counters' refresh of the main window (bgwAlerta_Mensagem), waited for.</summary>
@@ -204,7 +161,7 @@ Public Class AlertasTests
         PopUp(Of frmListaAlertasMensagens)(strItem, idVeiculo,
             Sub(lista)
                 EsperaLista(lista)
-                AoCarregar(Of frmEventoMensagem)(Sub() DuploClique(lista, idEvento), AddressOf EventoPronto,
+                Programa.AoAbrir(Of frmEventoMensagem)(Sub() DuploClique(lista, idEvento),
                                                        Sub(frm)
                                                            EsperaEvento(frm)
                                                            verificar(frm)
@@ -372,7 +329,7 @@ Public Class AlertasTests
         Programa.Consulta("UPDATE tbEvento SET Status = 'Concluído' WHERE idEvento = @p0", idNovo)
     End Sub
 
-    <Fact(Skip:="fails under Mono after a map view: its WebBrowser throws in Refresh when the main window is enabled again")>
+    <Fact>
     Public Sub NotificacaoDeAlerta_AbreListaFiltradaPeloTipo()
         Dim strAlerta = Unico("Alerta Aviso")
         Dim idEvento = NovoAlerta(1, strAlerta)
@@ -382,8 +339,8 @@ Public Class AlertasTests
         frm.altPrincipal.Show(frm, info)
         Dim aviso = frm.altPrincipal.AlertFormList.Last
         Dim args As New DevExpress.XtraBars.Alerter.AlertButtonClickEventArgs(frm.altPrincipal.Buttons(0), info, aviso)
-        AoCarregar(Of frmListaAlertasMensagens)(
-            Sub() GetType(frmPrincipal).GetMethod("altPrincipal_ButtonClick", Flags).Invoke(frm, New Object() {frm.altPrincipal, args}), AddressOf ListaPronta,
+        Programa.AoAbrir(Of frmListaAlertasMensagens)(
+            Sub() GetType(frmPrincipal).GetMethod("altPrincipal_ButtonClick", Flags).Invoke(frm, New Object() {frm.altPrincipal, args}),
             Sub(lista)
                 EsperaLista(lista)
                 Assert.Equal(New List(Of String) From {idEvento.ToString}, Coluna(lista, "idSistema"))
@@ -516,7 +473,7 @@ Public Class AlertasTests
         PopUp(Of frmListaAlertasMensagens)("Pop_Con_Mensagem_Nao_Lida", 1,
             Sub(lista)
                 EsperaLista(lista)
-                AoCarregar(Of frmEventoMensagem)(Sub() DuploClique(lista, idMensagem), AddressOf EventoPronto,
+                Programa.AoAbrir(Of frmEventoMensagem)(Sub() DuploClique(lista, idMensagem),
                     Sub(ev)
                         EsperaEvento(ev)
                         Assert.StartsWith("Mensagem de Teclado N° " & idMensagem, ev.Text)
@@ -539,7 +496,7 @@ Public Class AlertasTests
         PopUp(Of frmListaAlertasMensagens)("Pop_Con_Mensagem_Nao_Lida", 1,
             Sub(lista)
                 EsperaLista(lista)
-                AoCarregar(Of frmEventoMensagem)(Sub() DuploClique(lista, idMensagem), AddressOf EventoPronto,
+                Programa.AoAbrir(Of frmEventoMensagem)(Sub() DuploClique(lista, idMensagem),
                     Sub(ev)
                         EsperaEvento(ev)
                         Programa.Mensagens.Clear()
@@ -616,10 +573,10 @@ Public Class AlertasTests
                                     Assert.Contains("MapaEvento.html", ev.wvMapa.Source.ToString)
                                     ev.cmdVoltar.PerformClick()
                                     Assert.Same(ev.tpAlerta, ev.tabAlertaMapa.SelectedTabPage)
-                                    Try
-                                        Link(ev, ev.navAlertaGoogleEarth)   ' writes the KML, then asks the system to open it
-                                    Catch ex As TargetInvocationException
-                                    End Try
+                                    ' GeraKML writes the file, then asks the system to open it (Process.Start); where no program opens
+                                    ' .kml files that call throws, and the link's handler lets it out, as the code has no Catch there.
+                                    Dim ex = Record.Exception(Sub() Link(ev, ev.navAlertaGoogleEarth))
+                                    If ex IsNot Nothing Then Assert.IsType(Of ComponentModel.Win32Exception)(ex.InnerException)
                                     Assert.True(File.Exists(strKml))
                                     Assert.Contains("-23.55052", File.ReadAllText(strKml).Replace(",", "."))
                                     Programa.Mensagens.Clear()
@@ -762,13 +719,16 @@ Public Class AlertasTests
                 f.cmdEnviar.PerformClick()
                 Programa.Espera(300)
                 Assert.Contains("Criação de Alerta|Alerta criado com sucesso!", Programa.Mensagens)
-            End Sub, Function(f) True)
+            End Sub)
         Dim dt = Programa.Consulta("SELECT idEvento, Descricao, Prioridade, Observacao FROM tbEvento WHERE idEvento > @p0 AND idVeiculo = 2", idAntes)
         Assert.Equal(1, dt.Rows.Count)
         Assert.Equal("Alerta Criado - Suspeita de Roubo", CStr(dt.Rows(0)("Descricao")))
         Assert.Equal("URGENTE", CStr(dt.Rows(0)("Prioridade")))
         Assert.EndsWith("Administrador: MOTORISTA NÃO ATENDE" & vbCrLf, CStr(dt.Rows(0)("Observacao")))
-        PopUp(Of frmListaAlertasMensagens)("Pop_Con_Alerta_Aberto", 2, Sub(lista) Assert.Contains(CStr(dt.Rows(0)("idEvento")), Coluna(lista, "idSistema")))
+        PopUp(Of frmListaAlertasMensagens)("Pop_Con_Alerta_Aberto", 2, Sub(lista)
+                                                                             EsperaLista(lista)
+                                                                             Assert.Contains(CStr(dt.Rows(0)("idEvento")), Coluna(lista, "idSistema"))
+                                                                         End Sub)
         Programa.Consulta("UPDATE tbEvento SET Status = 'Concluído' WHERE idEvento = @p0", dt.Rows(0)("idEvento"))
     End Sub
 
@@ -784,7 +744,7 @@ Public Class AlertasTests
                 Programa.Espera(400)
                 Assert.Contains("Campo em Branco|O Campo TIPO DO ALERTA não pode estar em branco!", Programa.Mensagens)
                 Assert.Contains("Campo em Branco|O Campo OBSERVAÇÃO não pode estar em branco!", Programa.Mensagens)
-            End Sub, Function(f) True)
+            End Sub)
         Assert.Equal(idAntes, CLng(Escalar("SELECT MAX(idEvento) FROM tbEvento")))
     End Sub
 

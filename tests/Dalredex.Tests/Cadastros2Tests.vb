@@ -6,7 +6,8 @@ Imports System.Reflection
 ''' and automatic mirroring, each opened from its menu item of frmPrincipal behind the licence check,
 ''' against the SQL Server stand-in. Logged in as admin (organisation 1, client 1 "Transportadora Exemplo":
 ''' vehicles 1 to 4). The map pages are answered as the page would: each script the screen runs on the
-''' WebView2 stand-in gets the message the page posts back.
+''' WebView2 stand-in gets the message the page posts back; the legacy WebBrowser pages (Tempo Limite, Rota de
+''' Deslocamento, run by the stand-in engine of stubs/MonoWebKit) answer their functions from Pagina.Respostas.
 ''' </summary>
 Public Class Cadastros2Tests
 
@@ -54,6 +55,16 @@ Public Class Cadastros2Tests
                              End Sub
         tmr.Start()
         Return tmr
+    End Function
+
+    ''' <summary>
+    ''' The legacy map page (Mono's WebBrowser run by the stand-in engine of stubs/MonoWebKit) of a screen.
+    ''' Without MONO_BROWSER_ENGINE=webkit Mono's WebBrowser never completes a page and the screen waits for it.
+    ''' </summary>
+    Private Shared Function PaginaLegada(wb As WebBrowser) As Mono.WebKit.Pagina
+        Dim pag = Mono.WebKit.Pagina.DoControle(wb)
+        Assert.True(pag IsNot Nothing, "MONO_BROWSER_ENGINE=webkit não está definido: o mapa legado não carrega")
+        Return pag
     End Function
 
     ''' <summary>Waits for the list (grdRegistro) to finish loading.</summary>
@@ -249,8 +260,8 @@ Public Class Cadastros2Tests
     End Sub
 
     ''' <summary>
-    ''' Tempo Limite and Rota de Deslocamento draw on the legacy WebBrowser pages: their list and delete
-    ''' work; the rows come from the stored procedures the save calls.
+    ''' Tempo Limite and Rota de Deslocamento list and delete the rows the stored procedures their save
+    ''' calls have written.
     ''' </summary>
     <Fact>
     Public Sub CercasDeMapaLegadoListamEExcluem()
@@ -283,6 +294,134 @@ Public Class Cadastros2Tests
                 EsperaLista(frm)
                 Assert.Equal(-1, Linha(frm.grdRegistro, "Descrição", "Rota Teste SP-Campinas"))
             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CercaTempoLimiteCadastraComOPontoDoMapa()
+        Inicia()
+        Programa.Consulta("DELETE FROM tbCercaTempoLimite WHERE Descricao LIKE 'TL Teste%'")
+        AbreMenu(Of frmCercaTempoLimite)("Cad_Cerca_Tempo_Limite",
+            Sub(frm)
+                Dim pag = PaginaLegada(frm.wbMapa)
+                pag.Respostas("RetornaLatLongAlvo") = "(-23.5505, -46.6333)"
+                EsperaLista(frm)
+                frm.cmdNovoRegistro.PerformClick()
+                Programa.Espera(200)
+                Assert.Contains("CercaTempoLimite.html", pag.Url)
+                frm.cmbCliente.EditValue = 1L
+                frm.txtDescricao.Text = "TL Teste Doca"
+                frm.chkEntrar.Checked = True
+                frm.tedHoraChegada.Time = frm.tedHoraChegada.Time.Date.AddHours(8)
+                frm.tedPermanencia.Time = frm.tedPermanencia.Time.Date.AddMinutes(45)
+                frm.cmdSalvar.PerformClick()
+                Programa.Espera(300)
+                Assert.Contains("Salvar Cerca Tempo Limite|Registro cadastrado com sucesso.", Programa.Mensagens)
+                Assert.Contains("RetornaLatLongAlvo()", pag.ExecutedScripts)
+                EsperaLista(frm)
+                Dim i = Linha(frm.grdRegistro, "Descrição", "TL Teste Doca")
+                Assert.True(i >= 0)
+                Assert.Equal("Transportadora Exemplo", frm.grdRegistro.GetRowCellValue(i, "Cliente").ToString)
+                Assert.Equal("08:00", frm.grdRegistro.GetRowCellValue(i, "Hora Chegada").ToString)
+                Assert.Equal("00:45", frm.grdRegistro.GetRowCellValue(i, "Tempo Permanência").ToString)
+            End Sub)
+        Dim dt = Programa.Consulta("SELECT Latitude, Longitude FROM tbCercaTempoLimite WHERE Descricao = @p0 AND FakeDelete = 0", "TL Teste Doca")
+        Assert.Equal(-23.5505, CDbl(dt.Rows(0)("Latitude")), 4)
+        Assert.Equal(-46.6333, CDbl(dt.Rows(0)("Longitude")), 4)
+    End Sub
+
+    <Fact>
+    Public Sub CercaTempoLimiteEditaEMoveOPonto()
+        Inicia()
+        Programa.Consulta("DELETE FROM tbCercaTempoLimite WHERE Descricao LIKE 'TL Teste%'")
+        Programa.Consulta("EXEC Ins_Dalredex_Cadastro_Cerca_TempoLimite @p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13, @p14",
+                          0, 1L, "TL Teste Patio", "", "01/01/1900 00:00:00", "31/12/9999 00:00:00", 5400, 1800, 500, 1, 0, 1, idUsuario, -23.55, -46.63)
+        AbreMenu(Of frmCercaTempoLimite)("Cad_Cerca_Tempo_Limite",
+            Sub(frm)
+                Dim pag = PaginaLegada(frm.wbMapa)
+                EsperaLista(frm)
+                Edita(frm, "Descrição", "TL Teste Patio")
+                Assert.Equal("TL Teste Patio", frm.txtDescricao.Text)
+                ' The stored point is drawn back on the map
+                Assert.Contains("CarregaEndereco(""-23.55"",""-46.63"",""500"")", pag.ExecutedScripts)
+                ' The user moves the target on the map
+                pag.Respostas("RetornaLatLongAlvo") = "(-22.9068, -43.1729)"
+                frm.txtDescricao.Text = "TL Teste Patio 2"
+                frm.chkSair.Checked = True
+                frm.cmdSalvar.PerformClick()
+                Programa.Espera(300)
+                Assert.Contains("Salvar Cerca Tempo Limite|Registro atualizado com sucesso.", Programa.Mensagens)
+                EsperaLista(frm)
+                Assert.Equal(-1, Linha(frm.grdRegistro, "Descrição", "TL Teste Patio"))
+                Dim i = Linha(frm.grdRegistro, "Descrição", "TL Teste Patio 2")
+                Assert.True(i >= 0)
+                Assert.Equal("Sim", frm.grdRegistro.GetRowCellValue(i, "Ao Sair").ToString)
+                Assert.Equal("01:30", frm.grdRegistro.GetRowCellValue(i, "Hora Chegada").ToString)
+            End Sub)
+        Dim dt = Programa.Consulta("SELECT Latitude, Longitude FROM tbCercaTempoLimite WHERE Descricao = @p0 AND FakeDelete = 0", "TL Teste Patio 2")
+        Assert.Equal(-22.9068, CDbl(dt.Rows(0)("Latitude")), 4)
+        Assert.Equal(-43.1729, CDbl(dt.Rows(0)("Longitude")), 4)
+    End Sub
+
+    <Fact>
+    Public Sub CercaRotaDeslocamentoCadastraComARotaDoMapa()
+        Inicia()
+        Programa.Consulta("DELETE FROM tbCercaRota WHERE Descricao LIKE 'Rota Teste%'")
+        AbreMenu(Of frmCercaRotaDeslocamento)("Cad_Cerca_Rota_Deslocamento",
+            Sub(frm)
+                Dim pag = PaginaLegada(frm.wbMapa)
+                pag.Respostas("RecuperaLatLong") = "(-23.55, -46.63)|(-22.90, -47.06)"
+                pag.Respostas("RecuperaWayPoint") = "(-23.20, -46.88)"
+                EsperaLista(frm)
+                frm.cmdNovoRegistro.PerformClick()
+                Programa.Espera(200)
+                Assert.Contains("RotaDeslocamento.html", pag.Url)
+                frm.cmbCliente.EditValue = 1L
+                frm.txtDescricao.Text = "Rota Teste Campinas"
+                frm.cmbSentidoRota.EditValue = 2L
+                frm.speRaio.Value = 250
+                frm.cmdSalvar.PerformClick()
+                Programa.Espera(300)
+                Assert.Contains("Salvar Cerca Rota Deslocamento|Registro cadastrado com sucesso.", Programa.Mensagens)
+                EsperaLista(frm)
+                Dim i = Linha(frm.grdRegistro, "Descrição", "Rota Teste Campinas")
+                Assert.True(i >= 0)
+                Assert.Equal("Volta", frm.grdRegistro.GetRowCellValue(i, "Sentido").ToString)
+                Assert.Equal("250", frm.grdRegistro.GetRowCellValue(i, "Raio").ToString)
+                Assert.Equal("Transportadora Exemplo", frm.grdRegistro.GetRowCellValue(i, "Cliente").ToString)
+            End Sub)
+        Dim dt = Programa.Consulta("SELECT p.Tipo, p.Ponto FROM tbCercaRotaPonto p JOIN tbCercaRota r ON r.idCercaRota = p.idCercaRota WHERE r.Descricao = @p0 AND r.FakeDelete = 0 ORDER BY p.Ordem", "Rota Teste Campinas")
+        Assert.Equal({"Rota|-23.55, -46.63", "Rota|-22.90, -47.06", "WayPoint|-23.20, -46.88"}, dt.Rows.Cast(Of DataRow).Select(Function(r) r("Tipo") & "|" & r("Ponto")).ToArray)
+    End Sub
+
+    <Fact>
+    Public Sub CercaRotaDeslocamentoEditaERefazARota()
+        Inicia()
+        Programa.Consulta("DELETE FROM tbCercaRota WHERE Descricao LIKE 'Rota Teste%'")
+        Programa.Consulta("EXEC Ins_Dalredex_Cadastro_Cerca_Deslocamento @p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11",
+                          idOrganizacao, 1L, "Rota Teste Santos", "01/01/1900 00:00:00", "31/12/9999 00:00:00", "", 100D, 1, 1, idUsuario, "-23.55, -46.63", "")
+        AbreMenu(Of frmCercaRotaDeslocamento)("Cad_Cerca_Rota_Deslocamento",
+            Sub(frm)
+                Dim pag = PaginaLegada(frm.wbMapa)
+                EsperaLista(frm)
+                Edita(frm, "Descrição", "Rota Teste Santos")
+                Assert.Equal("Rota Teste Santos", frm.txtDescricao.Text)
+                ' The user draws the route again on the map
+                pag.Respostas("RecuperaLatLong") = "(-23.55, -46.63)|(-23.96, -46.33)"
+                pag.Respostas("RecuperaWayPoint") = ""
+                frm.txtDescricao.Text = "Rota Teste Santos 2"
+                frm.speRaio.Value = 300
+                frm.cmdSalvar.PerformClick()
+                Programa.Espera(300)
+                Assert.Contains("Salvar Cerca Rota Deslocamento|Registro atualizado com sucesso.", Programa.Mensagens)
+                EsperaLista(frm)
+                Assert.Equal(-1, Linha(frm.grdRegistro, "Descrição", "Rota Teste Santos"))
+                Dim i = Linha(frm.grdRegistro, "Descrição", "Rota Teste Santos 2")
+                Assert.True(i >= 0)
+                Assert.Equal("300", frm.grdRegistro.GetRowCellValue(i, "Raio").ToString)
+                Assert.Equal("Ida", frm.grdRegistro.GetRowCellValue(i, "Sentido").ToString)
+            End Sub)
+        Dim dt = Programa.Consulta("SELECT p.Ponto FROM tbCercaRotaPonto p JOIN tbCercaRota r ON r.idCercaRota = p.idCercaRota WHERE r.Descricao = @p0 AND r.FakeDelete = 0 ORDER BY p.Ordem", "Rota Teste Santos 2")
+        Assert.Equal({"-23.55, -46.63", "-23.96, -46.33"}, dt.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Ponto"))).ToArray)
     End Sub
 
     <Fact>

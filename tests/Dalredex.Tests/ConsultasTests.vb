@@ -10,42 +10,39 @@ Public Class ConsultasTests
 
 #Region "Helpers"
 
-    ''' <summary>Waits until the screen has run its procedure and loaded the grid.</summary>
+    ''' <summary>
+    ''' Waits until the grid shows the result of the screen's latest load: Atualizar (from Shown, F5, Atualizar or the end of a
+    ''' contact dialog) puts an empty DataSet in dsRegistro and starts bgwGrid; CarregaGrid binds that DataSet's table and
+    ''' hides the progress panel. A grid still bound to an earlier load's table, or a load not started yet, is waited for.
+    ''' </summary>
     Private Shared Sub EsperaGrade(frm As frmMatrizConsulta)
-        Dim limite = Now.AddSeconds(20)
-        Programa.Espera(100)
-        Do While (frm.bgwGrid.IsBusy OrElse frm.pgpProgresso.Visible OrElse frm.grdConsulta.DataSource Is Nothing) AndAlso Now < limite
-            Programa.Espera(50)
-        Loop
-        Programa.Espera(100)
+        Dim campo = GetType(frmMatrizConsulta).GetField("dsRegistro", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim carregada = Function()
+                            Dim ds = TryCast(campo.GetValue(frm), DataSet)
+                            Return ds IsNot Nothing AndAlso ds.Tables.Count > 0 AndAlso frm.grdConsulta.DataSource Is ds.Tables(0) AndAlso
+                                   Not frm.bgwGrid.IsBusy AndAlso Not frm.pgpProgresso.Visible
+                        End Function
+        Assert.True(Programa.Ate(Function() carregada() OrElse Programa.Mensagens.Any(Function(m) m.StartsWith("Erro ao Carregar Dados|")), 30000),
+                    "A grade de " & frm.Text & " não carregou.")
+    End Sub
+
+    ''' <summary>Waits until frmTrocaStatus has loaded (bgwSubstatus) the sub-statuses of its status into a table other than anterior.</summary>
+    Private Shared Sub EsperaSubStatus(ts As frmTrocaStatus, Optional anterior As Object = Nothing)
+        Assert.True(Programa.Ate(Function() Not ts.bgwSubstatus.IsBusy AndAlso ts.grdDadosSubStatus.DataSource IsNot Nothing AndAlso
+                                            ts.grdDadosSubStatus.DataSource IsNot anterior), "Os sub-status não carregaram.")
     End Sub
 
     ''' <summary>Clicks the Consulta menu item; verificar runs once the grid is loaded (without the load error).</summary>
     Private Shared Sub Abre(Of T As frmMatrizConsulta)(strItem As String, verificar As Action(Of T))
-        Programa.AbrePrincipal("comum", "comum")
-        Programa.Mensagens.Clear()
-        Programa.AoAbrir(Of T)(Sub() ItemMenu(strItem).PerformClick(), Sub(frm)
-                                             EsperaGrade(frm)
-                                             Assert.DoesNotContain(Programa.Mensagens, Function(m) m.StartsWith("Erro ao Carregar Dados|"))
-                                             verificar(frm)
-                                         End Sub)
-    End Sub
-
-    ''' <summary>The main menu item (Mono's Items.Find(key, True) does not look into drop-down items).</summary>
-    Private Shared Function ItemMenu(strItem As String) As ToolStripMenuItem
-        Dim busca As Func(Of ToolStripItemCollection, ToolStripMenuItem) = Nothing
-        busca = Function(itens)
-                    For Each it In itens.OfType(Of ToolStripMenuItem)()
-                        If it.Name = strItem Then Return it
-                        Dim achado = busca(it.DropDownItems)
-                        If achado IsNot Nothing Then Return achado
-                    Next
-                    Return Nothing
-                End Function
-        Dim item = busca(Programa.AbrePrincipal("comum", "comum").mnuPrincipal.Items)
+        Dim item = Programa.ItemMenu(Programa.AbrePrincipal("comum", "comum").mnuPrincipal.Items, strItem)
         Assert.True(item IsNot Nothing, "Item de menu " & strItem & " não encontrado.")
-        Return item
-    End Function
+        Programa.Mensagens.Clear()
+        Programa.AoAbrir(Of T)(Sub() item.PerformClick(), Sub(frm)
+                                                              EsperaGrade(frm)
+                                                              Assert.DoesNotContain(Programa.Mensagens, Function(m) m.StartsWith("Erro ao Carregar Dados|"))
+                                                              verificar(frm)
+                                                          End Sub)
+    End Sub
 
     ''' <summary>Runs an item of the vehicle grid's pop-up menu for a vehicle, as mnuPopUpClick does.</summary>
     Private Shared Sub AbrePopUp(Of T As frmMatrizConsulta)(strItem As String, idVeiculo As Integer, verificar As Action(Of T))
@@ -60,10 +57,11 @@ Public Class ConsultasTests
                                End Sub)
     End Sub
 
-    ''' <summary>The values of a field in the grid's data rows.</summary>
-    Private Shared Function Coluna(frm As frmMatrizConsulta, strCampo As String) As List(Of String)
+    ''' <summary>The values of a field in the grid's data rows (only those whose field strFiltro is strValor, when given).</summary>
+    Private Shared Function Coluna(frm As frmMatrizConsulta, strCampo As String, Optional strFiltro As String = Nothing, Optional strValor As String = Nothing) As List(Of String)
         Dim lst As New List(Of String)
         For i = 0 To frm.grdRegistro.DataRowCount - 1
+            If strFiltro IsNot Nothing AndAlso Convert.ToString(frm.grdRegistro.GetRowCellValue(i, strFiltro)) <> strValor Then Continue For
             lst.Add(Convert.ToString(frm.grdRegistro.GetRowCellValue(i, strCampo)))
         Next
         Return lst
@@ -75,21 +73,31 @@ Public Class ConsultasTests
     End Function
 
     Private Shared Function Escalar(strSQL As String, ParamArray valores() As Object) As Object
+        Programa.AbrePrincipal("comum", "comum")
         Dim dt = Programa.Consulta(strSQL, valores)
         Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0)(0))
     End Function
 
-    ''' <summary>A command the Command_Manager would hold as pending (Status 0) for the vehicle's equipment.</summary>
-    Private Shared Function Pendente(idVeiculo As Integer, idComando As Integer, strNome As String, strCategoria As String) As Long
+    ''' <summary>This test's mark, the Parâmetros of the pending commands it records: other classes record theirs meanwhile.</summary>
+    Private ReadOnly strMarca As String = "teste12 " & Guid.NewGuid.ToString("N").Substring(0, 8)
+
+    ''' <summary>A command the Command_Manager would hold as pending (Status 0) for the vehicle's equipment, with this test's mark.</summary>
+    Private Function Pendente(idVeiculo As Integer, idComando As Integer, strNome As String, strCategoria As String) As Long
+        Programa.AbrePrincipal("comum", "comum")
         Programa.Consulta("INSERT INTO Comunicacao.tbOutboxStatus (NumSerie, idComando, Status, idEquipamento, idVeiculo, idUsuario, Usuario, NomeComando, CategoriaComando, Parametros, DataCadastro, DataStatus) " &
-                          "SELECT e.NumSerie, @p1, 0, e.idEquipamento, v.idVeiculo, 1, 'admin', @p2, @p3, 'teste', NOW(), NOW() FROM tbVeiculo v JOIN tbEquipamento e ON e.idEquipamento = v.idEquipamento WHERE v.idVeiculo = @p0",
-                          idVeiculo, idComando, strNome, strCategoria)
-        Return CLng(Escalar("SELECT MAX(idOutboxStatus) FROM Comunicacao.tbOutboxStatus"))
+                          "SELECT e.NumSerie, @p1, 0, e.idEquipamento, v.idVeiculo, @p4, 'comum', @p2, @p3, @p5, NOW(), NOW() FROM tbVeiculo v JOIN tbEquipamento e ON e.idEquipamento = v.idEquipamento WHERE v.idVeiculo = @p0",
+                          idVeiculo, idComando, strNome, strCategoria, Main.idUsuario, strMarca)
+        Return CLng(Escalar("SELECT MAX(idOutboxStatus) FROM Comunicacao.tbOutboxStatus WHERE Parametros = @p0", strMarca))
     End Function
 
-    Private Shared Sub ApagaPendentes(idDesde As Long)
-        Programa.Consulta("DELETE FROM Comunicacao.tbOutboxStatus WHERE idOutboxStatus >= @p0", idDesde)
+    Private Sub ApagaPendentes()
+        Programa.Consulta("DELETE FROM Comunicacao.tbOutboxStatus WHERE Parametros = @p0", strMarca)
     End Sub
+
+    ''' <summary>The values of a field in the pending rows this test recorded.</summary>
+    Private Function Marcadas(frm As frmMatrizConsulta, strCampo As String) As List(Of String)
+        Return Coluna(frm, strCampo, "Parâmetros", strMarca)
+    End Function
 
     ''' <summary>Clicks an export button and answers the save dialog with the file name (and No to "open it?").</summary>
     Private Shared Sub Exporta(frm As frmMatrizConsulta, botao As Button, strArquivo As String)
@@ -148,81 +156,85 @@ Public Class ConsultasTests
 
     <Fact>
     Public Sub ComandosPendentesListaOsComandosAindaNaoEntregues()
-        Dim idPrimeiro = Pendente(1, 2, "EnviaComandoQuanta", "Comando")
+        Pendente(1, 2, "EnviaComandoQuanta", "Comando")
         Try
             Programa.Consulta("UPDATE Comunicacao.tbOutboxStatus SET Status = 3 WHERE idOutboxStatus = @p0", Pendente(2, 2, "EnviaComandoQuanta", "Comando"))
             Pendente(3, 1, "SolicitaPosicao", "SolicitacaoPosicao")
             Abre(Of frmComandoPendente)("Con_Comando_Pendente",
                 Sub(frm)
                     Assert.Equal("Envios de Comandos Pendentes", frm.Text)
-                    Assert.Contains("ABC1D23", Coluna(frm, "Placa"))
-                    Assert.DoesNotContain("DEF4G56", Coluna(frm, "Placa"))    ' delivered (Status 3)
-                    Assert.DoesNotContain("GHI7J89", Coluna(frm, "Placa"))    ' another category
-                    Assert.Equal("Comando de Saídas", frm.grdRegistro.GetRowCellValue(Linha(frm, "Placa", "ABC1D23"), "Comando"))
+                    ' DEF4G56's was delivered (Status 3), GHI7J89's is of another category
+                    Assert.Equal({"ABC1D23"}, Marcadas(frm, "Placa").ToArray)
+                    Assert.Equal({"Comando de Saídas"}, Marcadas(frm, "Comando").ToArray)
                 End Sub)
         Finally
-            ApagaPendentes(idPrimeiro)
+            ApagaPendentes()
         End Try
     End Sub
 
     <Fact>
     Public Sub MensagensPendentesListaAsMensagensAindaNaoEntregues()
-        Dim id = Pendente(2, 110, "EnviaDadosFormularios", "Mensagem")
+        Pendente(2, 110, "EnviaDadosFormularios", "Mensagem")
         Try
             Abre(Of frmComandoPendente)("Con_Mensagem_Pendente",
                 Sub(frm)
                     Assert.Equal("Envios de Mensagens Pendentes", frm.Text)
-                    Assert.Equal({"DEF4G56"}, Coluna(frm, "Placa").ToArray)
-                    Assert.Equal("Envio de Mensagem", frm.grdRegistro.GetRowCellValue(0, "Comando"))
+                    Assert.Equal({"DEF4G56"}, Marcadas(frm, "Placa").ToArray)
+                    Assert.Equal({"Envio de Mensagem"}, Marcadas(frm, "Comando").ToArray)
                 End Sub)
         Finally
-            ApagaPendentes(id)
+            ApagaPendentes()
         End Try
     End Sub
 
-    <Fact(Skip:="its list comes back empty in some runs under Mono; not yet understood")>
+    <Fact>
     Public Sub SolicitacoesDePosicaoPendentesMostramOQueOCommandManagerGravou()
-        Programa.AbrePrincipal("comum", "comum")
-        Dim idAntes = CLng(If(Escalar("SELECT IFNULL(MAX(idOutboxStatus), 0) FROM Comunicacao.tbOutboxStatus"), 0L))
+        Dim idAntes = CLng(Escalar("SELECT IFNULL(MAX(idOutboxStatus), 0) FROM Comunicacao.tbOutboxStatus"))
         Try
-            Dim strRetorno = New command_manager.Command_Manager().SolicitaPosicao("admin", "admin", "3", "0")
+            Dim strRetorno = New command_manager.Command_Manager().SolicitaPosicao("comum", "comum", "3", "0")
             Assert.DoesNotContain("Erro", strRetorno)
             Abre(Of frmComandoPendente)("Con_Solicitacao_Posicao_Pendente",
                 Sub(frm)
                     Assert.Equal("Envios de Solicitações de Posição Pendentes", frm.Text)
-                    Assert.Equal({"GHI7J89"}, Coluna(frm, "Placa").ToArray)
-                    Assert.Equal("100003", frm.grdRegistro.GetRowCellValue(0, "Nº Série"))
+                    Assert.Equal({"GHI7J89"}, Coluna(frm, "Placa", "Usuário", "comum").ToArray)
+                    Assert.Equal({"100003"}, Coluna(frm, "Nº Série", "Usuário", "comum").ToArray)
                 End Sub)
         Finally
-            ApagaPendentes(idAntes + 1)
+            Programa.Consulta("DELETE FROM Comunicacao.tbOutboxStatus WHERE idOutboxStatus > @p0 AND Usuario = 'comum' AND NomeComando = 'SolicitaPosicao'", idAntes)
         End Try
     End Sub
 
     <Fact>
     Public Sub TrocasDeGrupoPendentesListamAsMensagensPendentes()
-        Dim id = Pendente(4, 133, "AlteraGrupoFormularios", "Mensagem")
+        Pendente(4, 133, "AlteraGrupoFormularios", "Mensagem")
         Try
             Abre(Of frmComandoPendente)("Con_Troca_Grupo_Mensagem_Pendente",
                 Sub(frm)
                     Assert.Equal("Envios de Troca de Grupos de Mensagens Pendentes", frm.Text)
-                    Assert.Equal("Troca de Grupo de Formulários", frm.grdRegistro.GetRowCellValue(Linha(frm, "Placa", "JKL0M12"), "Comando"))
+                    Assert.Equal({"JKL0M12"}, Marcadas(frm, "Placa").ToArray)
+                    Assert.Equal({"Troca de Grupo de Formulários"}, Marcadas(frm, "Comando").ToArray)
                 End Sub)
         Finally
-            ApagaPendentes(id)
+            ApagaPendentes()
         End Try
     End Sub
 
+    ''' <summary>The fence uploads frmEmbarcarItensPGR records (Ins_Dalredex_Operacao_EmbarqueCercaAlvoLote), while not confirmed.</summary>
     <Fact>
-    Public Sub EnviosDeCercaPendentesListamACategoriaEnvioCerca()
-        Dim id = Pendente(1, 180, "EnviaCerca", "EnvioCerca")
+    Public Sub EnviosDeCercaPendentesListamOsEmbarquesDeCercasNaoConfirmados()
+        Programa.AbrePrincipal("comum", "comum")
+        Programa.Consulta("Ins_Dalredex_Operacao_EmbarqueCercaAlvoLote 1207, 1, @p0", Main.idUsuario)
+        Programa.Consulta("Ins_Dalredex_Operacao_EmbarqueCercaAlvoLote 1207, 2, @p0", Main.idUsuario)
+        Programa.Consulta("UPDATE tbEmbarqueCercaAlvoLote SET Status = 'Confirmado' WHERE idPGR = 1207 AND idVeiculo = 2")
         Try
             Abre(Of frmComandoPendente)("Con_Envio_Cerca_Pendente",
                 Sub(frm)
                     Assert.Equal("Envios de Cercas Eletrônicas Pendentes", frm.Text)
-                    Assert.Equal({"ABC1D23"}, Coluna(frm, "Placa").ToArray)
+                    Assert.Equal({"ABC1D23"}, Coluna(frm, "Placa", "Parâmetros", "idPGR=1207").ToArray)
+                    Assert.Equal({"comum"}, Coluna(frm, "Usuário", "Parâmetros", "idPGR=1207").ToArray)
                 End Sub)
         Finally
-            ApagaPendentes(id)
+            Programa.Consulta("DELETE FROM tbEmbarqueCercaAlvoLote WHERE idPGR = 1207")
         End Try
     End Sub
 
@@ -249,13 +261,14 @@ Public Class ConsultasTests
         Try
             Abre(Of frmEmbarqueIButton)("Con_Embarque_IButton",
                 Sub(frm)
-                    Dim i = Linha(frm, "Placa", "DEF4G56")
+                    Dim i = Linha(frm, "idSistema", id.ToString)
+                    Assert.Equal("DEF4G56", Convert.ToString(frm.grdRegistro.GetRowCellValue(i, "Placa")))
                     Assert.Equal("Lista de iButtons", frm.grdRegistro.GetRowCellValue(i, "Comando"))
                     Assert.Equal("Pendente", frm.grdRegistro.GetRowCellValue(i, "Status"))
                     Assert.False(frm.grdRegistro.Columns("idSistema").Visible)
                 End Sub)
         Finally
-            ApagaPendentes(id)
+            ApagaPendentes()
         End Try
     End Sub
 
@@ -266,9 +279,8 @@ Public Class ConsultasTests
         Try
             Abre(Of frmEmbarqueCercaAlvoLote)("Con_Embarque_Cerca_Lote",
                 Sub(frm)
-                    Dim i = Linha(frm, "Placa", "ABC1D23")
-                    Assert.Equal("7", Convert.ToString(frm.grdRegistro.GetRowCellValue(i, "PGR")))
-                    Assert.Equal("Pendente", frm.grdRegistro.GetRowCellValue(i, "Status"))
+                    Assert.Equal({"ABC1D23"}, Coluna(frm, "Placa", "PGR", "7").ToArray)
+                    Assert.Equal({"Pendente"}, Coluna(frm, "Status", "PGR", "7").ToArray)
                 End Sub)
         Finally
             Programa.Consulta("DELETE FROM tbEmbarqueCercaAlvoLote WHERE idPGR = 7 AND idVeiculo = 1")
@@ -279,44 +291,66 @@ Public Class ConsultasTests
 
 #Region "Vehicle lists"
 
-    <Fact(Skip:="depends on the driver association rows other tests leave; fails on a freshly loaded database")>
+    ''' <summary>A driver of client 1 of this class's own (other classes link and unlink the seeded ones meanwhile).</summary>
+    Private Shared Function NovoMotorista() As Long
+        Programa.AbrePrincipal("comum", "comum")
+        Programa.Consulta("INSERT INTO tbMotorista (idCliente, Nome) VALUES (1, 'Consultas12 Motorista')")
+        Return CLng(Escalar("SELECT MAX(idMotorista) FROM tbMotorista WHERE Nome = 'Consultas12 Motorista'"))
+    End Function
+
+    Private Shared Sub ApagaMotorista(idMotorista As Long)
+        Programa.Consulta("DELETE FROM tbMotoristaVeiculo WHERE idMotorista = @p0", idMotorista)
+        Programa.Consulta("DELETE FROM tbMotorista WHERE idMotorista = @p0", idMotorista)
+    End Sub
+
+    <Fact>
     Public Sub VeiculosComMotoristaMostraOMotoristaAssociado()
-        Abre(Of frmVeiculoComMotorista)("Con_Veiculo_Com_Motorista",
-            Sub(frm)
-                Assert.Equal({"ABC1D23"}, Coluna(frm, "Placa").ToArray)
-                Assert.Equal("João da Silva", frm.grdRegistro.GetRowCellValue(0, "Motorista"))
-            End Sub)
+        Dim idMotorista = NovoMotorista()
+        ' linked to GHI7J89 until yesterday, to JKL0M12 now
+        Programa.Consulta("INSERT INTO tbMotoristaVeiculo (idMotorista, idVeiculo, DataInicio, DataFim) VALUES (@p0, 3, NOW() - INTERVAL 2 DAY, NOW() - INTERVAL 1 DAY), (@p0, 4, NOW() - INTERVAL 1 HOUR, NULL)", idMotorista)
+        Try
+            Abre(Of frmVeiculoComMotorista)("Con_Veiculo_Com_Motorista",
+                Sub(frm) Assert.Equal({"JKL0M12"}, Coluna(frm, "Placa", "Motorista", "Consultas12 Motorista").ToArray))
+        Finally
+            ApagaMotorista(idMotorista)
+        End Try
     End Sub
 
     <Fact>
     Public Sub VeiculosSemMotoristaMostraOsDemaisVeiculosDoCliente()
-        Abre(Of frmVeiculoSemMotorista)("Con_Veiculo_Sem_Motorista",
-            Sub(frm)
-                Assert.Equal({"DEF4G56", "GHI7J89", "JKL0M12"}, Coluna(frm, "Placa").OrderBy(Function(s) s).ToArray)
-                Assert.DoesNotContain("MNO3P45", Coluna(frm, "Placa"))    ' another client
-            End Sub)
+        Dim idMotorista = NovoMotorista()
+        Programa.Consulta("INSERT INTO tbMotoristaVeiculo (idMotorista, idVeiculo, DataInicio) VALUES (@p0, 3, NOW() - INTERVAL 1 HOUR)", idMotorista)
+        Try
+            Abre(Of frmVeiculoSemMotorista)("Con_Veiculo_Sem_Motorista",
+                Sub(frm)
+                    Assert.Contains("JKL0M12", Coluna(frm, "Placa"))
+                    Assert.DoesNotContain("GHI7J89", Coluna(frm, "Placa"))    ' linked
+                    Assert.DoesNotContain("MNO3P45", Coluna(frm, "Placa"))    ' another client
+                End Sub)
+        Finally
+            ApagaMotorista(idMotorista)
+        End Try
     End Sub
 
     <Fact>
     Public Sub VeiculosEmRevisaoMostraARevisaoSolicitada()
-        Programa.AbrePrincipal("comum", "comum")
         Dim idAntes = CLng(Escalar("SELECT IFNULL(MAX(idRevisaoManutencaoVeiculo), 0) FROM tbRevisaoManutencaoVeiculo"))
-        Programa.Consulta("Upd_Dalredex_Operacao_RevisaoManutencaoVeiculos_SolicitaRevisao 2, 1")
+        Programa.Consulta("Upd_Dalredex_Operacao_RevisaoManutencaoVeiculos_SolicitaRevisao 2, @p0", Main.idUsuario)
         Try
             Abre(Of frmVeiculoRevisao)("Con_Veiculo_Revisao",
-                Sub(frm)
-                    Assert.Equal({"DEF4G56"}, Coluna(frm, "Placa").ToArray)
-                    Assert.Equal("Administrador", frm.grdRegistro.GetRowCellValue(0, "Usuário"))
-                End Sub)
+                Sub(frm) Assert.Equal({"Usuário Comum"}, Coluna(frm, "Usuário", "Placa", "DEF4G56").ToArray))
         Finally
-            Programa.Consulta("DELETE FROM tbRevisaoManutencaoVeiculo WHERE idRevisaoManutencaoVeiculo > @p0", idAntes)
+            Programa.Consulta("DELETE FROM tbRevisaoManutencaoVeiculo WHERE idRevisaoManutencaoVeiculo > @p0 AND idVeiculo = 2 AND idUsuario = @p1", idAntes, Main.idUsuario)
         End Try
     End Sub
 
     <Fact>
     Public Sub VeiculosEmManutencaoMostraOsVeiculosNesseStatus()
         Abre(Of frmVeiculoManutencao)("Con_Veiculo_Manutencao",
-            Sub(frm) Assert.Equal({"JKL0M12"}, Coluna(frm, "Placa").ToArray))
+            Sub(frm)
+                Assert.Contains("JKL0M12", Coluna(frm, "Placa"))
+                Assert.All(Coluna(frm, "Status"), Sub(s) Assert.Equal("MANUTENÇÃO", s, ignoreCase:=True))
+            End Sub)
     End Sub
 
     <Fact>
@@ -330,9 +364,9 @@ Public Class ConsultasTests
         Try
             Abre(Of frmStatusPortateis)("Con_Eqpto_Portatil",
                 Sub(frm)
-                    Assert.Equal({"TST1201"}, Coluna(frm, "Placa").ToArray)
-                    Assert.Equal("42", Convert.ToString(frm.grdRegistro.GetRowCellValue(0, "Bateria (%)")))
-                    Assert.Equal("Sim", frm.grdRegistro.GetRowCellValue(0, "Carregando"))
+                    Assert.Equal({"42"}, Coluna(frm, "Bateria (%)", "Placa", "TST1201").ToArray)
+                    Assert.Equal({"Sim"}, Coluna(frm, "Carregando", "Placa", "TST1201").ToArray)
+                    Assert.DoesNotContain("ABC1D23", Coluna(frm, "Placa"))    ' not a portable tracker
                 End Sub)
         Finally
             Programa.Consulta("DELETE FROM tbUltimaPosicao WHERE idVeiculo = @p0", idVeiculo)
@@ -379,7 +413,8 @@ Public Class ConsultasTests
     Public Sub UltimaPosicaoMostraCadaVeiculoEOcultaOSegmento()
         Abre(Of frmUltimaPosicao)("Con_Ultima_Posicao",
             Sub(frm)
-                Assert.Equal({"ABC1D23", "DEF4G56", "GHI7J89", "JKL0M12"}, Coluna(frm, "Placa").OrderBy(Function(s) s).ToArray)
+                Assert.Subset(Coluna(frm, "Placa").ToHashSet, New HashSet(Of String) From {"ABC1D23", "DEF4G56", "GHI7J89", "JKL0M12"})
+                Assert.DoesNotContain("MNO3P45", Coluna(frm, "Placa"))    ' another client
                 Assert.Equal("Jundiaí", frm.grdRegistro.GetRowCellValue(Linha(frm, "Placa", "JKL0M12"), "Cidade"))
                 Assert.False(frm.grdRegistro.Columns("Segmento").Visible)    ' admin is not an internal user
             End Sub)
@@ -392,15 +427,15 @@ Public Class ConsultasTests
         Try
             Abre(Of frmTelemetriaCAN)("Con_Ultima_TelemetriaCAN",
                 Sub(frm)
-                    Assert.Equal({"1500"}, Coluna(frm, "Valor").ToArray)
-                    Assert.Equal("RPM", frm.grdRegistro.GetRowCellValue(0, "Sensor"))
+                    Assert.Equal({"1500"}, Coluna(frm, "Valor", "Placa", "ABC1D23").ToArray)
+                    Assert.Equal({"RPM"}, Coluna(frm, "Sensor", "Placa", "ABC1D23").ToArray)
                 End Sub)
         Finally
             Programa.Consulta("DELETE FROM tbSensorTelemetriaCAN WHERE idVeiculo = 1 AND Sensor = 'RPM'")
         End Try
     End Sub
 
-    <Fact(Skip:="the first load of this screen in a process does not finish under Mono")>
+    <Fact>
     Public Sub PernoiteSeguroMostraVeiculoParadoDentroDeUmLocal()
         Programa.AbrePrincipal("comum", "comum")
         Dim dt = Programa.Consulta("SELECT v.Placa, u.Latitude, u.Longitude, u.Ignicao FROM tbVeiculo v JOIN tbUltimaPosicao u ON u.idVeiculo = v.idVeiculo WHERE v.idCliente = 1 ORDER BY u.Ignicao, v.Placa")
@@ -409,15 +444,11 @@ Public Class ConsultasTests
         Programa.Consulta("INSERT INTO tbPontoInteresse (idCliente, idCategoriaPontoInteresse, Descricao, Latitude, Longitude, Raio) VALUES (1, 1, 'Patio Teste 12', @p0, @p1, 50), (1, 1, 'Patio Teste 12', @p2, @p3, 50)",
                           parado("Latitude"), parado("Longitude"), andando("Latitude"), andando("Longitude"))
         Try
-            ' Without a call of the procedure before the screen's first one, the screen's first load never completes
-            ' here (spinner stays, no rows, no error); reported, cause not found.
-            Programa.Consulta("Qry_Dalredex_Consulta_RetornaVeiculoPernoiteSeguro @p0", Main.idUsuario)
             Abre(Of frmPernoiteSeguro)("Con_Veic_Pern_Seg",
                 Sub(frm)
-                    Dim i = Linha(frm, "Placa", CStr(parado("Placa")))
-                    Assert.True(i >= 0, String.Join(",", Coluna(frm, "Placa")))
-                    Assert.Equal("Patio Teste 12", frm.grdRegistro.GetRowCellValue(i, "Local Seguro"))
-                    If CInt(andando("Ignicao")) = 1 Then Assert.DoesNotContain(CStr(andando("Placa")), Coluna(frm, "Placa"))
+                    Dim lst = Coluna(frm, "Placa", "Local Seguro", "Patio Teste 12")
+                    Assert.Contains(CStr(parado("Placa")), lst)
+                    If CInt(andando("Ignicao")) = 1 Then Assert.DoesNotContain(CStr(andando("Placa")), lst)
                 End Sub)
         Finally
             Programa.Consulta("DELETE FROM tbPontoInteresse WHERE Descricao = 'Patio Teste 12'")
@@ -474,11 +505,12 @@ Public Class ConsultasTests
                     Programa.AoAbrir(Of frmTrocaStatus)(
                         Sub() DuploClique(frm, "Placa", "DEF4G56"),
                         Sub(ts)
-                            Programa.Espera(500)
+                            EsperaSubStatus(ts)
                             Assert.Equal(12, CInt(ts.cmbStatus.EditValue))
                             Assert.Equal(2, ts.grdViewSubStatus.GetSelectedRows.Count)    ' the call's sub-statuses
+                            Dim anterior = ts.grdDadosSubStatus.DataSource
                             ts.cmbStatus.EditValue = 7                                     ' ESTÁVEL
-                            Programa.Espera(800)
+                            EsperaSubStatus(ts, anterior)
                             ts.grdViewSubStatus.ClearSelection()
                             ts.grdViewSubStatus.SelectRow(0)
                             ts.txtObservacao.Text = "Liberado"
@@ -506,7 +538,7 @@ Public Class ConsultasTests
         frm.PassaDados("2", "OCORRÊNCIA")
         Programa.AoAbrir(Of frmTrocaStatus)(Sub() frm.Show(),
             Sub(ts)
-                Programa.Espera(800)
+                EsperaSubStatus(ts)
                 ts.grdViewSubStatus.ClearSelection()
                 ts.txtObservacao.Text = ""
                 ts.cmdEnviar.PerformClick()
@@ -525,9 +557,9 @@ Public Class ConsultasTests
             Programa.Mensagens.Clear()
             Dim frm As New frmTrocaStatus
             frm.PassaDados("3", "MANUTENÇÃO")
-            Programa.AoAbrir(Of frmTrocaStatus)(Sub() frm.Show(),
+                Programa.AoAbrir(Of frmTrocaStatus)(Sub() frm.Show(),
                 Sub(ts)
-                    Programa.Espera(800)
+                    EsperaSubStatus(ts)
                     Assert.True(ts.dtEncerramento.Visible)
                     ts.dtEncerramento.DateTime = Now.AddDays(-1)
                     ts.grdViewSubStatus.SelectRow(0)
@@ -536,8 +568,9 @@ Public Class ConsultasTests
                     Programa.Espera(300)
                     Assert.Contains("Data Inválida|O campo DATA DE ENCERRAMENTO não pode possuir uma data menor que a data atual!", Programa.Mensagens)
                     Assert.Equal(0L, CLng(Escalar("SELECT COUNT(*) FROM tbChamadoVeiculo WHERE idVeiculo = 3")))
+                    Dim anterior = ts.grdDadosSubStatus.DataSource
                     ts.cmbStatus.EditValue = 10     ' OCORRÊNCIA: Roubo/Furto opens an alert
-                    Programa.Espera(800)
+                    EsperaSubStatus(ts, anterior)
                     ts.grdViewSubStatus.ClearSelection()
                     ts.grdViewSubStatus.SelectRow(Enumerable.Range(0, ts.grdViewSubStatus.DataRowCount).First(Function(r) CStr(ts.grdViewSubStatus.GetRowCellValue(r, "SubStatus")) = "Roubo/Furto"))
                     ts.cmdEnviar.PerformClick()
@@ -646,18 +679,17 @@ Public Class ConsultasTests
 
     <Fact>
     Public Sub F5MostraUmComandoPendenteNovo()
-        Dim idAntes = CLng(If(Escalar("SELECT IFNULL(MAX(idOutboxStatus), 0) FROM Comunicacao.tbOutboxStatus"), 0L))
         Try
             Abre(Of frmComandoPendente)("Con_Comando_Pendente",
                 Sub(frm)
-                    Assert.DoesNotContain("GHI7J89", Coluna(frm, "Placa"))
+                    Assert.Empty(Marcadas(frm, "Placa"))
                     Pendente(3, 2, "EnviaComandoQuanta", "Comando")
                     TeclaF5(frm)
                     EsperaGrade(frm)
-                    Assert.Contains("GHI7J89", Coluna(frm, "Placa"))
+                    Assert.Equal({"GHI7J89"}, Marcadas(frm, "Placa").ToArray)
                 End Sub)
         Finally
-            ApagaPendentes(idAntes + 1)
+            ApagaPendentes()
         End Try
     End Sub
 
@@ -688,7 +720,7 @@ Public Class ConsultasTests
 
     <Fact>
     Public Sub ExportarListaVaziaAvisaQueNaoHaRegistros()
-        Abre(Of frmComandoPendente)("Con_Envio_Cerca_Pendente",
+        AbrePopUp(Of frmContatoVeiculo)("Pop_Con_Contato_Veiculo", 4,     ' JKL0M12 has no contacts
             Sub(frm)
                 Assert.Equal(0, frm.grdRegistro.DataRowCount)
                 frm.cmdExportaCSV.PerformClick()

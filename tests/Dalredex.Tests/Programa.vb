@@ -96,6 +96,11 @@ Public Module Programa
     ''' </summary>
     Public Sub AoAbrirTela(tipo As Type, acionar As Action, verificar As Action(Of Form), Optional resultado As DialogResult = DialogResult.Cancel)
         Dim erro As Exception = Nothing, feito As Boolean = False, visto As Date = Date.MaxValue
+        ' The program runs its screens under the Windows Forms context (Application.Run), so a BackgroundWorker's
+        ' completion comes back to the window's thread; xunit's own context would send it to another thread.
+        If Not TypeOf Threading.SynchronizationContext.Current Is WindowsFormsSynchronizationContext Then
+            Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+        End If
         Dim tmr As New Timer With {.Interval = 100}
         AddHandler tmr.Tick, Sub()
                                  Dim frm = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso tipo.IsInstanceOfType(f))

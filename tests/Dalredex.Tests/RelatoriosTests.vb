@@ -31,23 +31,10 @@ Public Class RelatoriosTests
     Private Shared Sub Abre(Of T As frmMatrizRelatorio)(strItem As String, verificar As Action(Of T))
         Programa.AbrePrincipal()
         Programa.Mensagens.Clear()
-        Programa.AoAbrir(Of T)(Sub() ItemMenu(strItem).PerformClick(), verificar)
-    End Sub
-
-    Private Shared Function ItemMenu(strItem As String) As ToolStripMenuItem
-        Dim busca As Func(Of ToolStripItemCollection, ToolStripMenuItem) = Nothing
-        busca = Function(itens)
-                    For Each it In itens.OfType(Of ToolStripMenuItem)()
-                        If it.Name = strItem Then Return it
-                        Dim achado = busca(it.DropDownItems)
-                        If achado IsNot Nothing Then Return achado
-                    Next
-                    Return Nothing
-                End Function
-        Dim item = busca(Programa.AbrePrincipal().mnuPrincipal.Items)
+        Dim item = Programa.ItemMenu(Programa.AbrePrincipal().mnuPrincipal.Items, strItem)
         Assert.True(item IsNot Nothing, "Item de menu " & strItem & " não encontrado.")
-        Return item
-    End Function
+        Programa.AoAbrir(Of T)(Sub() item.PerformClick(), verificar)
+    End Sub
 
     ''' <summary>Runs an item of the vehicle grid's pop-up menu for a vehicle of client 1, as mnuPopUpClick does.</summary>
     Private Shared Sub AbrePopUp(Of T As frmMatrizRelatorio)(strItem As String, idVeiculo As Integer, verificar As Action(Of T))

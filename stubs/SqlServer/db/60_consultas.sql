@@ -145,22 +145,38 @@ END $$
 
 -- ---------------------------------------------------------------------------------------------
 -- Con_Comando_Pendente, Con_Mensagem_Pendente, Con_Solicitacao_Posicao_Pendente,
--- Con_Troca_Grupo_Mensagem_Pendente, Con_Envio_Cerca_Pendente: pending commands of one category
+-- Con_Troca_Grupo_Mensagem_Pendente, Con_Envio_Cerca_Pendente: pending commands of one category.
+-- Fences reach the vehicles as batch uploads of a PGR's fences (frmEmbarcarItensPGR writes
+-- tbEmbarqueCercaAlvoLote): for EnvioCerca the uploads not yet confirmed are listed too.
 -- ---------------------------------------------------------------------------------------------
 DROP PROCEDURE IF EXISTS Qry_Dalredex_Consulta_RetornaComunicacaoEnvioVeiculos $$
 CREATE PROCEDURE Qry_Dalredex_Consulta_RetornaComunicacaoEnvioVeiculos(p_idUsuario BIGINT, p_CategoriaComando VARCHAR(30))
 BEGIN
-    SELECT c.Nome AS Cliente, v.Frota, v.Placa, o.NumSerie AS `Nº Série`, IFNULL(k.Descricao, o.NomeComando) AS Comando,
-           o.Parametros AS `Parâmetros`, o.Usuario AS `Usuário`, o.DataCadastro AS `Data Envio`,
-           fn60_Tempo(TIMESTAMPDIFF(MINUTE, o.DataCadastro, NOW())) AS `Tempo Pendente`
-    FROM Comunicacao.tbOutboxStatus o
-    LEFT JOIN Comunicacao.tbComando k ON k.idComando = o.idComando
-    JOIN tbVeiculo v ON v.idVeiculo = o.idVeiculo OR (o.idVeiculo IS NULL AND v.idEquipamento = o.idEquipamento AND v.FakeDelete = 0)
-    JOIN tbCliente c ON c.idCliente = v.idCliente
-    WHERE o.Status = 0
-      AND o.CategoriaComando = p_CategoriaComando
-      AND fn_Dalredex_VeiculoVisivel(p_idUsuario, v.idVeiculo)
-    ORDER BY c.Nome, v.Placa, o.DataCadastro;
+    SELECT Cliente, Frota, Placa, `Nº Série`, Comando, `Parâmetros`, `Usuário`, `Data Envio`,
+           fn60_Tempo(TIMESTAMPDIFF(MINUTE, `Data Envio`, NOW())) AS `Tempo Pendente`
+    FROM (
+        SELECT c.Nome AS Cliente, v.Frota, v.Placa, o.NumSerie AS `Nº Série`, IFNULL(k.Descricao, o.NomeComando) AS Comando,
+               o.Parametros AS `Parâmetros`, o.Usuario AS `Usuário`, o.DataCadastro AS `Data Envio`
+        FROM Comunicacao.tbOutboxStatus o
+        LEFT JOIN Comunicacao.tbComando k ON k.idComando = o.idComando
+        JOIN tbVeiculo v ON v.idVeiculo = o.idVeiculo OR (o.idVeiculo IS NULL AND v.idEquipamento = o.idEquipamento AND v.FakeDelete = 0)
+        JOIN tbCliente c ON c.idCliente = v.idCliente
+        WHERE o.Status = 0
+          AND o.CategoriaComando = p_CategoriaComando
+          AND fn_Dalredex_VeiculoVisivel(p_idUsuario, v.idVeiculo)
+        UNION ALL
+        SELECT c.Nome, v.Frota, v.Placa, e.NumSerie, 'Embarque de Cercas do PGR', CONCAT('idPGR=', l.idPGR),
+               us.Usuario, l.DataCriacao
+        FROM tbEmbarqueCercaAlvoLote l
+        JOIN tbVeiculo v ON v.idVeiculo = l.idVeiculo
+        JOIN tbCliente c ON c.idCliente = v.idCliente
+        LEFT JOIN tbEquipamento e ON e.idEquipamento = v.idEquipamento
+        LEFT JOIN tbUsuario us ON us.idUsuario = l.idUsuario
+        WHERE p_CategoriaComando = 'EnvioCerca'
+          AND l.Status = 'Pendente'
+          AND fn_Dalredex_VeiculoVisivel(p_idUsuario, v.idVeiculo)
+    ) t
+    ORDER BY Cliente, Placa, `Data Envio`;
 END $$
 
 -- ---------------------------------------------------------------------------------------------
