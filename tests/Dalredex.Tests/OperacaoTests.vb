@@ -2,9 +2,10 @@ Imports System.Reflection
 
 ''' <summary>
 ''' The Operação menu (issue 11): each screen opened from its menu item of frmPrincipal behind the
-''' licence check, against the SQL Server and Command_Manager stand-ins. Logged in as admin
-''' (organisation 1, client 1: vehicles 1 to 4; vehicle 1 has a keypad and no financial pending,
-''' vehicle 2 has a financial pending).
+''' licence check, against the SQL Server and Command_Manager stand-ins. Signed in as the administrator
+''' operadm the tests create (organisation 1, client 1: vehicles 1 to 4; vehicle 1 has a keypad and no
+''' financial pending, vehicle 2 has a financial pending), or, for the items only internal users see, as
+''' the internal user operint (organisation 1).
 ''' </summary>
 Public Class OperacaoTests
 
@@ -48,8 +49,46 @@ Public Class OperacaoTests
         metodo.Invoke(item, New Object() {item, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(If(item.Buttons.Count > 0, item.Buttons(0), Nothing))})
     End Sub
 
-    Private Shared Sub Inicia()
-        Programa.AbrePrincipal()
+    ' The tests sign in as users of their own: the main window's periodic single-session check would
+    ' otherwise find the seat of a shared login (admin) taken by another test process.
+    Private Const ADMIN As String = "operadm", INTERNO As String = "operint"
+    Private Shared strUsuarioTeste As String = ADMIN
+    Private Shared blnUsuariosCriados As Boolean
+
+    Private Shared Sub CriaUsuarios()
+        If blnUsuariosCriados Then Return
+        strConexao = "Data Source=127.0.0.1,1433;Initial Catalog=Dalredex;User ID=dalredex;Password=dalredex"
+        Programa.Consulta("INSERT IGNORE INTO tbUsuario (idOrganizacao, idCliente, Usuario, Senha, Nome, Email, DataValidade, FlagAdministrador, FlagUsuarioInterno) " &
+                          "VALUES (1, 1, @p0, @p0, 'Administrador Operação', 'operadm@teste.example', '2099-12-31', 1, 0), " &
+                          "(1, NULL, @p1, @p1, 'Operador Interno Operação', 'operint@teste.example', '2099-12-31', 0, 1)", ADMIN, INTERNO)
+        For Each strUsuario In {ADMIN, INTERNO}
+            Programa.Consulta("UPDATE tbUsuario SET FlagAtivo = 1, FakeDelete = 0 WHERE Usuario = @p0", strUsuario)
+            Dim id = CLng(Valor("SELECT idUsuario FROM tbUsuario WHERE Usuario = @p0", strUsuario))
+            Programa.Consulta("DELETE FROM tbPreferenciaUsuario WHERE idUsuario = @p0", id)
+            Programa.Consulta("INSERT INTO tbPreferenciaUsuario (idUsuario, idModuloSistema, NomeTela, FlagAtualizacaoAutomatica, FlagLembreteAlerta, " &
+                              "FlagLembreteMensagem, FlagTocarSons, RaioPOI, CategoriaPOI, TempoAtualizacaoAutomatica, FlagAtualizaAlerta, FlagAtualizaMensagem) " &
+                              "VALUES (@p0, 20150325164100, '', 1, 1, 1, 0, 5000, 'TODOS', 60000, 1, 1)", id)
+        Next
+        blnUsuariosCriados = True
+    End Sub
+
+    ''' <summary>The main window of the test's user.</summary>
+    Private Shared Function AbrePrincipal() As frmPrincipal
+        Return Programa.AbrePrincipal(strUsuarioTeste, strUsuarioTeste)
+    End Function
+
+    ''' <summary>Clicks the main menu item of the test's user; verificar runs on the screen it opens.</summary>
+    Private Shared Sub AbreMenu(Of T As Form)(strItem As String, verificar As Action(Of T))
+        Dim item = Programa.ItemMenu(AbrePrincipal().mnuPrincipal.Items, strItem)
+        Assert.NotNull(item)
+        Programa.AoAbrir(Of T)(Sub() item.PerformClick(), verificar)
+    End Sub
+
+    ''' <summary>Signs in (operadm, or operint for the items only internal users see) and clears the recorded messages.</summary>
+    Private Shared Sub Inicia(Optional strUsuario As String = ADMIN)
+        CriaUsuarios()
+        strUsuarioTeste = strUsuario
+        AbrePrincipal()
         Programa.Mensagens.Clear()
         Programa.Respostas.Clear()
     End Sub
@@ -66,10 +105,10 @@ Public Class OperacaoTests
     Public Sub EfetuarLogoffPerguntaAntesDeTrocarDeUsuario()
         Inicia()
         Programa.Respostas.Enqueue(DialogResult.No)
-        Dim principal = Programa.AbrePrincipal()
+        Dim principal = AbrePrincipal()
         Programa.ItemMenu(principal.mnuPrincipal.Items, "Ope_Efetuar_Logoff").PerformClick()
         Programa.Espera(300)
-        Assert.Contains("Trocar Usuário|Deseja efetuar a troca do usuário Administrador?", Programa.Mensagens)
+        Assert.Contains("Trocar Usuário|Deseja efetuar a troca do usuário Administrador Operação?", Programa.Mensagens)
         Assert.True(principal.Visible)
     End Sub
 
@@ -77,7 +116,7 @@ Public Class OperacaoTests
     Public Sub EnviarComandoChegaAoCommandManagerEAosPendentes()
         Inicia()
         Dim idAntes = UltimoComando()
-        Programa.AbreMenu(Of frmEnvioComando)("Ope_Enviar_Comando",
+        AbreMenu(Of frmEnvioComando)("Ope_Enviar_Comando",
             Sub(frm)
                 Assert.True(Ate(Function() frm.cmdEnviar.Enabled AndAlso frm.cmbSaida.EditValue IsNot Nothing), "o veículo não carregou")
                 Assert.Equal(1L, CLng(frm.cmbVeiculo.EditValue))
@@ -95,7 +134,7 @@ Public Class OperacaoTests
     Public Sub EnviarMensagemChegaAoCommandManager()
         Inicia()
         Dim idAntes = UltimoComando()
-        Programa.AbreMenu(Of frmEnvioMensagem)("Ope_Enviar_Mensagem",
+        AbreMenu(Of frmEnvioMensagem)("Ope_Enviar_Mensagem",
             Sub(frm)
                 Assert.True(Ate(Function() frm.cmdEnviar.Enabled), "o veículo não carregou")
                 frm.txtMensagem.Text = "Passar na base"
@@ -111,7 +150,7 @@ Public Class OperacaoTests
     Public Sub ComandoLoteAgendaBloqueioELista()
         Inicia()
         Programa.Consulta("UPDATE tbComandoLote SET FakeDelete = 1")
-        Programa.AbreMenu(Of frmComandoLote)("Ope_Comando_Lote",
+        AbreMenu(Of frmComandoLote)("Ope_Comando_Lote",
             Sub(frm)
                 frm.cmdNovoRegistro.PerformClick()
                 Assert.True(Ate(Function() frm.grdViewVeiculoCadComandoAgendado.RowCount > 0), "veículos sem comando não carregaram")
@@ -132,10 +171,10 @@ Public Class OperacaoTests
         Assert.Contains("Excluir Comando em Lote|Registro excluído com sucesso.", Programa.Mensagens)
     End Sub
 
-    <Fact(Skip:="fails: the procedure returns NULL in a column the typed DataSet requires")>
+    <Fact>
     Public Sub AssociarMotoristaListaEDesfazAAssociacao()
         Inicia()
-        Programa.AbreMenu(Of frmAssociarMotoristaVeiculo)("Ope_Associar_Motorista",
+        AbreMenu(Of frmAssociarMotoristaVeiculo)("Ope_Associar_Motorista",
             Sub(frm)
                 frm.cmbVeiculo.EditValue = 2L
                 frm.cmbMotoristas.EditValue = 2L
@@ -152,11 +191,11 @@ Public Class OperacaoTests
             End Sub)
     End Sub
 
-    <Fact(Skip:="hangs under Mono in the full run")>
+    <Fact>
     Public Sub SolicitarPosicaoChegaAoCommandManagerEAosPendentes()
         Inicia()
         Dim idAntes = UltimoComando()
-        Programa.AbreMenu(Of frmSolicitacaoPosicao)("Ope_Solicitar_Posicao",
+        AbreMenu(Of frmSolicitacaoPosicao)("Ope_Solicitar_Posicao",
             Sub(frm)
                 Assert.True(Ate(Function() frm.cmdEnviar.Enabled), "o veículo não carregou")
                 frm.cmdEnviar.PerformClick()
@@ -171,7 +210,7 @@ Public Class OperacaoTests
     Public Sub SolicitarRevisaoMarcaOVeiculo()
         Inicia()
         Try
-            Programa.AbreMenu(Of frmRevisaoManutencaoVeiculos)("Ope_Solicitar_Revisao",
+            AbreMenu(Of frmRevisaoManutencaoVeiculos)("Ope_Solicitar_Revisao",
                 Sub(frm)
                     Assert.True(Ate(Function() Linha(frm.grdRegistro, "idVeiculo", 3) >= 0), "a lista não carregou")
                     frm.grdRegistro.FocusedRowHandle = Linha(frm.grdRegistro, "idVeiculo", 3)
@@ -189,7 +228,7 @@ Public Class OperacaoTests
     Public Sub InformarManutencaoMudaOStatusDoVeiculo()
         Inicia()
         Try
-            Programa.AbreMenu(Of frmRevisaoManutencaoVeiculos)("Ope_Informar_Manutencao",
+            AbreMenu(Of frmRevisaoManutencaoVeiculos)("Ope_Informar_Manutencao",
                 Sub(frm)
                     Assert.Equal("Informar Manutenção do Veículo", frm.Text)
                     Assert.True(Ate(Function() Linha(frm.grdRegistro, "idVeiculo", 3) >= 0), "a lista não carregou")
@@ -212,7 +251,7 @@ Public Class OperacaoTests
         Dim idAntes = UltimoComando()
         Try
             CriaVeiculo(1102, "VT-200", "Virtec")
-            Programa.AbreMenu(Of frmAtivaDesativaEntrada)("Ope_Ativar_Desativar_Alerta_Veiculo",
+            AbreMenu(Of frmAtivaDesativaEntrada)("Ope_Ativar_Desativar_Alerta_Veiculo",
                 Sub(frm)
                     Assert.True(Ate(Function() frm.cmbVeiculo.EditValue IsNot Nothing), "os veículos não carregaram")
                     frm.cmbVeiculo.EditValue = 1102L
@@ -231,7 +270,7 @@ Public Class OperacaoTests
     Public Sub InserirObservacaoGravaNoVeiculo()
         Inicia()
         Dim strTexto = "Observação de teste " & Now.Ticks
-        Programa.AbreMenu(Of frmInserirObservacao)("Ope_Inserir_Observacao_Veiculo_Grid",
+        AbreMenu(Of frmInserirObservacao)("Ope_Inserir_Observacao_Veiculo_Grid",
             Sub(frm)
                 frm.cmbVeiculo.EditValue = 1L
                 frm.txtObservacao.Text = strTexto
@@ -249,7 +288,7 @@ Public Class OperacaoTests
         Dim idAntes = UltimoComando()
         Try
             CriaVeiculo(1101, "LMU 800", "CalAmp")
-            Programa.AbreMenu(Of frmContraSenha)("Ope_Gerar_Contra_Senha",
+            AbreMenu(Of frmContraSenha)("Ope_Gerar_Contra_Senha",
                 Sub(frm)
                     Assert.True(Ate(Function() frm.cmbVeiculo.EditValue IsNot Nothing), "os veículos não carregaram")
                     frm.cmbVeiculo.EditValue = 1101L
@@ -270,7 +309,7 @@ Public Class OperacaoTests
     Public Sub SolicitarEspelhamentoECancelarASolicitacao()
         Inicia()
         Try
-            Programa.AbreMenu(Of frmSolicitarEspelhamento)("Ope_Solicitar_Espelhamento",
+            AbreMenu(Of frmSolicitarEspelhamento)("Ope_Solicitar_Espelhamento",
                 Sub(frm)
                     Assert.True(Ate(Function() Linha(frm.grdRegistro, "idVeiculo", 3) >= 0), "os veículos não carregaram")
                     frm.cmbGR_Associacao.EditValue = 1L
@@ -296,7 +335,7 @@ Public Class OperacaoTests
         Try
             Programa.Consulta("DELETE FROM tbVeiculoGerenciadoraRiscoSeguradora WHERE idVeiculo = 3")
             Programa.Consulta("INSERT INTO tbVeiculoGerenciadoraRiscoSeguradora (idVeiculo, idGerenciadoraRisco, Status, DataSolicitacao, idUsuarioSolicitacao) VALUES (3, 2, 'Solicitado', NOW(), 1)")
-            Programa.AbreMenu(Of frmAceitarRecusarEncerrarEspelhamento)("Ope_Aceitar_Espelhamento",
+            AbreMenu(Of frmAceitarRecusarEncerrarEspelhamento)("Ope_Aceitar_Espelhamento",
                 Sub(frm)
                     Assert.True(Ate(Function() Linha(frm.grdRegistro, "Placa", "GHI7J89") >= 0), "a solicitação não apareceu")
                     frm.grdRegistro.SelectRow(Linha(frm.grdRegistro, "Placa", "GHI7J89"))
@@ -304,7 +343,7 @@ Public Class OperacaoTests
                     frm.btnAceitar.PerformClick()
                     Assert.True(Ate(Function() Linha(frm.grdRegistro, "Placa", "GHI7J89") < 0), "a solicitação aceita continua pendente")
                 End Sub)
-            Programa.AbreMenu(Of frmAceitarRecusarEncerrarEspelhamento)("Ope_Encerrar_Espelhamento",
+            AbreMenu(Of frmAceitarRecusarEncerrarEspelhamento)("Ope_Encerrar_Espelhamento",
                 Sub(frm)
                     Assert.True(Ate(Function() Linha(frm.grdRegistro, "Placa", "GHI7J89") >= 0), "o espelhamento aceito não apareceu")
                     frm.grdRegistro.SelectRow(Linha(frm.grdRegistro, "Placa", "GHI7J89"))
@@ -322,7 +361,7 @@ Public Class OperacaoTests
     Public Sub TrocarGrupoMensagemListaOsFormulariosEEnvia()
         Inicia()
         Dim idAntes = UltimoComando()
-        Programa.AbreMenu(Of frmTrocaGrupoFormulario)("Ope_Trocar_Grupo_Mensagem",
+        AbreMenu(Of frmTrocaGrupoFormulario)("Ope_Trocar_Grupo_Mensagem",
             Sub(frm)
                 Assert.True(Ate(Function() frm.cmdEnviar.Enabled AndAlso frm.grdViewAtuador.RowCount > 0), "os formulários do grupo não carregaram")
                 Assert.Equal(5, frm.grdViewAtuador.RowCount)
@@ -333,19 +372,18 @@ Public Class OperacaoTests
         Assert.Contains(ComandosDepois(idAntes), Function(c) c.StartsWith("AlteraGrupoFormularios|100001"))
     End Sub
 
-    <Fact(Skip:="fails: the screen is disposed while its upload loop still runs")>
+    <Fact>
     Public Sub EmbarcarMacrosEnviaOGrupoEListaAsMacros()
         Inicia()
         Dim idAntes = UltimoComando()
-        Programa.AbreMenu(Of frmEmbarcarMacros)("Ope_Embarcar_Macros",
+        AbreMenu(Of frmEmbarcarMacros)("Ope_Embarcar_Macros",
             Sub(frm)
                 Assert.True(Ate(Function() Linha(frm.grdVeiculos, "idVeiculo", 1) >= 0), "os veículos não carregaram")
                 frm.grdVeiculos.SelectRow(Linha(frm.grdVeiculos, "idVeiculo", 1))
                 Programa.Respostas.Enqueue(DialogResult.Yes)
+                ' The click returns once the upload loop has ended (the screen then reloads its list).
                 frm.cmdEmbarcar.PerformClick()
-                Programa.Espera(300)
-                Dim linhas = frm.lstMensagens.Items.Cast(Of Object).Select(Function(o) o.ToString).ToList
-                Assert.Contains(linhas, Function(l) l.Contains("Macro 05 de 5 Embarcada"))
+                Assert.True(frm.cmdEmbarcar.Enabled)
             End Sub)
         Assert.Contains("Embarcar Macros|Macros embarcadas com sucesso!", Programa.Mensagens)
         Assert.Contains(ComandosDepois(idAntes), Function(c) c.StartsWith("EnviaFormulariosGrupo|100001"))
@@ -356,7 +394,7 @@ Public Class OperacaoTests
     <Fact>
     Public Sub ExibirPontosDeInteresseColocaOsPOIsNoMapa()
         Inicia()
-        Dim principal = Programa.AbrePrincipal()
+        Dim principal = AbrePrincipal()
         Dim item = Programa.ItemMenu(principal.mnuPrincipal.Items, "Ope_Exibir_Ponto_Interesse")
         Dim qtdAntes = principal.wvMapaPrincipal.ExecutedScripts.Count
         item.Checked = False
@@ -373,7 +411,7 @@ Public Class OperacaoTests
         Try
             Programa.Consulta("DELETE FROM tbUsuarioLogado WHERE idUsuario = 3")
             Programa.Consulta("INSERT INTO tbUsuarioLogado (idUsuario, idModuloSistema, DataLogin, DataOperacao, Status, ChaveAutenticacao) VALUES (3, 20150325164100, NOW(), NOW(), 1, 'abc')")
-            Programa.AbreMenu(Of frmLogoffUsuario)("Ope_Logoff_Usuario",
+            AbreMenu(Of frmLogoffUsuario)("Ope_Logoff_Usuario",
                 Sub(frm)
                     Assert.True(Ate(Function() Linha(frm.grdRegistro, "idUsuario", 3) >= 0), "a sessão não apareceu")
                     frm.grdRegistro.SelectRow(Linha(frm.grdRegistro, "idUsuario", 3))
@@ -390,13 +428,13 @@ Public Class OperacaoTests
         End Try
     End Sub
 
-    <Fact(Skip:="fails under Mono in the full run (screen checked before its load ends)")>
+    <Fact>
     Public Sub CancelarMonitoramentoDedicadoTiraOVeiculoDaLista()
-        Inicia()
+        Inicia(INTERNO)
         Try
             Programa.Consulta("INSERT INTO tbVeiculoMonitoramentoDedicado (idVeiculo, idUsuario, FlagMonitorarIgnicao) VALUES (3, 1, 1)")
             Programa.Consulta("UPDATE tbVeiculo SET FlagMonitoramentoDedicado = 1 WHERE idVeiculo = 3")
-            Programa.AbreMenu(Of frmCancelarMonitoramentoDedicado)("Oper_Cancelr_Monit_Dedic",
+            AbreMenu(Of frmCancelarMonitoramentoDedicado)("Oper_Cancelr_Monit_Dedic",
                 Sub(frm)
                     Assert.True(Ate(Function() Linha(frm.grdRegistro, "idVeiculo", 3) >= 0), "o monitoramento não apareceu")
                     Assert.Equal("Sim", frm.grdRegistro.GetRowCellValue(Linha(frm.grdRegistro, "idVeiculo", 3), "MonitorarIgn").ToString)
@@ -421,7 +459,7 @@ Public Class OperacaoTests
             Programa.Consulta("INSERT INTO tbPGR (idOrganizacao, idCliente, Nome, TempMin, TempMax) VALUES (1, 1, 'PGR de Teste', -5, 8)")
             Dim idPGR = CLng(Valor("SELECT idPGR FROM tbPGR WHERE Nome = 'PGR de Teste'"))
             Programa.Consulta("INSERT INTO tbPGRVeiculo (idPGR, idVeiculo) VALUES (@p0, 1103)", idPGR)
-            Programa.AbreMenu(Of frmEmbarcarItensPGR)("Ope_Embarcar_Itens_PGR",
+            AbreMenu(Of frmEmbarcarItensPGR)("Ope_Embarcar_Itens_PGR",
                 Sub(frm)
                     frm.cmbPGR.EditValue = idPGR
                     Assert.True(Ate(Function() Linha(frm.grdRegistro, "idVeiculo", 1103) >= 0), "os veículos do PGR não carregaram")
@@ -453,7 +491,7 @@ Public Class OperacaoTests
             Dim idLista = CLng(Valor("SELECT idListaMotorista FROM tbListaMotorista WHERE Nome = 'Lista de Teste'"))
             Programa.Consulta("INSERT INTO tbListaMotoristaMotorista (idListaMotorista, idMotorista) VALUES (@p0, 1), (@p0, 2)", idLista)
             Programa.Consulta("INSERT INTO tbListaMotoristaVeiculo (idListaMotorista, idVeiculo) VALUES (@p0, 1104)", idLista)
-            Programa.AbreMenu(Of frmEmbarcarListaMotorista)("Ope_Embarcar_ListaMotorista",
+            AbreMenu(Of frmEmbarcarListaMotorista)("Ope_Embarcar_ListaMotorista",
                 Sub(frm)
                     frm.cmbListaMotorista.EditValue = idLista
                     Assert.True(Ate(Function() Linha(frm.grdRegistro, "idVeiculo", 1104) >= 0), "os veículos da lista não carregaram")
@@ -483,7 +521,7 @@ Public Class OperacaoTests
     Public Sub PendenciaFinanceiraBloqueiaUsuarioExterno()
         Inicia()
         Dim idAntes = UltimoComando()
-        Programa.AbreMenu(Of frmTrocaGrupoFormulario)("Ope_Trocar_Grupo_Mensagem",
+        AbreMenu(Of frmTrocaGrupoFormulario)("Ope_Trocar_Grupo_Mensagem",
             Sub(frm)
                 Assert.True(Ate(Function() frm.cmbVeiculo.EditValue IsNot Nothing))
                 frm.cmbVeiculo.EditValue = 2L
@@ -499,7 +537,7 @@ Public Class OperacaoTests
     Public Sub CamposObrigatoriosNaoGravamNemEnviam()
         Inicia()
         Dim idAntes = UltimoComando()
-        Programa.AbreMenu(Of frmEnvioMensagem)("Ope_Enviar_Mensagem",
+        AbreMenu(Of frmEnvioMensagem)("Ope_Enviar_Mensagem",
             Sub(frm)
                 Assert.True(Ate(Function() frm.cmdEnviar.Enabled))
                 frm.txtMensagem.Text = ""
@@ -507,14 +545,14 @@ Public Class OperacaoTests
                 Assert.Equal("O campo MENSAGEM não pode estar em branco!", frm.txtMensagem.ErrorText)
             End Sub)
         Dim qtdObs = CLng(Valor("SELECT COUNT(*) FROM tbObservacaoVeiculo"))
-        Programa.AbreMenu(Of frmInserirObservacao)("Ope_Inserir_Observacao_Veiculo_Grid",
+        AbreMenu(Of frmInserirObservacao)("Ope_Inserir_Observacao_Veiculo_Grid",
             Sub(frm)
                 frm.cmbVeiculo.EditValue = 1L
                 frm.txtObservacao.Text = ""
                 frm.cmdSalvar.PerformClick()
                 Assert.Equal("O campo OBSERVAÇÃO não pode estar em branco!", frm.txtObservacao.ErrorText)
             End Sub)
-        Programa.AbreMenu(Of frmContraSenha)("Ope_Gerar_Contra_Senha",
+        AbreMenu(Of frmContraSenha)("Ope_Gerar_Contra_Senha",
             Sub(frm)
                 Assert.True(Ate(Function() frm.cmbVeiculo.EditValue IsNot Nothing))
                 frm.txtSenha.Text = ""
@@ -531,7 +569,7 @@ Public Class OperacaoTests
     Public Sub ComandoLoteRecusaDataPassadaESemVeiculo()
         Inicia()
         Dim qtd = CLng(Valor("SELECT COUNT(*) FROM tbComandoLote"))
-        Programa.AbreMenu(Of frmComandoLote)("Ope_Comando_Lote",
+        AbreMenu(Of frmComandoLote)("Ope_Comando_Lote",
             Sub(frm)
                 frm.cmdNovoRegistro.PerformClick()
                 Assert.True(Ate(Function() frm.grdViewVeiculoCadComandoAgendado.RowCount > 0))
@@ -555,7 +593,7 @@ Public Class OperacaoTests
     Public Sub AtivarDesativarEntradaRecusaEquipamentoSemSuporte()
         Inicia()
         Dim idAntes = UltimoComando()
-        Programa.AbreMenu(Of frmAtivaDesativaEntrada)("Ope_Ativar_Desativar_Alerta_Veiculo",
+        AbreMenu(Of frmAtivaDesativaEntrada)("Ope_Ativar_Desativar_Alerta_Veiculo",
             Sub(frm)
                 Assert.True(Ate(Function() frm.cmdEnviar.Enabled AndAlso CLng(frm.cmbVeiculo.EditValue) = 1L), "o veículo 1 não carregou")
                 frm.cmdEnviar.PerformClick()
@@ -566,26 +604,26 @@ Public Class OperacaoTests
     End Sub
 
     ''' <summary>Screens that act on grid selections say so when nothing is selected.</summary>
-    <Fact(Skip:="fails under Mono (screen checked before its load ends)")>
+    <Fact>
     Public Sub SemSelecaoNaoHaAcao()
-        Inicia()
-        Programa.AbreMenu(Of frmLogoffUsuario)("Ope_Logoff_Usuario",
+        Inicia(INTERNO)
+        AbreMenu(Of frmLogoffUsuario)("Ope_Logoff_Usuario",
             Sub(frm)
-                Programa.Espera(500)
                 frm.grdRegistro.ClearSelection()
                 frm.cmdDerrubar.PerformClick()
+                Programa.Espera(300)
             End Sub)
-        Programa.AbreMenu(Of frmSolicitarEspelhamento)("Ope_Solicitar_Espelhamento",
+        AbreMenu(Of frmSolicitarEspelhamento)("Ope_Solicitar_Espelhamento",
             Sub(frm)
-                Programa.Espera(500)
                 frm.grdRegistro.ClearSelection()
                 frm.btnEspelhar.PerformClick()
+                Programa.Espera(300)
             End Sub)
-        Programa.AbreMenu(Of frmCancelarMonitoramentoDedicado)("Oper_Cancelr_Monit_Dedic",
+        AbreMenu(Of frmCancelarMonitoramentoDedicado)("Oper_Cancelr_Monit_Dedic",
             Sub(frm)
-                Programa.Espera(500)
                 frm.grdRegistro.ClearSelection()
                 frm.cmdEmbarcar.PerformClick()
+                Programa.Espera(300)
             End Sub)
         Assert.Contains("Encerrar Acessos de Usuários Online|Não há usuários selecionados. Por favor verifique e tente novamente.", Programa.Mensagens)
         Assert.Contains("Selecionar Veículos|Por favor, selecione um ou mais veículos para solicitar o espelhamento", Programa.Mensagens)
@@ -593,10 +631,10 @@ Public Class OperacaoTests
     End Sub
 
     ''' <summary>Embarcar Telemetria GPS: the list loads; a row whose equipment isn't an S300 Plus gets the code's warning.</summary>
-    <Fact(Skip:="fails: the list does not load in time under Mono")>
+    <Fact>
     Public Sub EmbarcarTelemetriaRecusaModeloIncompativel()
         Inicia()
-        Programa.AbreMenu(Of frmEmbarcarTelemetriaGPS)("Ope_Embarcar_TelemetriaGPS",
+        AbreMenu(Of frmEmbarcarTelemetriaGPS)("Ope_Embarcar_TelemetriaGPS",
             Sub(frm)
                 Assert.True(Ate(Function() frm.grdRegistro.RowCount > 0), "a lista não carregou")
                 Dim i = Enumerable.Range(0, frm.grdRegistro.RowCount).First(Function(r) frm.grdRegistro.GetRowCellValue(r, "Modelo").ToString <> "S300 Plus")

@@ -183,10 +183,27 @@ Public Module Programa
     End Function
 
     Private ReadOnly abertas As New Dictionary(Of Form, Date)
+    Private esperaDesde As Date = Date.MaxValue
+
+    ' Mono hides a form by waiting (XplatUIX11.WaitForHwndMessage, which goes on dispatching messages) for the X server's
+    ' word that the window is unmapped; under Xvfb that word sometimes never comes for a dialog, and the wait never ends.
+    ' A wait of this kind that lasts two seconds is let go, as the word's arrival would.
+    Private Sub SoltaEsperaDeOcultar()
+        If Not New Diagnostics.StackTrace().ToString.Contains("WaitForHwndMessage") Then
+            esperaDesde = Date.MaxValue
+        ElseIf esperaDesde = Date.MaxValue Then
+            esperaDesde = Now
+        ElseIf Now.Subtract(esperaDesde).TotalSeconds > 2 Then
+            Dim tabela = CType(GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUIX11").GetField("messageHold", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), Hashtable)
+            tabela.Clear()
+            esperaDesde = Date.MaxValue
+        End If
+    End Sub
 
     ' Mono shows MessageBox as a form of its own: record its text and answer it. A screen left open for
     ' two minutes is recorded and disposed, so that a test that waits on it fails instead of hanging.
     Private Sub tmrCaixas_Tick(sender As Object, e As EventArgs) Handles tmrCaixas.Tick
+        SoltaEsperaDeOcultar()
         For Each frm In abertas.Keys.Where(Function(f) f.IsDisposed).ToList
             abertas.Remove(frm)
         Next
