@@ -29,3 +29,7 @@ if ! answers 5080; then
 fi
 wait_port 1433
 wait_port 5080
+
+# CUPS with one queue: Mono's print dialog offers only the printers cupsd lists (the tests print to a file).
+if ! pgrep -x cupsd >/dev/null; then /usr/sbin/cupsd; fi
+lpstat -p Dalredex >/dev/null 2>&1 || { lpadmin -p Dalredex -E -v file:///dev/null && lpadmin -d Dalredex; }

@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Reflection
+Imports System.Text.RegularExpressions
 
 ''' <summary>
 ''' The query screens of the Consulta menu and of the vehicle pop-up menu (frmMatrizConsulta children), opened as
@@ -715,6 +716,40 @@ Public Class ConsultasTests
                 Exporta(frm, frm.cmdExportaPDF, strPdf)
                 Assert.Equal("%PDF", File.ReadAllText(strPdf).Substring(0, 4))
                 Assert.DoesNotContain(Programa.Mensagens, Function(m) m.StartsWith("Erro ao Gerar Documento|"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ImprimirMandaAsPaginasDaGradeParaOArquivo()
+        Dim strArquivo = Path.Combine(Path.GetTempPath(), "consultas12", "alertas.ps")
+        Directory.CreateDirectory(Path.GetDirectoryName(strArquivo))
+        If File.Exists(strArquivo) Then File.Delete(strArquivo)
+        Abre(Of frmAlertaAberto)("Con_Alerta_Aberto",
+            Sub(frm)
+                ' The user ticks "Print to file" in the print dialog, presses OK and names the file in "Save As".
+                Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
+                Dim tmr As New Timer With {.Interval = 100}
+                AddHandler tmr.Tick, Sub()
+                                         Dim dlg = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso (f.Text = "Print" OrElse f.Text = "Save As"))
+                                         If dlg Is Nothing Then Return
+                                         If dlg.Text = "Print" Then
+                                             Controles(dlg).OfType(Of CheckBox).First(Function(c) c.Text = "Print to fil&e").Checked = True
+                                             Controles(dlg).OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
+                                         Else
+                                             tmr.Stop()
+                                             Dim sfd = dlg.GetType.GetField("owner", flags).GetValue(dlg)
+                                             CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(sfd), ComboBox).Text = strArquivo
+                                             CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(sfd), Button).PerformClick()
+                                         End If
+                                     End Sub
+                tmr.Start()
+                frm.cmdImprimir.PerformClick()
+                tmr.Stop() : tmr.Dispose()
+                Assert.DoesNotContain(Programa.Mensagens, Function(m) m.StartsWith("Erro ao Gerar Documento|"))
+                Dim strPs = File.ReadAllText(strArquivo)
+                Assert.Matches("%%Pages: [1-9]", strPs)
+                ' cairo writes the page's text as (string)s of TJ arrays, with kerning numbers between them.
+                Assert.Contains("ABC1D23", String.Concat(Regex.Matches(strPs, "\(((?:\\.|[^)\\])*)\)").Cast(Of Match).Select(Function(m) m.Groups(1).Value)))
             End Sub)
     End Sub
 

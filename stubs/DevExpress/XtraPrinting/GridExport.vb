@@ -290,7 +290,10 @@ Namespace DevExpress.XtraPrinting
     Friend Module GdiRenderer
 
         Public Sub Draw(g As Graphics, p As PrintPage)
-            g.PageUnit = GraphicsUnit.Display
+            ' Hundredths of an inch, as points scaled by 0.72 (fonts too, hence size / 0.72): libgdiplus drops text drawn in
+            ' GraphicsUnit.Display on PostScript output.
+            g.PageUnit = GraphicsUnit.Point
+            g.ScaleTransform(0.72F, 0.72F)
             For Each op As DrawOp In p.Ops
                 Select Case op.Kind
                     Case OpKind.Fill
@@ -304,7 +307,7 @@ Namespace DevExpress.XtraPrinting
                     Case OpKind.Image
                         g.DrawImage(op.Image, op.Rect)
                     Case OpKind.Text
-                        Using f As New Font("Arial", op.FontSize, If(op.Bold, FontStyle.Bold, FontStyle.Regular), GraphicsUnit.Point)
+                        Using f As New Font("Arial", op.FontSize / 0.72F, If(op.Bold, FontStyle.Bold, FontStyle.Regular), GraphicsUnit.Point)
                             Using sf As New StringFormat()
                                 sf.Alignment = op.Align
                                 sf.LineAlignment = op.LineAlign
