@@ -595,7 +595,7 @@ Public Class frmEmbarcarMacros
 
     End Sub
 
-    Private Sub cmbCancelar_Click(sender As Object, e As EventArgs)
+    Private Sub cmbCancelar_Click(sender As Object, e As EventArgs) Handles cmbCancelar.Click
         If cmdEmbarcar.Enabled = True Then
             Me.Close()
         Else

@@ -8,8 +8,7 @@ dotnet build "$root/tests/Dalredex.Tests" -v q -nologo
 bash "$root/stubs/start-services.sh"
 runner="$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48)/xunit.console.exe"
 # Each test class runs in a program process of its own, as each start of the program is one process.
-# OperacaoTests is not in the default list yet (see README).
-classes="${*:-AlertasTests Cadastros1Tests Cadastros2Tests ConsultasTests InicioTests PrincipalTests RelatoriosTests}"
+classes="${*:-AlertasTests Cadastros1Tests Cadastros2Tests ConsultasTests InicioTests OperacaoTests PrincipalTests RelatoriosTests}"
 rc=0
 for c in $classes; do
   timeout 600 xvfb-run -a -s "-screen 0 1280x1024x24" \

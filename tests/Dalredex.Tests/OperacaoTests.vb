@@ -36,6 +36,11 @@ Public Class OperacaoTests
         Return dt.Rows.Cast(Of DataRow).Any(Function(r) r("Placa").ToString = strPlaca)
     End Function
 
+    ''' <summary>A click on a control, as the mouse gives it.</summary>
+    Private Shared Sub Clica(ctl As Control)
+        ctl.GetType.GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, New Object() {EventArgs.Empty})
+    End Sub
+
     Private Shared Function Linha(view As DevExpress.XtraGrid.Views.Grid.GridView, strCampo As String, objValor As Object) As Integer
         For i = 0 To view.RowCount - 1
             If view.GetRowCellValue(i, strCampo) IsNot Nothing AndAlso view.GetRowCellValue(i, strCampo).ToString = objValor.ToString Then Return i
@@ -43,10 +48,14 @@ Public Class OperacaoTests
         Return -1
     End Function
 
-    ''' <summary>Presses the button of an in-cell button editor, as a click on it in the grid does.</summary>
+    ''' <summary>
+    ''' A click on the button of an in-cell button editor: DevExpress raises the item's ButtonClick and, the in-place
+    ''' editor being clicked, its Click (some screens handle one, some the other).
+    ''' </summary>
     Private Shared Sub PressionaBotao(item As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)
-        Dim metodo = GetType(DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit).GetMethod("RaiseButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance)
-        metodo.Invoke(item, New Object() {item, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(If(item.Buttons.Count > 0, item.Buttons(0), Nothing))})
+        Dim tipo = GetType(DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)
+        tipo.GetMethod("RaiseButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, New Object() {item, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(If(item.Buttons.Count > 0, item.Buttons(0), Nothing))})
+        tipo.GetMethod("RaiseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, New Object() {item, EventArgs.Empty})
     End Sub
 
     ' The tests sign in as users of their own: the main window's periodic single-session check would
@@ -391,18 +400,121 @@ Public Class OperacaoTests
         Assert.Equal("Macro Embarcada", Valor("SELECT Mensagem FROM tbLogEmbarqueMacros WHERE idVeiculo = 1 ORDER BY idLogEmbarqueMacros DESC LIMIT 1").ToString)
     End Sub
 
+    ''' <summary>
+    ''' S300 upload: the screen waits for the trackers' acknowledgements, which the test writes as the trackers'
+    ''' server would: the clear request confirmed (Status 3), one delivery (command 116) per macro of the group, and a
+    ''' new row 133 with Status 3 for the group change (the screen's baseline is taken after the request's own row).
+    ''' </summary>
+    <Fact>
+    Public Sub EmbarcarMacrosS300AguardaOsAcksDoRastreador()
+        Inicia()
+        Dim tratados As New HashSet(Of Long)
+        Dim tmr As New Timer With {.Interval = 300}
+        AddHandler tmr.Tick,
+            Sub()
+                For Each r As DataRow In Programa.Consulta("SELECT idOutboxStatus, idComando FROM Comunicacao.tbOutboxStatus WHERE NumSerie = 'TST1106' AND Status = 0").Rows
+                    Dim id = CLng(r(0))
+                    If Not tratados.Add(id) Then Continue For
+                    Select Case CInt(r(1))
+                        Case 111
+                            Programa.Consulta("UPDATE Comunicacao.tbOutboxStatus SET Status = 3, DataStatus = NOW() WHERE idOutboxStatus = @p0", id)
+                        Case 113, 133
+                            Dim intQtd = If(CInt(r(1)) = 113, 5, 1)
+                            For i = 1 To intQtd
+                                Programa.Consulta("INSERT INTO Comunicacao.tbOutboxStatus (NumSerie, idComando, Status, idEquipamento, idVeiculo, NomeComando, CategoriaComando, DataCadastro, DataStatus) " &
+                                                  "SELECT NumSerie, @p1, 3, idEquipamento, idVeiculo, NomeComando, CategoriaComando, NOW(), NOW() FROM Comunicacao.tbOutboxStatus WHERE idOutboxStatus = @p0",
+                                                  id, If(CInt(r(1)) = 113, 116, 133))
+                            Next
+                    End Select
+                Next
+            End Sub
+        Try
+            CriaVeiculo(1106, "S300 Plus", "Satlink")
+            Programa.Consulta("UPDATE tbEquipamento SET HabilitaTeclado = 1 WHERE idEquipamento = 1106")
+            AbreMenu(Of frmEmbarcarMacros)("Ope_Embarcar_Macros",
+                Sub(frm)
+                    Assert.True(Ate(Function() Linha(frm.grdVeiculos, "idVeiculo", 1106) >= 0), "os veículos não carregaram")
+                    frm.grdVeiculos.SelectRow(Linha(frm.grdVeiculos, "idVeiculo", 1106))
+                    Programa.Respostas.Enqueue(DialogResult.Yes)
+                    tmr.Start()
+                    Dim inicio = Now
+                    frm.cmdEmbarcar.PerformClick()
+                    tmr.Stop()
+                    Assert.True(Now.Subtract(inicio).TotalSeconds < 60, "a tela não viu os acks")
+                    Dim itens = frm.lstMensagens.Items.Cast(Of Object).Select(Function(o) o.ToString).ToList
+                    Assert.Contains(itens, Function(m) m.Contains("Macros(s) Apagada(s)"))
+                    Assert.Contains(itens, Function(m) m.Contains("Macro 05 de 5 Embarcada"))
+                    Assert.Contains(itens, Function(m) m.Contains("Grupo de Macro(s) Ajustado"))
+                    Assert.DoesNotContain(itens, Function(m) m.Contains("Timeout"))
+                End Sub)
+            Assert.Contains("Embarcar Macros|Macros embarcadas com sucesso!", Programa.Mensagens)
+            Assert.Equal("Macro Embarcada", Valor("SELECT Mensagem FROM tbLogEmbarqueMacros WHERE idVeiculo = 1106 ORDER BY idLogEmbarqueMacros DESC LIMIT 1").ToString)
+        Finally
+            tmr.Dispose()
+            RemoveVeiculo(1106)
+        End Try
+    End Sub
+
+    ''' <summary>Cancelling an upload that waits for the trackers: the waits end and the log says so.</summary>
+    <Fact>
+    Public Sub EmbarcarMacrosCancelarInterrompeAEspera()
+        Inicia()
+        Dim tela As frmEmbarcarMacros = Nothing
+        Dim tmr As New Timer With {.Interval = 300}
+        AddHandler tmr.Tick,
+            Sub()
+                If CLng(Valor("SELECT COUNT(*) FROM Comunicacao.tbOutboxStatus WHERE NumSerie = 'TST1106' AND idComando = 111")) = 0 Then Return
+                tmr.Stop()
+                tela.cmbCancelar.PerformClick()
+            End Sub
+        Try
+            CriaVeiculo(1106, "S300 Plus", "Satlink")
+            Programa.Consulta("UPDATE tbEquipamento SET HabilitaTeclado = 1 WHERE idEquipamento = 1106")
+            AbreMenu(Of frmEmbarcarMacros)("Ope_Embarcar_Macros",
+                Sub(frm)
+                    tela = frm
+                    Assert.True(Ate(Function() Linha(frm.grdVeiculos, "idVeiculo", 1106) >= 0), "os veículos não carregaram")
+                    frm.grdVeiculos.SelectRow(Linha(frm.grdVeiculos, "idVeiculo", 1106))
+                    Programa.Respostas.Enqueue(DialogResult.Yes)
+                    tmr.Start()
+                    Dim inicio = Now
+                    frm.cmdEmbarcar.PerformClick()
+                    Assert.True(Now.Subtract(inicio).TotalSeconds < 60, "o cancelamento não interrompeu a espera")
+                    Assert.Contains(frm.lstMensagens.Items.Cast(Of Object), Function(o) o.ToString.Contains("Embarque de Macros Cancelado"))
+                End Sub)
+            Assert.True(Mensagem("Cancelamento de Envio|Deseja cancelar o embarque das macros?"))
+            Assert.Equal("Embarque Cancelado", Valor("SELECT Mensagem FROM tbLogEmbarqueMacros WHERE idVeiculo = 1106 ORDER BY idLogEmbarqueMacros DESC LIMIT 1").ToString)
+        Finally
+            tmr.Dispose()
+            RemoveVeiculo(1106)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub ExibirPontosDeInteresseColocaOsPOIsNoMapa()
         Inicia()
         Dim principal = AbrePrincipal()
         Dim item = Programa.ItemMenu(principal.mnuPrincipal.Items, "Ope_Exibir_Ponto_Interesse")
+        ' The POIs go to the map once its page has loaded: the map view is chosen first, as the user does.
+        Dim paineis As Control() = {principal.pnlMostraGrid, principal.pnlMostraGridMapa, principal.pnlMostraMapa, principal.pnlDashboard}
+        Dim intVisao = Global.Dalredex.My.MySettings.Default.ExibicaoTelaPrincipal
         Dim qtdAntes = principal.wvMapaPrincipal.ExecutedScripts.Count
-        item.Checked = False
-        item.PerformClick()
-        If Not item.Checked Then item.PerformClick()
-        Assert.True(Ate(Function() principal.wvMapaPrincipal.ExecutedScripts.Skip(qtdAntes).Any(Function(s) s.StartsWith("IncluirPOIs(") AndAlso s.Contains("Base Central São Paulo"))),
-                    "os pontos de interesse não foram ao mapa")
-        item.PerformClick()
+        Try
+            Clica(principal.pnlMostraMapa)
+            Assert.True(Ate(Function() principal.wvMapaPrincipal.ExecutedScripts.Skip(qtdAntes).Any(Function(s) s.StartsWith("RecebeItensMenu("))), "o mapa não carregou")
+            qtdAntes = principal.wvMapaPrincipal.ExecutedScripts.Count
+            item.Checked = False
+            item.PerformClick()
+            If Not item.Checked Then item.PerformClick()
+            Assert.True(Ate(Function() principal.wvMapaPrincipal.ExecutedScripts.Skip(qtdAntes).Any(Function(s) s.StartsWith("IncluirPOIs(") AndAlso s.Contains("Base Central São Paulo"))),
+                        "os pontos de interesse não foram ao mapa")
+            ' Unchecked, the map gets an empty list
+            qtdAntes = principal.wvMapaPrincipal.ExecutedScripts.Count
+            item.PerformClick()
+            Assert.True(Ate(Function() principal.wvMapaPrincipal.ExecutedScripts.Skip(qtdAntes).Contains("IncluirPOIs('');")), "os pontos de interesse continuam no mapa")
+        Finally
+            Clica(paineis(intVisao))
+        End Try
     End Sub
 
     <Fact>
@@ -634,15 +746,21 @@ Public Class OperacaoTests
     <Fact>
     Public Sub EmbarcarTelemetriaRecusaModeloIncompativel()
         Inicia()
-        AbreMenu(Of frmEmbarcarTelemetriaGPS)("Ope_Embarcar_TelemetriaGPS",
-            Sub(frm)
-                Assert.True(Ate(Function() frm.grdRegistro.RowCount > 0), "a lista não carregou")
-                Dim i = Enumerable.Range(0, frm.grdRegistro.RowCount).First(Function(r) frm.grdRegistro.GetRowCellValue(r, "Modelo").ToString <> "S300 Plus")
-                frm.grdRegistro.FocusedRowHandle = i
-                Dim campo = GetType(DevExpress.XtraGrid.Views.Grid.GridView).GetField("RowClickEvent", BindingFlags.NonPublic Or BindingFlags.Instance)
-                CType(campo.GetValue(frm.grdRegistro), [Delegate]).DynamicInvoke(frm.grdRegistro, Nothing)
-            End Sub)
-        Assert.Contains("Embarcar Telemetria|O veículo não possui um equipamento compatível com estes recursos!", Programa.Mensagens)
+        Try
+            ' The list shows the vehicles that have a telemetry setting, saved as the Cadastro de Telemetria GPS saves it.
+            CriaVeiculo(1105, "MXT-150", "Maxtrack")
+            Programa.Consulta("EXEC Ins_Dalredex_Cadastro_TelemetriaGPS @p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7", 1105, 80, 60, 12, 14, 1000, 5, 5)
+            AbreMenu(Of frmEmbarcarTelemetriaGPS)("Ope_Embarcar_TelemetriaGPS",
+                Sub(frm)
+                    Assert.True(Ate(Function() Linha(frm.grdRegistro, "idVeiculo", 1105) >= 0), "a lista não carregou")
+                    frm.grdRegistro.FocusedRowHandle = Linha(frm.grdRegistro, "idVeiculo", 1105)
+                    Dim campo = GetType(DevExpress.XtraGrid.Views.Grid.GridView).GetField("RowClickEvent", BindingFlags.NonPublic Or BindingFlags.Instance)
+                    CType(campo.GetValue(frm.grdRegistro), [Delegate]).DynamicInvoke(frm.grdRegistro, Nothing)
+                End Sub)
+            Assert.Contains("Embarcar Telemetria|O veículo não possui um equipamento compatível com estes recursos!", Programa.Mensagens)
+        Finally
+            RemoveVeiculo(1105)
+        End Try
     End Sub
 
     ' ---------------------------------------------------------------------------------------------
@@ -659,6 +777,10 @@ Public Class OperacaoTests
     End Sub
 
     Private Shared Sub RemoveVeiculo(id As Integer)
+        Programa.Consulta("DELETE FROM Comunicacao.tbOutboxStatus WHERE NumSerie = @p0", "TST" & id)
+        Programa.Consulta("DELETE FROM tbEquipamentoFormulario WHERE idEquipamento = @p0", id)
+        Programa.Consulta("DELETE FROM tbLogEmbarqueMacros WHERE idVeiculo = @p0", id)
+        Programa.Consulta("DELETE FROM tbTelemetriaGPS WHERE idVeiculo = @p0", id)
         Programa.Consulta("DELETE FROM tbSensorVeiculo WHERE idVeiculo = @p0", id)
         Programa.Consulta("DELETE FROM tbUltimaPosicao WHERE idVeiculo = @p0", id)
         Programa.Consulta("DELETE FROM tbVeiculo WHERE idVeiculo = @p0", id)

@@ -1668,6 +1668,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                                 Exit For
                             End If
                         Next
+                        ' A click on the cell's editor is a Click of the editor too.
+                        be.RaiseClick(be, EventArgs.Empty)
                     End If
                 End If
             End If

@@ -616,7 +616,7 @@ END$$
 DROP PROCEDURE IF EXISTS Qry_Dalredex_Cadastro_TelemetriaGPS_RetornaGrid$$
 CREATE PROCEDURE Qry_Dalredex_Cadastro_TelemetriaGPS_RetornaGrid(p_idUsuario BIGINT)
 BEGIN
-    SELECT t.idCalcTelemetria, t.idProfile, t.VelocidadeSeco, t.VelocidadeChuva, t.AceleracaoBrusca, t.FreadaBrusca,
+    SELECT t.idCalcTelemetria, IFNULL(t.idProfile, 0) AS idProfile, t.VelocidadeSeco, t.VelocidadeChuva, t.AceleracaoBrusca, t.FreadaBrusca,
            t.Odometro AS `Odômetro`, v.Placa, v.idVeiculo, t.DataTransmissao, e.Modelo, v.idEquipamento, v.idCliente,
            t.ToleranciaSeco, t.ToleranciaChuva
       FROM tbTelemetriaGPS t

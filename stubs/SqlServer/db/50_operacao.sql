@@ -369,13 +369,13 @@ BEGIN
     ORDER BY m.Nome;
 END $$
 
--- The links in force (no end date, or one still ahead)
+-- The links in force (no end date, or one still ahead); dates as dd/MM/yyyy, the typed table's 10 characters
 DROP PROCEDURE IF EXISTS Qry_Dalredex_Operacao_VinculaMotorista_RetornaVinculos $$
 CREATE PROCEDURE Qry_Dalredex_Operacao_VinculaMotorista_RetornaVinculos(IN p_idOrganizacao BIGINT, IN p_idCliente BIGINT)
 BEGIN
     SELECT CONCAT(v.Placa, IF(v.Frota = '', '', CONCAT(' - ', v.Frota))) AS `Veículo`, m.Nome AS Motorista,
-           DATE_FORMAT(mv.DataInicio, '%d/%m/%Y %H:%i:%s') AS `Data de Início`,
-           IFNULL(DATE_FORMAT(mv.DataFim, '%d/%m/%Y %H:%i:%s'), '') AS `Data de Fim`,
+           DATE_FORMAT(mv.DataInicio, '%d/%m/%Y') AS `Data de Início`,
+           IFNULL(DATE_FORMAT(mv.DataFim, '%d/%m/%Y'), '') AS `Data de Fim`,
            mv.idMotoristaVeiculo, mv.idVeiculo, mv.idMotorista
     FROM tbMotoristaVeiculo mv
     JOIN tbVeiculo v ON v.idVeiculo = mv.idVeiculo
