@@ -39,32 +39,12 @@ Public Class Cadastros1Tests
         Programa.Respostas.Clear()
     End Sub
 
-    ''' <summary>Clicks the main menu item as mnuPrincipal_Click receives it; verificar runs on the screen it opens.</summary>
-    Private Shared Sub AbreMenu(Of T As Form)(strItem As String, verificar As Action(Of T))
-        Dim item = ItemMenu(Programa.AbrePrincipal(USUARIO, USUARIO).mnuPrincipal.Items, strItem)
-        Assert.NotNull(item)
-        AoAbrir(Of T)(Sub() item.PerformClick(), verificar)
-    End Sub
-
-    Private Shared Function Valor(strSQL As String, ParamArray valores() As Object) As Object
-        Dim dt = Programa.Consulta(strSQL, valores)
-        If dt.Rows.Count = 0 Then Return Nothing
-        Return dt.Rows(0)(0)
-    End Function
-
     ''' <summary>Waits for the list (grdRegistro) to finish loading.</summary>
     Private Shared Sub EsperaLista(frm As frmMatrizCadastro)
         Programa.Espera(200)
         Assert.True(Ate(Function() Not frm.pgpProgresso.Visible AndAlso Not frm.bgwGrid.IsBusy), "a lista não carregou")
         Programa.Espera(100)
     End Sub
-
-    Private Shared Function Linha(view As DevExpress.XtraGrid.Views.Grid.GridView, strCampo As String, objValor As Object) As Integer
-        For i = 0 To view.RowCount - 1
-            If Convert.ToString(view.GetRowCellValue(i, strCampo)) = objValor.ToString Then Return i
-        Next
-        Return -1
-    End Function
 
     Private Shared Function Celula(frm As frmMatrizCadastro, strChave As String, strValorChave As String, strCampo As String) As String
         Dim i = Linha(frm.grdRegistro, strChave, strValorChave)

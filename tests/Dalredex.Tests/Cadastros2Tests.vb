@@ -17,24 +17,11 @@ Public Class Cadastros2Tests
 
     Private Const COORDENADA As String = "Coordenada|(-23.5505, -46.6333)"
 
-    ''' <summary>Clicks the main menu item as mnuPrincipal_Click receives it; verificar runs on the screen it opens.</summary>
-    Private Shared Sub AbreMenu(Of T As Form)(strItem As String, verificar As Action(Of T))
-        Dim item = ItemMenu(Programa.AbrePrincipal().mnuPrincipal.Items, strItem)
-        Assert.NotNull(item)
-        AoAbrir(Of T)(Sub() item.PerformClick(), verificar)
-    End Sub
-
     Private Shared Sub Inicia()
         Programa.AbrePrincipal()
         Programa.Mensagens.Clear()
         Programa.Respostas.Clear()
     End Sub
-
-    Private Shared Function Valor(strSQL As String, ParamArray valores() As Object) As Object
-        Dim dt = Programa.Consulta(strSQL, valores)
-        If dt.Rows.Count = 0 Then Return Nothing
-        Return dt.Rows(0)(0)
-    End Function
 
     ''' <summary>
     ''' Stands for the map page: each script the screen runs that asks the page for something gets the
@@ -74,13 +61,6 @@ Public Class Cadastros2Tests
         Programa.Espera(100)
     End Sub
 
-    Private Shared Function Linha(view As DevExpress.XtraGrid.Views.Grid.GridView, strCampo As String, objValor As Object) As Integer
-        For i = 0 To view.RowCount - 1
-            If view.GetRowCellValue(i, strCampo) IsNot Nothing AndAlso view.GetRowCellValue(i, strCampo).ToString = objValor.ToString Then Return i
-        Next
-        Return -1
-    End Function
-
     Private Shared Function ValoresColuna(view As DevExpress.XtraGrid.Views.Grid.GridView, strCampo As String) As List(Of String)
         Dim lst As New List(Of String)
         For i = 0 To view.RowCount - 1
@@ -113,10 +93,6 @@ Public Class Cadastros2Tests
         PressionaBotao(frm.btnExcluir)
         Programa.Espera(300)
     End Sub
-
-    Private Shared Function Mensagem(strInicio As String) As Boolean
-        Return Programa.Mensagens.Any(Function(m) m.StartsWith(strInicio))
-    End Function
 
     ''' <summary>Clicks an export button and answers the save dialog with the file name.</summary>
     Private Shared Sub Exporta(frm As frmMatrizCadastro, botao As Object, strArquivo As String)

@@ -35,10 +35,9 @@ Public Class ConsultasTests
 
     ''' <summary>Clicks the Consulta menu item; verificar runs once the grid is loaded (without the load error).</summary>
     Private Shared Sub Abre(Of T As frmMatrizConsulta)(strItem As String, verificar As Action(Of T))
-        Dim item = Programa.ItemMenu(Programa.AbrePrincipal("comum", "comum").mnuPrincipal.Items, strItem)
-        Assert.True(item IsNot Nothing, "Item de menu " & strItem & " não encontrado.")
+        Programa.AbrePrincipal("comum", "comum")
         Programa.Mensagens.Clear()
-        Programa.AoAbrir(Of T)(Sub() item.PerformClick(), Sub(frm)
+        Programa.AbreMenu(Of T)(strItem, Sub(frm)
                                                               EsperaGrade(frm)
                                                               Assert.DoesNotContain(Programa.Mensagens, Function(m) m.StartsWith("Erro ao Carregar Dados|"))
                                                               verificar(frm)
@@ -75,8 +74,7 @@ Public Class ConsultasTests
 
     Private Shared Function Escalar(strSQL As String, ParamArray valores() As Object) As Object
         Programa.AbrePrincipal("comum", "comum")
-        Dim dt = Programa.Consulta(strSQL, valores)
-        Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0)(0))
+        Return Programa.Valor(strSQL, valores)
     End Function
 
     ''' <summary>This test's mark, the Parâmetros of the pending commands it records: other classes record theirs meanwhile.</summary>

@@ -13,13 +13,6 @@ Public Class OperacaoTests
     ' Helpers
     ' ---------------------------------------------------------------------------------------------
 
-    ''' <summary>Lets the message loop run until the condition holds (or the time runs out).</summary>
-    Private Shared Function Valor(strSQL As String, ParamArray valores() As Object) As Object
-        Dim dt = Programa.Consulta(strSQL, valores)
-        If dt.Rows.Count = 0 Then Return Nothing
-        Return dt.Rows(0)(0)
-    End Function
-
     Private Shared Function UltimoComando() As Long
         Return CLng(If(Valor("SELECT IFNULL(MAX(idOutboxStatus), 0) FROM Comunicacao.tbOutboxStatus"), 0))
     End Function
@@ -40,13 +33,6 @@ Public Class OperacaoTests
     Private Shared Sub Clica(ctl As Control)
         ctl.GetType.GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, New Object() {EventArgs.Empty})
     End Sub
-
-    Private Shared Function Linha(view As DevExpress.XtraGrid.Views.Grid.GridView, strCampo As String, objValor As Object) As Integer
-        For i = 0 To view.RowCount - 1
-            If view.GetRowCellValue(i, strCampo) IsNot Nothing AndAlso view.GetRowCellValue(i, strCampo).ToString = objValor.ToString Then Return i
-        Next
-        Return -1
-    End Function
 
     ''' <summary>
     ''' A click on the button of an in-cell button editor: DevExpress raises the item's ButtonClick and, the in-place
@@ -86,13 +72,6 @@ Public Class OperacaoTests
         Return Programa.AbrePrincipal(strUsuarioTeste, strUsuarioTeste)
     End Function
 
-    ''' <summary>Clicks the main menu item of the test's user; verificar runs on the screen it opens.</summary>
-    Private Shared Sub AbreMenu(Of T As Form)(strItem As String, verificar As Action(Of T))
-        Dim item = Programa.ItemMenu(AbrePrincipal().mnuPrincipal.Items, strItem)
-        Assert.NotNull(item)
-        Programa.AoAbrir(Of T)(Sub() item.PerformClick(), verificar)
-    End Sub
-
     ''' <summary>Signs in (operadm, or operint for the items only internal users see) and clears the recorded messages.</summary>
     Private Shared Sub Inicia(Optional strUsuario As String = ADMIN)
         CriaUsuarios()
@@ -101,10 +80,6 @@ Public Class OperacaoTests
         Programa.Mensagens.Clear()
         Programa.Respostas.Clear()
     End Sub
-
-    Private Shared Function Mensagem(strInicio As String) As Boolean
-        Return Programa.Mensagens.Any(Function(m) m.StartsWith(strInicio))
-    End Function
 
     ' ---------------------------------------------------------------------------------------------
     ' One test per job

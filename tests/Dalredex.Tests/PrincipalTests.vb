@@ -122,16 +122,6 @@ Public Class PrincipalTests
         Programa.Espera(100)
     End Sub
 
-    Private Shared Function Mensagem(strInicio As String) As Boolean
-        Return Programa.Mensagens.Any(Function(m) m.StartsWith(strInicio))
-    End Function
-
-    Private Shared Function Valor(strSQL As String, ParamArray valores() As Object) As Object
-        Dim dt = Programa.Consulta(strSQL, valores)
-        If dt.Rows.Count = 0 Then Return Nothing
-        Return dt.Rows(0)(0)
-    End Function
-
     Friend Shared Function ArquivoTeste(strNome As String) As String
         Dim strPasta = IO.Path.Combine(IO.Path.GetTempPath, "dalredex-principal")
         IO.Directory.CreateDirectory(strPasta)

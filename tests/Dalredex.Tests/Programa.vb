@@ -66,9 +66,14 @@ Public Module Programa
         Return principal
     End Function
 
-    ''' <summary>Clicks the main menu item named strItem; while the screen it opens is shown, runs verificar on it.</summary>
+    ''' <summary>
+    ''' Clicks the item named strItem of the main menu of the user signed in (admin when no main window is open), as
+    ''' mnuPrincipal_Click receives it; while the screen it opens is shown, runs verificar on it.
+    ''' </summary>
     Public Sub AbreMenu(Of T As Form)(strItem As String, verificar As Action(Of T))
-        Dim item = ItemMenu(AbrePrincipal().mnuPrincipal.Items, strItem)
+        Dim frm = If(principal IsNot Nothing AndAlso Not principal.IsDisposed, principal, AbrePrincipal())
+        Dim item = ItemMenu(frm.mnuPrincipal.Items, strItem)
+        Assert.True(item IsNot Nothing, "Item de menu " & strItem & " não encontrado.")
         AoAbrir(Of T)(Sub() item.PerformClick(), verificar)
     End Sub
 
@@ -180,6 +185,26 @@ Public Module Programa
             End Using
             Return dt
         End Using
+    End Function
+
+    ''' <summary>The first value of the first row of a query (Nothing when it returns no row).</summary>
+    Public Function Valor(strSQL As String, ParamArray valores() As Object) As Object
+        Dim dt = Consulta(strSQL, valores)
+        If dt.Rows.Count = 0 Then Return Nothing
+        Return dt.Rows(0)(0)
+    End Function
+
+    ''' <summary>The grid row whose strCampo shows objValor (-1 when none does).</summary>
+    Public Function Linha(view As DevExpress.XtraGrid.Views.Grid.GridView, strCampo As String, objValor As Object) As Integer
+        For i = 0 To view.RowCount - 1
+            If view.GetRowCellValue(i, strCampo) IsNot Nothing AndAlso view.GetRowCellValue(i, strCampo).ToString = objValor.ToString Then Return i
+        Next
+        Return -1
+    End Function
+
+    ''' <summary>True when a recorded message box starts with strInicio ("caption|text").</summary>
+    Public Function Mensagem(strInicio As String) As Boolean
+        Return Mensagens.Any(Function(m) m.StartsWith(strInicio))
     End Function
 
     Private ReadOnly abertas As New Dictionary(Of Form, Date)

@@ -31,9 +31,7 @@ Public Class RelatoriosTests
     Private Shared Sub Abre(Of T As frmMatrizRelatorio)(strItem As String, verificar As Action(Of T))
         Programa.AbrePrincipal()
         Programa.Mensagens.Clear()
-        Dim item = Programa.ItemMenu(Programa.AbrePrincipal().mnuPrincipal.Items, strItem)
-        Assert.True(item IsNot Nothing, "Item de menu " & strItem & " não encontrado.")
-        Programa.AoAbrir(Of T)(Sub() item.PerformClick(), verificar)
+        Programa.AbreMenu(Of T)(strItem, verificar)
     End Sub
 
     ''' <summary>Runs an item of the vehicle grid's pop-up menu for a vehicle of client 1, as mnuPopUpClick does.</summary>
