@@ -378,7 +378,8 @@ Public Class ConsultasTests
     Public Sub VeiculosSemComunicacaoFiltraPorIgnicaoETempo()
         ' The seeded vehicles 1 and 2 last reported minutes ago (the seed's times are relative to the load)
         Programa.AbrePrincipal("comum", "comum")
-        Programa.Consulta("UPDATE tbUltimaPosicao SET Data = NOW() - INTERVAL IF(idVeiculo = 1, 2, 8) MINUTE WHERE idVeiculo IN (1, 2)")
+        Programa.Consulta("UPDATE tbUltimaPosicao u JOIN tbPosicao p ON p.idVeiculo = u.idVeiculo AND p.Data = u.Data " &
+                          "SET u.Data = NOW() - INTERVAL IF(u.idVeiculo = 1, 2, 8) MINUTE, p.Data = NOW() - INTERVAL IF(u.idVeiculo = 1, 2, 8) MINUTE WHERE u.idVeiculo IN (1, 2)")
         Abre(Of frmVeiculoSemComunicacao)("Con_Veiculo_Sem_Comunicacao",
             Sub(frm)
                 ' Defaults: the first item of each combo (Todos, 1 Hora)
