@@ -73,19 +73,6 @@ Public Class frmContraSenha
         End If
 
         txtSenha.Focus()
-
-        ' This check must come after the EditValue assignments, because the vehicle change event
-        ' decides which panel is visible. The map is only for models that use the counter-password
-        ' panel.
-        If pnlImobilizador.Visible Then
-            pnlMapa.Visible = False
-            wbMapa.Visible = False
-        Else
-            pnlMapa.Visible = True
-            wbMapa.Visible = True
-
-            Call InicializaMapa()
-        End If
     End Sub
 
     Private Function RetornaDatasetProcedimento(strProcedimento As String, ParamArray vValores() As Object) As DataSet
@@ -186,6 +173,19 @@ Public Class frmContraSenha
                 pnlCamposContraSenha.Visible = False
                 pnlImobilizador.Visible = True
         End Select
+
+        ' This check must come after the Select above, which decides which panel is visible. The
+        ' map is only for models that use the counter-password panel, and is loaded whenever such
+        ' a vehicle is chosen.
+        If pnlImobilizador.Visible Then
+            pnlMapa.Visible = False
+            wbMapa.Visible = False
+        Else
+            pnlMapa.Visible = True
+            wbMapa.Visible = True
+
+            Call InicializaMapa()
+        End If
 
         pnlFundoControle.Text = ""
         pnlFundoControle.AppearanceCaption.ForeColor = Color.Black
