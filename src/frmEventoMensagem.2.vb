@@ -198,6 +198,10 @@ Partial Public Class frmEventoMensagem
 
                 strSenhaUsuario = SenhaUsuario
 
+                ' The tracker of the message shown: the next-item and read buttons load another
+                ' vehicle's message into IdVeiculo.
+                vDadosEquipamento = RetornaDadosEquipamento(IdVeiculo)
+
                 'Verifica qual é o código da mensagem que será enviada para esse equipamento
                 strModelo = vDadosEquipamento.strModelo
                 'Se for MTC 500
