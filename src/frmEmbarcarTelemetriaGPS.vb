@@ -78,6 +78,11 @@ Public Class frmEmbarcarTelemetriaGPS
             Exit Sub
         End If
 
+        ' Telemetry and GPS odometer switched on, sent by GPRS (priority "3"); the reply is shown
+        ' as it comes.
+        Dim objCommandManager As New command_manager.Command_Manager
+        objCommandManager.Proxy = RetornaProxy()
+        MessageBox.Show(objCommandManager.EnviaConfiguracaoTelemetriaGPS(Usuario, SenhaUsuario, grdRegistro.GetFocusedRowCellValue("idEquipamento").ToString, "1", "1", "3"), "Embarcar Telemetria", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Function FormataXML(strXML As String) As String
