@@ -206,9 +206,8 @@ Public Class frmAtivaDesativaEntrada
             Select Case vDadosEquipamento.strFabricante
                 Case "Virtec"
                     strRetorno = CommandWS.EnviaConfiguracaoEntrada(Usuario, strSenha, vDadosEquipamento.strIdEquipamento, cmbFormaEnvio.EditValue.ToString)
-                    ' Only the Virtec branch sends. strRetorno still holds the empty string it was
-                    ' given above, so the success text has to match exactly for the success
-                    ' message to show.
+                    ' Only the Virtec branch sends. strRetorno holds the service's reply, and the
+                    ' success text has to match exactly for the success message to show.
                     If strRetorno = "Comando de Ativação/Desativação de Entradas Enviado ao Gateway com Sucesso!" Then
                         'Avisa ao Usuário que Comando foi Enviado.
                         MessageBox.Show(strRetorno, "Comando Enviado", MessageBoxButtons.OK, MessageBoxIcon.Information)
