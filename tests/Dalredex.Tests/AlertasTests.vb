@@ -514,6 +514,34 @@ Public Class AlertasTests
         Programa.Consulta("UPDATE tbMensagemTeclado SET FlagLida = 1 WHERE idMensagemTeclado = @p0", idMensagem)
     End Sub
 
+    <Fact>
+    Public Sub ResponderAposProximaMensagem_VaiAoRastreadorDaMensagemMostrada()
+        Dim strMensagem = Unico("Mensagem Próxima")
+        Dim idPrimeira = NovaMensagem(1, strMensagem, "Parada para almoço")
+        Dim idSegunda = NovaMensagem(2, strMensagem, "Pneu furado")
+        Dim idAntes = CLng(Escalar("SELECT COALESCE(MAX(idOutboxStatus), 0) FROM Comunicacao.tbOutboxStatus"))
+        Try
+            PopUp(Of frmListaAlertasMensagens)("Pop_Con_Mensagem_Nao_Lida", 1,
+                Sub(lista)
+                    EsperaLista(lista)
+                    Programa.AoAbrir(Of frmEventoMensagem)(Sub() DuploClique(lista, idPrimeira),
+                        Sub(ev)
+                            EsperaEvento(ev)
+                            ev.cmdProximoAlerta.PerformClick()
+                            EsperaEvento(ev)
+                            Assert.StartsWith("Mensagem de Teclado N° " & idSegunda & " - Placa: DEF4G56", ev.Text)
+                            ev.txtMensagem.Text = "Socorro a caminho"
+                            ev.cmdEnviarMensagem2.PerformClick()
+                            Programa.Espera(500)
+                        End Sub)
+                End Sub)
+            Dim dt = Programa.Consulta("SELECT NumSerie FROM Comunicacao.tbOutboxStatus WHERE idOutboxStatus > @p0", idAntes)
+            Assert.Equal({"100002"}, dt.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray)
+        Finally
+            Programa.Consulta("UPDATE tbMensagemTeclado SET FlagLida = 1 WHERE idMensagemTeclado IN (@p0, @p1)", idPrimeira, idSegunda)
+        End Try
+    End Sub
+
 #End Region
 
 #Region "frmEventoMensagem: side bar"

@@ -44,6 +44,13 @@ Public Class OperacaoTests
         tipo.GetMethod("RaiseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, New Object() {item, EventArgs.Empty})
     End Sub
 
+    ''' <summary>A click on a row of a grid whose screen handles RowClick.</summary>
+    Private Shared Sub ClicaLinha(view As DevExpress.XtraGrid.Views.Grid.GridView, intLinha As Integer)
+        view.FocusedRowHandle = intLinha
+        Dim campo = GetType(DevExpress.XtraGrid.Views.Grid.GridView).GetField("RowClickEvent", BindingFlags.NonPublic Or BindingFlags.Instance)
+        CType(campo.GetValue(view), [Delegate]).DynamicInvoke(view, Nothing)
+    End Sub
+
     ' The tests sign in as users of their own: the main window's periodic single-session check would
     ' otherwise find the seat of a shared login (admin) taken by another test process.
     Private Const ADMIN As String = "operadm", INTERNO As String = "operint"
@@ -286,6 +293,36 @@ Public Class OperacaoTests
             Assert.Contains(ComandosDepois(idAntes), Function(c) c.StartsWith("GeraContraSenha|TST1101"))
         Finally
             RemoveVeiculo(1101)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' An S300 Plus chosen after the list's first vehicle (one without the map): its map loads, and the counter-password
+    ''' its tracker answers (written as the trackers' server writes it) is shown with its address.
+    ''' </summary>
+    <Fact>
+    Public Sub GerarContraSenhaDeVeiculoEscolhidoDepoisCarregaOMapa()
+        Inicia()
+        Try
+            CriaVeiculo(1107, "S300 Plus", "Satlink")
+            AbreMenu(Of frmContraSenha)("Ope_Gerar_Contra_Senha",
+                Sub(frm)
+                    Assert.True(Ate(Function() frm.cmbVeiculo.EditValue IsNot Nothing), "os veículos não carregaram")
+                    frm.cmbVeiculo.EditValue = 1107L
+                    Dim pagina = Mono.WebKit.Pagina.DoControle(frm.wbMapa)
+                    Assert.True(pagina IsNot Nothing AndAlso pagina.Url.EndsWith("ContraSenha.html"), "o mapa não carregou")
+                    pagina.Respostas("RetornaEndereco") = "Praça da Sé, 100 - Sé"
+                    frm.txtSenha.Text = "A7K2M9P4Q1R8S"
+                    frm.cmdGerarContraSenha.PerformClick()
+                    Programa.Consulta("INSERT INTO Comunicacao.tbInboxStatus (NumSerie, idComando, Status, Mensagem, DataCadastro) VALUES ('TST1107', 3, 1, @p0, NOW())",
+                                      "<Package><Data Password=""X7Y8Z9"" Validity=""" & Now.ToUniversalTime.ToString("yyyy-MM-dd HH:mm:ss") & """ Lat=""-23.5"" Long=""-46.6""/></Package>")
+                    Assert.True(Ate(Function() frm.pnlCamposContraSenha.Enabled), "a contra-senha não apareceu")
+                    Assert.Equal("X7Y8Z9", frm.txtContraSenha.Text)
+                    Assert.Equal("Praça da Sé, 100 - Sé", frm.txtEndereco.Text)
+                End Sub)
+        Finally
+            Programa.Consulta("DELETE FROM Comunicacao.tbInboxStatus WHERE NumSerie = 'TST1107'")
+            RemoveVeiculo(1107)
         End Try
     End Sub
 
@@ -728,13 +765,32 @@ Public Class OperacaoTests
             AbreMenu(Of frmEmbarcarTelemetriaGPS)("Ope_Embarcar_TelemetriaGPS",
                 Sub(frm)
                     Assert.True(Ate(Function() Linha(frm.grdRegistro, "idVeiculo", 1105) >= 0), "a lista não carregou")
-                    frm.grdRegistro.FocusedRowHandle = Linha(frm.grdRegistro, "idVeiculo", 1105)
-                    Dim campo = GetType(DevExpress.XtraGrid.Views.Grid.GridView).GetField("RowClickEvent", BindingFlags.NonPublic Or BindingFlags.Instance)
-                    CType(campo.GetValue(frm.grdRegistro), [Delegate]).DynamicInvoke(frm.grdRegistro, Nothing)
+                    ClicaLinha(frm.grdRegistro, Linha(frm.grdRegistro, "idVeiculo", 1105))
                 End Sub)
             Assert.Contains("Embarcar Telemetria|O veículo não possui um equipamento compatível com estes recursos!", Programa.Mensagens)
         Finally
             RemoveVeiculo(1105)
+        End Try
+    End Sub
+
+    ''' <summary>Embarcar Telemetria GPS: a click on an S300 Plus row sends the setting to its tracker and shows the reply.</summary>
+    <Fact>
+    Public Sub EmbarcarTelemetriaEnviaAoEquipamentoCompativel()
+        Inicia()
+        Dim idAntes = UltimoComando()
+        Try
+            CriaVeiculo(1108, "S300 Plus", "Satlink")
+            Programa.Consulta("EXEC Ins_Dalredex_Cadastro_TelemetriaGPS @p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7", 1108, 80, 60, 12, 14, 1000, 5, 5)
+            AbreMenu(Of frmEmbarcarTelemetriaGPS)("Ope_Embarcar_TelemetriaGPS",
+                Sub(frm)
+                    Assert.True(Ate(Function() Linha(frm.grdRegistro, "idVeiculo", 1108) >= 0), "a lista não carregou")
+                    ClicaLinha(frm.grdRegistro, Linha(frm.grdRegistro, "idVeiculo", 1108))
+                End Sub)
+            Assert.Contains("Embarcar Telemetria|Comando Enviado ao Gateway com Sucesso!", Programa.Mensagens)
+            Assert.Equal({"EnviaConfiguracaoTelemetriaGPS|TST1108"}, ComandosDepois(idAntes).ToArray)
+            Assert.Equal("blnAtivaTelemetria=1 | blnAtivaOdometroGPS=1 | idPrioridade=3", Valor("SELECT Parametros FROM Comunicacao.tbOutboxStatus WHERE NumSerie = 'TST1108'").ToString)
+        Finally
+            RemoveVeiculo(1108)
         End Try
     End Sub
 
