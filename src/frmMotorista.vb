@@ -446,7 +446,7 @@ Public Class frmMotorista
 
                 'Adicionar Parametros
                 myCommand.Parameters.Add(New SqlParameter("@idOrganizacao", idOrganizacao))
-                myCommand.Parameters.Add(New SqlParameter("@idMotorista", IIf(blnEditar, grdRegistro.GetFocusedDataRow.Item("idSistema").ToString, "0").ToString))
+                myCommand.Parameters.Add(New SqlParameter("@idMotorista", If(blnEditar, grdRegistro.GetFocusedDataRow.Item("idSistema").ToString, "0").ToString))
 
                 Using dr As SqlClient.SqlDataReader = myCommand.ExecuteReader(CommandBehavior.CloseConnection)
                     If dr.HasRows Then

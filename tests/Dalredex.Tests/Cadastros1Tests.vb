@@ -336,6 +336,38 @@ Public Class Cadastros1Tests
         Programa.Consulta("DELETE FROM tbMotorista WHERE Nome LIKE 'Cad1%'")
     End Sub
 
+    <Fact>
+    Public Sub PrimeiroMotoristaDeClienteSemMotoristasSalva()
+        ' a user of a client without drivers: the list is empty and no row has the focus
+        Programa.Consulta("DELETE FROM tbUsuario WHERE Usuario = 'cad1vazio'")
+        Programa.Consulta("DELETE FROM tbCliente WHERE Nome = 'Cad1 Sem Motoristas'")
+        Programa.Consulta("INSERT INTO tbCliente (idOrganizacao, Nome) VALUES (1, 'Cad1 Sem Motoristas')")
+        Dim idClienteVazio = CLng(Valor("SELECT idCliente FROM tbCliente WHERE Nome = 'Cad1 Sem Motoristas'"))
+        Programa.Consulta("INSERT INTO tbUsuario (idOrganizacao, idCliente, Usuario, Senha, Nome, Email, DataValidade, FlagAdministrador) " &
+                          "VALUES (1, @p0, 'cad1vazio', 'cad1vazio', 'Administrador Cad1 Vazio', 'cad1vazio@teste.example', '2099-12-31', 1)", idClienteVazio)
+        Try
+            Programa.AbrePrincipal("cad1vazio", "cad1vazio")
+            AbreMenu(Of frmMotorista)("Cad_Motorista",
+                Sub(frm)
+                    EsperaLista(frm)
+                    Assert.Equal(0, frm.grdRegistro.RowCount)
+                    frm.cmdNovoRegistro.PerformClick()
+                    Programa.Espera(200)
+                    PreencheMotorista(frm, "7302")
+                    frm.cmbCliente.EditValue = idClienteVazio
+                    frm.cmbUF.EditValue = "SP"
+                    Salva(frm)
+                    Assert.True(Mensagem("Salvar Motorista|Registro cadastrado com sucesso."), String.Join(" / ", Programa.Mensagens))
+                    Assert.Equal("Cad1 Sem Motoristas", Celula(frm, "Nome", "Cad1 Motorista", "Cliente"))
+                End Sub)
+        Finally
+            Programa.AbrePrincipal(USUARIO, USUARIO)
+            Programa.Consulta("DELETE FROM tbMotorista WHERE idCliente = @p0", idClienteVazio)
+            Programa.Consulta("DELETE FROM tbUsuario WHERE Usuario = 'cad1vazio'")
+            Programa.Consulta("DELETE FROM tbCliente WHERE idCliente = @p0", idClienteVazio)
+        End Try
+    End Sub
+
     ' ---------------------------------------------------------------------------------------------
     ' Vehicles (Cad_Veiculo): only the fleet number is edited
     ' ---------------------------------------------------------------------------------------------
