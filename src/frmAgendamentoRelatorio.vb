@@ -178,7 +178,7 @@ ProximaLinha:
             cmbCliente.Focus()
             blnRetorno = False
 
-        ElseIf Me.cmbTipoVeiculo.SelectedText = "-" Then
+        ElseIf Me.cmbTipoVeiculo.Enabled AndAlso Me.cmbTipoVeiculo.SelectedText = "-" Then
 
             MessageBox.Show("Selecione um veículo.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             cmbTipoVeiculo.Focus()
@@ -222,9 +222,9 @@ ProximaLinha:
         Try
             If Not ValidaDados() Then Return False
 
-            ' Types 2 and 3 save with vehicle type "0". Every other type needs a chosen vehicle
+            ' Types 2, 3 and 7 save with vehicle type "0". Every other type needs a chosen vehicle
             ' type.
-            If CInt(Me.cmbTipoRelatorio.EditValue.ToString) <> 2 And CInt(Me.cmbTipoRelatorio.EditValue.ToString) <> 3 Then
+            If CInt(Me.cmbTipoRelatorio.EditValue.ToString) <> 2 And CInt(Me.cmbTipoRelatorio.EditValue.ToString) <> 3 And CInt(Me.cmbTipoRelatorio.EditValue.ToString) <> 7 Then
                 If Me.cmbTipoVeiculo.EditValue Is Nothing Or Me.cmbTipoVeiculo.Text = "Selecione" Then
                     MessageBox.Show("Favor informar o Tipo do Veículo.", "Erro ao Salvar Agendamento de Relatório.", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False

@@ -674,6 +674,32 @@ Public Class Cadastros2Tests
         Assert.Equal(intAntes, CInt(Valor("SELECT COUNT(*) FROM tbAgendamentoRelatorio")))
     End Sub
 
+    <Fact>
+    Public Sub AgendamentoDePosicaoSalvaComTipoDeVeiculoZero()
+        Inicia()
+        Programa.Consulta("UPDATE tbAgendamentoRelatorio SET FakeDelete = 1 WHERE EmailAviso = 'posicao@teste.example'")
+        AbreMenu(Of frmAgendamentoRelatorio)("Cad_Agendamento_Relatorio",
+            Sub(frm)
+                EsperaLista(frm)
+                frm.cmdNovoRegistro.PerformClick()
+                Programa.Espera(200)
+                frm.cmbTipoRelatorio.EditValue = 2 ' Posição
+                frm.cmbCliente.EditValue = 1L
+                Assert.True(Ate(Function() Linha(frm.grdViewVeiculoCadRelatorio, "Placa", "ABC1D23") >= 0), "os veículos não carregaram")
+                Assert.False(frm.cmbTipoVeiculo.Enabled)
+                frm.grdViewVeiculoCadRelatorio.SelectRow(Linha(frm.grdViewVeiculoCadRelatorio, "Placa", "ABC1D23"))
+                frm.txtEmail.Text = "posicao@teste.example"
+                frm.cmdSalvar.PerformClick()
+                Programa.Espera(300)
+                Assert.Contains("Salvar Comando|Registro cadastrado com sucesso.", Programa.Mensagens)
+            End Sub)
+        Dim dt = Programa.Consulta("SELECT idRelatorio, idTipoVeiculo FROM tbAgendamentoRelatorio WHERE EmailAviso = 'posicao@teste.example' AND FakeDelete = 0")
+        Programa.Consulta("UPDATE tbAgendamentoRelatorio SET FakeDelete = 1 WHERE EmailAviso = 'posicao@teste.example'")
+        Assert.Equal(1, dt.Rows.Count)
+        Assert.Equal(2, CInt(dt.Rows(0)("idRelatorio")))
+        Assert.Equal(0L, CLng(dt.Rows(0)("idTipoVeiculo")))
+    End Sub
+
     ' ---------------------------------------------------------------------------------------------
     ' Automatic mirroring and its acceptance
     ' ---------------------------------------------------------------------------------------------
