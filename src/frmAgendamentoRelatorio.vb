@@ -40,11 +40,13 @@ Public Class frmAgendamentoRelatorio
             blnEditar = False
             ' LimpaCampos writes default dates, so the passed dates must be assigned after it.
             LimpaCampos()
-            ' Setting the client fires cmbCliente_EditValueChanged, which clears the vehicle type.
-            ' The type must therefore be set after the client.
+            ' Setting the client fires cmbCliente_EditValueChanged, which loads the client's
+            ' vehicles. The vehicle must therefore be ticked after the client.
             cmbCliente.EditValue = idCliente
 
-            cmbTipoVeiculo.EditValue = IdVeiculo
+            For i As Integer = 0 To grdViewVeiculoCadRelatorio.DataRowCount - 1
+                If grdViewVeiculoCadRelatorio.GetRowCellValue(i, "idVeiculo").ToString = IdVeiculo Then grdViewVeiculoCadRelatorio.SelectRow(i)
+            Next
             dtInicio.EditValue = DataInicio
             dtFim.EditValue = DataFim
 

@@ -29,6 +29,13 @@ Public Class frmHistoricoPosicao
         AtualizaDados()
     End Sub
 
+    Private Sub cmdAgendar_Click(sender As System.Object, e As System.EventArgs) Handles cmdAgendar.Click
+        Dim objCadastro As New frmAgendamentoRelatorio
+        objCadastro.PassaDados(Me.cmbCliente.EditValue.ToString, Me.cmbVeiculo.EditValue.ToString, Me.dtInicio.DateTime, Me.dtFim.DateTime)
+        objCadastro.ShowDialog()
+        objCadastro.Dispose()
+    End Sub
+
     Private Sub cmdVerMapa_Click(sender As System.Object, e As System.EventArgs) Handles cmdVerMapa.Click
         Me.tabRelatorio.SelectedTabPage = tabMapa
 

@@ -250,6 +250,28 @@ Public Class RelatoriosTests
     End Sub
 
     <Fact>
+    Public Sub HistoricoDePosicaoDeTrintaDiasAgendaOVeiculoEOPeriodo()
+        Abre(Of frmHistoricoPosicao)("Rel_Posicao",
+            Sub(frm)
+                EscolheValor(frm.cmbVeiculo, 3)
+                frm.dtInicio.DateTime = Dia(1)
+                frm.dtFim.DateTime = Dia(1).AddDays(30)
+                Escolhe(frm.cmbPersonalizado, "Últimas 10")
+                Escolhe(frm.cmbPersonalizado, "Por Período")
+                Assert.True(frm.cmdAgendar.Visible)
+                Programa.AoAbrir(Of frmAgendamentoRelatorio)(Sub() frm.cmdAgendar.PerformClick(),
+                    Sub(frmAgenda)
+                        Assert.Same(frmAgenda.tabDadosCadastro, frmAgenda.tabCadastro.SelectedTabPage)
+                        Assert.Equal("Transportadora Exemplo", frmAgenda.cmbCliente.Text)
+                        Dim lstMarcados = frmAgenda.grdViewVeiculoCadRelatorio.GetSelectedRows.Select(Function(i) frmAgenda.grdViewVeiculoCadRelatorio.GetRowCellValue(i, "Placa").ToString)
+                        Assert.Equal({"GHI7J89"}, lstMarcados.ToArray)
+                        Assert.Equal(Dia(1), frmAgenda.dtInicio.DateTime)
+                        Assert.Equal(Dia(1).AddDays(30), frmAgenda.dtFim.DateTime)
+                    End Sub)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub HistoricoDeSensoresListaOsEventosDoSensor()
         Programa.Consulta("INSERT INTO tbHistoricoSensor (idVeiculo, idCategoriaSensor, Data, Valor, Velocidade, Endereco) VALUES (1, 6, @p0, 1, 0, 'Pátio'), (1, 6, @p1, 0, 12, 'Portão')",
                           Sql(Dia(3, 7)), Sql(Dia(3, 8)))
