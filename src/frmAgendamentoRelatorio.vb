@@ -40,11 +40,13 @@ Public Class frmAgendamentoRelatorio
             blnEditar = False
             ' LimpaCampos writes default dates, so the passed dates must be assigned after it.
             LimpaCampos()
-            ' Setting the client fires cmbCliente_EditValueChanged, which clears the vehicle type.
-            ' The type must therefore be set after the client.
+            ' Setting the client fires cmbCliente_EditValueChanged, which loads the client's
+            ' vehicles. The vehicle must therefore be ticked after the client.
             cmbCliente.EditValue = idCliente
 
-            cmbTipoVeiculo.EditValue = IdVeiculo
+            For i As Integer = 0 To grdViewVeiculoCadRelatorio.DataRowCount - 1
+                If grdViewVeiculoCadRelatorio.GetRowCellValue(i, "idVeiculo").ToString = IdVeiculo Then grdViewVeiculoCadRelatorio.SelectRow(i)
+            Next
             dtInicio.EditValue = DataInicio
             dtFim.EditValue = DataFim
 
@@ -178,7 +180,7 @@ ProximaLinha:
             cmbCliente.Focus()
             blnRetorno = False
 
-        ElseIf Me.cmbTipoVeiculo.SelectedText = "-" Then
+        ElseIf Me.cmbTipoVeiculo.Enabled AndAlso Me.cmbTipoVeiculo.SelectedText = "-" Then
 
             MessageBox.Show("Selecione um veículo.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             cmbTipoVeiculo.Focus()
@@ -222,9 +224,9 @@ ProximaLinha:
         Try
             If Not ValidaDados() Then Return False
 
-            ' Types 2 and 3 save with vehicle type "0". Every other type needs a chosen vehicle
+            ' Types 2, 3 and 7 save with vehicle type "0". Every other type needs a chosen vehicle
             ' type.
-            If CInt(Me.cmbTipoRelatorio.EditValue.ToString) <> 2 And CInt(Me.cmbTipoRelatorio.EditValue.ToString) <> 3 Then
+            If CInt(Me.cmbTipoRelatorio.EditValue.ToString) <> 2 And CInt(Me.cmbTipoRelatorio.EditValue.ToString) <> 3 And CInt(Me.cmbTipoRelatorio.EditValue.ToString) <> 7 Then
                 If Me.cmbTipoVeiculo.EditValue Is Nothing Or Me.cmbTipoVeiculo.Text = "Selecione" Then
                     MessageBox.Show("Favor informar o Tipo do Veículo.", "Erro ao Salvar Agendamento de Relatório.", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False
