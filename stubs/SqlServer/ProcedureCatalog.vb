@@ -1,11 +1,13 @@
-' Stand-in for Microsoft SQL Server: the MariaDB procedures and their parameters, read from
-' information_schema (kept in memory, read again when a name is not found).
+' Stand-in for Microsoft SQL Server: the MariaDB procedures and their parameters (type and, for
+' character types, declared length), read from information_schema (kept in memory, read again when
+' a name is not found).
 Imports MySqlConnector
 
 Public Class ProcParam
     Public Name As String
     Public Mode As String
     Public DataType As String
+    Public MaxLength As Long
 End Class
 
 Public Class ProcInfo
@@ -44,7 +46,7 @@ Public Class ProcedureCatalog
                 End While
             End Using
         End Using
-        Using cmd As New MySqlCommand("SELECT SPECIFIC_SCHEMA, SPECIFIC_NAME, PARAMETER_MODE, PARAMETER_NAME, DATA_TYPE FROM information_schema.PARAMETERS " &
+        Using cmd As New MySqlCommand("SELECT SPECIFIC_SCHEMA, SPECIFIC_NAME, PARAMETER_MODE, PARAMETER_NAME, DATA_TYPE, CHARACTER_MAXIMUM_LENGTH FROM information_schema.PARAMETERS " &
                                       "WHERE ROUTINE_TYPE = 'PROCEDURE' AND ORDINAL_POSITION > 0 ORDER BY SPECIFIC_SCHEMA, SPECIFIC_NAME, ORDINAL_POSITION", conn)
             Using r As MySqlDataReader = cmd.ExecuteReader()
                 While r.Read()
@@ -54,6 +56,7 @@ Public Class ProcedureCatalog
                     pp.Mode = If(r.IsDBNull(2), "IN", r.GetString(2))
                     pp.Name = If(r.IsDBNull(3), "", r.GetString(3))
                     pp.DataType = If(r.IsDBNull(4), "", r.GetString(4)).ToLowerInvariant()
+                    pp.MaxLength = If(r.IsDBNull(5), 0, Convert.ToInt64(r.GetValue(5)))
                     found(key).Params.Add(pp)
                 End While
             End Using

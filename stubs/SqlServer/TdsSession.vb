@@ -535,7 +535,7 @@ Public Class TdsSession
                 If i > 0 Then sb.Append(", ")
                 If String.Equals(info.Params(i).Mode, "IN", StringComparison.OrdinalIgnoreCase) Then
                     sb.Append("@a").Append(i)
-                    cmd.Parameters.AddWithValue("@a" & i, ConvertValue(values(i), info.Params(i).DataType))
+                    cmd.Parameters.AddWithValue("@a" & i, ConvertValue(values(i), info.Params(i).DataType, info.Params(i).MaxLength))
                 Else
                     sb.Append("@__out").Append(i)
                 End If
@@ -556,8 +556,9 @@ Public Class TdsSession
         Return -1
     End Function
 
-    ' What SQL Server would convert implicitly: dd/MM/yyyy strings to DATETIME, 'True'/'False' to bits.
-    Private Shared Function ConvertValue(ByVal v As Object, ByVal dataType As String) As Object
+    ' What SQL Server would convert implicitly: dd/MM/yyyy strings to DATETIME, 'True'/'False' to bits;
+    ' a string longer than a CHAR/VARCHAR parameter is cut to the declared length.
+    Private Shared Function ConvertValue(ByVal v As Object, ByVal dataType As String, ByVal maxLength As Long) As Object
         If v Is Nothing OrElse TypeOf v Is DBNull Then Return DBNull.Value
         Select Case dataType
             Case "datetime", "date", "timestamp"
@@ -582,6 +583,9 @@ Public Class TdsSession
                 Return v
             Case Else
                 If TypeOf v Is Boolean Then Return If(CBool(v), "1", "0")
+                If (dataType = "varchar" OrElse dataType = "char") AndAlso TypeOf v Is String AndAlso maxLength > 0 AndAlso CStr(v).Length > maxLength Then
+                    Return CStr(v).Substring(0, CInt(maxLength))
+                End If
                 Return v
         End Select
     End Function

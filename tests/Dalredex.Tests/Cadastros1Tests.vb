@@ -336,6 +336,22 @@ Public Class Cadastros1Tests
         Programa.Consulta("DELETE FROM tbMotorista WHERE Nome LIKE 'Cad1%'")
     End Sub
 
+    <Fact>
+    Public Sub MotoristaSemUFEscolhidaESalvo()
+        Programa.Consulta("DELETE FROM tbMotorista WHERE Nome LIKE 'Cad1%'")
+        AbreMenu(Of frmMotorista)("Cad_Motorista",
+            Sub(frm)
+                EsperaLista(frm)
+                frm.cmdNovoRegistro.PerformClick()
+                Programa.Espera(200)
+                PreencheMotorista(frm, "6927")
+                Assert.Null(frm.cmbUF.EditValue)
+                Salva(frm)
+                Assert.True(Mensagem("Salvar Motorista|Registro cadastrado com sucesso."), String.Join(" / ", Programa.Mensagens))
+            End Sub)
+        Programa.Consulta("DELETE FROM tbMotorista WHERE Nome LIKE 'Cad1%'")
+    End Sub
+
     ' ---------------------------------------------------------------------------------------------
     ' Vehicles (Cad_Veiculo): only the fleet number is edited
     ' ---------------------------------------------------------------------------------------------
