@@ -542,6 +542,20 @@ Public Class Cadastros1Tests
     End Sub
 
     <Fact>
+    Public Sub AlertaEditadoMostraOGerarAlertaGravado()
+        Programa.Consulta("DELETE FROM tbAlertaVelocidade WHERE Email = @p0", EMAIL)
+        Programa.Consulta("INSERT INTO tbAlertaVelocidade (idOrganizacao, idCliente, DataInicio, DataFim, Velocidade, Email, FlagEvento) " &
+                          "VALUES (1, 1, '1900-01-01', '9999-12-31', 90, @p0, 1)", EMAIL)
+        AbreMenu(Of frmAlertaVelocidade)("Cad_Alerta_Velocidade",
+            Sub(frm)
+                EsperaLista(frm)
+                Edita(frm, "idSistema", Valor("SELECT idAlertaVelocidade FROM tbAlertaVelocidade WHERE Email = @p0", EMAIL).ToString)
+                Assert.Equal("Gerar Alerta", frm.cmbGerarAlerta.Text)
+            End Sub)
+        Programa.Consulta("DELETE FROM tbAlertaVelocidade WHERE Email = @p0", EMAIL)
+    End Sub
+
+    <Fact>
     Public Sub AlertaVeiculoSemMotoristaCadastradoEditadoEExcluido()
         Programa.Consulta("DELETE FROM tbAlertaVeiculoSemMotorista WHERE Email = @p0", EMAIL)
         AbreMenu(Of frmAlertasVeiculosSemMotorista)("Cad_Alerta_VeiculoSemMotorista",

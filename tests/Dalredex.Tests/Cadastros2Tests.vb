@@ -702,6 +702,7 @@ Public Class Cadastros2Tests
 
                 Edita(frm, "GR_ASsoc", "Associação Beta")
                 Assert.Equal(2L, CLng(frm.cmbGRAssoc.EditValue))
+                Assert.Equal("Sim", frm.cmbEnviaComando.Text)
                 frm.cmbDuracao.EditValue = 1L
                 frm.cmbPermiteControle.EditValue = 1L
                 frm.cmdSalvar.PerformClick()
@@ -774,6 +775,24 @@ Public Class Cadastros2Tests
                 Assert.Equal("Não", frm.grdRegistro.GetRowCellValue(i, "TodosClientes").ToString)
             End Sub)
         Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM tbItemClienteAceiteEspelhamentoAutomatico i JOIN tbAceiteEspelhamentoAutomatico a ON a.idAceiteEspelhamentoAutomatico = i.idAceiteEspelhamentoAutomatico WHERE a.FakeDelete = 0 AND i.FakeDelete = 0")))
+    End Sub
+
+    <Fact>
+    Public Sub AceiteEspelhamentoAutomaticoEditadoMantemTodosOsClientes()
+        Inicia()
+        Programa.Consulta("UPDATE tbAceiteEspelhamentoAutomatico SET FakeDelete = 1")
+        Programa.Consulta("INSERT INTO tbAceiteEspelhamentoAutomatico (idOrganizacao, idGerenciadoraRisco, FlagTodosClientes, idStatus, idGrupo, DataInicio, DataFim, idUsuario) " &
+                          "VALUES (1, 1, 1, 1, 1, '1900-01-01', '9999-12-31', 1)")
+        AbreMenu(Of frmAceiteEspelhamentoAutomatico)("Cad_Ace_Esp_Automatico",
+            Sub(frm)
+                EsperaLista(frm)
+                Edita(frm, "GR_ASsoc", "GR Alfa")
+                frm.cmdSalvar.PerformClick()
+                Programa.Espera(300)
+                Assert.Contains("Salvar Aceite de Espelhamento Automático|Registro atualizado com sucesso.", Programa.Mensagens)
+                EsperaLista(frm)
+                Assert.Equal("Sim", frm.grdRegistro.GetRowCellValue(Linha(frm.grdRegistro, "GR_ASsoc", "GR Alfa"), "TodosClientes").ToString)
+            End Sub)
     End Sub
 
 End Class

@@ -76,7 +76,7 @@ CREATE TABLE IF NOT EXISTS tbAlertaSensor (
     FlagLigado          TINYINT(1)   NOT NULL DEFAULT 0,
     FlagDesligado       TINYINT(1)   NOT NULL DEFAULT 0,
     Email               VARCHAR(500) NOT NULL DEFAULT '',
-    FlagEvento          TINYINT(1)   NOT NULL DEFAULT 0,
+    FlagEvento          INT          NOT NULL DEFAULT 0,
     FakeDelete          TINYINT(1)   NOT NULL DEFAULT 0,
     idUsuarioAlteracao  BIGINT       NULL,
     DataAlteracao       DATETIME     NOT NULL DEFAULT CURRENT_TIMESTAMP
@@ -90,7 +90,7 @@ CREATE TABLE IF NOT EXISTS tbAlertaVelocidade (
     DataFim             DATETIME     NOT NULL,
     Velocidade          INT          NOT NULL,
     Email               VARCHAR(500) NOT NULL DEFAULT '',
-    FlagEvento          TINYINT(1)   NOT NULL DEFAULT 0,
+    FlagEvento          INT          NOT NULL DEFAULT 0,
     FakeDelete          TINYINT(1)   NOT NULL DEFAULT 0,
     idUsuarioAlteracao  BIGINT       NULL,
     DataAlteracao       DATETIME     NOT NULL DEFAULT CURRENT_TIMESTAMP
@@ -107,7 +107,7 @@ CREATE TABLE IF NOT EXISTS tbAlertaTemperatura (
     TempMinima          INT          NOT NULL,
     TempMaxima          INT          NOT NULL,
     Email               VARCHAR(500) NOT NULL DEFAULT '',
-    FlagEvento          TINYINT(1)   NOT NULL DEFAULT 0,
+    FlagEvento          INT          NOT NULL DEFAULT 0,
     FakeDelete          TINYINT(1)   NOT NULL DEFAULT 0,
     idUsuarioAlteracao  BIGINT       NULL,
     DataAlteracao       DATETIME     NOT NULL DEFAULT CURRENT_TIMESTAMP
@@ -120,7 +120,7 @@ CREATE TABLE IF NOT EXISTS tbAlertaVeiculoSemMotorista (
     DataInicio          DATETIME     NOT NULL,
     DataFim             DATETIME     NOT NULL,
     Email               VARCHAR(500) NOT NULL DEFAULT '',
-    FlagEvento          TINYINT(1)   NOT NULL DEFAULT 0,
+    FlagEvento          INT          NOT NULL DEFAULT 0,
     FakeDelete          TINYINT(1)   NOT NULL DEFAULT 0,
     idUsuarioAlteracao  BIGINT       NULL,
     DataAlteracao       DATETIME     NOT NULL DEFAULT CURRENT_TIMESTAMP
