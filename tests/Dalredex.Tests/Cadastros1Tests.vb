@@ -458,7 +458,7 @@ Public Class Cadastros1Tests
                 frm.cmdNovoRegistro.PerformClick()
                 Programa.Espera(200)
                 frm.cmbCliente.EditValue = 1L
-                frm.cmbSensor.EditValue = 5L ' Porta
+                frm.cmbSensor.EditValue = 0L ' Porta
                 frm.chkLigar.Checked = True
                 frm.cmbGerarAlerta.EditValue = 1
                 frm.txtEmail.Text = EMAIL

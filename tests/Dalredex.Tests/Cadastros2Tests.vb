@@ -570,12 +570,12 @@ Public Class Cadastros2Tests
                 frm.cmbVeiculo.EditValue = 1L
                 Assert.True(Ate(Function() frm.cmbSaida.Properties.DataSource IsNot Nothing), "as saídas não carregaram")
                 frm.cmbFormaEnvio.EditValue = 3L
-                frm.cmbSaida.EditValue = 2L
+                frm.cmbSaida.EditValue = 5L
                 Programa.Espera(200)
                 Assert.Equal("Bloquear", frm.cmdLigar.Text)
                 frm.cmdLigar.Checked = True
                 frm.cmdAdicionar.PerformClick()
-                frm.cmbSaida.EditValue = 3L
+                frm.cmbSaida.EditValue = 46L
                 Programa.Espera(200)
                 frm.cmdLigar.Checked = True
                 frm.cmdAdicionar.PerformClick()

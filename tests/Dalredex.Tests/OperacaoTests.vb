@@ -115,6 +115,31 @@ Public Class OperacaoTests
     End Sub
 
     <Fact>
+    Public Sub EnviarComandoLigaSoASaidaEscolhidaEBloqueioAcimaDe40KmhPergunta()
+        Inicia()
+        Dim idAntes = UltimoComando()
+        AbreMenu(Of frmEnvioComando)("Ope_Enviar_Comando",
+            Sub(frm)
+                Assert.True(Ate(Function() frm.cmdEnviar.Enabled AndAlso frm.cmbSaida.EditValue IsNot Nothing), "o veículo não carregou")
+                Dim saidas = CType(frm.cmbSaida.Properties.DataSource, DataTable)
+                frm.cmbSaida.EditValue = saidas.Select("[Saída] = 'Sirene'")(0)("idCategoriaSensor")
+                frm.cmdLigar.Checked = True
+                frm.cmdEnviar.PerformClick()
+                Programa.Espera(300)
+                Assert.StartsWith("Bloqueio=2 | Seta=2 | Sirene=1 | Generic=2 | TrailerLck=2 | TrailerLck2=2 | TrailerLck3=2 | FifthWheel=2 | Reset=0",
+                                  CStr(Valor("SELECT Parametros FROM Comunicacao.tbOutboxStatus WHERE idOutboxStatus > @p0", idAntes)))
+                ' the vehicle runs at 78 km/h: No to the question sends nothing
+                idAntes = UltimoComando()
+                frm.cmbSaida.EditValue = saidas.Select("[Saída] = 'Bloqueio'")(0)("idCategoriaSensor")
+                Programa.Respostas.Enqueue(DialogResult.No)
+                frm.cmdEnviar.PerformClick()
+                Programa.Espera(300)
+            End Sub)
+        Assert.True(Mensagem("Envio de Comando|A velocidade do veículo é maior que 40Km/h."), String.Join(" / ", Programa.Mensagens))
+        Assert.Equal(idAntes, UltimoComando())
+    End Sub
+
+    <Fact>
     Public Sub EnviarMensagemChegaAoCommandManager()
         Inicia()
         Dim idAntes = UltimoComando()
@@ -748,7 +773,7 @@ Public Class OperacaoTests
                           id, "TST" & id, strModelo, strFabricante)
         Programa.Consulta("INSERT INTO tbVeiculo (idVeiculo, idCliente, idEquipamento, Frota, Placa, PendenciaFinanceira) VALUES (@p0, 1, @p0, @p1, @p1, 0)", id, "TST" & id)
         Programa.Consulta("INSERT INTO tbUltimaPosicao (idVeiculo, idEquipamento, Data, DataGPS, Latitude, Longitude, TipoTransmissao) VALUES (@p0, @p0, NOW(), NOW(), -23.5, -46.6, 'GPRS')", id)
-        Programa.Consulta("INSERT INTO tbSensorVeiculo (idVeiculo, idCategoriaSensor, Nome, Tipo, Valor) VALUES (@p0, 1, 'Ignição', 'Entrada', 1)", id)
+        Programa.Consulta("INSERT INTO tbSensorVeiculo (idVeiculo, idCategoriaSensor, Nome, Tipo, Valor) VALUES (@p0, 45, 'Ignição', 'Entrada', 1)", id)
     End Sub
 
     Private Shared Sub RemoveVeiculo(id As Integer)

@@ -387,9 +387,10 @@ CREATE TABLE tbGrupoFormulario (
     KEY ix_tbGrupoFormulario (idGrupo)
 );
 
--- Sensor categories; AcaoLigar/AcaoDesligar are the names of an output's on/off actions
+-- Sensor categories; AcaoLigar/AcaoDesligar are the names of an output's on/off actions.
+-- Fixed ids (the program dispatches on them; 0 is the door), so no AUTO_INCREMENT.
 CREATE TABLE tbCategoriaSensor (
-    idCategoriaSensor   BIGINT       NOT NULL AUTO_INCREMENT PRIMARY KEY,
+    idCategoriaSensor   BIGINT       NOT NULL PRIMARY KEY,
     Nome                VARCHAR(100) NOT NULL,
     Tipo                VARCHAR(20)  NOT NULL DEFAULT 'Entrada',
     AcaoLigar           VARCHAR(50)  NOT NULL DEFAULT 'Ligar',

@@ -152,17 +152,18 @@ INSERT INTO tbMensagemTeclado (idMensagemTeclado, idVeiculo, idEquipamento, idFo
     (3, 6, 6, 3, 'Chegada ao Cliente', 'Cliente BH - doca 3',     NOW() - INTERVAL 15 MINUTE, 0, NULL, NULL),
     (4, 1, 1, 2, 'Parada para Almoço', 'Posto Graal',             NOW() - INTERVAL 10 MINUTE, 0, NULL, NULL);
 
--- Sensor categories (outputs: the on/off action names)
+-- Sensor categories (outputs: the on/off action names), under the ids frmEnvioComando dispatches on:
+-- 0 Porta, 5 Bloqueio, 45 Ignição, 46 Sirene, 69 Trava (1), 80 Trava 5ª roda, 178 Desengate Cavalo
 INSERT INTO tbCategoriaSensor (idCategoriaSensor, Nome, Tipo, AcaoLigar, AcaoDesligar) VALUES
-    (1, 'Ignição',           'Entrada', 'Ligar',     'Desligar'),
-    (2, 'Bloqueio',          'Saída',   'Bloquear',  'Desbloquear'),
-    (3, 'Sirene',            'Saída',   'Ligar',     'Desligar'),
-    (4, 'Trava de Baú',      'Saída',   'Travar',    'Destravar'),
-    (5, 'Porta',             'Entrada', 'Abrir',     'Fechar'),
-    (6, 'Botão de Pânico',   'Entrada', 'Acionar',   'Desacionar'),
-    (7, 'Temperatura',       'Entrada', 'Ligar',     'Desligar'),
-    (8, 'Engate de Carreta', 'Saída',   'Engatar',   'Desengatar'),
-    (9, 'Quinta Roda',       'Saída',   'Travar',    'Destravar');
+    (45,  'Ignição',           'Entrada', 'Ligar',     'Desligar'),
+    (5,   'Bloqueio',          'Saída',   'Bloquear',  'Desbloquear'),
+    (46,  'Sirene',            'Saída',   'Ligar',     'Desligar'),
+    (69,  'Trava de Baú',      'Saída',   'Travar',    'Destravar'),
+    (0,   'Porta',             'Entrada', 'Abrir',     'Fechar'),
+    (6,   'Botão de Pânico',   'Entrada', 'Acionar',   'Desacionar'),
+    (7,   'Temperatura',       'Entrada', 'Ligar',     'Desligar'),
+    (178, 'Engate de Carreta', 'Saída',   'Engatar',   'Desengatar'),
+    (80,  'Quinta Roda',       'Saída',   'Travar',    'Destravar');
 
 -- ---------------------------------------------------------------------------------------------
 -- Lists the combos read (NomeLista, ItemLista = text shown, ValorLista = value)

@@ -168,14 +168,14 @@ WHERE NOT EXISTS (SELECT 1 FROM tbConteudoAuxiliar c WHERE c.NomeLista = l.NomeL
 
 -- Inputs and outputs of the seeded vehicles
 INSERT INTO tbSensorVeiculo (idSensorVeiculo, idVeiculo, idCategoriaSensor, Nome, Tipo, Valor, Data) VALUES
-    (1, 1, 1, 'Ignição',   'Entrada', 1, NOW() - INTERVAL 2 MINUTE),
+    (1, 1, 45, 'Ignição',  'Entrada', 1, NOW() - INTERVAL 2 MINUTE),
     (2, 1, 6, 'Botão de Pânico', 'Entrada', 0, NOW() - INTERVAL 2 MINUTE),
-    (3, 1, 2, 'Bloqueio',  'Saída',   0, NOW() - INTERVAL 2 MINUTE),
-    (4, 1, 3, 'Sirene',    'Saída',   0, NOW() - INTERVAL 2 MINUTE),
-    (5, 2, 1, 'Ignição',   'Entrada', 0, NOW() - INTERVAL 8 MINUTE),
-    (6, 2, 2, 'Bloqueio',  'Saída',   1, NOW() - INTERVAL 8 MINUTE),
-    (7, 6, 1, 'Ignição',   'Entrada', 1, NOW() - INTERVAL 12 MINUTE),
-    (8, 6, 2, 'Bloqueio',  'Saída',   0, NOW() - INTERVAL 12 MINUTE)
+    (3, 1, 5, 'Bloqueio',  'Saída',   0, NOW() - INTERVAL 2 MINUTE),
+    (4, 1, 46, 'Sirene',   'Saída',   0, NOW() - INTERVAL 2 MINUTE),
+    (5, 2, 45, 'Ignição',  'Entrada', 0, NOW() - INTERVAL 8 MINUTE),
+    (6, 2, 5, 'Bloqueio',  'Saída',   1, NOW() - INTERVAL 8 MINUTE),
+    (7, 6, 45, 'Ignição',  'Entrada', 1, NOW() - INTERVAL 12 MINUTE),
+    (8, 6, 5, 'Bloqueio',  'Saída',   0, NOW() - INTERVAL 12 MINUTE)
 ON DUPLICATE KEY UPDATE Nome = VALUES(Nome);
 
 DELIMITER $$

@@ -285,7 +285,7 @@ BEGIN
     LIMIT p_Qtde;
 END $$
 
--- p_idCategoriaSensor 0 or NULL: every sensor
+-- p_idCategoriaSensor NULL: every sensor (0 is the door)
 DROP PROCEDURE IF EXISTS Qry_Dalredex_Relatorio_Historico_Sensor $$
 CREATE PROCEDURE Qry_Dalredex_Relatorio_Historico_Sensor(IN p_idVeiculo BIGINT, IN p_DataInicio DATETIME, IN p_DataFim DATETIME, IN p_idCategoriaSensor BIGINT)
 BEGIN
@@ -293,7 +293,7 @@ BEGIN
            h.Endereco AS `Endereço`, h.Cidade, h.UF, h.Latitude, h.Longitude
     FROM tbHistoricoSensor h JOIN tbCategoriaSensor cs ON cs.idCategoriaSensor = h.idCategoriaSensor
     WHERE h.idVeiculo = p_idVeiculo AND h.Data BETWEEN p_DataInicio AND p_DataFim
-      AND (IFNULL(p_idCategoriaSensor, 0) = 0 OR h.idCategoriaSensor = p_idCategoriaSensor)
+      AND (p_idCategoriaSensor IS NULL OR h.idCategoriaSensor = p_idCategoriaSensor)
     ORDER BY h.Data DESC;
 END $$
 
