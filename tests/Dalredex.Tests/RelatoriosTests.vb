@@ -907,7 +907,7 @@ Public Class RelatoriosTests
 
     <Fact>
     Public Sub PopUpHistoricoDeSensoresAbreParaOVeiculo()
-        Programa.Consulta("INSERT INTO tbHistoricoSensor (idVeiculo, idCategoriaSensor, Data, Valor, Endereco) VALUES (1, 1, @p0, 1, 'Pop-up')", Sql(Dia(26, 8)))
+        Programa.Consulta("INSERT INTO tbHistoricoSensor (idVeiculo, idCategoriaSensor, Data, Valor, Endereco) VALUES (1, 45, @p0, 1, 'Pop-up')", Sql(Dia(26, 8)))
         Try
             AbrePopUp(Of frmHistoricoSensor)("Pop_Rel_Sensor", 1,
                 Sub(frm)
