@@ -368,6 +368,22 @@ Public Class Cadastros1Tests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub MotoristaSemUFEscolhidaESalvo()
+        Programa.Consulta("DELETE FROM tbMotorista WHERE Nome LIKE 'Cad1%'")
+        AbreMenu(Of frmMotorista)("Cad_Motorista",
+            Sub(frm)
+                EsperaLista(frm)
+                frm.cmdNovoRegistro.PerformClick()
+                Programa.Espera(200)
+                PreencheMotorista(frm, "6927")
+                Assert.Null(frm.cmbUF.EditValue)
+                Salva(frm)
+                Assert.True(Mensagem("Salvar Motorista|Registro cadastrado com sucesso."), String.Join(" / ", Programa.Mensagens))
+            End Sub)
+        Programa.Consulta("DELETE FROM tbMotorista WHERE Nome LIKE 'Cad1%'")
+    End Sub
+
     ' ---------------------------------------------------------------------------------------------
     ' Vehicles (Cad_Veiculo): only the fleet number is edited
     ' ---------------------------------------------------------------------------------------------
@@ -474,7 +490,7 @@ Public Class Cadastros1Tests
                 frm.cmdNovoRegistro.PerformClick()
                 Programa.Espera(200)
                 frm.cmbCliente.EditValue = 1L
-                frm.cmbSensor.EditValue = 5L ' Porta
+                frm.cmbSensor.EditValue = 0L ' Porta
                 frm.chkLigar.Checked = True
                 frm.cmbGerarAlerta.EditValue = 1
                 frm.txtEmail.Text = EMAIL
@@ -555,6 +571,20 @@ Public Class Cadastros1Tests
                 Assert.True(Mensagem("Excluir Alerta de Velocidade|Registro excluído com sucesso."), String.Join(" / ", Programa.Mensagens))
                 Assert.Equal(-1, Linha(frm.grdRegistro, "idSistema", id))
             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AlertaEditadoMostraOGerarAlertaGravado()
+        Programa.Consulta("DELETE FROM tbAlertaVelocidade WHERE Email = @p0", EMAIL)
+        Programa.Consulta("INSERT INTO tbAlertaVelocidade (idOrganizacao, idCliente, DataInicio, DataFim, Velocidade, Email, FlagEvento) " &
+                          "VALUES (1, 1, '1900-01-01', '9999-12-31', 90, @p0, 1)", EMAIL)
+        AbreMenu(Of frmAlertaVelocidade)("Cad_Alerta_Velocidade",
+            Sub(frm)
+                EsperaLista(frm)
+                Edita(frm, "idSistema", Valor("SELECT idAlertaVelocidade FROM tbAlertaVelocidade WHERE Email = @p0", EMAIL).ToString)
+                Assert.Equal("Gerar Alerta", frm.cmbGerarAlerta.Text)
+            End Sub)
+        Programa.Consulta("DELETE FROM tbAlertaVelocidade WHERE Email = @p0", EMAIL)
     End Sub
 
     <Fact>
