@@ -128,7 +128,7 @@ Partial Public Class frmPGR
         If Me.grdViewMensagemPGR.RowCount Then
             'VERIFICA ORDEM DAS MENSAGENS
             If blnMoveuRegistroGrid AndAlso MessageBox.Show("A ordem original das mensagens do PGR foi alterada, deseja salvar estas alterações?", "Salvar Ordem das Mensagens", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-                strGrupo = grdRegistro.GetFocusedDataRow()("idSistema").ToString()
+                strGrupo = idGrupoPGR.ToString()
                 strSQLMensagem = "UPDATE tbGrupoFormulario SET FakeDelete = 1 WHERE idGrupo = " & strGrupo & vbCr
                 For vLinha = 0 To Me.grdViewMensagemPGR.RowCount - 1
                     strSQLMensagem += "EXEC Ins_Dalredex_Cadastro_ItemPGR " & strGrupo & ", " & Me.grdViewMensagemPGR.GetRowCellValue(vLinha, "idMensagem").ToString()

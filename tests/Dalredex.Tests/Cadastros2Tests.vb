@@ -550,6 +550,34 @@ Public Class Cadastros2Tests
         Assert.Equal(intAntes, CInt(Valor("SELECT COUNT(*) FROM tbGrupo")))
     End Sub
 
+    <Fact>
+    Public Sub PGRGravaAOrdemDasMensagensNoPGREditado()
+        Inicia()
+        Programa.Consulta("UPDATE tbGrupo SET FakeDelete = 1 WHERE Nome LIKE 'PGR Ordem%'")
+        Programa.Consulta("Ins_Dalredex_Cadastro_PGR 1, 'PGR Ordem A', '', 1, 1, 0")
+        Programa.Consulta("Ins_Dalredex_Cadastro_PGR 1, 'PGR Ordem Z', '', 1, 1, 0")
+        Dim idGrupo = CLng(Valor("SELECT idGrupo FROM tbGrupo WHERE Nome = 'PGR Ordem Z' AND FakeDelete = 0"))
+        Programa.Consulta("Ins_Dalredex_Cadastro_ItemPGR @p0, 1, 'Mensagem', 'tbGrupoFormulario', 1", idGrupo)
+        Programa.Consulta("Ins_Dalredex_Cadastro_ItemPGR @p0, 2, 'Mensagem', 'tbGrupoFormulario', 1", idGrupo)
+        AbreMenu(Of frmPGR)("Cad_PGR_Embarcador_Regiao",
+            Sub(frm)
+                EsperaLista(frm)
+                Edita(frm, "Nome", "PGR Ordem Z")
+                Assert.True(Ate(Function() frm.grdViewMensagemPGR.RowCount = 2), "as mensagens não carregaram")
+                frm.tabItensPGR.SelectedTabPage = frm.tabMensagemPGR
+                frm.grdViewMensagemPGR.FocusedRowHandle = 1
+                frm.cmdMoverAcima.PerformClick()
+                ' "Registro atualizado", then the question about the new order, asked while the list reloads
+                Programa.Respostas.Enqueue(DialogResult.OK)
+                Programa.Respostas.Enqueue(DialogResult.Yes)
+                frm.cmdSalvar.PerformClick()
+                Programa.Espera(300)
+                Assert.Contains("Salvar Ordem das Mensagens|Ordem das mensagens alterada com sucesso!", Programa.Mensagens)
+            End Sub)
+        Dim dt = Programa.Consulta("SELECT idFormulario FROM tbGrupoFormulario WHERE idGrupo = @p0 AND FakeDelete = 0 ORDER BY Ordem", idGrupo)
+        Assert.Equal({2L, 1L}, dt.Rows.Cast(Of DataRow).Select(Function(r) CLng(r(0))).ToArray)
+    End Sub
+
     ' ---------------------------------------------------------------------------------------------
     ' Command lists
     ' ---------------------------------------------------------------------------------------------
