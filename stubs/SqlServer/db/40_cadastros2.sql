@@ -1088,12 +1088,15 @@ BEGIN
      ORDER BY x.Tipo, x.`Descrição`;
 END $$
 
--- Alerts of a PGR: the alert tables of Cadastros part 1 (tbAlertaSensor, tbAlertaVelocidade, tbAlertaTemperatura)
+-- Alerts of a PGR: the alert tables of Cadastros part 1 (tbAlertaSensor, tbAlertaVelocidade, tbAlertaTemperatura).
+-- The sensor and speed lists give Duração in the 10 characters their typed tables hold: 'Permanente' for the
+-- 01/01/1900 .. 31/12/9999 pair, else 'Temporário' (the end date is in Data de Fim).
 DROP PROCEDURE IF EXISTS Qry_Dalredex_Cadastro_PGR_RetornaSensores $$
 CREATE PROCEDURE Qry_Dalredex_Cadastro_PGR_RetornaSensores(p_idGrupo BIGINT)
 BEGIN
     SELECT cs.Nome AS Sensor, IF(s.FlagLigado = 1, 'Sim', 'Não') AS `Ao Ligar`, IF(s.FlagDesligado = 1, 'Sim', 'Não') AS `Ao Desligar`,
-           s.DataInicio AS `Data de Início`, fn_Cad2_GerarAlerta(s.FlagEvento) AS `Gerar Alerta`, fn_Cad2_Duracao(s.DataFim) AS `Duração`,
+           s.DataInicio AS `Data de Início`, fn_Cad2_GerarAlerta(s.FlagEvento) AS `Gerar Alerta`,
+           IF(YEAR(s.DataFim) >= 9999, 'Permanente', 'Temporário') AS `Duração`,
            fn_Cad2_DataFim(s.DataFim) AS `Data de Fim`, s.Email AS `E-mail`, s.idAlertaSensor
       FROM tbGrupoItemPGR i
       JOIN tbAlertaSensor s ON s.idAlertaSensor = i.idRegistro
@@ -1105,7 +1108,8 @@ DROP PROCEDURE IF EXISTS Qry_Dalredex_Cadastro_PGR_RetornaVelocidades $$
 CREATE PROCEDURE Qry_Dalredex_Cadastro_PGR_RetornaVelocidades(p_idGrupo BIGINT)
 BEGIN
     SELECT CONCAT(s.Velocidade, ' Km/h') AS Velocidade, s.DataInicio AS `Data de Início`, fn_Cad2_GerarAlerta(s.FlagEvento) AS `Gerar Alerta`,
-           fn_Cad2_Duracao(s.DataFim) AS `Duração`, fn_Cad2_DataFim(s.DataFim) AS `Data de Fim`, s.Email AS `E-mail`, s.idAlertaVelocidade
+           IF(YEAR(s.DataFim) >= 9999, 'Permanente', 'Temporário') AS `Duração`, fn_Cad2_DataFim(s.DataFim) AS `Data de Fim`, s.Email AS `E-mail`,
+           s.idAlertaVelocidade
       FROM tbGrupoItemPGR i
       JOIN tbAlertaVelocidade s ON s.idAlertaVelocidade = i.idRegistro
      WHERE i.idGrupo = p_idGrupo AND i.FakeDelete = 0 AND i.NomeTabela = 'tbAlertaVelocidade';
