@@ -542,10 +542,11 @@ Public Class OperacaoTests
         Inicia()
         Try
             CriaVeiculo(1103, "LMU 800", "CalAmp")
-            Programa.Consulta("DELETE FROM tbPGR WHERE Nome = 'PGR de Teste'")
-            Programa.Consulta("INSERT INTO tbPGR (idOrganizacao, idCliente, Nome, TempMin, TempMax) VALUES (1, 1, 'PGR de Teste', -5, 8)")
-            Dim idPGR = CLng(Valor("SELECT idPGR FROM tbPGR WHERE Nome = 'PGR de Teste'"))
-            Programa.Consulta("INSERT INTO tbPGRVeiculo (idPGR, idVeiculo) VALUES (@p0, 1103)", idPGR)
+            ' A PGR as Cad_PGR_Embarcador_Regiao saves it: a group with FlagPGR = 1 and its vehicles
+            Programa.Consulta("DELETE FROM tbGrupo WHERE Nome = 'PGR de Teste'")
+            Programa.Consulta("INSERT INTO tbGrupo (idCliente, Nome, FlagPGR) VALUES (1, 'PGR de Teste', 1)")
+            Dim idPGR = CLng(Valor("SELECT idGrupo FROM tbGrupo WHERE Nome = 'PGR de Teste'"))
+            Programa.Consulta("INSERT INTO tbGrupoVeiculo (idGrupo, idVeiculo) VALUES (@p0, 1103)", idPGR)
             AbreMenu(Of frmEmbarcarItensPGR)("Ope_Embarcar_Itens_PGR",
                 Sub(frm)
                     frm.cmbPGR.EditValue = idPGR
@@ -561,9 +562,70 @@ Public Class OperacaoTests
             Assert.True(Mensagem("Embarcar Itens PGR|Cercas enviadas para embarque."))
         Finally
             Programa.Consulta("DELETE FROM tbEmbarqueCercaAlvoLote WHERE idVeiculo = 1103")
-            Programa.Consulta("DELETE FROM tbPGRVeiculo WHERE idVeiculo = 1103")
-            Programa.Consulta("DELETE FROM tbPGR WHERE Nome = 'PGR de Teste'")
+            Programa.Consulta("DELETE FROM tbGrupoVeiculo WHERE idVeiculo = 1103")
+            Programa.Consulta("DELETE FROM tbGrupo WHERE Nome = 'PGR de Teste'")
             RemoveVeiculo(1103)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PGRCadastradoEmbarcaSeusLimitesDeTemperatura()
+        Inicia()
+        Dim idAntes = UltimoComando()
+        Try
+            CriaVeiculo(1107, "TTU 2830", "CalAmp")
+            Programa.Consulta("UPDATE tbGrupo SET FakeDelete = 1 WHERE Nome = 'PGR Temperatura'")
+            Programa.Consulta("INSERT INTO tbAlertaTemperatura (idOrganizacao, idCliente, IndiceTemp, DataInicio, DataFim, TempMinima, TempMaxima, Email) " &
+                              "VALUES (1, 1, 1, '1900-01-01', '9999-12-31', -18, -12, 'pgr@temperatura.example')")
+            Dim idAlerta = CLng(Valor("SELECT MAX(idAlertaTemperatura) FROM tbAlertaTemperatura WHERE Email = 'pgr@temperatura.example'"))
+            ' The PGR made in Cad_PGR_Embarcador_Regiao, with the vehicle and the temperature alert added from frmItemPGR
+            AbreMenu(Of frmPGR)("Cad_PGR_Embarcador_Regiao",
+                Sub(frm)
+                    Assert.True(Ate(Function() Not frm.bgwGrid.IsBusy AndAlso Not frm.pgpProgresso.Visible), "a lista não carregou")
+                    frm.cmdNovoRegistro.PerformClick()
+                    frm.cmbCliente.EditValue = 1L
+                    frm.txtNome.Text = "PGR Temperatura"
+                    frm.cmbComportamentoCerca.EditValue = 0L
+                    frm.cmdSalvar.PerformClick()
+                    Assert.True(Ate(Function() Linha(frm.grdRegistro, "Nome", "PGR Temperatura") >= 0), "o PGR não entrou na lista")
+                    frm.grdRegistro.FocusedRowHandle = Linha(frm.grdRegistro, "Nome", "PGR Temperatura")
+                    PressionaBotao(frm.btnEditar)
+                    For Each item In {New With {.Aba = frm.tabVeiculoPGR, .Botao = frm.cmdIncluirVeiculo, .Campo = "idVeiculo", .Id = 1107L},
+                                      New With {.Aba = frm.tabTemperatura, .Botao = frm.cmdNovoTemperatura, .Campo = "idAlertaTemperatura", .Id = idAlerta}}
+                        Dim it = item
+                        frm.tabItensPGR.SelectedTabPage = it.Aba
+                        AoAbrir(Of frmItemPGR)(Sub() it.Botao.PerformClick(),
+                            Sub(frmItem)
+                                Assert.True(Ate(Function() Linha(frmItem.grdRegistro, it.Campo, it.Id) >= 0), "o item não está na lista")
+                                frmItem.grdRegistro.SelectRow(Linha(frmItem.grdRegistro, it.Campo, it.Id))
+                                Programa.Respostas.Enqueue(DialogResult.Yes)
+                                frmItem.cmdSalvar.PerformClick()
+                            End Sub)
+                    Next
+                End Sub)
+            Dim idPGR = CLng(Valor("SELECT idGrupo FROM tbGrupo WHERE Nome = 'PGR Temperatura' AND FakeDelete = 0"))
+            AbreMenu(Of frmEmbarcarItensPGR)("Ope_Embarcar_Itens_PGR",
+                Sub(frm)
+                    frm.cmbPGR.EditValue = idPGR
+                    Assert.True(Ate(Function() Linha(frm.grdRegistro, "idVeiculo", 1107) >= 0), "os veículos do PGR não carregaram")
+                    frm.chkTemperatura.Checked = True
+                    frm.grdRegistro.SelectRow(Linha(frm.grdRegistro, "idVeiculo", 1107))
+                    Programa.Respostas.Enqueue(DialogResult.Yes)
+                    frm.cmdEmbarcar.PerformClick()
+                End Sub)
+            Assert.Equal("IndiceSensor=0 | LimiteMinimo=-18 | LimiteMaximo=-12",
+                         Valor("SELECT Parametros FROM Comunicacao.tbOutboxStatus WHERE idOutboxStatus > @p0 AND NumSerie = 'TST1107' AND NomeComando = 'EnviaConfiguracaoTemperaturaCalamp'", idAntes))
+            ' A PGR is not one of the groups of Cad_Grupo
+            AbreMenu(Of frmGrupo)("Cad_Grupo",
+                Sub(frm)
+                    Assert.True(Ate(Function() Linha(frm.grdRegistro, "Nome", "Frota São Paulo") >= 0), "os grupos não carregaram")
+                    Assert.Equal(-1, Linha(frm.grdRegistro, "Nome", "PGR Temperatura"))
+                End Sub)
+        Finally
+            Programa.Consulta("UPDATE tbAlertaTemperatura SET FakeDelete = 1 WHERE Email = 'pgr@temperatura.example'")
+            Programa.Consulta("UPDATE tbGrupo SET FakeDelete = 1 WHERE Nome = 'PGR Temperatura'")
+            Programa.Consulta("DELETE FROM tbGrupoVeiculo WHERE idVeiculo = 1107")
+            RemoveVeiculo(1107)
         End Try
     End Sub
 

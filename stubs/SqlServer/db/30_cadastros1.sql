@@ -892,7 +892,8 @@ END$$
 -- Groups of vehicles and users (frmGrupo, frmItemGrupo)
 -- ---------------------------------------------------------------------------------------------
 DROP PROCEDURE IF EXISTS Qry_Dalredex_Cadastro_Grupo_RetornaGrid$$
--- frmGrupo sends its organisation (0 for internal users) under the name @idCliente.
+-- frmGrupo sends its organisation (0 for internal users) under the name @idCliente. PGRs (FlagPGR = 1,
+-- added by 40_cadastros2.sql) are groups of their own screen, not listed here.
 CREATE PROCEDURE Qry_Dalredex_Cadastro_Grupo_RetornaGrid(p_idCliente BIGINT, p_idUsuario BIGINT, p_idRegistro INT)
 BEGIN
     SELECT COALESCE(c.Nome, 'TODOS') AS Cliente, g.Nome, g.Descricao AS `Descrição`,
@@ -902,7 +903,7 @@ BEGIN
            g.idGrupo AS idSistema
       FROM tbGrupo g
       LEFT JOIN tbCliente c ON c.idCliente = g.idCliente
-     WHERE g.FakeDelete = 0
+     WHERE g.FakeDelete = 0 AND g.FlagPGR = 0
        AND fn_Cad1_RegistroVisivel(p_idCliente, p_idUsuario,
                COALESCE(g.idOrganizacao, c.idOrganizacao, (SELECT idOrganizacao FROM tbUsuario WHERE idUsuario = g.idUsuarioCriacao)),
                g.idCliente) = 1

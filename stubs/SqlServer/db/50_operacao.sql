@@ -110,8 +110,9 @@ CREATE TABLE IF NOT EXISTS tbVeiculoMonitoramentoDedicado (
     KEY ix_tbVeiculoMonitoramentoDedicado (idVeiculo)
 );
 
--- PGR (risk-management plans) and driver lists: the rows the upload screens read. frmPGR and
--- frmListaMotorista (Cadastro) maintain them; created here only when no earlier file has.
+-- PGR (risk-management plans) and driver lists: the rows the upload screens read. frmListaMotorista
+-- (Cadastro) maintains the lists; created here only when no earlier file has. tbPGR and tbPGRVeiculo
+-- are no longer read: a PGR is the tbGrupo row (FlagPGR = 1) frmPGR saves.
 CREATE TABLE IF NOT EXISTS tbPGR (
     idPGR               BIGINT       NOT NULL AUTO_INCREMENT PRIMARY KEY,
     idOrganizacao       BIGINT       NOT NULL,
@@ -777,15 +778,19 @@ BEGIN
                    ORDER BY o.idOutboxStatus DESC LIMIT 1), '');
 END $$
 
+-- The PGRs Cad_PGR_Embarcador_Regiao saves: tbGrupo rows with FlagPGR = 1 (40_cadastros2.sql), of the
+-- organisation of their client
 DROP PROCEDURE IF EXISTS Qry_Dalredex_Operacao_EmbarcarItensPGR_RetornaPGR $$
 CREATE PROCEDURE Qry_Dalredex_Operacao_EmbarcarItensPGR_RetornaPGR(IN p_idOrganizacao BIGINT)
 BEGIN
-    SELECT p.Nome, p.idPGR AS idSistema FROM tbPGR p
-    WHERE p.FakeDelete = 0 AND (IFNULL(p_idOrganizacao, 0) = 0 OR p.idOrganizacao = p_idOrganizacao)
+    SELECT p.Nome, p.idGrupo AS idSistema FROM tbGrupo p
+    LEFT JOIN tbCliente c ON c.idCliente = p.idCliente
+    WHERE p.FakeDelete = 0 AND p.FlagPGR = 1 AND (IFNULL(p_idOrganizacao, 0) = 0 OR c.idOrganizacao = p_idOrganizacao)
     ORDER BY p.Nome;
 END $$
 
--- p_idGrupo: the PGR
+-- p_idGrupo: the PGR; its vehicles are in tbGrupoVeiculo, its temperature limits those of its temperature alert
+-- (tbGrupoItemPGR, the lowest sensor first)
 DROP PROCEDURE IF EXISTS Qry_Dalredex_Operacao_EmbarcarItensPGR_RetornaVeiculos $$
 CREATE PROCEDURE Qry_Dalredex_Operacao_EmbarcarItensPGR_RetornaVeiculos(IN p_idGrupo BIGINT, IN p_idUsuario BIGINT)
 BEGIN
@@ -793,13 +798,17 @@ BEGIN
            fnOperacao_EstadoEmbarque(v.idVeiculo, 'EnviaConfiguracaoIButtonSuntech,EnviaConfiguracaoCartaoTecladoSINNAIRFID') AS `Embarque de Motoristas`,
            fnOperacao_EstadoEmbarque(v.idVeiculo, 'EnviaFormulariosGrupo,EnviaDadosFormularios') AS `Embarque de Mensagens`,
            fnOperacao_EstadoEmbarque(v.idVeiculo, 'EnviaConfiguracaoTemperaturaCalamp') AS `Embarque de Temperaturas`,
-           IFNULL((SELECT l.Status FROM tbEmbarqueCercaAlvoLote l WHERE l.idVeiculo = v.idVeiculo AND l.idPGR = p.idPGR
+           IFNULL((SELECT l.Status FROM tbEmbarqueCercaAlvoLote l WHERE l.idVeiculo = v.idVeiculo AND l.idPGR = p.idGrupo
                    ORDER BY l.idEmbarqueCercaAlvoLote DESC LIMIT 1), '') AS `Embarque de Cercas`,
-           IFNULL(p.TempMin, 0) AS TempMin, IFNULL(p.TempMax, 0) AS TempMax, v.idVeiculo
-    FROM tbPGR p
-    JOIN tbPGRVeiculo pv ON pv.idPGR = p.idPGR AND pv.FakeDelete = 0
+           IFNULL(t.TempMinima, 0) AS TempMin, IFNULL(t.TempMaxima, 0) AS TempMax, v.idVeiculo
+    FROM tbGrupo p
+    JOIN tbGrupoVeiculo pv ON pv.idGrupo = p.idGrupo AND pv.FakeDelete = 0
     JOIN tbVeiculo v ON v.idVeiculo = pv.idVeiculo
-    WHERE p.idPGR = p_idGrupo AND fn_Dalredex_VeiculoVisivel(p_idUsuario, v.idVeiculo)
+    LEFT JOIN tbAlertaTemperatura t ON t.idAlertaTemperatura =
+        (SELECT a.idAlertaTemperatura FROM tbGrupoItemPGR i JOIN tbAlertaTemperatura a ON a.idAlertaTemperatura = i.idRegistro
+         WHERE i.idGrupo = p.idGrupo AND i.NomeTabela = 'tbAlertaTemperatura' AND i.FakeDelete = 0 AND a.FakeDelete = 0
+         ORDER BY a.IndiceTemp, a.idAlertaTemperatura LIMIT 1)
+    WHERE p.idGrupo = p_idGrupo AND p.FlagPGR = 1 AND fn_Dalredex_VeiculoVisivel(p_idUsuario, v.idVeiculo)
     ORDER BY v.Placa;
 END $$
 
