@@ -343,7 +343,9 @@ Module Main
                                         Dim Resultado As Integer = frmUsuarioLogado.DialogResult
                                         frmUsuarioLogado.Dispose()
                                         If Resultado = Windows.Forms.DialogResult.OK Then
-                                            ExecutaProcedimentoThread("Upd_Dalredex_Home_AtualizaDadosUsuarioLogado", idUsuario, strIdModulo, 0, _
+                                            'O novo acesso segue com a sua chave (abaixo); a sessão que o permitiu libera o acesso
+                                            blnExibeNormal = blnLogin
+                                            If Not blnLogin Then ExecutaProcedimentoThread("Upd_Dalredex_Home_AtualizaDadosUsuarioLogado", idUsuario, strIdModulo, 0, _
                                                 CStr(dtOperacao), ChaveAutenticacao, strNumVersao)
                                         ElseIf Resultado = Windows.Forms.DialogResult.Cancel Then
                                             'Caso o usuário tenha escolhido sair do sistema
@@ -352,8 +354,7 @@ Module Main
                                             End
                                         ElseIf Resultado = Windows.Forms.DialogResult.Abort Then
                                             MessageBox.Show("O usuário da sessão anterior recusou o novo acesso ao sistema.", "Acesso ao Sistema Recusado", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                                            'E saia da aplicação
-                                            EncerraAcessoUsuario()
+                                            'E saia da aplicação (o acesso registrado já é de outra chave e fica como está)
                                             Application.Exit()
                                             End
                                             'Caso o usuário tenha decidido continuar no sistema como um usuário que já estava logado ou selecionou a opção não

@@ -52,20 +52,23 @@ Partial Public Class frmPrincipal
                 objSolicitarPosicao.ShowDialog()
                 objSolicitarPosicao.Dispose()
             Case "Pop_Ope_Copiar_Coordenada"
-                ' Both copy actions read the focused grid row, not the ids passed to this method.
+                ' Both copy actions read the row of the vehicle passed to this method, which the map's menu
+                ' gives and which need not be the focused grid row.
                 Try
+                    Dim rowVeiculo As DataRow = CType(grdPrincipal.DataSource, DataTable).Rows.Cast(Of DataRow).First(Function(r) r("idVeiculo").ToString = idVeiculoGrid)
                     My.Computer.Clipboard.Clear()
                     ' Commas in each number become dots so a comma decimal separator can't clash
                     ' with the comma between latitude and longitude. For example, "-23,55" and
                     ' "-46,63" become "-23.55,-46.63".
-                    My.Computer.Clipboard.SetText(grdVeiculo.GetFocusedDataRow.Item("Latitude").ToString.Replace(",", ".") & "," & grdVeiculo.GetFocusedDataRow.Item("Longitude").ToString.Replace(",", "."))
+                    My.Computer.Clipboard.SetText(rowVeiculo.Item("Latitude").ToString.Replace(",", ".") & "," & rowVeiculo.Item("Longitude").ToString.Replace(",", "."))
                     MessageBox.Show("Coordenadas copiadas para a área de transferência com sucesso!", "Copiar Coordenadas", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Catch ex As Exception
                     MessageBox.Show("Ocorreu um erro ao copiar as coordenadas para a área de transferência." & vbCrLf & vbCrLf & "Erro: " & ex.Message, "Copiar Coordenadas", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
             Case "Pop_Ope_Copiar_Endereco"
                 Try
-                    Dim strEndereco As String = "Endereço: " & grdVeiculo.GetFocusedDataRow.Item("Endereço").ToString & " - " & grdVeiculo.GetFocusedDataRow.Item("Cidade").ToString & "/" & grdVeiculo.GetFocusedDataRow.Item("UF").ToString & vbCrLf & "Coordenadas: " & grdVeiculo.GetFocusedDataRow.Item("Latitude").ToString.Replace(",", ".") & "," & grdVeiculo.GetFocusedDataRow.Item("Longitude").ToString.Replace(",", ".")
+                    Dim rowVeiculo As DataRow = CType(grdPrincipal.DataSource, DataTable).Rows.Cast(Of DataRow).First(Function(r) r("idVeiculo").ToString = idVeiculoGrid)
+                    Dim strEndereco As String = "Endereço: " & rowVeiculo.Item("Endereço").ToString & " - " & rowVeiculo.Item("Cidade").ToString & "/" & rowVeiculo.Item("UF").ToString & vbCrLf & "Coordenadas: " & rowVeiculo.Item("Latitude").ToString.Replace(",", ".") & "," & rowVeiculo.Item("Longitude").ToString.Replace(",", ".")
 
                     My.Computer.Clipboard.Clear()
                     My.Computer.Clipboard.SetText(strEndereco)
@@ -249,7 +252,7 @@ Partial Public Class frmPrincipal
         If MessageBox.Show("Deseja efetuar a troca do usuário " & NomeUsuario & "?", "Trocar Usuário", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             ' Switching user starts a new copy of this executable and then closes this form. If
             ' starting it throws, the form stays open.
-            Start(My.Application.Info.DirectoryPath & "\" & My.Application.Info.AssemblyName & ".exe")
+            Start(IO.Path.Combine(My.Application.Info.DirectoryPath, My.Application.Info.AssemblyName & ".exe"))
             Close()
         End If
     End Sub

@@ -21,7 +21,7 @@ Public Class frmUsuarioLogado
                                    ", '" &
                                    Date.Now &
                                    "', '" &
-                                   Main.ChaveAutenticacao &
+                                   strNovaChave &
                                    "', " &
                                    Main.strNumVersao
 

@@ -173,16 +173,25 @@ Public Class InicioTests
             Sub()
                 OutraSessao("CHAVEDAOUTRASESSAO")
                 ChaveAutenticacao = Nothing
+                Dim strChave = ""
                 Programa.AoAbrir(Of frmUsuarioLogado)(Sub() VerificaUsuarioLogado(idUsuario, Now, 1, True),
                     Sub(f)
                         Assert.Equal("Acesso ao Sistema em Andamento", f.Text)
                         Assert.StartsWith("O usuário Usuário de Teste já está acessando o sistema em outro computador.", f.lblMensagem.Text)
                         Assert.False(f.cmdNao.Visible)
-                        ' the earlier session ends (its EncerraAcessoUsuario): the next poll lets this one in
+                        ' the seat now shows this login's key (the open session's check sees a new access); nobody
+                        ' answers: the polls go on waiting
+                        strChave = Sessao()("ChaveAutenticacao").ToString
+                        Assert.Equal(32, strChave.Length)
+                        Programa.Espera(6000)
+                        Assert.Equal(DialogResult.None, f.DialogResult)
+                        ' the earlier session ends or lets it in (either frees the seat): the next poll lets this one in
                         Programa.Consulta("UPDATE Dalredex.tbUsuarioLogado SET Status = 0, ChaveAutenticacao = '0' WHERE idUsuario = 801")
                         Assert.True(Ate(Function() f.DialogResult = DialogResult.OK, 8000))
                     End Sub, DialogResult.OK)
-                Assert.Equal("0", Sessao()("Status").ToString)
+                ' it goes on holding the seat with its key
+                Assert.Equal(strChave, ChaveAutenticacao)
+                Assert.True(Ate(Function() Sessao()("Status").ToString = "1" AndAlso Sessao()("ChaveAutenticacao").ToString = strChave))
             End Sub)
     End Sub
 

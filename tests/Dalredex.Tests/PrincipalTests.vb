@@ -157,6 +157,13 @@ Public Class PrincipalTests
         Programa.Espera(200)
     End Sub
 
+    ''' <summary>What a command prints.</summary>
+    Private Shared Function Saida(strPrograma As String, strArgs As String) As String
+        Using p = Process.Start(New ProcessStartInfo(strPrograma, strArgs) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Return p.StandardOutput.ReadToEnd
+        End Using
+    End Function
+
     Private Shared Function Unzip(strArq As String) As String
         Dim psi As New ProcessStartInfo("unzip", "-p """ & strArq & """") With {.UseShellExecute = False, .RedirectStandardOutput = True}
         Using p = Process.Start(psi)
@@ -451,6 +458,26 @@ Public Class PrincipalTests
     End Sub
 
     <Fact>
+    Public Sub MenuDoVeiculoNoMapaCopiaOVeiculoDoMenu()
+        Dim frm = Inicia()
+        Try
+            Clica(frm.pnlMostraMapa)
+            Assert.True(Ate(Function() frm.wvMapaPrincipal.CoreWebView2 IsNot Nothing AndAlso frm.wvMapaPrincipal.CoreWebView2.Source IsNot Nothing))
+            Programa.Espera(300)
+            ' GHI7J89 is the grid's focused row; the map's menu is opened on ABC1D23 (vehicle 1)
+            frm.grdVeiculo.FocusedRowHandle = Linha(frm, "GHI7J89")
+            frm.wvMapaPrincipal.SimulateWebMessage("ItemMenu|Pop_Ope_Copiar_Coordenada|1")
+            Assert.True(Ate(Function() Mensagem("Copiar Coordenadas|")))
+            Assert.Equal("-23.55052,-46.633308", Clipboard.GetText())
+            frm.wvMapaPrincipal.SimulateWebMessage("ItemMenu|Pop_Ope_Copiar_Endereco|1")
+            Assert.True(Ate(Function() Mensagem("Copiar Endereço|")))
+            Assert.StartsWith("Endereço: Praça da Sé, 100 - Sé - São Paulo/SP", Clipboard.GetText())
+        Finally
+            FechaPrincipalDoMapa(frm)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub VeiculoComPendenciaFinanceiraNaoTemMenu()
         Dim frm = Inicia()
         Dim mnu = MenuDoVeiculo(frm, "DEF4G56")
@@ -587,6 +614,22 @@ Public Class PrincipalTests
         Assert.Contains("Trocar Usuário|Deseja efetuar a troca do usuário Administrador?", Programa.Mensagens)
         Assert.False(frm.IsDisposed)
         Assert.True(frm.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub TrocarUsuarioAbreOLoginNumaNovaCopia()
+        Dim frm = Inicia()
+        Programa.Respostas.Enqueue(DialogResult.Yes)
+        Programa.ItemMenu(frm.mnuPrincipal.Items, "Ope_Efetuar_Logoff").PerformClick()
+        Try
+            ' the new copy of the program shows its frmLogin on this display, and this window closes
+            Assert.True(Ate(Function() Saida("xwininfo", "-root -tree").Contains("""Login do Sistema"""), 20000), "o login da nova cópia não abriu")
+            Assert.True(Ate(Function() frm.IsDisposed, 5000))
+        Finally
+            For Each strPid In Saida("pgrep", "-P " & Process.GetCurrentProcess.Id & " -f Dalredex.exe").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+                Process.GetProcessById(CInt(strPid)).Kill()
+            Next
+        End Try
     End Sub
 
     <Fact>
