@@ -110,26 +110,8 @@ CREATE TABLE IF NOT EXISTS tbVeiculoMonitoramentoDedicado (
     KEY ix_tbVeiculoMonitoramentoDedicado (idVeiculo)
 );
 
--- PGR (risk-management plans) and driver lists: the rows the upload screens read. frmListaMotorista
--- (Cadastro) maintains the lists; created here only when no earlier file has. tbPGR and tbPGRVeiculo
--- are no longer read: a PGR is the tbGrupo row (FlagPGR = 1) frmPGR saves.
-CREATE TABLE IF NOT EXISTS tbPGR (
-    idPGR               BIGINT       NOT NULL AUTO_INCREMENT PRIMARY KEY,
-    idOrganizacao       BIGINT       NOT NULL,
-    idCliente           BIGINT       NULL,
-    Nome                VARCHAR(100) NOT NULL,
-    TempMin             INT          NULL,
-    TempMax             INT          NULL,
-    FakeDelete          TINYINT(1)   NOT NULL DEFAULT 0,
-    DataCriacao         DATETIME     NOT NULL DEFAULT CURRENT_TIMESTAMP
-);
-CREATE TABLE IF NOT EXISTS tbPGRVeiculo (
-    idPGRVeiculo        BIGINT       NOT NULL AUTO_INCREMENT PRIMARY KEY,
-    idPGR               BIGINT       NOT NULL,
-    idVeiculo           BIGINT       NOT NULL,
-    FakeDelete          TINYINT(1)   NOT NULL DEFAULT 0,
-    KEY ix_tbPGRVeiculo (idPGR)
-);
+-- Driver lists: the rows the upload screens read. frmListaMotorista (Cadastro) maintains them; created
+-- here only when no earlier file has. (A PGR is the tbGrupo row, FlagPGR = 1, that frmPGR saves.)
 CREATE TABLE IF NOT EXISTS tbListaMotorista (
     idListaMotorista    BIGINT       NOT NULL AUTO_INCREMENT PRIMARY KEY,
     idOrganizacao       BIGINT       NOT NULL,
