@@ -156,7 +156,10 @@ Public Class AlertasTests
         Programa.Espera(200)
     End Sub
 
-    ''' <summary>Opens the vehicle's open-alert list from the pop-up menu, double-clicks the alert and hands over its window.</summary>
+    ''' <summary>
+    ''' Opens the vehicle's list strItem (open alerts unless told) from the pop-up menu, double-clicks the alert or message
+    ''' and hands over its window.
+    ''' </summary>
     Private Shared Sub AbreAlerta(idVeiculo As Integer, idEvento As Long, verificar As Action(Of frmEventoMensagem), Optional strItem As String = "Pop_Con_Alerta_Aberto")
         PopUp(Of frmListaAlertasMensagens)(strItem, idVeiculo,
             Sub(lista)
@@ -470,20 +473,15 @@ Public Class AlertasTests
         Dim frm = Principal()
         AtualizaContadores(frm)
         Dim intAntes = QtdeMensagens(frm)
-        PopUp(Of frmListaAlertasMensagens)("Pop_Con_Mensagem_Nao_Lida", 1,
-            Sub(lista)
-                EsperaLista(lista)
-                Programa.AoAbrir(Of frmEventoMensagem)(Sub() DuploClique(lista, idMensagem),
-                    Sub(ev)
-                        EsperaEvento(ev)
-                        Assert.StartsWith("Mensagem de Teclado N° " & idMensagem, ev.Text)
-                        Assert.Equal("Mensagem Lida", ev.cmdConcluir.Text)
-                        Dim dt = CType(ev.grdMensagem.DataSource, DataTable)
-                        Assert.Contains(dt.Rows.Cast(Of DataRow), Function(r) CStr(r("Valor")) = "Saída do cliente")
-                        ev.cmdConcluir.PerformClick()
-                        EsperaEvento(ev)
-                    End Sub)
-            End Sub)
+        AbreAlerta(1, idMensagem,
+            Sub(ev)
+                Assert.StartsWith("Mensagem de Teclado N° " & idMensagem, ev.Text)
+                Assert.Equal("Mensagem Lida", ev.cmdConcluir.Text)
+                Dim dt = CType(ev.grdMensagem.DataSource, DataTable)
+                Assert.Contains(dt.Rows.Cast(Of DataRow), Function(r) CStr(r("Valor")) = "Saída do cliente")
+                ev.cmdConcluir.PerformClick()
+                EsperaEvento(ev)
+            End Sub, "Pop_Con_Mensagem_Nao_Lida")
         Assert.True(CBool(Escalar("SELECT FlagLida FROM tbMensagemTeclado WHERE idMensagemTeclado = @p0", idMensagem)))
         AtualizaContadores(frm)
         Assert.Equal(intAntes - 1, QtdeMensagens(frm))
@@ -493,21 +491,16 @@ Public Class AlertasTests
     Public Sub ResponderAoMotorista_EnviaAMensagemPeloCommandManager()
         Dim idMensagem = NovaMensagem(1, Unico("Mensagem Resposta"), "Preciso de ajuda")
         Dim idAntes = CLng(Escalar("SELECT COALESCE(MAX(idOutboxStatus), 0) FROM Comunicacao.tbOutboxStatus"))
-        PopUp(Of frmListaAlertasMensagens)("Pop_Con_Mensagem_Nao_Lida", 1,
-            Sub(lista)
-                EsperaLista(lista)
-                Programa.AoAbrir(Of frmEventoMensagem)(Sub() DuploClique(lista, idMensagem),
-                    Sub(ev)
-                        EsperaEvento(ev)
-                        Programa.Mensagens.Clear()
-                        ev.cmdEnviarMensagem2.PerformClick()   ' empty text: not sent
-                        Assert.Equal("O campo MENSAGEM não pode estar em branco!", ev.txtMensagem.ErrorText)
-                        ev.txtMensagem.Text = "Equipe a caminho"
-                        ev.cmdEnviarMensagem2.PerformClick()
-                        Programa.Espera(500)
-                        Assert.Contains("Comando Enviado|Mensagem Enviada com Sucesso!", Programa.Mensagens)
-                    End Sub)
-            End Sub)
+        AbreAlerta(1, idMensagem,
+            Sub(ev)
+                Programa.Mensagens.Clear()
+                ev.cmdEnviarMensagem2.PerformClick()   ' empty text: not sent
+                Assert.Equal("O campo MENSAGEM não pode estar em branco!", ev.txtMensagem.ErrorText)
+                ev.txtMensagem.Text = "Equipe a caminho"
+                ev.cmdEnviarMensagem2.PerformClick()
+                Programa.Espera(500)
+                Assert.Contains("Comando Enviado|Mensagem Enviada com Sucesso!", Programa.Mensagens)
+            End Sub, "Pop_Con_Mensagem_Nao_Lida")
         Dim dt = Programa.Consulta("SELECT Parametros FROM Comunicacao.tbOutboxStatus WHERE idOutboxStatus > @p0 AND idVeiculo = 1", idAntes)
         Assert.Equal(1, dt.Rows.Count)
         Assert.Contains("Equipe a caminho", CStr(dt.Rows(0)(0)))
@@ -521,20 +514,15 @@ Public Class AlertasTests
         Dim idSegunda = NovaMensagem(2, strMensagem, "Pneu furado")
         Dim idAntes = CLng(Escalar("SELECT COALESCE(MAX(idOutboxStatus), 0) FROM Comunicacao.tbOutboxStatus"))
         Try
-            PopUp(Of frmListaAlertasMensagens)("Pop_Con_Mensagem_Nao_Lida", 1,
-                Sub(lista)
-                    EsperaLista(lista)
-                    Programa.AoAbrir(Of frmEventoMensagem)(Sub() DuploClique(lista, idPrimeira),
-                        Sub(ev)
-                            EsperaEvento(ev)
-                            ev.cmdProximoAlerta.PerformClick()
-                            EsperaEvento(ev)
-                            Assert.StartsWith("Mensagem de Teclado N° " & idSegunda & " - Placa: DEF4G56", ev.Text)
-                            ev.txtMensagem.Text = "Socorro a caminho"
-                            ev.cmdEnviarMensagem2.PerformClick()
-                            Programa.Espera(500)
-                        End Sub)
-                End Sub)
+            AbreAlerta(1, idPrimeira,
+                Sub(ev)
+                    ev.cmdProximoAlerta.PerformClick()
+                    EsperaEvento(ev)
+                    Assert.StartsWith("Mensagem de Teclado N° " & idSegunda & " - Placa: DEF4G56", ev.Text)
+                    ev.txtMensagem.Text = "Socorro a caminho"
+                    ev.cmdEnviarMensagem2.PerformClick()
+                    Programa.Espera(500)
+                End Sub, "Pop_Con_Mensagem_Nao_Lida")
             Dim dt = Programa.Consulta("SELECT NumSerie FROM Comunicacao.tbOutboxStatus WHERE idOutboxStatus > @p0", idAntes)
             Assert.Equal({"100002"}, dt.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray)
         Finally

@@ -558,20 +558,14 @@ Public Class Cadastros2Tests
         ' One alert without a time limit, one until an end date; their categories picked by name
         Programa.Consulta("INSERT INTO tbAlertaSensor (idOrganizacao, idCliente, idCategoriaSensor, DataInicio, DataFim, Email) " &
                           "SELECT 1, 1, idCategoriaSensor, '1900-01-01', IF(Nome = 'Porta', '9999-12-31', '2099-06-30'), 'pgr@sensores.example' FROM tbCategoriaSensor WHERE Nome IN ('Ignição', 'Porta')")
-        Dim ids = Programa.Consulta("SELECT idAlertaSensor FROM tbAlertaSensor WHERE Email = 'pgr@sensores.example' AND FakeDelete = 0").Rows.Cast(Of DataRow).Select(Function(r) r(0)).ToList
+        Dim ids = Programa.Consulta("SELECT idAlertaSensor FROM tbAlertaSensor WHERE Email = 'pgr@sensores.example' AND FakeDelete = 0").Rows.Cast(Of DataRow).Select(Function(r) r(0)).ToArray
         Try
             AbreMenu(Of frmPGR)("Cad_PGR_Embarcador_Regiao",
                 Sub(frm)
                     EsperaLista(frm)
                     Edita(frm, "Nome", "PGR Sensores")
                     frm.tabItensPGR.SelectedTabPage = frm.tabSensorPGR
-                    AoAbrir(Of frmItemPGR)(Sub() frm.cmdNovoSensor.PerformClick(),
-                        Sub(frmItem)
-                            Assert.True(Ate(Function() ids.All(Function(id) Linha(frmItem.grdRegistro, "idAlertaSensor", id) >= 0)), "os alertas não carregaram")
-                            ids.ForEach(Sub(id) frmItem.grdRegistro.SelectRow(Linha(frmItem.grdRegistro, "idAlertaSensor", id)))
-                            Programa.Respostas.Enqueue(DialogResult.Yes)
-                            frmItem.cmdSalvar.PerformClick()
-                        End Sub)
+                    IncluiItensPGR(frm.cmdNovoSensor, "idAlertaSensor", ids)
                     Assert.True(Ate(Function() frm.grdViewSensorPGR.RowCount = 2), "os alertas de sensor do PGR não aparecem")
                     Assert.Equal({"Ignição", "Porta"}, ValoresColuna(frm.grdViewSensorPGR, "Sensor").OrderBy(Function(s) s).ToArray)
                 End Sub)

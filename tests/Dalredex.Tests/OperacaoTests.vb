@@ -29,11 +29,6 @@ Public Class OperacaoTests
         Return dt.Rows.Cast(Of DataRow).Any(Function(r) r("Placa").ToString = strPlaca)
     End Function
 
-    ''' <summary>A click on a control, as the mouse gives it.</summary>
-    Private Shared Sub Clica(ctl As Control)
-        ctl.GetType.GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, New Object() {EventArgs.Empty})
-    End Sub
-
     ''' <summary>
     ''' A click on the button of an in-cell button editor: DevExpress raises the item's ButtonClick and, the in-place
     ''' editor being clicked, its Click (some screens handle one, some the other).
@@ -652,18 +647,10 @@ Public Class OperacaoTests
                     Assert.True(Ate(Function() Linha(frm.grdRegistro, "Nome", "PGR Temperatura") >= 0), "o PGR não entrou na lista")
                     frm.grdRegistro.FocusedRowHandle = Linha(frm.grdRegistro, "Nome", "PGR Temperatura")
                     PressionaBotao(frm.btnEditar)
-                    For Each item In {New With {.Aba = frm.tabVeiculoPGR, .Botao = frm.cmdIncluirVeiculo, .Campo = "idVeiculo", .Id = 1107L},
-                                      New With {.Aba = frm.tabTemperatura, .Botao = frm.cmdNovoTemperatura, .Campo = "idAlertaTemperatura", .Id = idAlerta}}
-                        Dim it = item
-                        frm.tabItensPGR.SelectedTabPage = it.Aba
-                        AoAbrir(Of frmItemPGR)(Sub() it.Botao.PerformClick(),
-                            Sub(frmItem)
-                                Assert.True(Ate(Function() Linha(frmItem.grdRegistro, it.Campo, it.Id) >= 0), "o item não está na lista")
-                                frmItem.grdRegistro.SelectRow(Linha(frmItem.grdRegistro, it.Campo, it.Id))
-                                Programa.Respostas.Enqueue(DialogResult.Yes)
-                                frmItem.cmdSalvar.PerformClick()
-                            End Sub)
-                    Next
+                    frm.tabItensPGR.SelectedTabPage = frm.tabVeiculoPGR
+                    IncluiItensPGR(frm.cmdIncluirVeiculo, "idVeiculo", 1107L)
+                    frm.tabItensPGR.SelectedTabPage = frm.tabTemperatura
+                    IncluiItensPGR(frm.cmdNovoTemperatura, "idAlertaTemperatura", idAlerta)
                 End Sub)
             Dim idPGR = CLng(Valor("SELECT idGrupo FROM tbGrupo WHERE Nome = 'PGR Temperatura' AND FakeDelete = 0"))
             AbreMenu(Of frmEmbarcarItensPGR)("Ope_Embarcar_Itens_PGR",

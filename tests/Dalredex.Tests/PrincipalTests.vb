@@ -26,11 +26,6 @@ Public Class PrincipalTests
         Programa.Espera(200)
     End Sub
 
-    ''' <summary>A click on a control, through its own Click handlers.</summary>
-    Private Shared Sub Clica(ctl As Control)
-        ctl.GetType.GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, New Object() {EventArgs.Empty})
-    End Sub
-
     Private Shared Sub Tecla(frm As Form, k As Keys)
         frm.GetType.GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, New Object() {New KeyEventArgs(k)})
     End Sub
@@ -160,13 +155,6 @@ Public Class PrincipalTests
     ''' <summary>What a command prints.</summary>
     Private Shared Function Saida(strPrograma As String, strArgs As String) As String
         Using p = Process.Start(New ProcessStartInfo(strPrograma, strArgs) With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            Return p.StandardOutput.ReadToEnd
-        End Using
-    End Function
-
-    Private Shared Function Unzip(strArq As String) As String
-        Dim psi As New ProcessStartInfo("unzip", "-p """ & strArq & """") With {.UseShellExecute = False, .RedirectStandardOutput = True}
-        Using p = Process.Start(psi)
             Dim s = p.StandardOutput.ReadToEnd
             p.WaitForExit()
             Return s
@@ -193,7 +181,7 @@ Public Class PrincipalTests
         GeraImpressao(frm.grdPrincipal, "Veículos", 3, strPdf)
         Programa.Espera(300)
         Assert.False(Mensagem("Erro ao Gerar Documento|"), String.Join(" / ", Programa.Mensagens))
-        Dim strPlanilha = Unzip(strXlsx)
+        Dim strPlanilha = Saida("unzip", "-p """ & strXlsx & """")
         Assert.Contains("ABC1D23", strPlanilha)
         Assert.Contains("JKL0M12", strPlanilha)
         Dim bytPdf = IO.File.ReadAllBytes(strPdf)

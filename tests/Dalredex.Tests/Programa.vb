@@ -77,6 +77,27 @@ Public Module Programa
         AoAbrir(Of T)(Sub() item.PerformClick(), verificar)
     End Sub
 
+    ''' <summary>A click on a control, as the mouse gives it (its OnClick, so its own Click handlers run).</summary>
+    Public Sub Clica(ctl As Control)
+        ctl.GetType.GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Clicks botao of frmPGR (a tab's "add" button), ticks the rows of the frmItemPGR it opens whose strCampo holds one
+    ''' of ids once they are listed, and saves them (Yes to its question).
+    ''' </summary>
+    Public Sub IncluiItensPGR(botao As Control, strCampo As String, ParamArray ids() As Object)
+        AoAbrir(Of frmItemPGR)(Sub() CType(botao, Object).PerformClick(),
+            Sub(frmItem)
+                Assert.True(Ate(Function() ids.All(Function(id) Linha(frmItem.grdRegistro, strCampo, id) >= 0)), "os itens não estão na lista")
+                For Each id In ids
+                    frmItem.grdRegistro.SelectRow(Linha(frmItem.grdRegistro, strCampo, id))
+                Next
+                Respostas.Enqueue(DialogResult.Yes)
+                frmItem.cmdSalvar.PerformClick()
+            End Sub)
+    End Sub
+
     ''' <summary>The menu item named strItem at any depth (Mono's Items.Find does not look into drop-downs).</summary>
     Public Function ItemMenu(itens As ToolStripItemCollection, strItem As String) As ToolStripMenuItem
         For Each it In itens.OfType(Of ToolStripMenuItem)()
