@@ -198,10 +198,10 @@ Partial Class frmContraSenha
         '
         'pnlCampos
         '
+        Me.pnlCampos.Controls.Add(Me.pnlCamposContraSenha)
         Me.pnlCampos.Controls.Add(Me.pnlImobilizador)
         Me.pnlCampos.Controls.Add(Me.pnlSeparador2)
         Me.pnlCampos.Controls.Add(Me.PanelControl1)
-        Me.pnlCampos.Controls.Add(Me.pnlCamposContraSenha)
         Me.pnlCampos.Dock = System.Windows.Forms.DockStyle.Left
         Me.pnlCampos.Location = New System.Drawing.Point(6, 25)
         Me.pnlCampos.Name = "pnlCampos"

@@ -338,6 +338,10 @@ Public Class OperacaoTests
                                       "<Package><Data Password=""X7Y8Z9"" Validity=""" & Now.ToUniversalTime.ToString("yyyy-MM-dd HH:mm:ss") & """ Lat=""-23.5"" Long=""-46.6""/></Package>")
                     Assert.True(Ate(Function() frm.pnlCamposContraSenha.Enabled), "a contra-senha não apareceu")
                     Assert.Equal("X7Y8Z9", frm.txtContraSenha.Text)
+                    Dim caixa = frm.PanelControl1.RectangleToScreen(frm.PanelControl1.ClientRectangle)
+                    For Each t In {frm.txtContraSenha, frm.txtValidade}
+                        Assert.True(t.Visible AndAlso Not caixa.IntersectsWith(t.RectangleToScreen(t.ClientRectangle)), t.Name & " sob o cliente/veículo")
+                    Next
                     Assert.Equal("Praça da Sé, 100 - Sé", frm.txtEndereco.Text)
                 End Sub)
         Finally
