@@ -236,6 +236,7 @@ Public Class frmMotorista
             txtCidade.Text = ""
             cmbUF.EditValue = Nothing
             txtMatricula.Text = ""
+            txtIButton.Text = ""
             cmbTipoMotorista.EditValue = Nothing
             txtSenha.Text = ""
             txtConfereSenha.Text = ""

@@ -374,6 +374,8 @@ Public Class Cadastros1Tests
         AbreMenu(Of frmMotorista)("Cad_Motorista",
             Sub(frm)
                 EsperaLista(frm)
+                Edita(frm, "Nome", "João da Silva") ' a driver with an iButton shown first
+                frm.cmdCancelar.PerformClick()
                 frm.cmdNovoRegistro.PerformClick()
                 Programa.Espera(200)
                 PreencheMotorista(frm, "6927")
@@ -381,6 +383,7 @@ Public Class Cadastros1Tests
                 Salva(frm)
                 Assert.True(Mensagem("Salvar Motorista|Registro cadastrado com sucesso."), String.Join(" / ", Programa.Mensagens))
             End Sub)
+        Assert.Equal("", Valor("SELECT Ibutton FROM tbMotorista WHERE Nome = 'Cad1 Motorista'"))
         Programa.Consulta("DELETE FROM tbMotorista WHERE Nome LIKE 'Cad1%'")
     End Sub
 
