@@ -674,7 +674,7 @@ Public Class Cadastros2Tests
     Private Shared Sub PreencheAgendamento(frm As frmAgendamentoRelatorio)
         frm.cmdNovoRegistro.PerformClick()
         Programa.Espera(200)
-        frm.cmbTipoRelatorio.EditValue = 1
+        frm.cmbTipoRelatorio.EditValue = 5 ' Distância Percorrida
         frm.cmbCliente.EditValue = 1L
         Programa.Espera(200)
         frm.cmbTipoVeiculo.EditValue = 0L
@@ -699,7 +699,7 @@ Public Class Cadastros2Tests
                 Assert.True(i >= 0)
                 Assert.Equal("ABC1D23", frm.grdRegistro.GetRowCellValue(i, "Placa").ToString)
                 Assert.Equal("Pendente", frm.grdRegistro.GetRowCellValue(i, "Status").ToString)
-                Assert.Equal("Alertas", frm.grdRegistro.GetRowCellValue(i, "Relatório").ToString)
+                Assert.Equal("Distância Percorrida", frm.grdRegistro.GetRowCellValue(i, "Relatório").ToString)
                 Exclui(frm, "Email", "agenda@teste.example")
                 Assert.Contains("Excluir Agendamento|Registro excluído com sucesso.", Programa.Mensagens)
                 EsperaLista(frm)

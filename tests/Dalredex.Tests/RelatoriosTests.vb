@@ -267,8 +267,16 @@ Public Class RelatoriosTests
                         Assert.Equal({"GHI7J89"}, lstMarcados.ToArray)
                         Assert.Equal(Dia(1), frmAgenda.dtInicio.DateTime)
                         Assert.Equal(Dia(1).AddDays(30), frmAgenda.dtFim.DateTime)
+                        frmAgenda.txtEmail.Text = "trinta@teste.example"
+                        frmAgenda.cmdSalvar.PerformClick()
+                        Programa.Espera(300)
                     End Sub)
             End Sub)
+        Dim dt = Programa.Consulta("SELECT idVeiculo, idRelatorio, idTipoVeiculo, DataInicio, DataFim FROM tbAgendamentoRelatorio WHERE EmailAviso = 'trinta@teste.example'")
+        Programa.Consulta("DELETE FROM tbAgendamentoRelatorio WHERE EmailAviso = 'trinta@teste.example'")
+        Assert.Equal(1, dt.Rows.Count)
+        Assert.Equal({3L, 2L, 0L}, {CLng(dt.Rows(0)("idVeiculo")), CLng(dt.Rows(0)("idRelatorio")), CLng(dt.Rows(0)("idTipoVeiculo"))})
+        Assert.Equal({Dia(1), Dia(1).AddDays(30)}, {CDate(dt.Rows(0)("DataInicio")), CDate(dt.Rows(0)("DataFim"))})
     End Sub
 
     <Fact>

@@ -296,7 +296,7 @@ CREATE TABLE IF NOT EXISTS tbItemClienteAceiteEspelhamentoAutomatico (
 -- ---------------------------------------------------------------------------------------------
 -- The names the report history (70_relatorios.sql) gives each id
 INSERT INTO tbTipoRelatorioAgendado (idTipoRelatorioAgendado, Nome) VALUES
-    (1, 'Alertas'), (2, 'Posição'), (3, 'Utilização'), (4, 'Utilização Fora do Expediente'),
+    (2, 'Posição'), (3, 'Utilização'), (4, 'Utilização Fora do Expediente'),
     (5, 'Distância Percorrida'), (6, 'Posição Detalhada'), (7, 'Identificação do Motorista')
 ON DUPLICATE KEY UPDATE Nome = VALUES(Nome);
 
