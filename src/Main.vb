@@ -343,10 +343,13 @@ Module Main
                                         Dim Resultado As Integer = frmUsuarioLogado.DialogResult
                                         frmUsuarioLogado.Dispose()
                                         If Resultado = Windows.Forms.DialogResult.OK Then
-                                            'O novo acesso segue com a sua chave (abaixo); a sessão que o permitiu libera o acesso
+                                            'O novo acesso segue com a sua chave (abaixo); a sessão que o permitiu libera o acesso e sai do sistema
                                             blnExibeNormal = blnLogin
-                                            If Not blnLogin Then ExecutaProcedimentoThread("Upd_Dalredex_Home_AtualizaDadosUsuarioLogado", idUsuario, strIdModulo, 0, _
-                                                CStr(dtOperacao), ChaveAutenticacao, strNumVersao)
+                                            If Not blnLogin Then
+                                                EncerraAcessoUsuario()
+                                                Application.Exit()
+                                                End
+                                            End If
                                         ElseIf Resultado = Windows.Forms.DialogResult.Cancel Then
                                             'Caso o usuário tenha escolhido sair do sistema
                                             EncerraAcessoUsuario()

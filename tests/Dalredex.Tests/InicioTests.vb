@@ -195,22 +195,32 @@ Public Class InicioTests
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' frmUsuarioLogado as VerificaUsuarioLogado(idUsuario, Now, 1, False) opens it when the seat holds another key: every
+    ''' answer there ends the program (End), which would end the test run, so the tests open it here as that does.
+    ''' </summary>
+    Private Shared Function PerguntaASessaoAberta(strNovaChave As String) As DialogResult
+        Using f As New frmUsuarioLogado
+            f.PassaDados(False, strNovaChave)
+            Return f.ShowDialog()
+        End Using
+    End Function
+
     <Fact>
     Public Sub NovoAcessoEmOutroComputadorPerguntaSePermite()
         SessaoDeTeste(
             Sub()
-                ChaveAutenticacao = "CHAVEDESTASESSAO"
-                OutraSessao("CHAVEDONOVOACESSO")
-                Programa.AoAbrir(Of frmUsuarioLogado)(Sub() VerificaUsuarioLogado(idUsuario, Now, 1, False),
+                Dim resultado As DialogResult
+                Programa.AoAbrir(Of frmUsuarioLogado)(Sub() resultado = PerguntaASessaoAberta("CHAVEDONOVOACESSO"),
                     Sub(f)
                         Assert.Equal("Novo Acesso ao Sistema", f.Text)
                         Assert.Contains("Deseja permitir o acesso?", f.lblMensagem.Text)
                         Assert.True(f.cmdNao.Visible)
                         Assert.True(f.lblTempo.Visible)
                         f.cmdSim.PerformClick()
-                    End Sub, DialogResult.OK)
-                ' allowing it frees this session's seat
-                Assert.True(Ate(Function() Sessao()("Status").ToString = "0"))
+                    End Sub)
+                ' Sim allows it: VerificaUsuarioLogado then frees this session's seat and ends the program
+                Assert.Equal(DialogResult.OK, resultado)
             End Sub)
     End Sub
 
@@ -223,15 +233,13 @@ Public Class InicioTests
                 ' frmLogoffUsuario's procedure marks the session
                 Programa.Consulta("EXEC Qry_Dalredex_Operacao_DerrubaUsuarioOnline @p0", "801")
                 Assert.Equal("99999", Sessao()("ChaveAutenticacao").ToString)
-                Programa.AoAbrir(Of frmUsuarioLogado)(Sub() VerificaUsuarioLogado(idUsuario, Now, 1, False),
+                Programa.AoAbrir(Of frmUsuarioLogado)(Sub() PerguntaASessaoAberta(Sessao()("ChaveAutenticacao").ToString),
                     Sub(f)
                         Assert.Equal("Encerrar Acesso ao Sistema", f.Text)
                         Assert.StartsWith("O usuário administrador solicitou o encerramento do acesso do usuário Usuário de Teste", f.lblMensagem.Text)
                         Assert.Equal(DialogResult.Cancel, f.cmdSim.DialogResult)
                         Assert.False(f.cmdNao.Visible)
-                        ' "Sim" and the countdown end the program with End, which would end the test run too:
-                        ' the dialog is closed the other way (OK)
-                    End Sub, DialogResult.OK)
+                    End Sub)
             End Sub)
     End Sub
 
