@@ -116,7 +116,9 @@ Public Class AlertadeVelocidade
     Private Sub grdRegistro_DoubleClick(sender As Object, e As EventArgs) Handles grdRegistro.DoubleClick
         ' This reads the idVeiculo field from the focused summary row, so the summary query must
         ' return that column even though its grid column is hidden.
-        strIdVeiculo = grdRegistro.GetFocusedDataRow()("idVeiculo").ToString
+        Dim drFocado = grdRegistro.GetFocusedDataRow()
+        If drFocado Is Nothing Then Exit Sub
+        strIdVeiculo = drFocado("idVeiculo").ToString
         blnDuploClick = True
         ' blnDuploClick is True here, so RelatorioAnalitico takes the vehicle from strIdVeiculo
         ' instead of the vehicle combo and skips the selection checks.
