@@ -56,7 +56,8 @@ Public Class DB
         Try
             cmd = New SqlCommand(paramSQL, conn)
             cmd.CommandTimeout = 300
-            strAux = cmd.ExecuteScalar.ToString
+            Dim objAux As Object = cmd.ExecuteScalar
+            If objAux IsNot Nothing Then strAux = objAux.ToString
         Catch ex As Exception
             Throw New Exception(ex.Message.Trim, ex)
         Finally
