@@ -179,7 +179,11 @@ Public Class Download
         ' B/s.
         _Velocidade = CDbl(_BytesRecebidos) / CDbl(Now.Subtract(_DataInicio).TotalSeconds)
         ' Seconds left at the average speed, e.g. (10,000,000 - 2,000,000) / 500,000 = 16 s.
-        _TempoRestante = CInt((CDbl(_TamanhoDownload) - CDbl(_BytesRecebidos)) / _Velocidade)
+        If _Velocidade > 0 Then
+            _TempoRestante = CInt((CDbl(_TamanhoDownload) - CDbl(_BytesRecebidos)) / _Velocidade)
+        Else
+            _TempoRestante = 0
+        End If
 
         ' Raises the event only when the percentage changes, so handlers run at most once per
         ' percent.
