@@ -38,8 +38,8 @@ Partial Public Class frmPrincipal
             '' Voltando posição anterior do grid
             blnGeraEvento = False
             ' blnGeraEvento stays False while the layout, filters and selection are applied. It is
-            ' set back to True only after the selection loop. Filters are applied only when a
-            ' non-empty layout stream exists.
+            ' set back to True after the selection loop or on an error. Filters are applied only
+            ' when a non-empty layout stream exists.
             Dim arq As MemoryStream = CarregaLayout()
             If Not arq Is Nothing Then
                 If arq.Length > 0 Then
@@ -95,6 +95,8 @@ Partial Public Class frmPrincipal
             OcultaColunasGrid()
 
         Catch ex As Exception
+            blnGeraEvento = True
+            grdPrincipal.EndUpdate()
         Finally
             ' The progress panel is hidden and the controls are re-enabled even when loading
             ' throws. This undoes what AtualizaDados set.
