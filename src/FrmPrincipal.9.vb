@@ -132,6 +132,8 @@ Partial Public Class frmPrincipal
 
         Catch ex As Exception
 
+            System.Diagnostics.Trace.TraceError("AtualizaPontosMapa: " & ex.ToString)
+
         End Try
 
 
@@ -239,6 +241,8 @@ Partial Public Class frmPrincipal
 
 
         Catch ex As Exception
+
+            System.Diagnostics.Trace.TraceError("ExibeOcultaPOI: " & ex.ToString)
 
         End Try
 
