@@ -301,7 +301,7 @@ Module Main
     '@ Objetivo: Armazena Informações do Usuário Logado
     Public Sub UsuarioLogado(ByVal idUsuario As String, ByVal dtLogin As Date, ByVal dtOperacao As Date, ByVal Status As Integer)
         Try
-            ExecutaProcedimentoThread("InsUsuarioLogado", 0, idUsuario, dtLogin.ToString, dtOperacao.ToString, _
+            ExecutaProcedimentoThread("InsUsuarioLogado", 0, idUsuario, dtLogin.ToString("yyyyMMdd HH:mm:ss", Globalization.CultureInfo.InvariantCulture), dtOperacao.ToString("yyyyMMdd HH:mm:ss", Globalization.CultureInfo.InvariantCulture), _
                 Status, 0, strIdModulo, strNumVersao, ChaveAutenticacao)
         Catch ex As Exception
             MessageBox.Show("Ocorreu um erro ao executar função." & vbLf & ex.Message & vbLf & "Em:" & vbLf & ex.StackTrace, "Erro Crítico", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -413,7 +413,7 @@ Module Main
     Public Function ValidaEmail(ByVal strEmail As String) As Boolean
         Dim strExpressao As String
         strExpressao = "^([a-z0-9,!#\$%&'\*\+/=\?\^_`\{\|}~-]+(\.[a-z0-9,!#\$%&'\*\+/=\?\^_`\{\|}~-]+)*@[a-z0-9-]+(\.[a-z0-9-]+)*\.([a-z]{2,})){1}(;[a-z0-9,!#\$%&'\*\+/=\?\^_`\{\|}~-]+(\.[a-z0-9,!#\$%&'\*\+/=\?\^_`\{\|}~-]+)*@[a-z0-9-]+(\.[a-z0-9-]+)*\.([a-z]{2,}))*$"
-        ValidaEmail = (Regex.IsMatch(strEmail, strExpressao))
+        ValidaEmail = (Regex.IsMatch(strEmail, strExpressao, RegexOptions.IgnoreCase))
     End Function
 
     '@ Retorna senha criptografada
@@ -656,7 +656,7 @@ Module Main
         CPF_CNPJ = Replace(CPF_CNPJ, "-", "") 'troca os tracos da string por vazio
         CPF_CNPJ = Replace(CPF_CNPJ, "/", "") 'troca as barras da string por vazio
         CPF_CNPJ = Replace(CPF_CNPJ, " ", "") 'troca os espaços da string por vazio
-        If (CPF_CNPJ.Length <> 14 And CPF_CNPJ.Length <> 11) Then
+        If (CPF_CNPJ.Length <> 14 And CPF_CNPJ.Length <> 11) OrElse CPF_CNPJ <> SoNumero(CPF_CNPJ) Then
             Resultado = False
         Else
             If CPF_CNPJ.Length = 14 Then
@@ -800,7 +800,7 @@ Module Main
     '@ Objetivo: Gerar Impressão
     Public Sub GeraImpressao(ByRef vGrid As GridControl, ByVal strCabecalho As String, _
     ByVal intTipoImpressao As Integer, Optional ByVal strPath As String = "")
-        Dim printableComponentLink1 As DevExpress.XtraPrinting.PrintableComponentLink
+        Dim printableComponentLink1 As DevExpress.XtraPrinting.PrintableComponentLink = Nothing
 
         Try
             ' Instantiate a PrintableComponentLink object and assign the grid to it.
@@ -874,6 +874,12 @@ Module Main
 
         Catch ex As Exception
             MessageBox.Show("Ocorreu um erro ao gerar o documento, por favor, verifique e tente novamente." & vbCr & "Erro: " & ex.Message, "Erro ao Gerar Documento", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If printableComponentLink1 IsNot Nothing Then
+                Dim ps As IDisposable = printableComponentLink1.PrintingSystem
+                printableComponentLink1.Dispose()
+                If ps IsNot Nothing Then ps.Dispose()
+            End If
         End Try
     End Sub
 
@@ -1043,14 +1049,18 @@ Module Main
 
     '@ Objetivo: Obtém imagem do marcador do mapa
     Public Function GetBitmap(ByVal Caption As String, ByVal Cor As System.Drawing.Color, ByVal Fonte As Font) As Bitmap
-        Dim Size As System.Drawing.Size = Graphics.FromImage(New Bitmap(1, 1)).MeasureString(Caption, Fonte).ToSize()
+        Dim Size As System.Drawing.Size
+        Using TmpBmp As New Bitmap(1, 1), TmpGfx As Graphics = Graphics.FromImage(TmpBmp)
+            Size = TmpGfx.MeasureString(Caption, Fonte).ToSize()
+        End Using
         Size.Width += 1
         Size.Height += 1
         Dim Bitmap As New Bitmap(Size.Width, Size.Height)
-        Dim Gfx As Graphics = Graphics.FromImage(Bitmap)
         Dim Rect As New Rectangle(New Point(0, 0), Size)
-        Gfx.FillRectangle(Brushes.White, Rect)
-        Gfx.DrawString(Caption, Fonte, New SolidBrush(Cor), Rect)
+        Using Gfx As Graphics = Graphics.FromImage(Bitmap), Pincel As New SolidBrush(Cor)
+            Gfx.FillRectangle(Brushes.White, Rect)
+            Gfx.DrawString(Caption, Fonte, Pincel, Rect)
+        End Using
         Bitmap.MakeTransparent(Color.White)
         Return Bitmap
     End Function
