@@ -34,6 +34,8 @@ Public Class MenuRenderer
 
                 e.Graphics.FillRectangle(sb, r)
                 e.Graphics.DrawRectangle(p, 0, 0, r.Width - 1, r.Height - 1)
+                sb.Dispose()
+                p.Dispose()
                 e.Item.ForeColor = Color.White
             End If
         End If
