@@ -9,7 +9,7 @@ Friend Class PTBR_Localizer_Grid
     ''' </summary>
     Public Overrides Function GetLocalizedString(ByVal id As GridStringId) As String
         Select Case id
-            Case GridStringId.MenuGroupPanelFullExpand : Return "Selecionar"
+            Case GridStringId.MenuGroupPanelFullExpand : Return "Expandir Tudo"
         End Select
 
 
