@@ -42,6 +42,11 @@ Public Class frmAceiteEspelhamentoAutomatico
     End Sub
 
     Private Sub bgwGrid_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            pgpProgresso.Visible = False
+            MessageBox.Show("Erro ao carregar os aceites: " & e.Error.Message, "Aceite de Espelhamento Automático", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         CarregaGrid(dTable)
     End Sub
 
@@ -287,6 +292,7 @@ Public Class frmAceiteEspelhamentoAutomatico
 
         Catch ex As Exception
             Dim strMensagemErro As String = "Erro: " & ex.Message
+            MessageBox.Show(strMensagemErro, "Carregar Aceite de Espelhamento Automático", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -354,18 +360,22 @@ Public Class frmAceiteEspelhamentoAutomatico
 
     Private Sub bgwGridCliente_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgwGridCliente.DoWork
         Try
-            ' The table is filled locally and assigned only on success. On an error the exception
-            ' is dropped, and dTableCliente keeps whatever it held before, which is then bound
-            ' again.
+            ' The table is filled locally and assigned only on success. On an error dTableCliente
+            ' is cleared and the exception is passed on to RunWorkerCompleted, which shows it.
             Dim dTable As New dsCadAceiteEspelhamentoAutomatico_Cliente.Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridClientesDataTable
             Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGridClientesTableAdapter.Fill(dTable, idAceiteEspelhamentoAutomatico)
             dTableCliente = dTable
         Catch ex As Exception
+            dTableCliente = Nothing
+            Throw
         End Try
     End Sub
 
     Private Sub bgwGridCliente_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGridCliente.RunWorkerCompleted
         CarregaGridDadosCliente(dTableCliente)
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Erro ao carregar os clientes: " & e.Error.Message, "Clientes do Aceite de Espelhamento Automático", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
     End Sub
 
     Private Sub cmdIncluirCliente_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIncluirCliente.Click
