@@ -38,6 +38,11 @@ Public Class frmAlertaSensor
     End Sub
 
     Private Sub bgwGrid_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Erro ao carregar os registros: " & e.Error.Message, "Alerta de Sensor", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Me.pgpProgresso.Visible = False
+            Exit Sub
+        End If
         CarregaGrid(dTable)
 
     End Sub
@@ -274,6 +279,7 @@ Public Class frmAlertaSensor
 
         Catch ex As Exception
             Dim str As String = "Erro: " & ex.Message
+            MessageBox.Show(str, "Erro ao Carregar Alerta de Sensor", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
