@@ -35,6 +35,12 @@ Public Class frmAlertaTemperatura
     End Sub
     Private Sub bgwGrid_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
 
+        If e.Error IsNot Nothing Then
+            System.Windows.Forms.MessageBox.Show("Ocorreu um erro ao carregar os alertas de temperatura.", "Erro ao Carregar Alerta de Temperatura", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Me.pgpProgresso.Visible = False
+            Return
+        End If
+
         CarregaGrid(dTable)
 
     End Sub
@@ -252,6 +258,7 @@ Public Class frmAlertaTemperatura
 
         Catch ex As Exception
             Dim s As String = "Erro: " & ex.Message
+            System.Windows.Forms.MessageBox.Show("Ocorreu um erro ao carregar os dados do alerta. Não salve este registro.", "Erro ao Carregar Alerta de Temperatura", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
