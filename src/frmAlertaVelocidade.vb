@@ -29,6 +29,11 @@ Public Class frmAlertaVelocidade
     End Sub
 
     Private Sub bgwGrid_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Erro ao carregar os registros: " & e.Error.Message, "Alerta de Velocidade", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            pgpProgresso.Visible = False
+            Exit Sub
+        End If
         CarregaGrid(dTable)
     End Sub
 #End Region
@@ -225,6 +230,7 @@ Public Class frmAlertaVelocidade
             End Using
         Catch ex As Exception
             Dim strError As String = "Erro: " & ex.Message
+            MessageBox.Show("Erro ao carregar os dados do registro. " & strError, "Alerta de Velocidade", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
