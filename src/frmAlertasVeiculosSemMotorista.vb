@@ -32,6 +32,12 @@ Public Class frmAlertasVeiculosSemMotorista
     End Sub
 
     Private Sub bgwGrid_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Ocorreu um erro ao carregar os registros. Por favor tente novamente.", "Alerta de Veículo sem Motorista", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Me.pgpProgresso.Visible = False
+            Return
+        End If
+
         Me.CarregaGrid(dTable)
     End Sub
 
@@ -255,6 +261,7 @@ Public Class frmAlertasVeiculosSemMotorista
             End Using
         Catch ex As Exception
             Dim strInfo As String = "Erro: " & ex.Message
+            MessageBox.Show(strInfo, "Editar Alerta de Veículo sem Motorista", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
