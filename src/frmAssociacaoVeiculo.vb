@@ -30,6 +30,11 @@ Public Class frmAssociacaoVeiculo
     End Sub
 
     Private Sub bgwGrid_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            Me.pgpProgresso.Visible = False
+            System.Windows.Forms.MessageBox.Show(e.Error.Message, Me.Text, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
+            Exit Sub
+        End If
         Call CarregaGrid(dTable)
     End Sub
 
