@@ -67,6 +67,7 @@ Public Class frmAssociarMotoristaVeiculo
     End Sub
 
     Private Sub btnCancelar_Click(sender As Object, e As EventArgs) Handles btnCancelar.Click
+        If Me.grdRegistro.GetFocusedRowCellValue("idMotoristaVeiculo") Is Nothing Then Exit Sub
         If MessageBox.Show("Deseja cancelar a associação do veículo: '" & Me.grdRegistro.GetFocusedRowCellValue("Veículo").ToString & "', com o motorista: '" & Me.grdRegistro.GetFocusedRowCellValue("Motorista").ToString & "' ", "Cancelar Associação", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
             Dim idMotoristaVeiculo As Long
             Try
@@ -94,36 +95,39 @@ Public Class frmAssociarMotoristaVeiculo
         Me.pgpProgresso.Visible = True
         Application.DoEvents()
         Me.grdCadastro.BeginUpdate()
+        Try
 
-        dtRegistros = New dsOperVincularVeiculoMororista.Qry_Dalredex_Operacao_VinculaMotorista_RetornaVinculosDataTable
-        Me.Qry_Dalredex_Operacao_VinculaMotorista_RetornaVinculosTableAdapter.Fill(dtRegistros, idOrganizacao, idCliente)
-        ' Each load binds a fresh table, replacing the designer's binding source.
-        Me.grdCadastro.DataSource = dtRegistros
+            dtRegistros = New dsOperVincularVeiculoMororista.Qry_Dalredex_Operacao_VinculaMotorista_RetornaVinculosDataTable
+            Me.Qry_Dalredex_Operacao_VinculaMotorista_RetornaVinculosTableAdapter.Fill(dtRegistros, idOrganizacao, idCliente)
+            ' Each load binds a fresh table, replacing the designer's binding source.
+            Me.grdCadastro.DataSource = dtRegistros
 
-        ' The count summary sits on the first column and reads, for example, "Registros: 12" for
-        ' 12 rows. The Clear before Add stops repeated reloads from stacking duplicate summaries.
-        Dim summaryItem As New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, Me.grdRegistro.Columns(0).Name, strTitulo)
-        Me.grdRegistro.Columns(0).Summary.Clear()
-        Me.grdRegistro.Columns(0).Summary.Add(summaryItem)
+            ' The count summary sits on the first column and reads, for example, "Registros: 12" for
+            ' 12 rows. The Clear before Add stops repeated reloads from stacking duplicate summaries.
+            Dim summaryItem As New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, Me.grdRegistro.Columns(0).Name, strTitulo)
+            Me.grdRegistro.Columns(0).Summary.Clear()
+            Me.grdRegistro.Columns(0).Summary.Add(summaryItem)
 
-        For Each objColuna As GridColumn In Me.grdRegistro.Columns
-            If objColuna.ColumnType.FullName = "System.DateTime" Then
-                objColuna.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-                objColuna.DisplayFormat.FormatString = strFormato
-            End If
+            For Each objColuna As GridColumn In Me.grdRegistro.Columns
+                If objColuna.ColumnType.FullName = "System.DateTime" Then
+                    objColuna.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+                    objColuna.DisplayFormat.FormatString = strFormato
+                End If
 
-            ' Every column except colCancelar is locked, so colCancelar is the only cell whose
-            ' button takes clicks.
-            If objColuna.FieldName <> "colCancelar" Then
-                objColuna.OptionsColumn.AllowEdit = False
-            End If
-        Next
+                ' Every column except colCancelar is locked, so colCancelar is the only cell whose
+                ' button takes clicks.
+                If objColuna.FieldName <> "colCancelar" Then
+                    objColuna.OptionsColumn.AllowEdit = False
+                End If
+            Next
 
-        Me.grdRegistro.OptionsView.ColumnAutoWidth = True
-        Me.grdRegistro.BestFitColumns()
+            Me.grdRegistro.OptionsView.ColumnAutoWidth = True
+            Me.grdRegistro.BestFitColumns()
 
-        Me.grdCadastro.EndUpdate()
-        Me.pgpProgresso.Visible = False
+        Finally
+            Me.grdCadastro.EndUpdate()
+            Me.pgpProgresso.Visible = False
+        End Try
     End Sub
 
     Private Sub cmdImprimir_Click(sender As Object, e As EventArgs) Handles cmdImprimir.Click
