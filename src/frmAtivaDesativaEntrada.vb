@@ -118,7 +118,9 @@ Public Class frmAtivaDesativaEntrada
         'Carrega Dados da Tela
         If bgwCarregaDadosVeiculo.IsBusy <> True Then
             ' Start the asynchronous operation.
-            bgwCarregaDadosVeiculo.RunWorkerAsync()
+            bgwCarregaDadosVeiculo.RunWorkerAsync(CLng(cmbVeiculo.EditValue))
+        Else
+            blnRecarregaDadosVeiculo = True
         End If
     End Sub
 
@@ -128,23 +130,32 @@ Public Class frmAtivaDesativaEntrada
     Private dTablePosicao As New dsOprRetornaVeiculoUltimaPosicao.Qry_Dalredex_Evento_RetornaVeiculoUltimaPosicaoDataTable
     Private dTableSensor As New dsConsRetornaSensorVeiculo.Qry_Dalredex_Consulta_RetornaVeiculosUltimoEstadoSensorDataTable
     Private dTableAtuador As New dsConsRetornaSensorVeiculo.Qry_Dalredex_Consulta_RetornaVeiculosUltimoEstadoSensorDataTable
+    Private blnRecarregaDadosVeiculo As Boolean = False
 
     Private Sub bgwCarregaDadosVeiculo_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgwCarregaDadosVeiculo.DoWork
+        Dim lngIdVeiculo As Long = CLng(e.Argument)
         dTablePosicao = New dsOprRetornaVeiculoUltimaPosicao.Qry_Dalredex_Evento_RetornaVeiculoUltimaPosicaoDataTable
         ' New tables are created on the worker thread and only bound to the grids later, in
         ' RunWorkerCompleted, on the UI thread.
-        Qry_Dalredex_Evento_RetornaVeiculoUltimaPosicaoTableAdapter.Fill(dTablePosicao, CLng(cmbVeiculo.EditValue))
+        Qry_Dalredex_Evento_RetornaVeiculoUltimaPosicaoTableAdapter.Fill(dTablePosicao, lngIdVeiculo)
 
         dTableSensor = New dsConsRetornaSensorVeiculo.Qry_Dalredex_Consulta_RetornaVeiculosUltimoEstadoSensorDataTable
         ' The last argument picks the list: 0 fills the Entradas grid and 1 (the next call) fills
         ' the Saídas grid.
-        Qry_Dalredex_Consulta_RetornaVeiculosUltimoEstadoSensorTableAdapter.Fill(dTableSensor, CLng(idUsuario), CLng(cmbVeiculo.EditValue), 0)
+        Qry_Dalredex_Consulta_RetornaVeiculosUltimoEstadoSensorTableAdapter.Fill(dTableSensor, CLng(idUsuario), lngIdVeiculo, 0)
 
         dTableAtuador = New dsConsRetornaSensorVeiculo.Qry_Dalredex_Consulta_RetornaVeiculosUltimoEstadoSensorDataTable
-        Qry_Dalredex_Consulta_RetornaVeiculosUltimoEstadoSensorTableAdapter.Fill(dTableAtuador, CLng(idUsuario), CLng(cmbVeiculo.EditValue), 1)
+        Qry_Dalredex_Consulta_RetornaVeiculosUltimoEstadoSensorTableAdapter.Fill(dTableAtuador, CLng(idUsuario), lngIdVeiculo, 1)
     End Sub
 
     Private Sub bgwCarregaDadosVeiculo_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwCarregaDadosVeiculo.RunWorkerCompleted
+        ' Se o veículo foi trocado durante a carga, carrega novamente para o veículo atual
+        If blnRecarregaDadosVeiculo Then
+            blnRecarregaDadosVeiculo = False
+            bgwCarregaDadosVeiculo.RunWorkerAsync(CLng(cmbVeiculo.EditValue))
+            Exit Sub
+        End If
+
         ' Carrega Posição do Veículo
         CarregaGridPosicao()
 
