@@ -56,6 +56,11 @@ Public Class frmCadListaComandos
     End Sub
 
     Private Sub bgwGrid_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            pgpProgresso.Visible = False
+            MessageBox.Show(e.Error.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         'Carrega o grid
         CarregaGrid(dTable)
 
@@ -181,7 +186,7 @@ Public Class frmCadListaComandos
             .GridControl.Focus()
             Dim intRowIndex As Integer = .FocusedRowHandle
             ' The last data row (DataRowCount - 1) cannot move further down.
-            If CType(intRowIndex, Integer) < .DataRowCount - 1 Then
+            If intRowIndex >= 0 AndAlso CType(intRowIndex, Integer) < .DataRowCount - 1 Then
 
                 Dim drLinhaAtual As DataRow = .GetDataRow(intRowIndex)
                 Dim drLinhaAbaixo As DataRow = .GetDataRow(CType(intRowIndex + 1, Integer))
@@ -251,9 +256,12 @@ Public Class frmCadListaComandos
         drLinha.Item("idCatSensor") = cmbSaida.EditValue.ToString()
         drLinha.Item("Sensor") = cmbSaida.Text
         drLinha.Item("Ação") = strAcao
-        ' New items go to the end, e.g. with 3 rows in the grid the new row gets Indice 4; the
+        ' New items go to the end, one past the highest Indice in the list; the
         ' first item gets 1.
-        Dim intIndice As Integer = (grdViewComandos.RowCount + 1)
+        Dim intIndice As Integer = 1
+        For Each r As DataRow In dtComando.Rows
+            If CInt(r("Indice")) >= intIndice Then intIndice = CInt(r("Indice")) + 1
+        Next
         drLinha.Item("Indice") = intIndice
         dtComando.Rows.Add(drLinha)
 
@@ -363,19 +371,19 @@ Public Class frmCadListaComandos
             MessageBox.Show("Digite um nome para o comando.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtNome.Focus()
             Return False
-        ElseIf cmbCliente.SelectedText = "-" Then
+        ElseIf String.IsNullOrEmpty(Convert.ToString(cmbCliente.EditValue)) Then
             MessageBox.Show("Selecione um cliente.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             cmbCliente.Focus()
             Return False
-        ElseIf cmbVeiculo.SelectedText = "-" Then
+        ElseIf String.IsNullOrEmpty(Convert.ToString(cmbVeiculo.EditValue)) Then
             MessageBox.Show("Selecione um veículo.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             cmbVeiculo.Focus()
             Return False
-        ElseIf cmbFormaEnvio.SelectedText = "-" Then
+        ElseIf String.IsNullOrEmpty(Convert.ToString(cmbFormaEnvio.EditValue)) Then
             MessageBox.Show("Selecione uma forma de envio.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             cmbFormaEnvio.Focus()
             Return False
-        ElseIf cmbSaida.SelectedText = "-" Then
+        ElseIf String.IsNullOrEmpty(Convert.ToString(cmbSaida.EditValue)) Then
             MessageBox.Show("Selecione um sensor.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             cmbSaida.Focus()
             Return False
@@ -481,6 +489,10 @@ Public Class frmCadListaComandos
 
     Public Overrides Sub NovoRegistro()
         blnEditar = False
+        cmbCliente.Enabled = True
+        cmbVeiculo.Enabled = True
+        cmbFormaEnvio.Enabled = True
+        txtNome.Enabled = True
 
         LimpaCampos()
     End Sub
@@ -564,7 +576,7 @@ Public Class frmCadListaComandos
     End Sub
     ''' <summary>
     ''' Only the first item row fills the header fields; the items themselves load through
-    ''' bgwGridComandos. With no rows, the fields stay enabled and unchanged. Errors are swallowed.
+    ''' bgwGridComandos. With no rows, the fields stay enabled and unchanged. Errors are shown.
     ''' </summary>
     Private Sub CarregaDados(ByVal idComando As String)
 
@@ -610,6 +622,7 @@ Public Class frmCadListaComandos
 
         Catch ex As Exception
             Dim strErro As String = "Erro: " & ex.Message
+            MessageBox.Show("Ocorreu um erro ao carregar o registro." & vbCrLf & strErro, "Editar Lista de Comandos", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
