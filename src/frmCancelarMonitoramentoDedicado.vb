@@ -56,6 +56,11 @@ Public Class frmCancelarMonitoramentoDedicado
     End Sub
 
     Private Sub bgwGrid_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            pgpProgresso.Visible = False
+            MessageBox.Show("Ocorreu um erro ao carregar os registros." & vbCrLf & vbCrLf & "Erro: " & e.Error.Message, "Monitoramento Dedicado", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         CarregaGrid(dTable)
     End Sub
 
