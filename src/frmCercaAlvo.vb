@@ -36,6 +36,12 @@ Public Class frmCercaAlvo
 
     Private Sub bgwGrid_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
 
+        If e.Error IsNot Nothing Then
+            pgpProgresso.Visible = False
+            MessageBox.Show("Erro: " & e.Error.Message, "Carregar Cercas Alvo", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
         CarregaGrid(dTable)
 
     End Sub
@@ -331,7 +337,7 @@ Public Class frmCercaAlvo
 
     Private Sub wvMapa_WebMessageReceived(sender As Object, e As CoreWebView2WebMessageReceivedEventArgs) Handles wvMapa.WebMessageReceived
 
-        If blnControleCriado = False AndAlso blnPaginaCarregada = False Then Exit Sub
+        If blnControleCriado = False OrElse blnPaginaCarregada = False Then Exit Sub
 
         Dim strMsg As String
 
@@ -357,10 +363,12 @@ Public Class frmCercaAlvo
                     ' The spin change below comes from the map. This flag stops
                     ' speRaio_EditValueChanged from sending it back to the page, and that handler
                     ' turns the flag on again.
-                    blnEditaRaio = False
                     ' The dot becomes a comma before the Integer conversion, so this depends on
                     ' the current culture using a comma decimal.
-                    speRaio.Value = CType(strRetRaio.Replace(".", ","), Integer)
+                    If speRaio.Value <> CType(strRetRaio.Replace(".", ","), Integer) Then
+                        blnEditaRaio = False
+                        speRaio.Value = CType(strRetRaio.Replace(".", ","), Integer)
+                    End If
                     strRetRaio = ""
                 End If
         End Select
@@ -457,7 +465,7 @@ Public Class frmCercaAlvo
 
         Catch ex As Exception
             Dim Mensagem As String = "Erro: " & ex.Message
-
+            MessageBox.Show(Mensagem, "Carregar Cerca Alvo", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
