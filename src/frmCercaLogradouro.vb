@@ -35,6 +35,12 @@ Public Class frmCercaLogradouro
 
     Private Sub bgwGrid_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
 
+        If e.Error IsNot Nothing Then
+            pgpProgresso.Visible = False
+            MessageBox.Show("Erro ao carregar os registros.", "Cerca Logradouro", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        End If
+
         CarregaGrid(dTable)
 
     End Sub
@@ -208,8 +214,12 @@ Public Class frmCercaLogradouro
             End If
         End If
 
-        If wbMapa.Document IsNot Nothing Then
-            If CStr(wbMapa.Document.InvokeScript("RetornaEndereco")).Split(";")(0) = "" Then
+        If blnControleCriado And blnPaginaCarregada Then
+            RetornaEndereco()
+            While strRetEndereco = ""
+                System.Windows.Forms.Application.DoEvents()
+            End While
+            If strRetEndereco.Split(";")(0) = "" Then
                 txtDescricao.ErrorIconAlignment = ErrorIconAlignment.MiddleRight
                 txtDescricao.ErrorText = "O ENDEREÇO não pode estar em branco!"
                 ValidaDados = False
@@ -408,6 +418,7 @@ Public Class frmCercaLogradouro
             End Using
         Catch ex As Exception
             Dim strErro As String = "Erro: " & ex.Message
+            MessageBox.Show("Erro ao carregar os dados do registro." & vbCrLf & strErro, "Cerca Logradouro", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
