@@ -8,6 +8,7 @@ Public Class frmCercaRotaDeslocamento
     Dim dTable As dsCadDeslocamentoGridPrincipal.Qry_Dalredex_Cadastro_Cerca_Deslocamento_RetornaGridDataTable
     Private idOrganizacaoRegistro As String = "0"
     Private dtInicio As Date
+    Private blnFalhaCarga As Boolean = False
 
     '#Region "Desenhar no Mapa de Selecao da Posicao"
     Private Sub frmCercaRotaDeslocamento_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
@@ -34,6 +35,11 @@ Public Class frmCercaRotaDeslocamento
     End Sub
 
     Private Sub bgwGrid_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            pgpProgresso.Visible = False
+            MessageBox.Show("Ocorreu um erro ao carregar a lista de registros.", "Cerca Rota Deslocamento", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         Call CarregaGrid(dTable)
     End Sub
     '#End Region
@@ -65,6 +71,11 @@ Public Class frmCercaRotaDeslocamento
         Dim alValores As New ArrayList
 
         Try
+            If blnEditar AndAlso blnFalhaCarga Then
+                MessageBox.Show("Os dados do registro não foram carregados. Por favor abra o registro novamente.", "Erro ao Salvar Cerca Rota Deslocamento", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return False
+            End If
+
             If ValidaDados() = False Then
                 Return False
             End If
@@ -80,7 +91,11 @@ Public Class frmCercaRotaDeslocamento
                 strMsgRetorno = "Registro atualizado com sucesso."
             End If
 
-            alValores.Add(Main.idOrganizacao)
+            If blnEditar Then
+                alValores.Add(idOrganizacaoRegistro)
+            Else
+                alValores.Add(Main.idOrganizacao)
+            End If
             If Me.cmbCliente.EditValue Is Nothing Then
                 alValores.Add(DBNull.Value)
             Else
@@ -231,6 +246,7 @@ Public Class frmCercaRotaDeslocamento
         Dim strSQL As String = ""
         Dim alPontos As New ArrayList
 
+        blnFalhaCarga = False
         Try
             strSQL = "Qry_Dalredex_Cadastro_Cerca_Deslocamento_RetornaDados"
 
@@ -296,8 +312,10 @@ Public Class frmCercaRotaDeslocamento
                 wbMapa.Document.InvokeScript("AtualizaMarcadores", alPontos.ToArray)
             End If
         Catch ex As Exception
-            ' Load failures go only to debug output, and the user sees no message.
+            ' Load failures go to debug output, the user is told, and saving the record is blocked.
             Debug.Print("Erro: " & ex.Message)
+            blnFalhaCarga = True
+            MessageBox.Show("Ocorreu um erro ao carregar os dados do registro.", "Cerca Rota Deslocamento", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
