@@ -37,6 +37,12 @@ Public Class frmCercaTempoLimite
     End Sub
 
     Private Sub bgwGrid_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            pgpProgresso.Visible = False
+            MessageBox.Show("Ocorreu um erro ao carregar os dados. Por favor tente novamente.", "Cerca Tempo Limite", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
         'Carrega os dados na grid
         Call CarregaGrid(dTable)
 
@@ -370,6 +376,7 @@ Public Class frmCercaTempoLimite
         Catch ex As Exception
             Dim strMsg As String
             strMsg = "Erro: " & ex.Message
+            MessageBox.Show("Ocorreu um erro ao carregar o registro. Os dados exibidos podem estar incompletos." & vbCrLf & strMsg, "Editar Cerca Tempo Limite", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
