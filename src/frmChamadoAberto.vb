@@ -39,6 +39,7 @@ Public Class frmChamadoAberto
             End If
         Catch ex As Exception
             Dim Msg As String = ex.Message
+            MessageBox.Show(Msg, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' Also runs on both early Exit Sub paths.
             Me.Cursor = Cursors.Arrow
