@@ -63,6 +63,7 @@ Public Class frmContatoVeiculo
 
         Catch ex As Exception
             Dim strMsg As String = ex.Message
+            MessageBox.Show(strMsg, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Me.Cursor = Cursors.Arrow
         End Try
