@@ -89,6 +89,8 @@ Public Class frmContatos
 
         Catch ex As Exception
             Dim errorMessage As String = "Erro: " & ex.Message
+            MessageBox.Show("Ocorreu um erro ao carregar os dados do contato.", "Carregar Contato", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            cmdEnviar.Enabled = False
         End Try
 
     End Sub
@@ -220,6 +222,11 @@ Public Class frmContatos
     Private Function ValidaDados() As Boolean
 
         Dim validado As Boolean = True
+
+        txtNome.ErrorText = ""
+        txtRG.ErrorText = ""
+        txtCPF.ErrorText = ""
+        txtEmail.ErrorText = ""
 
         If txtNome.Text Is Nothing Or txtNome.Text = "" Then
             txtNome.ErrorIconAlignment = System.Windows.Forms.ErrorIconAlignment.MiddleRight
