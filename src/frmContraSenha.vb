@@ -124,6 +124,7 @@ Public Class frmContraSenha
 
         BuscaSenhaEmbarcada(cmbVeiculo.EditValue.ToString)
         LimpaCampos()
+        pgpProgresso.Visible = False
 
         ' "0" means the device has no embedded password, so requests are blocked.
         If strSenhaEmbarcada = "0" Then
@@ -217,9 +218,9 @@ Public Class frmContraSenha
 
                         Dim resultado As String() = wsEnviaSolicitacao.GeraContraSenha(Usuario, SenhaUsuario, strIdEquipamento, txtSenha.Text, "", "1").Split("|"c)
                         ' The first field must be at least three digits; each digit is doubled and
-                        ' padded to two places, so "253" shows as "04 - 10 - 06". Any parse
-                        ' failure is caught by the empty inner Catch, so the panel stays hidden
-                        ' and the request is still logged below.
+                        ' padded to two places, so "253" shows as "04 - 10 - 06". Any failure
+                        ' hides the panel and is passed on to the outer Catch, so it is reported
+                        ' and the request is not logged below.
                         Dim strSequencia As String = (CInt(resultado(0).Substring(0, 1)) * 2).ToString.PadLeft(2, "0"c) & " - " & (CInt(resultado(0).Substring(1, 1)) * 2).ToString.PadLeft(2, "0"c) & " - " & (CInt(resultado(0).Substring(2, 1)) * 2).ToString.PadLeft(2, "0"c)
                         txtContraSenhaImobilizador.Text = strSequencia
                         txtMotivoImobilizacao.Text = resultado(1)
@@ -234,6 +235,8 @@ Public Class frmContraSenha
                         pnlContraSenha.Visible = True
 
                     Catch ex As Exception
+                        pnlContraSenha.Visible = False
+                        Throw
                     Finally
                         pgpProgresso.Visible = False
                     End Try
@@ -242,13 +245,17 @@ Public Class frmContraSenha
 
                     ' Polling starts only on this exact reply text; any other reply leaves the
                     ' timer off and no password is shown.
-                    If wsEnviaSolicitacao.GeraContraSenha(Usuario, SenhaUsuario, strIdEquipamento, strSenhaEmbarcada, txtSenha.Text, "1") = "Comando Enviado ao Gateway com Sucesso!" Then
+                    Dim strResposta As String = wsEnviaSolicitacao.GeraContraSenha(Usuario, SenhaUsuario, strIdEquipamento, strSenhaEmbarcada, txtSenha.Text, "1")
+                    If strResposta = "Comando Enviado ao Gateway com Sucesso!" Then
                         tmrContraSenha.Enabled = True
+                    Else
+                        pgpProgresso.Visible = False
+                        MessageBox.Show("Erro: " & strResposta, "Erro ao Gerar Contra-Senha", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End If
 
                 End If
 
-                ' This runs for both model groups, even when the inner block caught an error.
+                ' This runs for both model groups once the request was sent without error.
                 GravaAcao("0", idUsuario, cmbVeiculo.EditValue.ToString, Format(Now, "dd/MM/yyyy HH:mm:ss"), "tbVeiculo", "SOLICITAÇÃO CONTRA-SENHA - " & txtSenha.Text, "URGENTE")
             Catch ex As WebException
                 VerificaAcessoInternet(ex, True)
@@ -300,6 +307,12 @@ Public Class frmContraSenha
                             Latitude = xmlConteudo.SelectSingleNode("/Package/Data").Attributes("Lat").InnerText
                             Longitude = xmlConteudo.SelectSingleNode("/Package/Data").Attributes("Long").InnerText
                             txtCoordenadas.Text = Latitude & ", " & Longitude
+
+                            If wbMapa.ReadyState = WebBrowserReadyState.Uninitialized Then
+                                pnlMapa.Visible = True
+                                wbMapa.Visible = True
+                                Call InicializaMapa()
+                            End If
 
                             MostraEscondePontoMapa(True)
 
@@ -488,6 +501,10 @@ Public Class frmContraSenha
                         strModelo = reader.Item("Modelo").ToString
 
                     Else
+                        strIdEquipamento = ""
+                        strNumSerie = ""
+                        strSenhaEmbarcada = "0"
+                        strModelo = ""
                         Exit Sub
                     End If
                 End Using
