@@ -42,7 +42,7 @@ Public Class frmCriarAlerta
             CamposOK = False
         End If
         If txtObservacao.Text = "" Then
-            MessageBox.Show("O Campo OBSERVAÇÃO não pode estar em branco!", "Campo em Branco", MessageBoxButtons.OK, MessageBoxIcon.Question)
+            MessageBox.Show("O Campo OBSERVAÇÃO não pode estar em branco!", "Campo em Branco", MessageBoxButtons.OK, MessageBoxIcon.Error)
             CamposOK = False
         End If
         Return CamposOK
