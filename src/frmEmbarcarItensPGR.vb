@@ -1,6 +1,7 @@
 Public Class frmEmbarcarItensPGR
 
     Dim dTable As dsOprRetornaVeiculosPGR.Qry_Dalredex_Operacao_EmbarcarItensPGR_RetornaVeiculosDataTable
+    Dim blnRecarregar As Boolean
 
     Private Sub frmEmbarcarItensPGR_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'Verifica o controle de acesso do usuário
@@ -42,10 +43,21 @@ Public Class frmEmbarcarItensPGR
     Private Sub bgwGrid_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwGrid.DoWork
         'Atualiza a grade com base nos filtros selecionados
         dTable = New dsOprRetornaVeiculosPGR.Qry_Dalredex_Operacao_EmbarcarItensPGR_RetornaVeiculosDataTable
-        Qry_Dalredex_Operacao_EmbarcarItensPGR_RetornaVeiculosTableAdapter.Fill(dTable, CLng(cmbPGR.EditValue), CLng(Main.idUsuario))
+        Qry_Dalredex_Operacao_EmbarcarItensPGR_RetornaVeiculosTableAdapter.Fill(dTable, CLng(e.Argument), CLng(Main.idUsuario))
     End Sub
 
     Private Sub bgwGrid_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
+        If blnRecarregar Then
+            blnRecarregar = False
+            bgwGrid.RunWorkerAsync(cmbPGR.EditValue)
+            Return
+        End If
+        If e.Error IsNot Nothing Then
+            grdCadastro.DataSource = Nothing
+            pgpProgresso.Visible = False
+            MessageBox.Show("Erro ao carregar os veículos: " & e.Error.Message, "Embarcar Itens PGR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        End If
         CarregaGrid(dTable)
     End Sub
 
@@ -55,10 +67,12 @@ Public Class frmEmbarcarItensPGR
         ' Lets the progress panel paint before the load starts.
         Application.DoEvents()
 
-        ' A refresh asked for while a load is running is dropped, not queued. The grid then shows
-        ' the earlier load's result, even if the plan changed in the meantime.
+        ' A refresh asked for while a load is running is queued and run once that load ends, with
+        ' the plan selected at that time.
         If Me.bgwGrid.IsBusy <> True Then
-            bgwGrid.RunWorkerAsync()
+            bgwGrid.RunWorkerAsync(cmbPGR.EditValue)
+        Else
+            blnRecarregar = True
         End If
     End Sub
 
@@ -157,7 +171,7 @@ Public Class frmEmbarcarItensPGR
                         DB.ExecutaSQL(strSQL, Nothing)
                         strDescricao &= "Cercas enviadas para embarque." & vbCrLf & vbCrLf & "Por favor, acompanhe o progresso através do menu 'Consulta' -> 'Embarque de Cercas Alvo em Lote'"
                     Catch ex As Exception
-
+                        strDescricao &= "Erro ao enviar as cercas para embarque: " & ex.Message
                     End Try
                 End If
 
