@@ -41,16 +41,27 @@ Public Class frmEmbarcarListaMotorista
 
     'intervenção do processamento em memória
     Dim dTable As Dalredex.dsOprEmbarcaListaMotoristaRetornaVeic.Qry_Dalredex_Operacao_EmbarcarListaMotorista_RetornaVeiculosDataTable
+    Dim blnAtualizarPendente As Boolean
 
     Private Sub bgwGrid_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwGrid.DoWork
         ' The table is built on the worker thread and stored in a field so the completion handler
         ' can bind it.
         dTable = New Dalredex.dsOprEmbarcaListaMotoristaRetornaVeic.Qry_Dalredex_Operacao_EmbarcarListaMotorista_RetornaVeiculosDataTable
-        Qry_Dalredex_Operacao_EmbarcarListaMotorista_RetornaVeiculosTableAdapter.Fill(dTable, New Nullable(Of Long)(CType(cmbListaMotorista.EditValue, Long)), New Nullable(Of Long)(CType(idUsuario, Long)))
+        Qry_Dalredex_Operacao_EmbarcarListaMotorista_RetornaVeiculosTableAdapter.Fill(dTable, New Nullable(Of Long)(CType(e.Argument, Long)), New Nullable(Of Long)(CType(idUsuario, Long)))
 
     End Sub
 
     Private Sub bgwGrid_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
+        If blnAtualizarPendente Then
+            blnAtualizarPendente = False
+            Me.bgwGrid.RunWorkerAsync(cmbListaMotorista.EditValue)
+            Exit Sub
+        End If
+        If e.Error IsNot Nothing Then
+            Me.pgpProgresso.Visible = False
+            MessageBox.Show(e.Error.Message, "Embarcar Lista de Motorista", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         Call CarregaGrid(dTable)
     End Sub
 
@@ -58,10 +69,11 @@ Public Class frmEmbarcarListaMotorista
         Me.pgpProgresso.Visible = True
         ' Lets the progress panel paint before the background load starts.
         System.Windows.Forms.Application.DoEvents()
-        ' While a load is running, a new request is dropped, so the grid can show vehicles for the
-        ' previously chosen list.
+        ' While a load is running, a new request is queued and runs when the current load ends.
         If Not Me.bgwGrid.IsBusy Then
-            Me.bgwGrid.RunWorkerAsync()
+            Me.bgwGrid.RunWorkerAsync(cmbListaMotorista.EditValue)
+        Else
+            blnAtualizarPendente = True
         End If
 
     End Sub
@@ -100,6 +112,7 @@ Public Class frmEmbarcarListaMotorista
             If MessageBox.Show("Deseja embarcar os itens da Lista de Motorista nos veículos selecionados?", "Embarcar Lista de Motorista", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
                 Dim objCommandManager As New command_manager.Command_Manager
                 Dim result As String = ""
+                Dim strErros As String = ""
 
                 Dim strUsuario As String = Dalredex.Main.SenhaUsuario
                 Dim strListaMotorista As String = String.Empty
@@ -107,9 +120,8 @@ Public Class frmEmbarcarListaMotorista
                 ' sent to every selected vehicle.
                 strListaMotorista = CarregaInfoMotoristas(Me.grdRegistro.GetRowCellValue(SelectedRowHandles(0), "idGrupo").ToString())
                 ' Each key is stored with a trailing ";", so dropping the last character gives
-                ' "A;B" from "A;B;". With no rows the string is empty and Remove raises
-                ' ArgumentOutOfRangeException.
-                strListaMotorista = strListaMotorista.Remove(strListaMotorista.Length - 1, 1)
+                ' "A;B" from "A;B;". With no rows the string stays empty.
+                If strListaMotorista.Length > 0 Then strListaMotorista = strListaMotorista.Remove(strListaMotorista.Length - 1, 1)
 
                 For i = 0 To SelectedRowHandles.Count - 1
                     Dim dadosEquipamento As Estrutura_Dados.DadosEquipamento
@@ -120,25 +132,31 @@ Public Class frmEmbarcarListaMotorista
                         Select Case dadosEquipamento.strModelo
                             Case "ST300H"
                                 result = objCommandManager.LimpaConfiguracaoIButtonSuntech(Dalredex.Main.Usuario, strUsuario, dadosEquipamento.strIdEquipamento, "3")
+                                If result <> "Limpeza da Lista de iButtons Enviada ao Gateway com Sucesso!" Then strErros &= result & vbCrLf
                                 ' Clearing always comes before sending. The pause blocks the UI
                                 ' thread for 5 s, so 3 vehicles with both boxes checked take at
                                 ' least 30 s.
                                 System.Threading.Thread.Sleep(5000)
                                 result = objCommandManager.EnviaConfiguracaoIButtonSuntech(Dalredex.Main.Usuario, strUsuario, dadosEquipamento.strIdEquipamento, strListaMotorista, "3")
+                                If result <> "Lista de iButtons Enviada ao Gateway com Sucesso!" Then strErros &= result & vbCrLf
                         End Select
                     End If
                     If chkCartaoRFID.Checked Then
                         Select Case dadosEquipamento.strModelo
                             Case "ST300H"
                                 result = objCommandManager.LimpaConfiguracaoCartaoTecladoSINNAIRFID(Dalredex.Main.Usuario, strUsuario, dadosEquipamento.strIdEquipamento, "3")
+                                If result <> "Limpeza da Lista de Cartões RFID Enviada ao Gateway com Sucesso!" Then strErros &= result & vbCrLf
                                 System.Threading.Thread.Sleep(5000)
                                 result = objCommandManager.EnviaConfiguracaoCartaoTecladoSINNAIRFID(Dalredex.Main.Usuario, strUsuario, dadosEquipamento.strIdEquipamento, strListaMotorista, "3")
+                                If result <> "Lista de Cartões RFID Enviada ao Gateway com Sucesso!" Then strErros &= result & vbCrLf
                         End Select
                     End If
 
                 Next
-                ' Only the reply to the last command sent is shown. If no vehicle matched a
-                ' checked option, the message is empty.
+                ' The reply to the last command is shown, or every reply that was not a success.
+                ' If no vehicle matched a checked option, a notice is shown instead.
+                If strErros <> "" Then result = strErros
+                If String.IsNullOrEmpty(result) Then result = "Nenhum comando foi enviado aos veículos selecionados."
                 MessageBox.Show(result, "Embarcar Lista de Motorista", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
 
             End If
