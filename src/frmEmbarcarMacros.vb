@@ -28,6 +28,7 @@ Public Class frmEmbarcarMacros
     Dim blnCancela As Boolean
     Dim QtdVeiculoTotal As Integer = 0
     Dim stridVeiculo As String = ""
+    Dim blnRecarregar As Boolean
 
     Private Sub frmEmbarcarMacros_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Call ControleAcesso(Me.Text, strIPExterno, idUsuario)
@@ -75,11 +76,19 @@ Public Class frmEmbarcarMacros
     End Sub
 
     Private Sub bgwGrid_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
-        Call CarregaGrid(dTable)
+        If blnRecarregar Then
+            blnRecarregar = False
+            bgwGrid.RunWorkerAsync()
+        ElseIf e.Error IsNot Nothing Then
+            pgpProgresso.Visible = False
+            MessageBox.Show("Ocorreu um erro ao carregar os veículos." & vbCrLf & "Erro: " & e.Error.Message, "Erro de Execução", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Else
+            Call CarregaGrid(dTable)
+        End If
     End Sub
 
     ''' <summary>
-    ''' If a load is already running, this request is dropped and the running one supplies the data.
+    ''' If a load is already running, another load is started when the running one completes.
     ''' DoEvents paints the wait panel before the work starts.
     ''' </summary>
     Private Sub Atualizar()
@@ -88,6 +97,8 @@ Public Class frmEmbarcarMacros
 
         If bgwGrid.IsBusy <> True Then
             bgwGrid.RunWorkerAsync()
+        Else
+            blnRecarregar = True
         End If
 
     End Sub
@@ -432,10 +443,11 @@ Public Class frmEmbarcarMacros
             ' failure for this vehicle.
             If strRetorno = "Formulários Enviados ao Gateway com Sucesso!" Then
 
-                If Modelo = "S300" Or Modelo = "S300 Plus" Then
+                If Modelo.ToUpper = "S300" Or Modelo.ToUpper = "S300 PLUS" Then
                     'Aguarda ack de envio de formulário
                     Dim blnRet As Boolean = False
                     DataInicio = Now
+                    Me.Qtd = 0
 
                     Do While blnCancela = False AndAlso (blnRet = False And Now.Subtract(DataInicio).TotalSeconds < 180)
                         blnRet = ValidaAckEnviaFormulario(NumSerie, Tipo, DataInicio)
@@ -553,6 +565,8 @@ Public Class frmEmbarcarMacros
 
                 Catch ex As Exception
                     Call GravaLog(ex.Message, stridVeiculo)
+                    blnErro = True
+                    MessageBox.Show("Ocorreu um erro no embarque das macros." & vbCrLf & "Erro: " & ex.Message, "Erro de Execução", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
 
                 If blnCancela = True Then
@@ -582,10 +596,9 @@ Public Class frmEmbarcarMacros
     Private Sub GravaLog(msgRetorno As String, idVeiculo As String)
         Dim strSQL As String = ""
 
-        ' idUsuario and idVeiculo go in unquoted. DateTime.Now is written in the current culture's
-        ' format. Logging errors are swallowed.
+        ' idUsuario and idVeiculo go in unquoted. Logging errors are swallowed.
         strSQL = "InsLogEmbarqueMacros " & idUsuario & ", " & idVeiculo
-        strSQL = strSQL & ", '" & DateTime.Now & "', '" & Replace(msgRetorno, "'", "''") & "', 0"
+        strSQL = strSQL & ", '" & DateTime.Now.ToString("yyyyMMdd HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "', '" & Replace(msgRetorno, "'", "''") & "', 0"
 
         Try
             ExecutaSQL(strSQL, Nothing)
@@ -608,7 +621,7 @@ Public Class frmEmbarcarMacros
 
     Private Sub frmEmbarcarMacros_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         ' KeyPreview is on, so these keys reach the form even when a child control has focus.
-        If e.KeyCode = Keys.F5 Then
+        If e.KeyCode = Keys.F5 AndAlso cmdAtualizar.Enabled Then
             Call Atualizar()
         End If
         If e.KeyCode = Keys.F11 Then
