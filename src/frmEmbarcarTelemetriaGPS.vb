@@ -25,31 +25,34 @@ Public Class frmEmbarcarTelemetriaGPS
         Application.DoEvents()
 
         grdConsulta.BeginUpdate()
+        Try
 
-        Dim objDados As New dsOperTelemetriaGPSRetornaVeiculos.Qry_Dalredex_Cadastro_TelemetriaGPS_RetornaGridDataTable
+            Dim objDados As New dsOperTelemetriaGPSRetornaVeiculos.Qry_Dalredex_Cadastro_TelemetriaGPS_RetornaGridDataTable
 
-        Me.Qry_Dalredex_Cadastro_TelemetriaGPS_RetornaGridTableAdapter.Fill(objDados, CLng(idUsuario))
+            Me.Qry_Dalredex_Cadastro_TelemetriaGPS_RetornaGridTableAdapter.Fill(objDados, CLng(idUsuario))
 
-        ' Each load binds a freshly filled table in place of the designer binding source.
-        grdConsulta.DataSource = objDados
+            ' Each load binds a freshly filled table in place of the designer binding source.
+            grdConsulta.DataSource = objDados
 
-        For Each c As DevExpress.XtraGrid.Columns.GridColumn In grdRegistro.Columns
+            For Each c As DevExpress.XtraGrid.Columns.GridColumn In grdRegistro.Columns
 
-            If c.ColumnType.FullName = "System.DateTime" Then
-                c.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-                c.DisplayFormat.FormatString = "dd/MM/yyyy HH:mm:ss"
-            End If
+                If c.ColumnType.FullName = "System.DateTime" Then
+                    c.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+                    c.DisplayFormat.FormatString = "dd/MM/yyyy HH:mm:ss"
+                End If
 
-            If c.Name <> "EmbarcarTelemetria" Then
-                c.OptionsColumn.AllowEdit = False
-            End If
-        Next
+                If c.Name <> "EmbarcarTelemetria" Then
+                    c.OptionsColumn.AllowEdit = False
+                End If
+            Next
 
-        grdRegistro.OptionsView.ColumnAutoWidth = False
-        grdRegistro.BestFitColumns()
+            grdRegistro.OptionsView.ColumnAutoWidth = False
+            grdRegistro.BestFitColumns()
 
-        grdConsulta.EndUpdate()
-        pgpProgresso.Visible = False
+        Finally
+            grdConsulta.EndUpdate()
+            pgpProgresso.Visible = False
+        End Try
     End Sub
 
     Public Overrides Sub Atualizar()
