@@ -11,6 +11,7 @@ Public Class frmEnvioComando
     Dim NomeAcaoDesligar As String = "Desligar"
     Dim vDadosEquipamento As Estrutura_Dados.DadosEquipamento
     Dim blnPosicionaPrimeiroRegistro As Boolean = False
+    Dim blnRecarregaVeiculo As Boolean = False
     Dim dsRetorno As DataSet
 
     Dim dTablePosicao As New dsOprRetornaVeiculoUltimaPosicao.Qry_Dalredex_Evento_RetornaVeiculoUltimaPosicaoDataTable
@@ -102,9 +103,11 @@ Public Class frmEnvioComando
         Me.Cursor = Cursors.WaitCursor
         pgpProgresso.Visible = True
 
-        ' A change while a load is running starts no second load.
+        ' A change while a load is running is loaded again when that load completes.
         If Not bgwCarregaDadosVeiculo.IsBusy Then
-            bgwCarregaDadosVeiculo.RunWorkerAsync()
+            bgwCarregaDadosVeiculo.RunWorkerAsync(cmbVeiculo.EditValue)
+        Else
+            blnRecarregaVeiculo = True
         End If
     End Sub
 
@@ -284,17 +287,31 @@ SaiEnvio:
     Private Sub bgwCarregaDadosVeiculo_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwCarregaDadosVeiculo.DoWork
         'Atualiza dToale com os dados da tabela
         dTablePosicao = New dsOprRetornaVeiculoUltimaPosicao.Qry_Dalredex_Evento_RetornaVeiculoUltimaPosicaoDataTable
-        Me.Qry_Dalredex_Evento_RetornaVeiculoUltimaPosicaoTableAdapter.Fill(dTablePosicao, CLng(cmbVeiculo.EditValue))
+        Me.Qry_Dalredex_Evento_RetornaVeiculoUltimaPosicaoTableAdapter.Fill(dTablePosicao, CLng(e.Argument))
 
         dTableSensor = New dsConsRetornaSensorVeiculo.Qry_Dalredex_Consulta_RetornaVeiculosUltimoEstadoSensorDataTable
         ' The last argument 0 fills the Entradas grid. 1 fills the Saídas grid below.
-        Me.Qry_Dalredex_Consulta_RetornaVeiculosUltimoEstadoSensorTableAdapter.Fill(dTableSensor, CLng(idUsuario), CLng(cmbVeiculo.EditValue), CByte(0))
+        Me.Qry_Dalredex_Consulta_RetornaVeiculosUltimoEstadoSensorTableAdapter.Fill(dTableSensor, CLng(idUsuario), CLng(e.Argument), CByte(0))
 
         dTableAtuador = New dsConsRetornaSensorVeiculo.Qry_Dalredex_Consulta_RetornaVeiculosUltimoEstadoSensorDataTable
-        Me.Qry_Dalredex_Consulta_RetornaVeiculosUltimoEstadoSensorTableAdapter.Fill(dTableAtuador, CLng(idUsuario), CLng(cmbVeiculo.EditValue), CByte(1))
+        Me.Qry_Dalredex_Consulta_RetornaVeiculosUltimoEstadoSensorTableAdapter.Fill(dTableAtuador, CLng(idUsuario), CLng(e.Argument), CByte(1))
     End Sub
 
     Private Sub bgwCarregaDadosVeiculo_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwCarregaDadosVeiculo.RunWorkerCompleted
+        If blnRecarregaVeiculo Then
+            blnRecarregaVeiculo = False
+            bgwCarregaDadosVeiculo.RunWorkerAsync(cmbVeiculo.EditValue)
+            Exit Sub
+        End If
+
+        If e.Error IsNot Nothing Then
+            cmdEnviar.Enabled = False
+            pgpProgresso.Visible = False
+            Me.Cursor = Cursors.Arrow
+            MessageBox.Show("Erro: " & e.Error.Message, "Erro ao Carregar Dados do Veículo", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
         CarregaGridPosicao()
         CarregaGridSensor()
         CarregaGridAtuador()
