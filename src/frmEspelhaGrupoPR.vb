@@ -21,8 +21,11 @@ Public Class frmEspelhaGrupoPR
 
     Private Sub cmbGrupo_EditValueChanged(sender As Object, e As EventArgs) Handles cmbGrupo.EditValueChanged
         Try
-            ' EditValue is Nothing when the selection is cleared; the ToString then throws into
-            ' the Catch below and the description keeps its previous text.
+            ' EditValue is Nothing when the selection is cleared; the description is then emptied.
+            If cmbGrupo.EditValue Is Nothing Then
+                txtDescricao.Text = String.Empty
+                Exit Sub
+            End If
             Dim strIdGrupo As String = cmbGrupo.EditValue.ToString
             Dim strSQL As String = "Qry_Dalredex_Operacao_EspelhaGrupoPR_RetornaGrupos @idGrupo"
             Using con As New SqlClient.SqlConnection(strConexao)
@@ -41,6 +44,8 @@ Public Class frmEspelhaGrupoPR
             End Using
         Catch ex As Exception
             Dim strError As String = "Erro: " & ex.Message
+            txtDescricao.Text = String.Empty
+            MessageBox.Show(strError, "Espelhar para Grupo de Pronta Resposta", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
