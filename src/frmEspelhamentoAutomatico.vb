@@ -53,6 +53,12 @@ Public Class frmEspelhamentoAutomatico
 
     'Após o termino da busca em bakcground de dados no banco de daos...
     Private Sub bgwGrid_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            pgpProgresso.Visible = False
+            MessageBox.Show("Erro ao carregar os registros: " & e.Error.Message, "Espelhamento Automático", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
         CarregaGrid(dTable)
     End Sub
 
@@ -213,6 +219,12 @@ Public Class frmEspelhamentoAutomatico
         ' error icon in one pass.
         Dim retorno As Boolean = True
 
+        If cmbCliente.EditValue Is Nothing Then
+            cmbCliente.ErrorIconAlignment = System.Windows.Forms.ErrorIconAlignment.MiddleRight
+            cmbCliente.ErrorText = "O campo CLIENTE não pode estar em branco!"
+            retorno = False
+        End If
+
         If cmbGRAssoc.EditValue Is Nothing Then
             cmbGRAssoc.ErrorIconAlignment = System.Windows.Forms.ErrorIconAlignment.MiddleRight
             cmbGRAssoc.ErrorText = "O campo GERENCIADORA DE RISCO/ASSOCIAÇÃO não pode estar em branco!"
@@ -292,6 +304,7 @@ Public Class frmEspelhamentoAutomatico
             End Using
         Catch ex As Exception
             Dim strErro As String = "Erro: " & ex.Message
+            MessageBox.Show("Erro ao carregar os dados do registro. " & strErro, "Editar Espelhamento Automático", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
