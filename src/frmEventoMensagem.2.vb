@@ -242,7 +242,7 @@ Partial Public Class frmEventoMensagem
                     MessageBox.Show("Erro no envio da mensagem." & vbCr & strRetorno.Replace("1|", ""), "Mensagem Não Enviada", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
             Catch ex As Exception
-
+                MessageBox.Show("Erro no envio da mensagem." & vbCr & ex.Message, "Mensagem Não Enviada", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
     End Sub
@@ -255,6 +255,12 @@ Partial Public Class frmEventoMensagem
     End Sub
 
     Private Sub bgwDadosEvento_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwDadosEvento.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            pgpProgresso.Visible = False
+            Me.Cursor = Cursors.Arrow
+            MessageBox.Show("Erro ao carregar os dados." & vbCr & e.Error.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         ' A result with no plate means nothing is left to handle, so the else branch tells the
         ' user and closes the form.
         If vDadosAlerta_Mensagem.Placa IsNot Nothing Then
@@ -275,6 +281,9 @@ Partial Public Class frmEventoMensagem
             If strAssociacaoGR <> "" Then
                 lblAssociacaoGR.Text = strAssociacaoGR
                 lblAssociacaoGR.Visible = True
+            Else
+                lblAssociacaoGR.Text = ""
+                lblAssociacaoGR.Visible = False
             End If
 
             'Mensagem de Teclado
