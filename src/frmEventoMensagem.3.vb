@@ -90,6 +90,8 @@ Partial Public Class frmEventoMensagem
                 End Using
             End Using
         Catch ex As Exception
+            ' Runs on the worker thread: the error goes to bgwDadosEvento_RunWorkerCompleted in e.Error.
+            Throw
 
         End Try
 
