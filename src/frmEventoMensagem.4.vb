@@ -390,7 +390,7 @@ Partial Public Class frmEventoMensagem
 
 
         Catch ex As Exception
-
+            MessageBox.Show("Ocorreu um erro ao atualizar as posições no mapa." & vbCrLf & vbCrLf & "Erro: " & ex.Message, "Mapa", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -429,6 +429,7 @@ Partial Public Class frmEventoMensagem
             End Using
         Catch ex As Exception
             Dim strErro As String = "Erro: " & ex.Message
+            MessageBox.Show("Ocorreu um erro ao carregar os dados da cerca." & vbCrLf & vbCrLf & strErro, "Mapa", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
