@@ -35,6 +35,7 @@ Partial Public Class frmEventoMensagem
 
         Catch ex As Exception
             Dim msgErro = "Erro: " & ex.Message
+            System.Windows.Forms.MessageBox.Show(msgErro, Me.Text, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -68,6 +69,7 @@ Partial Public Class frmEventoMensagem
 
         Catch ex As Exception
             Dim msgErro = "Erro: " & ex.Message
+            System.Windows.Forms.MessageBox.Show(msgErro, Me.Text, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         End Try
 
     End Sub
