@@ -41,6 +41,12 @@ Public Class frmGrupo
 
     Private Sub bgwGrid_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
 
+        If e.Error IsNot Nothing Then
+            pgpProgresso.Visible = False
+            MessageBox.Show("Erro ao carregar os grupos: " & e.Error.Message, "Carregar Grupo", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
         CarregaGrid(dTable)
 
     End Sub
@@ -281,8 +287,8 @@ Public Class frmGrupo
             'Exibe os grids do form
 
             dTableVeiculo = New dsCadGrupoRetornaVeiculos.Qry_Dalredex_Cadastro_Grupo_RetornaVeiculosDataTable
-            ' The tables are reset before the workers start. If a Fill fails, the worker swallows
-            ' the error and the grids show empty instead of the previous group's items.
+            ' The tables are reset before the workers start. If a Fill fails, an error message is
+            ' shown and the grids show empty instead of the previous group's items.
             dTableUsuario = New dsCadGrupoRetornaUsuarios.Qry_Dalredex_Cadastro_Grupo_RetornaUsuariosDataTable
 
             ' RunWorkerAsync throws while the worker is busy, so a reload requested during a load
@@ -298,6 +304,7 @@ Public Class frmGrupo
         Catch ex As Exception
             Dim e As String
             e = "Erro: " & ex.Message
+            MessageBox.Show(e, "Carregar Grupo", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -317,19 +324,24 @@ Public Class frmGrupo
 
             'Monta o DataTable
             Dim dTempTable As New dsCadGrupoRetornaVeiculos.Qry_Dalredex_Cadastro_Grupo_RetornaVeiculosDataTable
-            ' The group id is read from the main grid's focused row when the worker runs, so focus
-            ' must stay on the group being edited.
-            Qry_Dalredex_Cadastro_Grupo_RetornaVeiculosTableAdapter.Fill(dTempTable, New System.Nullable(Of Long)(grdRegistro.GetFocusedDataRow()("idSistema")))
+            ' The group id is the one stored by EditarRegistro, so the worker does not read the
+            ' main grid.
+            Qry_Dalredex_Cadastro_Grupo_RetornaVeiculosTableAdapter.Fill(dTempTable, New System.Nullable(Of Long)(idGrupo))
 
             'Atualiza o objeto global
             dTableVeiculo = dTempTable
 
         Catch ex As Exception
+            Throw
         End Try
 
     End Sub
 
     Private Sub bgwGridVeiculo_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGridVeiculo.RunWorkerCompleted
+
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Erro ao carregar os veículos do grupo: " & e.Error.Message, "Carregar Grupo", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
 
         CarregaGridDadosGrupo(dTableVeiculo, grdGridVeiculoGrupo, grdViewVeiculoGrupo)
 
@@ -341,17 +353,22 @@ Public Class frmGrupo
 
             'Monta o DataTable
             Dim dTempTable As New dsCadGrupoRetornaUsuarios.Qry_Dalredex_Cadastro_Grupo_RetornaUsuariosDataTable
-            Qry_Dalredex_Cadastro_Grupo_RetornaUsuariosTableAdapter.Fill(dTempTable, New System.Nullable(Of Long)(grdRegistro.GetFocusedDataRow()("idSistema")))
+            Qry_Dalredex_Cadastro_Grupo_RetornaUsuariosTableAdapter.Fill(dTempTable, New System.Nullable(Of Long)(idGrupo))
 
             'Atualiza o objeto global
             dTableUsuario = dTempTable
 
         Catch ex As Exception
+            Throw
         End Try
 
     End Sub
 
     Private Sub bgwGridUsuario_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGridUsuario.RunWorkerCompleted
+
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Erro ao carregar os usuários do grupo: " & e.Error.Message, "Carregar Grupo", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
 
         CarregaGridDadosGrupo(dTableUsuario, grdGridUsuarioGrupo, grdViewUsuarioGrupo)
 
