@@ -1,5 +1,6 @@
 Public Class frmHistoricoAgendamentoRelatorio
     Inherits frmMatrizRelatorio
+    Private strTipoRelatorioCarregado As String = String.Empty
     Private Sub HistoricoAgendamentoRelatorio_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         ' The report-type list is filled on Shown, after Load, so the combo is empty while Load
         ' runs.
@@ -66,8 +67,8 @@ Public Class frmHistoricoAgendamentoRelatorio
         lstCamposAgrupamento.Add(oAgrupamento)
 
         ' Types "2" and "6" share the position query. Any other value leaves strConsulta empty and
-        ' hides no column. A combo with no value throws here.
-        Select Case cmbPersonalizado.EditValue.ToString
+        ' hides no column. The type used is the one the grid was last loaded with.
+        Select Case strTipoRelatorioCarregado
             Case "2", "6" 'NORMAL
                 strConsulta = "Qry_Dalredex_Historico_Relatorios_Agendados_PosicaoAgendado"
                 frmAgendamento.Text = "Relatório Agendado de Posição"
@@ -130,6 +131,7 @@ Public Class frmHistoricoAgendamentoRelatorio
         Dim oParam2 = New Estrutura_Dados.ParametrosConsulta
         oParam2.Nome = "@idTipoRelatorio"
         oParam2.Valor = cmbPersonalizado.EditValue.ToString
+        strTipoRelatorioCarregado = cmbPersonalizado.EditValue.ToString
         lstParamConsulta.Add(oParam2)
 
         Dim oParam4 = New Estrutura_Dados.ParametrosConsulta
