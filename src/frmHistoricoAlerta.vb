@@ -13,7 +13,8 @@ Public Class frmHistoricoAlerta
     End Sub
 
     Private Sub cmbVeiculo_EditValueChanged(sender As Object, e As EventArgs) Handles cmbVeiculo.EditValueChanged
-        ' EditValue.ToString throws when no vehicle is selected.
+        ' Nothing is loaded while no vehicle is selected.
+        If cmbVeiculo.EditValue Is Nothing Then Exit Sub
         PreencheComboDevExpress(cmbPersonalizado, "Qry_Dalredex_Relatorio_Geral_RetornaAlerta_Veiculo " & cmbVeiculo.EditValue.ToString, "Descrição", "idEvento", True, False)
         lblPersonalizado.Text = "Alerta"
     End Sub
@@ -25,6 +26,8 @@ Public Class frmHistoricoAlerta
     End Sub
 
     Private Sub AtualizaDados()
+
+        If cmbVeiculo.EditValue Is Nothing Then Exit Sub
 
         ConsultaSQL = "Qry_Dalredex_Relatorio_Historico_Alerta"
 
