@@ -37,7 +37,8 @@ Public Class frmHistoricoCarretaEngatada
 
         objParam = New ParametrosConsulta
         objParam.Nome = "@idVeiculo"
-        ' A vehicle must be selected; when EditValue is Nothing, ToString throws.
+        ' A vehicle must be selected; without one there is nothing to load.
+        If cmbVeiculo.EditValue Is Nothing Then Exit Sub
         objParam.Valor = cmbVeiculo.EditValue.ToString
         lstParamConsulta.Add(objParam)
 
