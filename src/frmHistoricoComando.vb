@@ -23,6 +23,8 @@ Public Class frmHistoricoComando
     End Sub
 
     Private Sub AtualizaDados()
+        If cmbVeiculo.EditValue Is Nothing Then Exit Sub
+
         'Adiciona a procedure com a consulta
         ConsultaSQL = "Qry_Dalredex_Relatorio_Historico_Comando"
 
@@ -33,8 +35,7 @@ Public Class frmHistoricoComando
         'idVeiculo
         objParametro = New ParametrosConsulta
         objParametro.Nome = "@idVeiculo"
-        ' A vehicle must be chosen first, because EditValue is Nothing otherwise and ToString
-        ' throws.
+        ' A vehicle must be chosen first; otherwise the refresh stops at the top.
         objParametro.Valor = cmbVeiculo.EditValue.ToString
         lstParamConsulta.Add(objParametro)
 
