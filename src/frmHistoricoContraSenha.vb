@@ -31,6 +31,11 @@ Public Class frmHistoricoContraSenha
 
     Private Sub AtualizaDados()
 
+        If cmbVeiculo.EditValue Is Nothing Then
+            MessageBox.Show("Selecione um veículo.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
+
         ConsultaSQL = "Qry_Dalredex_Relatorio_Historico_ContraSenha"
 
         ' New lists on each refresh stop earlier parameters and groupings from piling up.
@@ -39,7 +44,7 @@ Public Class frmHistoricoContraSenha
         Dim ParametroConsultaTemp As New ParametrosConsulta
 
         ParametroConsultaTemp.Nome = "@idVeiculo"
-        ' A vehicle must be chosen first, since ToString on a Nothing EditValue throws.
+        ' A vehicle must be chosen first; the check at the top asks for one.
         ParametroConsultaTemp.Valor = cmbVeiculo.EditValue.ToString
         lstParamConsulta.Add(ParametroConsultaTemp)
 
