@@ -46,7 +46,11 @@ Public Class frmHistoricoImobilizador
         Dim Parametro As New Estrutura_Dados.ParametrosConsulta
 
         Parametro.Nome = "@idVeiculo"
-        ' Needs a vehicle to be selected; with no EditValue this call throws.
+        ' Needs a vehicle to be selected; with no EditValue the user is warned and nothing is queried.
+        If cmbVeiculo.EditValue Is Nothing Then
+            MessageBox.Show("Selecione um veículo.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
         Parametro.Valor = cmbVeiculo.EditValue.ToString
 
         lstParamConsulta.Add(Parametro)
