@@ -24,6 +24,12 @@ Public Class frmHistoricoMensagem
     ''' reloads.
     ''' </summary>
     Public Sub AtualizaDados()
+        If cmbVeiculo.EditValue Is Nothing Then
+            MsgBox("Selecione um veículo.", MsgBoxStyle.Exclamation)
+            cmbVeiculo.Focus()
+            Exit Sub
+        End If
+
         ConsultaSQL = "Qry_Dalredex_Relatorio_Historico_Mensagem"
 
         lstParamConsulta = New List(Of Estrutura_Dados.ParametrosConsulta)
@@ -31,7 +37,7 @@ Public Class frmHistoricoMensagem
         Dim ParametrosConsulta1 As New Estrutura_Dados.ParametrosConsulta
 
         ParametrosConsulta1.Nome = "@idVeiculo"
-        ' A vehicle must be chosen first. If EditValue is Nothing, ToString throws.
+        ' A vehicle must be chosen first; the check at the top of this routine asks for one.
         ParametrosConsulta1.Valor = cmbVeiculo.EditValue.ToString
         lstParamConsulta.Add(ParametrosConsulta1)
 
