@@ -28,6 +28,8 @@ Public Class frmHistoricoParada
 
     Private Sub AtualizaDados()
 
+        If cmbVeiculo.EditValue Is Nothing Then Exit Sub
+
         ConsultaSQL = "Qry_Dalredex_Relatorio_Historico_ParadaVeiculo"
 
         ' A fresh list on every refresh keeps parameters from an earlier run from piling up.
@@ -36,8 +38,8 @@ Public Class frmHistoricoParada
         Dim ParamVeiculo As New Estrutura_Dados.ParametrosConsulta
         With ParamVeiculo
             .Nome = "@idVeiculo"
-            ' A vehicle must be chosen first; with no selection EditValue is Nothing and ToString
-            ' throws.
+            ' A vehicle must be chosen first; with no selection EditValue is Nothing and the
+            ' refresh stops at the top.
             .Valor = cmbVeiculo.EditValue.ToString
         End With
         lstParamConsulta.Add(ParamVeiculo)
