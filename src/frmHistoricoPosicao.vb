@@ -77,8 +77,8 @@ Public Class frmHistoricoPosicao
             lblDataFim.Visible = True
 
             ' A range of 30 days or more only offers scheduling. For example, 01/03 00:00 to 31/03
-            ' 00:00 is exactly 30 days, so Atualizar is disabled. This is only re-checked when the
-            ' history type changes.
+            ' 00:00 is exactly 30 days, so Atualizar is disabled. This is re-checked when the
+            ' history type or either date changes.
             If CDate(Me.dtInicio.EditValue.ToString).AddDays(30) <= CDate(Me.dtFim.EditValue.ToString) Then
                 cmdAgendar.Visible = True
                 cmdAtualizar.Enabled = False
@@ -99,6 +99,12 @@ Public Class frmHistoricoPosicao
             cmdAtualizar.Enabled = True
         End If
 
+    End Sub
+
+    Private Sub dtPeriodo_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles dtInicio.EditValueChanged, dtFim.EditValueChanged
+        If Me.cmbPersonalizado.Text = "Por Período" AndAlso Me.dtInicio.EditValue IsNot Nothing AndAlso Me.dtFim.EditValue IsNot Nothing Then
+            cmbPersonalizado_EditValueChanged(sender, e)
+        End If
     End Sub
 
     Private Sub chkMostraInfo_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chkMostraInfo.CheckedChanged
@@ -271,6 +277,7 @@ Public Class frmHistoricoPosicao
             End If
         Catch ex As Exception
             Dim strErro As String = ex.Message
+            MessageBox.Show("Ocorreu um erro ao atualizar os pontos no mapa." & vbNewLine & vbNewLine & "Erro: " & strErro, "Mapa", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
