@@ -16,7 +16,7 @@ Public Class frmHistoricoSensor
         lblPersonalizado.Text = "Sensor"
 
         ' Setting Checked can fire CheckedChanged during load, and that handler does nothing until
-        ' the map document exists.
+        ' the map's CoreWebView2 exists.
         chkMostraInfo.Checked = My.Settings.MostraInfoPosicao
     End Sub
 
@@ -160,7 +160,7 @@ Public Class frmHistoricoSensor
 #End Region
 #Region "Funções Mapa"
     Private Sub chkMostraInfo_CheckedChanged(sender As Object, e As EventArgs) Handles chkMostraInfo.CheckedChanged
-        If Not wbMapa.Document Is Nothing Then
+        If Not wvMapa.CoreWebView2 Is Nothing Then
             My.Settings.MostraInfoPosicao = chkMostraInfo.Checked
             AtualizaPontosMapa()
         End If
