@@ -19,9 +19,10 @@ Public Class frmHistoricoTelemetriaCAN
         Me.AtualizaDados()
     End Sub
     Public Sub AtualizaDados()
+        If cmbVeiculo.EditValue Is Nothing Then Exit Sub
         ConsultaSQL = "Qry_Dalredex_Relatorios_Historico_SensorTelemetriaCAN"
         lstParamConsulta = New List(Of Estrutura_Dados.ParametrosConsulta)
-        ' With no vehicle chosen, EditValue is Nothing and ToString throws, so a refresh needs a
+        ' With no vehicle chosen, EditValue is Nothing, so a refresh needs a
         ' selected vehicle.
         lstParamConsulta.Add(New Estrutura_Dados.ParametrosConsulta With {.Nome = "@idVeiculo", .Valor = cmbVeiculo.EditValue.ToString})
         ' Both dates go to the query as text in day/month/year order, the same pattern the pickers
