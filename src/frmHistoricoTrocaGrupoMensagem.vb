@@ -18,6 +18,7 @@ Public Class frmHistoricoTrocaGrupoMensagem
     ''' values from an earlier run never carry over.
     ''' </summary>
     Private Sub AtualizaDados()
+        If cmbVeiculo.EditValue Is Nothing Then Exit Sub
         ConsultaSQL = "Qry_Dalredex_Relatorio_Historico_TrocaGrupoMensagem"
         lstParamConsulta = New List(Of Estrutura_Dados.ParametrosConsulta)
 
