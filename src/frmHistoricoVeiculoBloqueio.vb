@@ -18,6 +18,8 @@ Public Class frmHistoricoVeiculoBloqueio
 
     Private Sub AtualizaDados()
 
+        If cmbVeiculo.EditValue Is Nothing Then Exit Sub
+
         ConsultaSQL = "Qry_Dalredex_Relatorio_Historico_VeiculoBloqueado"
         lstParamConsulta = New List(Of ParametrosConsulta)
 
