@@ -149,8 +149,13 @@ Public Class frmInserirObservacao
     Private Function ValidaDados() As Boolean
         Dim blnRetorno As Boolean = True
 
-        ' While the custom panel is visible, the text box is not checked for emptiness.
-        If Not PnlCustomizado.Visible AndAlso (txtObservacao.Text Is Nothing Or txtObservacao.Text = "") Then
+        ' The text source chosen for saving (predefined message or text box) must not be empty.
+        If PnlCustomizado.Visible And optSim.Checked Then
+            If cmbMsgPreDefinidas.Text Is Nothing Or cmbMsgPreDefinidas.Text = "" Then
+                MessageBox.Show("O campo OBSERVAÇÃO não pode estar em branco!", "Inserir Observação", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                blnRetorno = False
+            End If
+        ElseIf txtObservacao.Text Is Nothing Or txtObservacao.Text = "" Then
             txtObservacao.ErrorIconAlignment = ErrorIconAlignment.MiddleRight
             txtObservacao.ErrorText = "O campo OBSERVAÇÃO não pode estar em branco!"
             blnRetorno = False
