@@ -141,8 +141,8 @@ Public Class frmItemPGR
                         Next
                     End If
                     da.SelectCommand = cmd
-                    ' If the procedure fails, dsRegistro gets no table. Tables(0) in CarregaGrid
-                    ' then throws, and the user sees the load error message.
+                    ' If the procedure fails, RunWorkerCompleted shows the load error message and
+                    ' binds nothing, not even a partly filled table.
                     da.Fill(dsRegistro, "Registro")
                 End Using
             End Using
@@ -153,10 +153,16 @@ Public Class frmItemPGR
     ''' Raised on the thread that called RunWorkerAsync, so the grid can be touched directly.
     ''' </summary>
     Private Sub bgwGrid_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            pgpProgresso.Visible = False
+            MessageBox.Show("Ocorreu um erro ao carregar o dados da consulta. Por favor verifique e tente novamente.", "Erro ao Carregar Dados", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         CarregaGrid()
     End Sub
 
     Private Sub CarregaGrid()
+        Dim emAtualizacao As Boolean = False
         Try
             grdCadastro.DataSource = dsRegistro.Tables(0)
             ' Columns are rebuilt from the result set on every load, so names in lstCampoOcultar
@@ -164,6 +170,7 @@ Public Class frmItemPGR
             ' Nothing, and the load fails.
             grdRegistro.PopulateColumns()
             grdRegistro.BeginUpdate()
+            emAtualizacao = True
             ' The row count is attached to the first column, which must exist.
             Dim mySummaryItem As New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, grdRegistro.Columns(0).Name, "Registros: {0}")
             grdRegistro.Columns(0).Summary.Add(mySummaryItem)
@@ -205,10 +212,10 @@ Public Class frmItemPGR
             ' be cut off.
             grdRegistro.BestFitMaxRowCount = 100
             grdRegistro.BestFitColumns()
-            grdRegistro.EndUpdate()
         Catch ex As Exception
             MessageBox.Show("Ocorreu um erro ao carregar o dados da consulta. Por favor verifique e tente novamente.", "Erro ao Carregar Dados", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            If emAtualizacao Then grdRegistro.EndUpdate()
             pgpProgresso.Visible = False
         End Try
     End Sub
@@ -225,48 +232,54 @@ Public Class frmItemPGR
         Dim SelectedRows() As Integer = grdRegistro.GetSelectedRows
         If SelectedRows.Count > 0 Then
             If MessageBox.Show("Deseja incluir os itens ao PGR?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
-                Using conn As New SqlConnection(strConexao)
-                    conn.Open()
-                    ' One command per selected row with no transaction. An error on a later row
-                    ' leaves the earlier inserts committed and skips the success message.
-                    Using cmd As New SqlCommand("EXEC Ins_Dalredex_Cadastro_ItemPGR @idGrupo, @idItem, @TipoItem, @NomeTabela, @idUsuario", conn)
-                        Dim cont As Integer
-                        For cont = 0 To SelectedRows.Count - 1
-                            Dim campoId As String = ""
-                            Dim nomeTabela As String = ""
-                            Select Case TipoItem
-                                Case "Veículo"
-                                    campoId = "idVeiculo" : nomeTabela = "tbGrupoVeiculo"
-                                Case "Motorista"
-                                    campoId = "idMotorista" : nomeTabela = "tbGrupoMotorista"
-                                Case "Mensagem"
-                                    campoId = "idMensagem" : nomeTabela = "tbGrupoFormulario"
-                                Case "Cerca"
-                                    campoId = "idCerca" : nomeTabela = grdRegistro.GetRowCellValue(SelectedRows(cont), "NomeTabela").ToString
-                                Case "Sensor"
-                                    campoId = "idAlertaSensor" : nomeTabela = "tbAlertaSensor"
-                                Case "Velocidade"
-                                    campoId = "idAlertaVelocidade" : nomeTabela = "tbAlertaVelocidade"
-                                Case "Temperatura"
-                                    campoId = "idAlertaTemperatura" : nomeTabela = "tbAlertaTemperatura"
-                            End Select
-                            If campoId <> "" Then
-                                Dim valorItem As Object = grdRegistro.GetRowCellValue(SelectedRows(cont), campoId)
-                                ' Parameters are rebuilt for each row, since the same command
-                                ' object is executed repeatedly.
-                                cmd.Parameters.Clear()
-                                ' A Nothing parameter value would mean the parameter is not sent
-                                ' at all. DBNull sends SQL NULL instead.
-                                cmd.Parameters.AddWithValue("@idGrupo", If(CObj(idGrupoPGR), DBNull.Value))
-                                cmd.Parameters.AddWithValue("@idItem", If(valorItem, DBNull.Value))
-                                cmd.Parameters.AddWithValue("@TipoItem", TipoItem)
-                                cmd.Parameters.AddWithValue("@NomeTabela", nomeTabela)
-                                cmd.Parameters.AddWithValue("@idUsuario", If(CObj(idUsuario), DBNull.Value))
-                                cmd.ExecuteNonQuery()
-                            End If
-                        Next
+                Try
+                    Using conn As New SqlConnection(strConexao)
+                        conn.Open()
+                        ' One command per selected row inside one transaction. An error on a later row
+                        ' rolls back the earlier inserts and skips the success message.
+                        Using trans As SqlTransaction = conn.BeginTransaction(), cmd As New SqlCommand("EXEC Ins_Dalredex_Cadastro_ItemPGR @idGrupo, @idItem, @TipoItem, @NomeTabela, @idUsuario", conn, trans)
+                            Dim cont As Integer
+                            For cont = 0 To SelectedRows.Count - 1
+                                Dim campoId As String = ""
+                                Dim nomeTabela As String = ""
+                                Select Case TipoItem
+                                    Case "Veículo"
+                                        campoId = "idVeiculo" : nomeTabela = "tbGrupoVeiculo"
+                                    Case "Motorista"
+                                        campoId = "idMotorista" : nomeTabela = "tbGrupoMotorista"
+                                    Case "Mensagem"
+                                        campoId = "idMensagem" : nomeTabela = "tbGrupoFormulario"
+                                    Case "Cerca"
+                                        campoId = "idCerca" : nomeTabela = grdRegistro.GetRowCellValue(SelectedRows(cont), "NomeTabela").ToString
+                                    Case "Sensor"
+                                        campoId = "idAlertaSensor" : nomeTabela = "tbAlertaSensor"
+                                    Case "Velocidade"
+                                        campoId = "idAlertaVelocidade" : nomeTabela = "tbAlertaVelocidade"
+                                    Case "Temperatura"
+                                        campoId = "idAlertaTemperatura" : nomeTabela = "tbAlertaTemperatura"
+                                End Select
+                                If campoId <> "" Then
+                                    Dim valorItem As Object = grdRegistro.GetRowCellValue(SelectedRows(cont), campoId)
+                                    ' Parameters are rebuilt for each row, since the same command
+                                    ' object is executed repeatedly.
+                                    cmd.Parameters.Clear()
+                                    ' A Nothing parameter value would mean the parameter is not sent
+                                    ' at all. DBNull sends SQL NULL instead.
+                                    cmd.Parameters.AddWithValue("@idGrupo", If(CObj(idGrupoPGR), DBNull.Value))
+                                    cmd.Parameters.AddWithValue("@idItem", If(valorItem, DBNull.Value))
+                                    cmd.Parameters.AddWithValue("@TipoItem", TipoItem)
+                                    cmd.Parameters.AddWithValue("@NomeTabela", nomeTabela)
+                                    cmd.Parameters.AddWithValue("@idUsuario", If(CObj(idUsuario), DBNull.Value))
+                                    cmd.ExecuteNonQuery()
+                                End If
+                            Next
+                            trans.Commit()
+                        End Using
                     End Using
-                End Using
+                Catch ex As Exception
+                    MessageBox.Show("Ocorreu um erro ao incluir os itens ao PGR. Nenhum item foi incluído. Por favor verifique e tente novamente.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Exit Sub
+                End Try
                 MessageBox.Show("Itens incluídos com sucesso!", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Me.Close()
             End If
