@@ -68,8 +68,8 @@ Public Class frmListaAlertasMensagens
 
     ''' <summary>
     ''' This runs off the UI thread and must not touch controls. The result reaches CarregaGrid only
-    ''' through dsRegistro. If the query throws, dsRegistro stays an empty DataSet, CarregaGrid then
-    ''' fails at Tables(0), and its catch shows the load error.
+    ''' through dsRegistro. If the query throws, RunWorkerCompleted shows the load error and skips
+    ''' CarregaGrid, so a partly filled table is never shown.
     ''' </summary>
     Private Sub bgwGrid_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwGrid.DoWork
 
@@ -129,6 +129,13 @@ Public Class frmListaAlertasMensagens
 
     Private Sub bgwGrid_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
 
+        If e.Error IsNot Nothing Then
+            MudaTituloTela(False)
+            pgpProgresso.Visible = False
+            MessageBox.Show("Ocorreu um erro ao carregar o dados da consulta. Por favor verifique e tente novamente.", "Erro ao Carregar Dados", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
         'ATUALIZA O CONTEÚDO DO DATA GRID NA TELA
         CarregaGrid()
 
@@ -137,6 +144,11 @@ Public Class frmListaAlertasMensagens
     Private Sub bgwCombos_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwCombos.RunWorkerCompleted
 
         If blnCarregaCombo Then
+
+            If e.Error IsNot Nothing Then
+                MessageBox.Show("Ocorreu um erro ao carregar os clientes. Por favor verifique e tente novamente.", "Erro ao Carregar Dados", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
 
             Application.DoEvents()
 
@@ -174,6 +186,8 @@ Public Class frmListaAlertasMensagens
         Else
             If IdCliente = cmbCliente.EditValue.ToString Then
                 PreencheComboDevExpress(cmbVeiculo, RetornaComboVeiculo(cmbCliente.EditValue), "Veículo", "idVeiculo", False, False)
+            Else
+                PreencheComboDevExpress(cmbVeiculo, RetornaComboVeiculo(cmbCliente.EditValue), "Veículo", "idVeiculo", blnPosicionaPrimeiroRegistro, False)
             End If
         End If
 
