@@ -1,6 +1,8 @@
 Public Class frmListaMotorista
     Private blnEditar As Boolean
     Private idGrupo As Long = 0
+    Private blnRecarregaVeiculo As Boolean = False
+    Private blnRecarregaMotorista As Boolean = False
     Private dTable As dsCadListaMotoristaRetornaGrid.Qry_Dalredex_Cadastro_ListaMotorista_RetornaGridDataTable
     Private dTableVeiculo As dsCadListaMotoristaRetornaVeiculo.Qry_Dalredex_Cadastro_ListaMotorista_RetornaVeiculosDataTable
     Private dTableMotorista As dsCadListaMotoristaRetornaMotorista.Qry_Dalredex_Cadastro_ListaMotorista_RetornaMotoristasDataTable
@@ -33,6 +35,9 @@ Public Class frmListaMotorista
     End Sub
 
     Private Sub bgwGrid_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Erro ao carregar os registros: " & e.Error.Message, "Lista de Motoristas", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
         CarregaGrid(dTable)
     End Sub
 
@@ -186,51 +191,74 @@ Public Class frmListaMotorista
 
             Me.tabItensPGR.SelectedTabPage = Me.tabVeiculoGrupo
 
-            ' Fresh empty tables are set before the workers start. Their DoWork handlers swallow
-            ' errors, so a failed load shows an empty grid.
+            ' Fresh empty tables are set before the workers start. A failed load reports the
+            ' error and shows an empty grid.
             dTableVeiculo = New dsCadListaMotoristaRetornaVeiculo.Qry_Dalredex_Cadastro_ListaMotorista_RetornaVeiculosDataTable
             dTableMotorista = New dsCadListaMotoristaRetornaMotorista.Qry_Dalredex_Cadastro_ListaMotorista_RetornaMotoristasDataTable
-            ' If a worker is still running, no new load starts, and that run's result is what gets
-            ' shown.
+            ' If a worker is still running, it is started again when it finishes, and only the new
+            ' run's result is shown.
             If Not Me.bgwGridVeiculo.IsBusy Then
                 Me.bgwGridVeiculo.RunWorkerAsync()
+            Else
+                blnRecarregaVeiculo = True
             End If
             If Not Me.bgwGridMotorista.IsBusy Then
                 Me.bgwGridMotorista.RunWorkerAsync()
+            Else
+                blnRecarregaMotorista = True
             End If
 
         Catch ex As Exception
             Dim msg As String = "Erro: " + ex.Message
+            MessageBox.Show(msg, "Editar Grupo", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
     Private Sub bgwGridVeiculo_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwGridVeiculo.DoWork
         Try
             Dim dTable As New dsCadListaMotoristaRetornaVeiculo.Qry_Dalredex_Cadastro_ListaMotorista_RetornaVeiculosDataTable
-            Me.Qry_Dalredex_Cadastro_ListaMotorista_RetornaVeiculosTableAdapter.Fill(dTable, Me.grdRegistro.GetFocusedDataRow()("idSistema"))
+            Me.Qry_Dalredex_Cadastro_ListaMotorista_RetornaVeiculosTableAdapter.Fill(dTable, idGrupo)
 
             ' Assigned only after Fill succeeds. On an exception dTableVeiculo keeps its previous
             ' table.
             dTableVeiculo = dTable
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
     Private Sub bgwGridVeiculo_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGridVeiculo.RunWorkerCompleted
+        If blnRecarregaVeiculo Then
+            blnRecarregaVeiculo = False
+            Me.bgwGridVeiculo.RunWorkerAsync()
+            Return
+        End If
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Erro ao carregar os veículos do grupo: " & e.Error.Message, "Editar Grupo", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
         CarregaGridDadosGrupo(dTableVeiculo, Me.grdGridVeiculoGrupo, Me.grdViewVeiculoGrupo)
     End Sub
 
     Private Sub bgwGridMotorista_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwGridMotorista.DoWork
         Try
             Dim dTable As New dsCadListaMotoristaRetornaMotorista.Qry_Dalredex_Cadastro_ListaMotorista_RetornaMotoristasDataTable
-            Me.Qry_Dalredex_Cadastro_ListaMotorista_RetornaMotoristasTableAdapter.Fill(dTable, Me.grdRegistro.GetFocusedDataRow()("idSistema"))
+            Me.Qry_Dalredex_Cadastro_ListaMotorista_RetornaMotoristasTableAdapter.Fill(dTable, idGrupo)
 
             dTableMotorista = dTable
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
     Private Sub bgwGridMotorista_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGridMotorista.RunWorkerCompleted
+        If blnRecarregaMotorista Then
+            blnRecarregaMotorista = False
+            Me.bgwGridMotorista.RunWorkerAsync()
+            Return
+        End If
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Erro ao carregar os motoristas do grupo: " & e.Error.Message, "Editar Grupo", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
         CarregaGridDadosGrupo(dTableMotorista, Me.grdGridMotoristaGrupo, Me.grdViewUsuarioGrupo)
     End Sub
 
