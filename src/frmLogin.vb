@@ -39,7 +39,7 @@ Public Class frmLogin
     Private Sub txtSenha_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSenha.LostFocus
 
         If txtUsuario.Text <> "" Then
-            If txtSenha.Text <> "" Then
+            If txtSenha.Text <> "" AndAlso System.Windows.Forms.Control.MouseButtons = System.Windows.Forms.MouseButtons.None Then
                 EfetuaLogin()
             End If
         End If
@@ -115,10 +115,11 @@ Public Class frmLogin
                             If strIPExterno <> "" Then
                                 blnResultIp = False
                             End If
+                            blnResultIp = False
                             Application.DoEvents()
                         Loop
 
-                        If InStr(strEnderecoAcesso, strIPExterno) = 0 Then
+                        If strIPExterno = "" OrElse Array.IndexOf(Split(strEnderecoAcesso, "|"), strIPExterno) < 0 Then
 
                             Dim intAux As Integer = 0, blnAchei As Boolean
 
