@@ -135,8 +135,10 @@ Public Class frmLogoffUsuario
         ' Lets the progress panel paint before the query starts.
         Application.DoEvents()
 
-        ' A fresh DataSet is created on each refresh, and the worker fills whichever instance the
-        ' field holds when it runs.
+        If bgwGrid.IsBusy Then Exit Sub
+
+        ' A fresh DataSet is created on each refresh that starts a load, and the worker fills
+        ' whichever instance the field holds when it runs.
         If dsRegistro IsNot Nothing Then
 
             dsRegistro.Clear()
@@ -159,6 +161,7 @@ Public Class frmLogoffUsuario
     Private Sub CarregaGrid()
 
         Dim objLayout As MemoryStream
+        Dim blnEmAtualizacao As Boolean = False
 
         Try
 
@@ -177,6 +180,7 @@ Public Class frmLogoffUsuario
             grdRegistro.PopulateColumns()
 
             grdRegistro.BeginUpdate()
+            blnEmAtualizacao = True
 
             ' Puts a row count in the footer of the first column, e.g. "Registros: 12".
             Dim fmt As New GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, grdRegistro.Columns(0).Name, "Registros: {0}")
@@ -217,6 +221,7 @@ Public Class frmLogoffUsuario
             grdRegistro.BestFitColumns()
 
             grdRegistro.EndUpdate()
+            blnEmAtualizacao = False
 
         Catch ex As Exception
 
@@ -225,6 +230,7 @@ Public Class frmLogoffUsuario
             MessageBox.Show("Ocorreu um erro ao carregar o dados da consulta. Por favor verifique e tente novamente.", "Erro ao Carregar Dados", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
 
+            If blnEmAtualizacao Then grdRegistro.EndUpdate()
             pgpProgresso.Visible = False
         End Try
     End Sub
