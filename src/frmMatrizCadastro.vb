@@ -23,8 +23,8 @@ Public Class frmMatrizCadastro
         ' (972 - 192) / 2 = 390 and (615 - 51) / 2 = 282.
         Me.pgpProgresso.Left = (Me.grdCadastro.Width - Me.pgpProgresso.Width) / 2
         Me.pgpProgresso.Top = (Me.grdCadastro.Height - Me.pgpProgresso.Height) / 2
-        Me.pgpProgresso2.Left = (Me.grdCadastro.Width - Me.pgpProgresso.Width) / 2
-        Me.pgpProgresso2.Top = (Me.grdCadastro.Height - Me.pgpProgresso.Height) / 2
+        Me.pgpProgresso2.Left = (Me.grdCadastro.Width - Me.pgpProgresso2.Width) / 2
+        Me.pgpProgresso2.Top = (Me.grdCadastro.Height - Me.pgpProgresso2.Height) / 2
     End Sub
 
     ''' <summary>
@@ -33,8 +33,8 @@ Public Class frmMatrizCadastro
     Private Sub frmMatrizCadastro_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         Me.pgpProgresso.Left = (Me.grdCadastro.Width - Me.pgpProgresso.Width) / 2
         Me.pgpProgresso.Top = (Me.grdCadastro.Height - Me.pgpProgresso.Height) / 2
-        Me.pgpProgresso2.Left = (Me.grdCadastro.Width - Me.pgpProgresso.Width) / 2
-        Me.pgpProgresso2.Top = (Me.grdCadastro.Height - Me.pgpProgresso.Height) / 2
+        Me.pgpProgresso2.Left = (Me.grdCadastro.Width - Me.pgpProgresso2.Width) / 2
+        Me.pgpProgresso2.Top = (Me.grdCadastro.Height - Me.pgpProgresso2.Height) / 2
     End Sub
 
     Private Sub frmMatrizCadastro_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
