@@ -122,6 +122,13 @@ Public Class frmMatrizConsulta
     ''' </summary>
     Private Sub bgwGrid_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
 
+        'Exibe o erro da consulta, se houver
+        If e.Error IsNot Nothing Then
+            pgpProgresso.Visible = False
+            MessageBox.Show("Ocorreu um erro ao carregar o dados da consulta. " & e.Error.Message, "Erro ao Carregar Dados", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
         'Carrega grid
         Call CarregaGrid()
 
@@ -343,7 +350,7 @@ Public Class frmMatrizConsulta
     ''' </summary>
     Public Overridable Sub Atualizar()
 
-        If (ConsultaSQL <> "") Then
+        If (ConsultaSQL <> "") AndAlso Not bgwGrid.IsBusy Then
 
             'Centraliza o progresso
             pgpProgresso.Left = (grdConsulta.Width - pgpProgresso.Width) / 2
@@ -394,6 +401,7 @@ Public Class frmMatrizConsulta
 
         'Variaveis
         Dim ms As System.IO.MemoryStream
+        Dim blnEmAtualizacao As Boolean = False
 
         Try
 
@@ -420,6 +428,7 @@ Public Class frmMatrizConsulta
             grdConsulta.DataSource = dsRegistro.Tables(0)
             grdRegistro.PopulateColumns() 'cria colunas no grid
             grdRegistro.BeginUpdate() 'inicializa o grid
+            blnEmAtualizacao = True
 
             'adiciona contador
             Dim summaryItem_Registro As New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, grdRegistro.Columns(0).Name, "Registros: {0}")
@@ -544,6 +553,7 @@ Public Class frmMatrizConsulta
 
             'Finaliza inicialização do grid
             grdRegistro.EndUpdate()
+            blnEmAtualizacao = False
 
             'Ajusta campos
             Call AjustaCampos()
@@ -555,6 +565,11 @@ Public Class frmMatrizConsulta
             MessageBox.Show("Ocorreu um erro ao carregar o dados da consulta. Por favor verifique e tente novamente.", "Erro ao Carregar Dados", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
+
+            'Finaliza inicialização do grid caso tenha sido interrompida
+            If blnEmAtualizacao Then
+                grdRegistro.EndUpdate()
+            End If
 
             'Oculta progresso
             pgpProgresso.Visible = False
