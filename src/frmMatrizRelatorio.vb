@@ -307,84 +307,87 @@ Public Class frmMatrizRelatorio
             End Using
 
             grdRegistro.BeginUpdate()
+            Try
 
-            ' The row count goes on the first column, which assumes the result has at least one
-            ' column. Otherwise the outer Catch shows the error message.
-            Dim objItem As New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, grdRegistro.Columns(0).Name, "Registros: {0}")
-            grdRegistro.Columns(0).Summary.Add(objItem)
+                ' The row count goes on the first column, which assumes the result has at least one
+                ' column. Otherwise the outer Catch shows the error message.
+                Dim objItem As New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, grdRegistro.Columns(0).Name, "Registros: {0}")
+                grdRegistro.Columns(0).Summary.Add(objItem)
 
-            For Each itemColuna As DevExpress.XtraGrid.Columns.GridColumn In grdRegistro.Columns
-                If itemColuna.ColumnType.FullName = "System.DateTime" Then
-                    itemColuna.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-                    itemColuna.DisplayFormat.FormatString = "dd/MM/yyyy HH:mm:ss"
-                End If
-            Next
-
-            If objStream IsNot Nothing AndAlso objStream.Length > 0 Then
-                grdRegistro.RestoreLayoutFromStream(objStream)
-                ' After the layout is restored, the auto-filter row cells are refilled to match
-                ' the restored filter.
-                grdRegistro.GuessAutoFilterRowValuesFromFilter()
-            Else
-                ' Default grouping applies only when there is no saved layout and the query
-                ' returned rows. GroupIndex follows list order: the first entry is 0, the next 1,
-                ' and so on.
-                If lstCampoAgrupamento IsNot Nothing AndAlso grdRegistro.RowCount > 0 Then
-                    Dim blnExibirContagem As Boolean = True
-                    grdRegistro.ClearGrouping()
-                    Dim intControleOrdenacao As Integer = 0
-                    For Each itemCampoAgrupamento As CamposAgrupamento In lstCampoAgrupamento
-                        grdRegistro.Columns(itemCampoAgrupamento.Nome).GroupIndex = intControleOrdenacao
-                        Select Case itemCampoAgrupamento.Ordenacao
-                            Case TipoOrdenacao.Crescente
-                                grdRegistro.Columns(itemCampoAgrupamento.Nome).SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
-                            Case TipoOrdenacao.Decrescente
-                                grdRegistro.Columns(itemCampoAgrupamento.Nome).SortOrder = DevExpress.Data.ColumnSortOrder.Descending
-                            Case TipoOrdenacao.Nenhuma
-                                grdRegistro.Columns(itemCampoAgrupamento.Nome).SortOrder = DevExpress.Data.ColumnSortOrder.None
-                        End Select
-
-                        If blnExibirContagem Then
-                            Dim igsi As New DevExpress.XtraGrid.GridGroupSummaryItem
-                            igsi.SummaryType = DevExpress.Data.SummaryItemType.Count
-                            igsi.FieldName = itemCampoAgrupamento.Nome
-                            igsi.ShowInGroupColumnFooter = Nothing
-                            igsi.DisplayFormat = " ({0})"
-                            ' The group summary is cleared on every pass, so only one count item
-                            ' remains, keyed to the last grouping field.
-                            grdRegistro.GroupSummary.Clear()
-                            grdRegistro.GroupSummary.Add(igsi)
-                        End If
-                        intControleOrdenacao = intControleOrdenacao + 1
-                    Next
-                End If
-            End If
-
-            If lstCampoTotalizador IsNot Nothing Then
-                For count As Integer = 0 To lstCampoTotalizador.Count - 1
-                    ' Only the names "Hora" and "" get a sum footer; any other name in the list
-                    ' adds nothing.
-                    If lstCampoTotalizador(count).Nome = "Hora" Then
-                        grdRegistro.Columns(lstCampoTotalizador(count).Nome).Summary.Add(DevExpress.Data.SummaryItemType.Sum, lstCampoTotalizador(count).Nome, "Total: {0} Km")
-                    ElseIf lstCampoTotalizador(count).Nome = "" Then
-                        grdRegistro.Columns(lstCampoTotalizador(count).Nome).Summary.Add(DevExpress.Data.SummaryItemType.Sum, lstCampoTotalizador(count).Nome, "Total: {0} Km")
+                For Each itemColuna As DevExpress.XtraGrid.Columns.GridColumn In grdRegistro.Columns
+                    If itemColuna.ColumnType.FullName = "System.DateTime" Then
+                        itemColuna.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+                        itemColuna.DisplayFormat.FormatString = "dd/MM/yyyy HH:mm:ss"
                     End If
                 Next
-            End If
 
-            ' Auto width is turned off so the best-fit widths stick. Best fit only measures the
-            ' first 100 rows.
-            grdRegistro.OptionsView.ColumnAutoWidth = False
-            grdRegistro.BestFitMaxRowCount = 100
-            grdRegistro.BestFitColumns()
-            Try
-                ' The fixed 400 replaces the best-fit width for this column.
-                If grdRegistro.Columns("Observação") IsNot Nothing Then
-                    grdRegistro.Columns("Observação").Width = 400
+                If objStream IsNot Nothing AndAlso objStream.Length > 0 Then
+                    grdRegistro.RestoreLayoutFromStream(objStream)
+                    ' After the layout is restored, the auto-filter row cells are refilled to match
+                    ' the restored filter.
+                    grdRegistro.GuessAutoFilterRowValuesFromFilter()
+                Else
+                    ' Default grouping applies only when there is no saved layout and the query
+                    ' returned rows. GroupIndex follows list order: the first entry is 0, the next 1,
+                    ' and so on.
+                    If lstCampoAgrupamento IsNot Nothing AndAlso grdRegistro.RowCount > 0 Then
+                        Dim blnExibirContagem As Boolean = True
+                        grdRegistro.ClearGrouping()
+                        Dim intControleOrdenacao As Integer = 0
+                        For Each itemCampoAgrupamento As CamposAgrupamento In lstCampoAgrupamento
+                            grdRegistro.Columns(itemCampoAgrupamento.Nome).GroupIndex = intControleOrdenacao
+                            Select Case itemCampoAgrupamento.Ordenacao
+                                Case TipoOrdenacao.Crescente
+                                    grdRegistro.Columns(itemCampoAgrupamento.Nome).SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
+                                Case TipoOrdenacao.Decrescente
+                                    grdRegistro.Columns(itemCampoAgrupamento.Nome).SortOrder = DevExpress.Data.ColumnSortOrder.Descending
+                                Case TipoOrdenacao.Nenhuma
+                                    grdRegistro.Columns(itemCampoAgrupamento.Nome).SortOrder = DevExpress.Data.ColumnSortOrder.None
+                            End Select
+
+                            If blnExibirContagem Then
+                                Dim igsi As New DevExpress.XtraGrid.GridGroupSummaryItem
+                                igsi.SummaryType = DevExpress.Data.SummaryItemType.Count
+                                igsi.FieldName = itemCampoAgrupamento.Nome
+                                igsi.ShowInGroupColumnFooter = Nothing
+                                igsi.DisplayFormat = " ({0})"
+                                ' The group summary is cleared on every pass, so only one count item
+                                ' remains, keyed to the last grouping field.
+                                grdRegistro.GroupSummary.Clear()
+                                grdRegistro.GroupSummary.Add(igsi)
+                            End If
+                            intControleOrdenacao = intControleOrdenacao + 1
+                        Next
+                    End If
                 End If
-            Catch ex As Exception
+
+                If lstCampoTotalizador IsNot Nothing Then
+                    For count As Integer = 0 To lstCampoTotalizador.Count - 1
+                        ' Only the names "Hora" and "" get a sum footer; any other name in the list
+                        ' adds nothing.
+                        If lstCampoTotalizador(count).Nome = "Hora" Then
+                            grdRegistro.Columns(lstCampoTotalizador(count).Nome).Summary.Add(DevExpress.Data.SummaryItemType.Sum, lstCampoTotalizador(count).Nome, "Total: {0} Km")
+                        ElseIf lstCampoTotalizador(count).Nome = "" Then
+                            grdRegistro.Columns(lstCampoTotalizador(count).Nome).Summary.Add(DevExpress.Data.SummaryItemType.Sum, lstCampoTotalizador(count).Nome, "Total: {0} Km")
+                        End If
+                    Next
+                End If
+
+                ' Auto width is turned off so the best-fit widths stick. Best fit only measures the
+                ' first 100 rows.
+                grdRegistro.OptionsView.ColumnAutoWidth = False
+                grdRegistro.BestFitMaxRowCount = 100
+                grdRegistro.BestFitColumns()
+                Try
+                    ' The fixed 400 replaces the best-fit width for this column.
+                    If grdRegistro.Columns("Observação") IsNot Nothing Then
+                        grdRegistro.Columns("Observação").Width = 400
+                    End If
+                Catch ex As Exception
+                End Try
+            Finally
+                grdRegistro.EndUpdate()
             End Try
-            grdRegistro.EndUpdate()
         Catch ex As Exception
             MessageBox.Show("Ocorreu um erro ao carregar o dados do relatório. Por favor verifique e tente novamente.", "Erro ao Carregar Dados", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
