@@ -78,13 +78,13 @@ Public Class frmMonitoramentoDedicadoEvento
                             ' The stored hour is read only when its flag is on. Otherwise the
                             ' editor is reset to midnight.
                             If tstBloquearVeiculo.IsOn = True Then
-                                tedHoraBloqueio.Time = CDate(dr("HorarioBloquearVeiculo"))
+                                tedHoraBloqueio.Time = CDate("00:00:00").Add(CDate(dr("HorarioBloquearVeiculo")).TimeOfDay)
                             Else
                                 tedHoraBloqueio.Time = CDate("00:00:00")
                             End If
 
                             If tstDesbloquearVeiculo.IsOn = True Then
-                                tedHoraDesbloqueio.Time = CDate(dr("HorarioDesbloquearVeiculo"))
+                                tedHoraDesbloqueio.Time = CDate("00:00:00").Add(CDate(dr("HorarioDesbloquearVeiculo")).TimeOfDay)
                             Else
                                 tedHoraDesbloqueio.Time = CDate("00:00:00")
                             End If
@@ -98,9 +98,11 @@ Public Class frmMonitoramentoDedicadoEvento
                 End Using
             End Using
         Catch ex As Exception
-            ' On failure nothing is shown to the user, and the controls keep whatever values were
-            ' set before the error.
+            ' On failure the user is told, saving is disabled, and the controls keep whatever values
+            ' were set before the error.
             Dim StrErro As String = "Erro: " & ex.Message
+            cmdEnviar.Enabled = False
+            MessageBox.Show("Ocorreu um erro ao carregar os dados. " & StrErro, "Erro ao Carregar Monitoramento Dedicado", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
