@@ -35,6 +35,11 @@ Public Class frmMotorista
     End Sub
 
     Private Sub bgwGrid_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            Me.pgpProgresso.Visible = False
+            MessageBox.Show("Ocorreu um erro ao carregar os motoristas." & vbCrLf & e.Error.Message, "Carregar Motorista", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         Me.CarregaGrid(dTable)
     End Sub
 
@@ -430,6 +435,8 @@ Public Class frmMotorista
 
         Catch ex As Exception
             Dim mens As String = "Erro: " & ex.Message
+            MessageBox.Show("Ocorreu um erro ao carregar os dados do motorista." & vbCrLf & mens, "Carregar Motorista",
+                            MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
