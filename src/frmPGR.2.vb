@@ -88,7 +88,7 @@ Partial Public Class frmPGR
             Call DB.ExecutaSQL(strSQL, Nothing)
 
             'SALVAR DADOS DO ALERTA
-            If idGrupoPGR > 0 Then
+            If blnEditar AndAlso idGrupoPGR > 0 Then
                 SalvarAlertaPGR()
             End If
 
@@ -237,6 +237,7 @@ Partial Public Class frmPGR
 
         Catch ex As Exception
             Dim e As String = "Erro: " & ex.Message
+            MessageBox.Show("Ocorreu um erro ao carregar os dados do PGR. " & e, "Carregar PGR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -261,7 +262,7 @@ Partial Public Class frmPGR
             Call DB.ExecutaSQL("Qry_Dalredex_Cadastro_PGR_AlertaTempoOcioso " & idGrupoPGR & "," & idUsuario & "," & Math.Abs(CInt(tsAlertaOcioso.IsOn)) & "," & vMinutos, Nothing)
 
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
@@ -276,11 +277,14 @@ Partial Public Class frmPGR
             Me.Qry_Dalredex_Cadastro_PGR_RetornaVeiculosTableAdapter.Fill(dtRegistro, idGrupoPGR)
             dTableVeiculo = dtRegistro
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
     Private Sub bgwGridVeiculo_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwGridVeiculo.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Ocorreu um erro ao carregar os veículos do PGR. Erro: " & e.Error.Message, "Carregar PGR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
         CarregaGridDadosPGR(dTableVeiculo, grdGridVeiculoPGR, grdViewVeiculoPGR)
     End Sub
 
@@ -291,11 +295,14 @@ Partial Public Class frmPGR
             Me.Qry_Dalredex_Cadastro_PGR_RetornaMotoristasTableAdapter.Fill(dtRegistro, idGrupoPGR)
             dTableMotorista = dtRegistro
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
     Private Sub bgwGridMotorista_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwGridMotorista.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Ocorreu um erro ao carregar os motoristas do PGR. Erro: " & e.Error.Message, "Carregar PGR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
         CarregaGridDadosPGR(dTableMotorista, grdGridMotoristaPGR, grdViewMotoristaPGR)
     End Sub
 
@@ -306,11 +313,14 @@ Partial Public Class frmPGR
             Me.Qry_Dalredex_Cadastro_PGR_RetornaMensagensTableAdapter.Fill(dtRegistro, idGrupoPGR)
             dTableMensagem = dtRegistro
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
     Private Sub bgwGridMensagem_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwGridMensagem.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Ocorreu um erro ao carregar as mensagens do PGR. Erro: " & e.Error.Message, "Carregar PGR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
         Try
             grdViewMensagemPGR.Columns("Índice").SortOrder = ColumnSortOrder.Ascending
             grdViewMensagemPGR.OptionsCustomization.AllowSort = False
@@ -327,11 +337,14 @@ Partial Public Class frmPGR
             Me.Qry_Dalredex_Cadastro_PGR_RetornaCercasTableAdapter.Fill(dtRegistro, idGrupoPGR)
             dTableCerca = dtRegistro
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
     Private Sub bgwGridCerca_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwGridCerca.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Ocorreu um erro ao carregar as cercas do PGR. Erro: " & e.Error.Message, "Carregar PGR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
         CarregaGridDadosPGR(dTableCerca, grdGridCercaPGR, grdViewCercaPGR)
     End Sub
 
@@ -342,11 +355,14 @@ Partial Public Class frmPGR
             Me.Qry_Dalredex_Cadastro_PGR_RetornaSensoresTableAdapter.Fill(dtRegistro, idGrupoPGR)
             dTableSensores = dtRegistro
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
     Private Sub bgwGridSensor_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwGridSensor.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Ocorreu um erro ao carregar os sensores do PGR. Erro: " & e.Error.Message, "Carregar PGR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
         CarregaGridDadosPGR(dTableSensores, grdGridSensorPGR, grdViewSensorPGR)
     End Sub
 
@@ -357,11 +373,14 @@ Partial Public Class frmPGR
             Me.Qry_Dalredex_Cadastro_PGR_RetornaVelocidadesTableAdapter.Fill(dtRegistro, idGrupoPGR)
             dTableVelocidade = dtRegistro
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
     Private Sub bgwGridVelocidade_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwGridVelocidade.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Ocorreu um erro ao carregar as velocidades do PGR. Erro: " & e.Error.Message, "Carregar PGR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
         CarregaGridDadosPGR(dTableVelocidade, grdGridVelocidadePGR, grdViewVelocidadePGR)
     End Sub
 
@@ -372,11 +391,14 @@ Partial Public Class frmPGR
             Me.Qry_Dalredex_Cadastro_PGR_RetornaTemperaturasTableAdapter.Fill(dtRegistro, idGrupoPGR)
             dTableTemperatura = dtRegistro
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
     Private Sub bgwGridTemperatura_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwGridTemperatura.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Ocorreu um erro ao carregar as temperaturas do PGR. Erro: " & e.Error.Message, "Carregar PGR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
         CarregaGridDadosPGR(dTableTemperatura, grdGridTemperaturaPGR, grdViewTemperaturaPGR)
     End Sub
 
