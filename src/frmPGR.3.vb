@@ -237,8 +237,9 @@ Partial Public Class frmPGR
         Dim gridView As DevExpress.XtraGrid.Views.Grid.GridView = grdViewMensagemPGR
         gridView.GridControl.Focus()
         Dim focusedRowHandle As Integer = gridView.FocusedRowHandle
-        ' The last data row can't move down.
-        If focusedRowHandle < gridView.DataRowCount - 1 Then
+        ' The last data row can't move down. Negative handles, which mean no data row has focus,
+        ' are also skipped.
+        If focusedRowHandle >= 0 AndAlso focusedRowHandle < gridView.DataRowCount - 1 Then
             Dim draggedRow As DataRow = gridView.GetDataRow(focusedRowHandle)
             Dim targetRow As DataRow = gridView.GetDataRow(focusedRowHandle + 1)
             Dim indexDraggedRow As Object = draggedRow("Índice")
