@@ -33,6 +33,9 @@ Public Class frmPontoInteresse
     End Sub
 
     Private Sub bgwGrid_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Erro ao carregar os registros.", "Ponto de Interesse", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
         Me.CarregaGrid(dTable)
     End Sub
 
@@ -69,8 +72,10 @@ Public Class frmPontoInteresse
 
             RetornaCoordenadas()
 
-            Do While strRetCoordenada = ""
+            Dim dtLimite As Date = Now.AddSeconds(10)
+            Do While strRetCoordenada = "" AndAlso Now < dtLimite
                 Application.DoEvents()
+                Threading.Thread.Sleep(10)
             Loop
 
             Coordenada = strRetCoordenada
@@ -117,6 +122,7 @@ Public Class frmPontoInteresse
 
     Private Function FormataCoordenada(coordenada As String) As String
         Dim partes As String() = coordenada.Replace("(", "").Replace(")", "").Split(","c)
+        If partes.Length <> 2 Then Throw New FormatException()
         For i As Integer = 0 To partes.Length - 1
             Dim valor As Double
             If Not Double.TryParse(partes(i).Trim(), System.Globalization.NumberStyles.Float, System.Globalization.CultureInfo.InvariantCulture, valor) OrElse Double.IsNaN(valor) OrElse Double.IsInfinity(valor) Then
@@ -284,6 +290,7 @@ Public Class frmPontoInteresse
         Catch ex As Exception
             Dim strErro As String
             strErro = "Erro: " & ex.Message
+            MessageBox.Show(strErro, "Editar Ponto de Interesse", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
