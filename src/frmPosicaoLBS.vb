@@ -118,20 +118,21 @@ Public Class frmPosicaoLBS
             strlatitude = jsonResponse.SelectToken("location").SelectToken("lat").ToString.Replace(",", ".")
             strLongitude = jsonResponse.SelectToken("location").SelectToken("lng").ToString.Replace(",", ".")
             ' Latitude and longitude are forced to a dot decimal for the map page and the
-            ' clipboard. The radius is forced to a comma so CDbl reads it under a comma-decimal
-            ' culture, e.g. "1234.5" becomes "1234,5", then 1.2345 km, shown as 1.23 km.
-            strRaio = jsonResponse.SelectToken("accuracy").ToString.Replace(".", ",")
+            ' clipboard. The radius is also forced to a dot and read with the invariant culture,
+            ' e.g. "1234.5" gives 1.2345 km, shown rounded to two decimals.
+            strRaio = jsonResponse.SelectToken("accuracy").ToString.Replace(",", ".")
 
             ' Exibir dados na tela
-            txtCoordenada.Text = "Latitude: " & strlatitude & "  Longitude: " & strLongitude & "  Raio Estimado: " & (Math.Round(CDbl(strRaio) / 1000, 2)).ToString & " km"
+            txtCoordenada.Text = "Latitude: " & strlatitude & "  Longitude: " & strLongitude & "  Raio Estimado: " & (Math.Round(Double.Parse(strRaio, Globalization.CultureInfo.InvariantCulture) / 1000, 2)).ToString & " km"
 
         Catch ex As Exception
             ' Salva as informações de LBS não conseguidas
             strlatitude = "0"
             strLongitude = "0"
+            Return False
         End Try
 
-        ' This returns True on every path. A failed lookup shows only as "0" coordinates.
+        ' This returns True only when the lookup succeeded.
         Return True
 
     End Function
@@ -155,21 +156,32 @@ Public Class frmPosicaoLBS
             '' Enviar o Request
             Dim _RequestStream As System.IO.Stream
             _RequestStream = _WebRequest.GetRequestStream()
-            _RequestStream.Write(objByteConteudo, 0, objByteConteudo.Length)
-            _RequestStream.Close()
+            Try
+                _RequestStream.Write(objByteConteudo, 0, objByteConteudo.Length)
+            Finally
+                _RequestStream.Close()
+            End Try
 
             ' Obter o Response
             Dim _ResponseStream As System.IO.Stream
-            _ResponseStream = _WebRequest.GetResponse.GetResponseStream()
+            Dim _Response As Net.WebResponse = _WebRequest.GetResponse()
+            _ResponseStream = _Response.GetResponseStream()
 
             '' Ler o conteudo do Response
             Dim _Reader As System.IO.StreamReader
             _Reader = New System.IO.StreamReader(_ResponseStream)
-            strRetorno = _Reader.ReadToEnd()
-            _Reader.Close()
-            _ResponseStream.Close()
+            Try
+                strRetorno = _Reader.ReadToEnd()
+            Finally
+                _Reader.Close()
+                _ResponseStream.Close()
+                _Response.Close()
+            End Try
 
         Catch ex As Exception
+            If TypeOf ex Is Net.WebException AndAlso DirectCast(ex, Net.WebException).Response IsNot Nothing Then
+                DirectCast(ex, Net.WebException).Response.Close()
+            End If
             ' Any failure, including a non-success HTTP status thrown by GetResponse, comes back
             ' as an empty string, which JObject.Parse rejects.
             strRetorno = ""
