@@ -131,6 +131,8 @@ Public Class frmPreferenciaUsuario
             End Using
         Catch ex As Exception
             Dim strErro As String = "Erro: " + ex.Message
+            cmdSalvar.Enabled = False
+            MessageBox.Show(strErro, "Carregar Preferência do Usuário", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
