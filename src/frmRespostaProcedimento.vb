@@ -55,7 +55,7 @@ Public Class frmRespostaProcedimento
                 Dim lngIdPergunta As Long = Long.Parse(idPergunta, Globalization.NumberStyles.Integer, Globalization.CultureInfo.InvariantCulture)
 
                 ExecutaSQL("UPDATE tbEvento SET Status = 'Em Andamento', Observacao = Observacao + '" & strObservacaoSQL & "' WHERE idEvento = " & lngIdEvento.ToString(Globalization.CultureInfo.InvariantCulture) & " ", Nothing)
-                ExecutaSQL("InsScriptEvento 0, " & lngIdEvento.ToString(Globalization.CultureInfo.InvariantCulture) & ", " & lngIdPergunta.ToString(Globalization.CultureInfo.InvariantCulture) & ", 1, '" & strObservacaoSQL & "', '" & Date.Now & "', 0", Nothing)
+                ExecutaSQL("InsScriptEvento 0, " & lngIdEvento.ToString(Globalization.CultureInfo.InvariantCulture) & ", " & lngIdPergunta.ToString(Globalization.CultureInfo.InvariantCulture) & ", 1, '" & strObservacaoSQL & "', '" & Date.Now.ToString("yyyyMMdd HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "', 0", Nothing)
 
                 ' Yes tells the caller an answer was saved; Cancel closes with Cancel.
                 Me.DialogResult = DialogResult.Yes
@@ -69,8 +69,8 @@ Public Class frmRespostaProcedimento
     Private Function ValidaDados() As Boolean
         Dim blnRetorno As Boolean = True
 
-        ' Spaces alone pass this check, and Trim empties them when saved.
-        If txtResposta.Text Is Nothing Or txtResposta.Text = "" Then
+        ' Spaces alone are treated as blank, because Trim empties them when saved.
+        If txtResposta.Text Is Nothing OrElse txtResposta.Text.Trim = "" Then
             txtResposta.ErrorIconAlignment = ErrorIconAlignment.MiddleRight
             txtResposta.ErrorText = "O campo RESPOSTA não pode estar em branco!"
             blnRetorno = False
