@@ -34,8 +34,12 @@ Public Class frmRevisaoManutencaoVeiculos
     End Sub
 
     Private Sub bgwGrid_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
-        ' This also runs when DoWork throws. e.Error is not read here, so the grid shows whatever
-        ' rows dTable holds at that point.
+        ' This also runs when DoWork throws. In that case the table is not bound and the error is shown.
+        If e.Error IsNot Nothing Then
+            pgpProgresso.Visible = False
+            MessageBox.Show("Erro ao carregar os dados.")
+            Return
+        End If
         CarregaGrid(dTable)
     End Sub
 
