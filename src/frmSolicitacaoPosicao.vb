@@ -25,6 +25,11 @@ Public Class frmSolicitacaoPosicao
 
     Private Sub bgwCarregaDados_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwCarregaDados.RunWorkerCompleted
 
+        If e.Error IsNot Nothing Then
+            System.Windows.Forms.MessageBox.Show("Erro: " & e.Error.Message, "Erro ao Carregar Dados", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
         'Carregamento convencional
         blnPosicionaPrimeiroRegistro = True
         Main.PreencheComboDevExpress(cmbCliente, dsRetorno, "Cliente", "idCliente", blnPosicionaPrimeiroRegistro, False)
