@@ -48,8 +48,8 @@ Public Class frmSolicitarEspelhamento
     Private Sub btnCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancelar.Click
 
         ' An empty Status marks a vehicle with no share request, so there is nothing to cancel.
-        If grdRegistro.GetFocusedRowCellValue("Status").ToString = "" Then
-            MessageBox.Show("Não existem solicitações de espelhamento para o veiculo: '" + grdRegistro.GetFocusedRowCellValue("Placa").ToString + "'", "Sem Solicitação de Espelhamento", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        If Convert.ToString(grdRegistro.GetFocusedRowCellValue("Status")) = "" Then
+            MessageBox.Show("Não existem solicitações de espelhamento para o veiculo: '" + Convert.ToString(grdRegistro.GetFocusedRowCellValue("Placa")) + "'", "Sem Solicitação de Espelhamento", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
 
@@ -148,6 +148,11 @@ Public Class frmSolicitarEspelhamento
         ' Carrega dados para o gridControl1
         ' ------------------------------------------------------------------------
         '
+        If e.Error IsNot Nothing Then
+            pgpProgresso.Visible = False
+            MessageBox.Show("Erro ao carregar os dados.")
+            Exit Sub
+        End If
         Call CarregaGrid(dTable)
 
     End Sub
