@@ -35,6 +35,11 @@ Public Class frmTelemetriaGPS
     '-----------------------------------------------------------------------------------------
     Private Sub bgwGrid_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
         ' This runs back on the UI thread, so the grid is loaded here rather than in DoWork.
+        If e.Error IsNot Nothing Then
+            pgpProgresso.Visible = False
+            MessageBox.Show("Ocorreu um erro ao carregar os dados. Por favor verifique e tente novamente.", "Erro ao Carregar as Configurações de Telemetria", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        End If
         CarregaGrid(dTable)
     End Sub
 
