@@ -44,6 +44,11 @@ Public Class frmTrocaGrupoFormulario
                                         e As System.ComponentModel.RunWorkerCompletedEventArgs) _
                                         Handles bgwCarregaDados.RunWorkerCompleted
 
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Erro ao carregar os dados." & vbCr & e.Error.Message, "Erro", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
         ' Set before the client fill, and reused later by the vehicle and group fills.
         blnPosicionaPrimeiroRegistro = True
         PreencheComboDevExpress(cmbCliente, dsRetorno, "Cliente", "idCliente", blnPosicionaPrimeiroRegistro, False)
