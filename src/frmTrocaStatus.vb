@@ -66,9 +66,9 @@ Public Class frmTrocaStatus
         End Select
 
 
-        ' A status change made while a load is running starts no new load.
+        ' A status change made while a load is running is loaded when that load completes.
         If bgwSubstatus.IsBusy <> True Then
-            bgwSubstatus.RunWorkerAsync()
+            bgwSubstatus.RunWorkerAsync(cmbStatus.EditValue)
         End If
 
     End Sub
@@ -82,12 +82,19 @@ Public Class frmTrocaStatus
     Private Sub bgwSubstatus_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwSubstatus.DoWork
         dTable = New dsOperRetornaSubStatus.Qry_Dalredex_Operacao_TrocarStatus_RetornaSubStatusDataTable
 
-        Qry_Dalredex_Operacao_TrocarStatus_RetornaSubStatusTableAdapter.Fill(dTable, cmbStatus.EditValue, strIdVeiculo)
+        Qry_Dalredex_Operacao_TrocarStatus_RetornaSubStatusTableAdapter.Fill(dTable, e.Argument, strIdVeiculo)
+        e.Result = e.Argument
 
     End Sub
 
     Private Sub bgwSubstatus_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwSubstatus.RunWorkerCompleted
-        CarregaGrid(dTable)
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Ocorreu um erro ao carregar os SUB-STATUS. Por favor verifique e tente novamente.", "Erro ao Carregar Sub-Status", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        ElseIf Object.Equals(e.Result, cmbStatus.EditValue) Then
+            CarregaGrid(dTable)
+        Else
+            bgwSubstatus.RunWorkerAsync(cmbStatus.EditValue)
+        End If
     End Sub
 
 #End Region
@@ -105,7 +112,7 @@ Public Class frmTrocaStatus
 
                 ' The closing date is sent even when hidden. For statuses other than maintenance
                 ' it is the default value or the last one picked.
-                ExecutaSQL("Ins_Dalredex_Operacao_TrocaStatus_TrocaStatusVeiculo " & CLng(strIdVeiculo).ToString() & ", " & idUsuario & ", '" & cmbStatus.EditValue.ToString.Replace("'", "''") & "', '" & dtEncerramento.DateTime & "', '" & StrSubStatus.Replace("'", "''") & "', '" & txtObservacao.Text.Replace("'", "''") & "'", Nothing)
+                ExecutaSQL("Ins_Dalredex_Operacao_TrocaStatus_TrocaStatusVeiculo " & CLng(strIdVeiculo).ToString() & ", " & idUsuario & ", '" & cmbStatus.EditValue.ToString.Replace("'", "''") & "', '" & dtEncerramento.DateTime.ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "', '" & StrSubStatus.Replace("'", "''") & "', '" & txtObservacao.Text.Replace("'", "''") & "'", Nothing)
 
                 MessageBox.Show("Status do veículo alterado com sucesso!", "Alteração de Status", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
