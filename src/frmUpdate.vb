@@ -77,7 +77,6 @@ Public Class frmUpdate
         Catch ex As Exception
             MessageBox.Show("Ocorreu um erro ao baixar o arquivo de instalação." & vbCr & vbCr & _
                             "Erro: " & ex.Message, "Erro ao Baixar Arquivo", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        Finally
             Me.cmdAtualizar.Enabled = True
         End Try
 
@@ -90,9 +89,9 @@ Public Class frmUpdate
             Dim velocidade As String
 
             If sender.Velocidade >= (1024 * 1024) Then
-                velocidade = Math.Round((sender.Velocidade * 8) / (1024 * 1024), 2).ToString("#,##0") & " MBps"
+                velocidade = Math.Round(sender.Velocidade / (1024 * 1024), 2).ToString("#,##0.00") & " MBps"
             Else
-                velocidade = Math.Round((sender.Velocidade * 8) / 1024, 2).ToString("#,##0") & " KBps"
+                velocidade = Math.Round(sender.Velocidade / 1024, 2).ToString("#,##0.00") & " KBps"
             End If
 
             Me.lblDadosVelocidade.Text = velocidade
@@ -116,6 +115,7 @@ Public Class frmUpdate
             End
         Else
             MessageBox.Show("Ocorreu um erro ao baixar o arquivo de instalação.", "Erro ao Baixar Arquivo", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Me.cmdAtualizar.Enabled = True
         End If
     End Sub
 
