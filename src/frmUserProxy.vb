@@ -81,7 +81,15 @@ Public Class frmUserProxy
             Application.DoEvents()
 
             ' Processo de Proxy
-            Dim myProxy As WebProxy = New WebProxy(Me.txtServidor.Text.Trim, CInt(Me.txtPorta.Text))
+            Dim porta As Integer
+            If Not Integer.TryParse(Me.txtPorta.Text, porta) Then
+                Me.Cursor = Cursors.Arrow
+                prbTesteNet.Visible = False
+                Me.lblStatus.Text = String.Empty : Me.lblStatus.Visible = False
+                MessageBox.Show("Porta inválida.", "Proxy", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Exit Sub
+            End If
+            Dim myProxy As WebProxy = New WebProxy(Me.txtServidor.Text.Trim, porta)
             prbTesteNet.Position = 7
             Application.DoEvents()
 
@@ -179,7 +187,9 @@ Public Class frmUserProxy
             Catch ex As System.Exception
             End Try
 
-            If Not s.Connected Then
+            Dim conectado As Boolean = s.Connected
+            s.Close()
+            If Not conectado Then
                 If MessageBox.Show(String.Format("Não foi possível conectar no endereço '{0}:{1}', deseja manter esta configuração?", Me.txtServidor.Text.Trim, Me.txtPorta.Text.Trim), "Proxy", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
                     Me.Cursor = Cursors.Arrow
                     prbTesteNet.Visible = False
@@ -201,25 +211,26 @@ Public Class frmUserProxy
                 ' In milliseconds: 10000 is 10 seconds before a WebException is raised.
                 wr.Timeout = 10000
 
-                Dim resp As System.Net.WebResponse = wr.GetResponse()
-                Dim respStream As Stream = resp.GetResponseStream()
+                Using resp As System.Net.WebResponse = wr.GetResponse()
+                    Dim respStream As Stream = resp.GetResponseStream()
 
-                ' A VB array bound of 256 gives 257 elements (0 to 256), so reading 256 characters
-                ' at a time always fits. The body is only drained. Reaching the end without an
-                ' exception is what counts as success.
-                Dim buffer(256) As [Char]
-                Dim reader As StreamReader = New StreamReader(respStream)
+                    ' A VB array bound of 256 gives 257 elements (0 to 256), so reading 256 characters
+                    ' at a time always fits. The body is only drained. Reaching the end without an
+                    ' exception is what counts as success.
+                    Dim buffer(256) As [Char]
+                    Dim reader As StreamReader = New StreamReader(respStream)
 
-                Dim count As Integer = reader.Read(buffer, 0, 256)
-                While count > 0
-                    Console.Write(buffer, 0, count)
-                    count = reader.Read(buffer, 0, 256)
-                    Application.DoEvents()
-                End While
+                    Dim count As Integer = reader.Read(buffer, 0, 256)
+                    While count > 0
+                        Console.Write(buffer, 0, count)
+                        count = reader.Read(buffer, 0, 256)
+                        Application.DoEvents()
+                    End While
 
-                respStream.Close()
-                reader.Close()
-                resp.Close()
+                    respStream.Close()
+                    reader.Close()
+                    resp.Close()
+                End Using
 
                 prbTesteNet.Position = 43
                 Application.DoEvents()
@@ -231,35 +242,39 @@ Public Class frmUserProxy
                 Application.DoEvents()
 
             Catch wex As WebException
-                ' No response means nothing came back over HTTP (name, connection or timeout
-                ' failure), so there is no status to report.
-                If wex.Response Is Nothing Then
-                    If MessageBox.Show("Não foi possível conectar à internet com as configurações informadas, deseja manter?", "Proxy", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then
-                        Me.Cursor = Cursors.Arrow
-                        prbTesteNet.Visible = False
-                        Me.lblStatus.Text = String.Empty : Me.lblStatus.Visible = False
-                        Exit Sub
-                    End If
-                Else
-                    ' 407 comes from the proxy itself, which means the credentials were rejected
-                    ' rather than the site being unreachable.
-                    If CType(wex.Response, HttpWebResponse).StatusCode = HttpStatusCode.ProxyAuthenticationRequired Then
-                        If MessageBox.Show(String.Format("Não foi possível conectar à internet com as configurações informadas, falha na autenticação no Proxy: '{0}' , manter configuração ?", Me.txtServidor.Text.Trim & ":" & Me.txtPorta.Text), "Proxy", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then
+                Try
+                    ' No response means nothing came back over HTTP (name, connection or timeout
+                    ' failure), so there is no status to report.
+                    If wex.Response Is Nothing Then
+                        If MessageBox.Show("Não foi possível conectar à internet com as configurações informadas, deseja manter?", "Proxy", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then
                             Me.Cursor = Cursors.Arrow
                             prbTesteNet.Visible = False
                             Me.lblStatus.Text = String.Empty : Me.lblStatus.Visible = False
                             Exit Sub
                         End If
                     Else
-                        ' Placeholder {3} is vbCrLf and is used to break the message into lines.
-                        If MessageBox.Show(String.Format("Falha no acesso à Internet, Status: '{0}'. {3}{3}Endereço: '{1}'.{3}Mensagem: '{2}'.{3}{3}Deseja manter estas configurações?", CType(wex.Response, HttpWebResponse).StatusCode.ToString, CType(wex.Response, HttpWebResponse).ResponseUri.AbsoluteUri.ToString, wex.Message.Trim, vbCrLf), "ERRO", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.No Then
-                            Me.Cursor = Cursors.Arrow
-                            prbTesteNet.Visible = False
-                            Me.lblStatus.Text = String.Empty : Me.lblStatus.Visible = False
-                            Exit Sub
+                        ' 407 comes from the proxy itself, which means the credentials were rejected
+                        ' rather than the site being unreachable.
+                        If CType(wex.Response, HttpWebResponse).StatusCode = HttpStatusCode.ProxyAuthenticationRequired Then
+                            If MessageBox.Show(String.Format("Não foi possível conectar à internet com as configurações informadas, falha na autenticação no Proxy: '{0}' , manter configuração ?", Me.txtServidor.Text.Trim & ":" & Me.txtPorta.Text), "Proxy", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then
+                                Me.Cursor = Cursors.Arrow
+                                prbTesteNet.Visible = False
+                                Me.lblStatus.Text = String.Empty : Me.lblStatus.Visible = False
+                                Exit Sub
+                            End If
+                        Else
+                            ' Placeholder {3} is vbCrLf and is used to break the message into lines.
+                            If MessageBox.Show(String.Format("Falha no acesso à Internet, Status: '{0}'. {3}{3}Endereço: '{1}'.{3}Mensagem: '{2}'.{3}{3}Deseja manter estas configurações?", CType(wex.Response, HttpWebResponse).StatusCode.ToString, CType(wex.Response, HttpWebResponse).ResponseUri.AbsoluteUri.ToString, wex.Message.Trim, vbCrLf), "ERRO", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.No Then
+                                Me.Cursor = Cursors.Arrow
+                                prbTesteNet.Visible = False
+                                Me.lblStatus.Text = String.Empty : Me.lblStatus.Visible = False
+                                Exit Sub
+                            End If
                         End If
                     End If
-                End If
+                Finally
+                    If wex.Response IsNot Nothing Then wex.Response.Close()
+                End Try
             Catch ex As System.Exception
                 Me.Cursor = Cursors.Arrow
                 MessageBox.Show(String.Format("Erro geral: {0}", ex.Message.Trim), "Erro", MessageBoxButtons.OK, MessageBoxIcon.Information)
