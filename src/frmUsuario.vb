@@ -28,6 +28,11 @@ Public Class frmUsuario
     End Sub
 
     Private Sub bgwGrid_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            pgpProgresso.Visible = False
+            MessageBox.Show("Ocorreu um erro ao carregar os dados: " & e.Error.Message, "Erro ao Carregar Usuários", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        End If
         CarregaGrid(dTable)
 
     End Sub
@@ -375,6 +380,7 @@ Public Class frmUsuario
             End Using
         Catch ex As Exception
             Dim s As String = "Erro: " & ex.Message
+            MessageBox.Show("Ocorreu um erro ao carregar os dados do usuário. Os dados exibidos podem estar incompletos." & vbCrLf & s, "Erro ao Carregar Usuário", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         blnVerificaMudancaTipoUsuario = True
     End Sub
