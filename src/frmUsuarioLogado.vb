@@ -19,7 +19,7 @@ Public Class frmUsuarioLogado
                                    Main.strIdModulo &
                                    ", 1" &
                                    ", '" &
-                                   Date.Now &
+                                   Date.Now.ToString("yyyy-MM-dd'T'HH:mm:ss.fff", System.Globalization.CultureInfo.InvariantCulture) &
                                    "', '" &
                                    strNovaChave &
                                    "', " &
