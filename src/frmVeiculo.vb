@@ -41,13 +41,18 @@ Public Class frmVeiculo
             dTable = New dsCadVeiculoGridPrincipal.Qry_Dalredex_Cadastro_Veiculo_RetornaGridDataTable
             Me.Qry_Dalredex_Cadastro_Veiculo_RetornaGridTableAdapter.Fill(dTable, lCodOrg, Main.idUsuario, 0)
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
 
     Private Sub bgwGrid_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
         ' Runs after DoWork, which sets dTable before this reads it.
+        If e.Error IsNot Nothing Then
+            pgpProgresso.Visible = False
+            MessageBox.Show("Ocorreu um erro ao carregar os veículos. Por favor tente novamente.", "Erro ao Carregar Veiculos", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        End If
         Me.CarregaGrid(dTable)
     End Sub
 #End Region
