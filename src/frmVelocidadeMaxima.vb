@@ -22,6 +22,14 @@ Public Class frmVelocidadeMaxima
     End Sub
 
     Private Sub AtualizaDados()
+        If cmbVeiculo.EditValue Is Nothing Then
+            MsgBox("Selecione um veículo.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+        If cmbCliente.EditValue Is Nothing Then
+            MsgBox("Selecione um cliente.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
 
         ConsultaSQL = "Qry_Dalredex_Relatorios_VelocidadeLimite"
         ' A new list on each refresh, so parameters from an earlier run are not carried over.
