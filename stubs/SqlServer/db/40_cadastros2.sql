@@ -452,13 +452,14 @@ END $$
 -- Cerca Alvo
 -- ---------------------------------------------------------------------------------------------
 
+-- Duração in the 10 characters the list's typed table holds, as the PGR lists give it.
 DROP PROCEDURE IF EXISTS Qry_Dalredex_Cadastro_Cerca_Alvo_RetornaGrid $$
 CREATE PROCEDURE Qry_Dalredex_Cadastro_Cerca_Alvo_RetornaGrid(p_idCliente BIGINT, p_idUsuario BIGINT, p_idRegistro INT)
 BEGIN
     SELECT c.Nome AS Cliente, a.Descricao AS `Descrição`, CAST(a.Raio AS CHAR) AS Raio,
            COALESCE(p.Descricao, '') AS `Ponto de Interesse`,
            IF(a.FlagAlertaEntrada = 1, 'Sim', 'Não') AS `Ao Entrar`, IF(a.FlagAlertaSaida = 1, 'Sim', 'Não') AS `Ao Sair`,
-           fn_Cad2_GerarAlerta(a.FlagEvento) AS `Gerar Alerta`, fn_Cad2_Duracao(a.DataFim) AS `Duração`,
+           fn_Cad2_GerarAlerta(a.FlagEvento) AS `Gerar Alerta`, IF(YEAR(a.DataFim) >= 9999, 'Permanente', 'Temporário') AS `Duração`,
            fn_Cad2_DataFim(a.DataFim) AS `Data de Fim`, a.Email AS `E-mail`, a.Latitude, a.Longitude,
            DATE_FORMAT(COALESCE(a.DataAlteracao, a.DataCriacao), '%d/%m/%Y %H:%i:%s') AS `Data Alteração`,
            COALESCE(u.Nome, '') AS `Alterado Por`, a.idCercaAlvo AS idSistema
@@ -585,13 +586,14 @@ END $$
 -- Cerca Logradouro
 -- ---------------------------------------------------------------------------------------------
 
+-- Duração in the 10 characters the list's typed table holds, as the PGR lists give it.
 DROP PROCEDURE IF EXISTS Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid $$
 CREATE PROCEDURE Qry_Dalredex_Cadastro_Cerca_Logradouro_RetornaGrid(p_idCliente BIGINT, p_idUsuario BIGINT, p_idRegistro INT)
 BEGIN
     SELECT c.Nome AS Cliente, l.Descricao AS `Descrição`,
            CONCAT_WS(', ', NULLIF(l.Endereco, ''), NULLIF(l.Bairro, ''), NULLIF(l.Cidade, ''), NULLIF(l.UF, '')) AS Logradouro,
            IF(l.FlagAlertaEntrada = 1, 'Sim', 'Não') AS `Ao Entrar`, IF(l.FlagAlertaSaida = 1, 'Sim', 'Não') AS `Ao Sair`,
-           fn_Cad2_GerarAlerta(l.FlagEvento) AS `Gerar Alerta`, fn_Cad2_Duracao(l.DataFim) AS `Duração`,
+           fn_Cad2_GerarAlerta(l.FlagEvento) AS `Gerar Alerta`, IF(YEAR(l.DataFim) >= 9999, 'Permanente', 'Temporário') AS `Duração`,
            fn_Cad2_DataFim(l.DataFim) AS `Data de Fim`,
            IF(l.FlagUF = 1, 'Sim', 'Não') AS UF, IF(l.FlagCidade = 1, 'Sim', 'Não') AS Cidade,
            IF(l.FlagBairro = 1, 'Sim', 'Não') AS Bairro, IF(l.FlagEndereco = 1, 'Sim', 'Não') AS `Endereço`,
