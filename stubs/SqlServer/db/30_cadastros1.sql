@@ -22,6 +22,8 @@ ALTER TABLE tbMotorista ADD COLUMN IF NOT EXISTS Numero VARCHAR(10) NOT NULL DEF
 ALTER TABLE tbMotorista ADD COLUMN IF NOT EXISTS Complemento VARCHAR(50) NOT NULL DEFAULT '';
 ALTER TABLE tbMotorista ADD COLUMN IF NOT EXISTS Nivel INT NOT NULL DEFAULT 0;
 ALTER TABLE tbMotorista ADD COLUMN IF NOT EXISTS ValidadeCNH DATETIME NULL;
+-- The seeded drivers hold a licence validity date, as every driver frmMotorista saves does.
+UPDATE tbMotorista SET ValidadeCNH = '2030-12-31' WHERE ValidadeCNH IS NULL;
 ALTER TABLE tbMotorista ADD COLUMN IF NOT EXISTS idUsuarioAlteracao BIGINT NULL;
 ALTER TABLE tbMotorista ADD COLUMN IF NOT EXISTS DataAlteracao DATETIME NULL;
 
