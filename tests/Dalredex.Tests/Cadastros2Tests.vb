@@ -776,7 +776,7 @@ Public Class Cadastros2Tests
                 Dim i = Linha(frm.grdRegistro, "GR_ASsoc", "Associação Beta")
                 Assert.True(i >= 0)
                 Assert.Equal("Sim", frm.grdRegistro.GetRowCellValue(i, "EnviaComando").ToString)
-                Assert.Equal("Indeterminado", frm.grdRegistro.GetRowCellValue(i, "Duracao").ToString)
+                Assert.Equal("Permanente", frm.grdRegistro.GetRowCellValue(i, "Duracao").ToString)
 
                 Edita(frm, "GR_ASsoc", "Associação Beta")
                 Assert.Equal(2L, CLng(frm.cmbGRAssoc.EditValue))
@@ -789,7 +789,7 @@ Public Class Cadastros2Tests
                 EsperaLista(frm)
                 i = Linha(frm.grdRegistro, "GR_ASsoc", "Associação Beta")
                 Assert.Equal("Sim", frm.grdRegistro.GetRowCellValue(i, "PermiteControle").ToString)
-                Assert.Equal("Até a Data de Fim", frm.grdRegistro.GetRowCellValue(i, "Duracao").ToString)
+                Assert.Equal("Temporário", frm.grdRegistro.GetRowCellValue(i, "Duracao").ToString)
             End Sub)
     End Sub
 

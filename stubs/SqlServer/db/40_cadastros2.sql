@@ -1368,11 +1368,12 @@ END $$
 -- Espelhamento Automático
 -- ---------------------------------------------------------------------------------------------
 
+-- Duracao in the 10 characters the list's typed table holds, as the PGR lists give it.
 DROP PROCEDURE IF EXISTS Qry_Dalredex_Cadastro_EspelhamentoAutomatico_RetornaGrid $$
 CREATE PROCEDURE Qry_Dalredex_Cadastro_EspelhamentoAutomatico_RetornaGrid(p_idOrganizacao BIGINT, p_idUsuario BIGINT, p_idRegistro INT)
 BEGIN
     SELECT c.Nome AS Cliente, g.NomeFantasia AS GR_ASsoc, IF(e.FlagControleEspelhamento = 1, 'Sim', 'Não') AS PermiteControle,
-           IF(e.FlagEnviaComando = 1, 'Sim', 'Não') AS EnviaComando, e.DataCriacao, fn_Cad2_Duracao(e.DataFim) AS Duracao,
+           IF(e.FlagEnviaComando = 1, 'Sim', 'Não') AS EnviaComando, e.DataCriacao, IF(YEAR(e.DataFim) >= 9999, 'Permanente', 'Temporário') AS Duracao,
            e.DataInicio, fn_Cad2_DataFim(e.DataFim) AS DataFim,
            IF(NOW() BETWEEN e.DataInicio AND e.DataFim, 'Sim', 'Não') AS Ativo,
            u.Nome AS CriadoPor, e.IPOrigem, CAST(e.idEspelhamentoAutomatico AS SIGNED) AS idSistema
@@ -1431,12 +1432,13 @@ BEGIN
       FROM tbConteudoAuxiliar WHERE NomeLista = 'StatusAceiteEspelhamento' ORDER BY Ordem;
 END $$
 
+-- Duracao in the 10 characters the list's typed table holds, as the PGR lists give it.
 DROP PROCEDURE IF EXISTS Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid $$
 CREATE PROCEDURE Qry_Dalredex_Cadastro_AceiteEspelhamentoAutomatico_RetornaGrid(p_idOrganizacao BIGINT)
 BEGIN
     SELECT g.NomeFantasia AS GR_ASsoc, IF(a.FlagTodosClientes = 1, 'Sim', 'Não') AS TodosClientes,
            (SELECT ItemLista FROM tbConteudoAuxiliar WHERE NomeLista = 'StatusAceiteEspelhamento' AND ValorLista = CAST(a.idStatus AS CHAR) LIMIT 1) AS StatusPadrao,
-           gr.Nome AS Grupo, a.DataCriacao, fn_Cad2_Duracao(a.DataFim) AS Duracao, a.DataInicio, fn_Cad2_DataFim(a.DataFim) AS DataFim,
+           gr.Nome AS Grupo, a.DataCriacao, IF(YEAR(a.DataFim) >= 9999, 'Permanente', 'Temporário') AS Duracao, a.DataInicio, fn_Cad2_DataFim(a.DataFim) AS DataFim,
            IF(NOW() BETWEEN a.DataInicio AND a.DataFim, 'Sim', 'Não') AS Ativo, u.Nome AS CriadoPor, a.IPOrigem,
            CAST(a.idAceiteEspelhamentoAutomatico AS SIGNED) AS idSistema
       FROM tbAceiteEspelhamentoAutomatico a
