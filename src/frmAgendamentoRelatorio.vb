@@ -421,6 +421,7 @@ ProximaLinha:
 
         Catch ex As Exception
             Dim strMensagem As String = "Erro: " & ex.Message
+            MessageBox.Show(strMensagem, "Erro ao Carregar Agendamento de Relatório", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
