@@ -77,6 +77,11 @@ ProximaLinha:
     End Sub
 
     Private Sub bgwGrid_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Erro ao carregar os registros: " & e.Error.Message, "Agendamento de Relatório", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Me.pgpProgresso.Visible = False
+            Exit Sub
+        End If
 
         Me.CarregaGrid(dTable)
 
