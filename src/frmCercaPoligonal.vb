@@ -42,6 +42,11 @@ Public Class frmCercaPoligonal
     End Sub
 
     Private Sub bgwGrid_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Erro ao carregar os registros: " & e.Error.Message, "Cerca Poligonal", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            pgpProgresso.Visible = False
+            Exit Sub
+        End If
         CarregaGrid(dTable)
     End Sub
 
@@ -477,6 +482,7 @@ Public Class frmCercaPoligonal
                 Await wvMapa.ExecuteScriptAsync("CarregaPoligono('" & sbPontos.ToString & "');")
             End If
         Catch ex As Exception
+            MessageBox.Show("Erro: " & ex.Message, "Erro ao Carregar Cerca Poligonal", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
