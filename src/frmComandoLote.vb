@@ -20,6 +20,11 @@ Public Class frmComandoLote
         Qry_Dalredex_Operacao_ComandoLote_RetornaGridTableAdapter.Fill(dTable, CLng(idUsuario))
     End Sub
     Private Sub BgwGrid_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Erro ao carregar os registros: " & e.Error.Message, "Comando em Lote", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            pgpProgresso.Visible = False
+            Exit Sub
+        End If
         CarregaGrid(dTable)
     End Sub
 
