@@ -109,6 +109,11 @@ Public Class frmAceitarRecusarEncerrarEspelhamento
     End Sub
 
     Private Sub bgwGrid_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Erro ao carregar os espelhamentos: " & e.Error.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            pgpProgresso.Visible = False
+            Exit Sub
+        End If
         Call CarregaGrid(dTable)
     End Sub
 
