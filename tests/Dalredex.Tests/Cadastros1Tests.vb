@@ -230,6 +230,16 @@ Public Class Cadastros1Tests
                 frm.cmdSalvar.PerformClick()
                 Programa.Espera(200)
                 Assert.Equal("Os campos SENHA e CONFERE SENHA devem ser iguais!", frm.txtConfSenha.ErrorText)
+
+                ' a CPF of the right length with a letter is refused, an e-mail in capitals is accepted
+                frm.txtCPF.ErrorText = ""
+                frm.txtEmail.ErrorText = ""
+                frm.txtCPF.Text = "529.982.247-2A"
+                frm.txtEmail.Text = "Cad1.Novo@Teste.Example"
+                frm.cmdSalvar.PerformClick()
+                Programa.Espera(200)
+                Assert.Equal("O campo CPF possui um valor inválido!", frm.txtCPF.ErrorText)
+                Assert.Equal("", frm.txtEmail.ErrorText)
                 Assert.DoesNotContain(Programa.Mensagens, Function(m) m.StartsWith("Salvar Usuário|"))
             End Sub)
         Assert.Equal(intAntes, CInt(Valor("SELECT COUNT(*) FROM tbUsuario")))
