@@ -734,6 +734,9 @@ Public Class RelatoriosTests
             Abre(Of AlertadeVelocidade)("Rel_Alerta_Velocidade",
                 Sub(frm)
                     Escolhe(frm.cmbPersonalizado, "Consolidado")
+                    ' a double-click on the grid before any query ran does nothing
+                    frm.GetType.GetMethods(BindingFlags.NonPublic Or BindingFlags.Instance).First(Function(mi) mi.Name.EndsWith("_DoubleClick")).Invoke(frm, New Object() {frm.grdRegistro, EventArgs.Empty})
+                    Assert.Equal("Consolidado", frm.cmbPersonalizado.Text)
                     Atualiza(frm, Dia(18), Dia(18, 23, 59))
                     Assert.Equal("2", Valor(frm, "Placa", "JKL0M12", "Quantidade"))
                     Assert.Equal("1", Valor(frm, "Placa", "DEF4G56", "Quantidade"))
