@@ -179,7 +179,7 @@ ProximaLinha:
         Dim blnRetorno As Boolean = False
 
         ' "-" is the NullText the lookups show when nothing is chosen.
-        If Me.cmbCliente.SelectedText = "-" Then
+        If String.IsNullOrEmpty(Convert.ToString(Me.cmbCliente.EditValue)) Then
 
             MessageBox.Show("Selecione um cliente.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             cmbCliente.Focus()
@@ -191,7 +191,7 @@ ProximaLinha:
             cmbTipoVeiculo.Focus()
             blnRetorno = False
 
-        ElseIf Me.cmbTipoRelatorio.SelectedText = "-" Then
+        ElseIf String.IsNullOrEmpty(Convert.ToString(Me.cmbTipoRelatorio.EditValue)) Then
 
             MessageBox.Show("Selecione um tipo de relatório.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             cmbTipoRelatorio.Focus()
