@@ -145,6 +145,11 @@ Public Class Cadastros2Tests
                 Edita(frm, "Descrição", "Alvo Teste Base")
                 Assert.Equal("Alvo Teste Base", frm.txtDescricao.Text)
                 Assert.True(frm.chkEntrar.Checked)
+                ' The map reports the radius the fence already has; a radius typed next still goes to the map
+                frm.wvMapa.SimulateWebMessage("Raio|" & frm.speRaio.Value.ToString)
+                Programa.Espera(100)
+                frm.speRaio.Value = 800
+                Assert.True(Ate(Function() frm.wvMapa.ExecutedScripts.ToArray.Any(Function(s) s.StartsWith("CarregaEndereco(") AndAlso s.EndsWith(", 800);"))), "o novo raio não foi ao mapa")
                 frm.txtDescricao.Text = "Alvo Teste Base 2"
                 frm.chkSair.Checked = True
                 frm.cmdSalvar.PerformClick()
