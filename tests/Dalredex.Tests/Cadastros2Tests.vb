@@ -648,6 +648,38 @@ Public Class Cadastros2Tests
         Assert.Equal(2, dt.Rows.Count)
         Assert.Equal("Bloquear", dt.Rows(0)("Acao").ToString)
         Assert.Equal("Ligar", dt.Rows(1)("Acao").ToString)
+
+        ' An item added after a middle one was removed goes after the last, not onto its order
+        AbreMenu(Of frmCadListaComandos)("Cad_Lista_Comandos",
+            Sub(frm)
+                EsperaLista(frm)
+                frm.cmdNovoRegistro.PerformClick()
+                Programa.Espera(200)
+                frm.txtNome.Text = "Lista Teste Ordem"
+                frm.cmbCliente.EditValue = 1L
+                Programa.Espera(200)
+                frm.cmbVeiculo.EditValue = 1L
+                Assert.True(Ate(Function() frm.cmbSaida.Properties.DataSource IsNot Nothing), "as saídas não carregaram")
+                frm.cmbFormaEnvio.EditValue = 3L
+                Dim Adiciona = Sub(idSaida As Long, blnLigar As Boolean)
+                                   frm.cmbSaida.EditValue = idSaida
+                                   Programa.Espera(200)
+                                   frm.cmdLigar.Checked = blnLigar
+                                   frm.cmdAdicionar.PerformClick()
+                                   Programa.Espera(200)
+                               End Sub
+                Adiciona(5L, True)
+                Adiciona(46L, True)
+                Adiciona(5L, False)
+                frm.grdViewComandos.FocusedRowHandle = 1
+                frm.cmdExcluir.PerformClick()
+                Adiciona(46L, False)
+                Assert.Equal(3, frm.grdViewComandos.RowCount)
+                frm.cmdSalvar.PerformClick()
+                Programa.Espera(300)
+            End Sub)
+        dt = Programa.Consulta("SELECT i.Indice FROM tbItemListaComando i JOIN tbListaComando l ON l.idComando = i.idComando WHERE l.Nome = 'Lista Teste Ordem' AND l.FakeDelete = 0")
+        Assert.Equal(3, dt.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Indice"))).Distinct.Count)
     End Sub
 
     <Fact>
