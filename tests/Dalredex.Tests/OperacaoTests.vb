@@ -707,6 +707,21 @@ Public Class OperacaoTests
             Assert.Contains("Embarcar Lista de Motorista|Lista de iButtons Enviada ao Gateway com Sucesso!", Programa.Mensagens)
             Assert.Equal({"LimpaConfiguracaoIButtonSuntech|TST1104", "EnviaConfiguracaoIButtonSuntech|TST1104"}, ComandosDepois(idAntes).ToArray)
             Assert.Contains("01A2B3C4D5000012;01A2B3C4D5000013", Valor("SELECT Parametros FROM Comunicacao.tbOutboxStatus WHERE NomeComando = 'EnviaConfiguracaoIButtonSuntech' ORDER BY idOutboxStatus DESC LIMIT 1").ToString)
+            ' A list with no drivers left: the vehicle's iButtons are cleared and an empty list is sent
+            Programa.Consulta("DELETE FROM tbListaMotoristaMotorista WHERE idListaMotorista = @p0", idLista)
+            idAntes = UltimoComando()
+            AbreMenu(Of frmEmbarcarListaMotorista)("Ope_Embarcar_ListaMotorista",
+                Sub(frm)
+                    frm.cmbListaMotorista.EditValue = idLista
+                    Assert.True(Ate(Function() Linha(frm.grdRegistro, "idVeiculo", 1104) >= 0), "os veículos da lista não carregaram")
+                    frm.chkIbutton.Checked = True
+                    frm.chkCartaoRFID.Checked = False
+                    frm.grdRegistro.SelectRow(Linha(frm.grdRegistro, "idVeiculo", 1104))
+                    Programa.Respostas.Enqueue(DialogResult.Yes)
+                    frm.cmdEmbarcar.PerformClick()
+                    Programa.Espera(300)
+                End Sub)
+            Assert.Equal({"LimpaConfiguracaoIButtonSuntech|TST1104", "EnviaConfiguracaoIButtonSuntech|TST1104"}, ComandosDepois(idAntes).ToArray)
         Finally
             Programa.Consulta("DELETE FROM tbListaMotorista WHERE Nome = 'Lista de Teste'")
             Programa.Consulta("DELETE FROM tbListaMotoristaVeiculo WHERE idVeiculo = 1104")
