@@ -450,6 +450,24 @@ Public Class AlertasTests
                                       Assert.StartsWith("Tratamento de Alerta N° " & idSegundo & " - Placa: DEF4G56", ev.Text)
                                   End Sub)
         Programa.Consulta("UPDATE tbEvento SET Status = 'Concluído' WHERE idEvento IN (@p0, @p1)", idPrimeiro, idSegundo)
+        ' From a vehicle with a risk manager to one without: the manager's name goes
+        Programa.Consulta("INSERT INTO tbVeiculoGerenciadoraRiscoSeguradora (idVeiculo, idGerenciadoraRisco, Status, FlagEnviaComando, Seguradora, DataSolicitacao, DataInicio, idUsuarioSolicitacao) " &
+                          "VALUES (1, 1, 'Aceito', 1, 'Seguradora Exemplo', NOW(), NOW(), 1)")
+        strAlerta = Unico("Alerta Próximo GR")
+        Dim idComGR = NovoAlerta(1, strAlerta)
+        Dim idSemGR = NovoAlerta(2, strAlerta)
+        Try
+            AbreAlerta(1, idComGR, Sub(ev)
+                                       Assert.Equal("GR: GR Alfa", ev.lblAssociacaoGR.Text)
+                                       ev.cmdProximoAlerta.PerformClick()
+                                       EsperaEvento(ev)
+                                       Assert.StartsWith("Tratamento de Alerta N° " & idSemGR & " ", ev.Text)
+                                       Assert.False(ev.lblAssociacaoGR.Visible)
+                                   End Sub)
+        Finally
+            Programa.Consulta("DELETE FROM tbVeiculoGerenciadoraRiscoSeguradora WHERE idVeiculo = 1")
+            Programa.Consulta("UPDATE tbEvento SET Status = 'Concluído' WHERE idEvento IN (@p0, @p1)", idComGR, idSemGR)
+        End Try
     End Sub
 
     <Fact>
