@@ -454,6 +454,9 @@ Public Class RelatoriosTests
         Try
             Abre(Of frmHistoricoMensagem)("Rel_Mensagem",
                 Sub(frm)
+                    frm.cmbVeiculo.EditValue = Nothing    ' no vehicle chosen: Atualizar asks for one
+                    frm.cmdAtualizar.PerformClick()
+                    Assert.Contains(Programa.Mensagens, Function(m) m.EndsWith("|Selecione um veículo."))
                     EscolheValor(frm.cmbVeiculo, 3)
                     Escolhe(frm.cmbPersonalizado, "Recebidas")
                     Atualiza(frm, Dia(11), Dia(11, 23, 59))
