@@ -840,6 +840,10 @@ Public Class RelatoriosTests
                             Assert.Equal("Relatório Agendado de Posição", rel.Text)
                             Assert.Equal("Agendada", Convert.ToString(rel.grdRegistro.GetDataRow(0)("Endereço")))
                         End Sub)
+                    ' Another type chosen without Atualizar: the rows listed are still shown as the type they were loaded with.
+                    EscolheValor(frm.cmbPersonalizado, 3)
+                    Programa.AoAbrir(Of frmRelatorioAgendado)(Sub() frm.cmdVisualizar.PerformClick(),
+                        Sub(rel) Assert.Equal("Relatório Agendado de Posição", rel.Text))
                 End Sub)
         Finally
             LimpaDia(22)
