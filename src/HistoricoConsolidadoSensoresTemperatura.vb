@@ -42,6 +42,8 @@ Public Class HistoricoConsolidadoSensoresTemperatura
 #Region "Rotinas"
     Private Sub AtualizaDados()
 
+        If Me.cmbVeiculo.EditValue Is Nothing Then Exit Sub
+
         ' Equal dates are accepted; when the end is earlier, nothing is queried and the grid keeps
         ' its previous contents.
         If Me.dtFim.DateTime < Me.dtInicio.DateTime Then
