@@ -37,6 +37,8 @@ Public Class frmHistoricoEspelhamento
     ''' </summary>
     Private Sub AtualizaDados()
 
+        If cmbVeiculo.EditValue Is Nothing Then Exit Sub
+
         ConsultaSQL = "Qry_Dalredex_Relatorio_Historico_EspelhamentoVeiculo"
 
         ' A new list each time, so parameters from the previous refresh are not sent again.
