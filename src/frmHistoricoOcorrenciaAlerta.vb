@@ -17,6 +17,7 @@ Public Class frmHistoricoOcorrenciaAlerta
     End Sub
 
     Private Sub AtualizaDados()
+        If cmbVeiculo.EditValue Is Nothing Then Exit Sub
         ConsultaSQL = "Qry_Dalredex_Relatorio_Historico_OcorrenciaAlertaVeiculo"
 
         ' A new list on each refresh stops parameters from an earlier run being sent again.
@@ -29,8 +30,8 @@ Public Class frmHistoricoOcorrenciaAlerta
 
         Dim p1 As Estrutura_Dados.ParametrosConsulta = Nothing
         p1.Nome = "@idCliente"
-        ' A client must be selected: with none, EditValue is Nothing and ToString throws. The
-        ' vehicle below has the same rule.
+        ' A client must be selected: with none, EditValue is Nothing and ToString throws. With
+        ' no vehicle, the refresh stops at the top.
         p1.Valor = cmbCliente.EditValue.ToString
         lstParamConsulta.Add(p1)
 
