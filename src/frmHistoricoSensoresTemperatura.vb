@@ -34,6 +34,7 @@ Public Class frmHistoricoSensoresTemperatura
     ''' are never reused, and loads the grid only after they are all set.
     ''' </summary>
     Private Sub AtualizaDados()
+        If cmbVeiculo.EditValue Is Nothing Then Exit Sub
         'VALIDAÇÃO FILTROS
         If dtFim.DateTime < dtInicio.DateTime Then
             MessageBox.Show("A Data Final não pode ser menor que a Data Inicial", Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
