@@ -21,6 +21,7 @@ Public Class frmHistoricoUtilizacao
     ''' Parameter names must match those the query expects.
     ''' </summary>
     Private Sub AtualizaDados()
+        If cmbVeiculo.EditValue Is Nothing Then Exit Sub
         ConsultaSQL = "Qry_Dalredex_Relatorio_Historico_UtilizacaoVeiculo"
         ' A new list on each refresh keeps old parameters from piling up.
         lstParamConsulta = New List(Of Estrutura_Dados.ParametrosConsulta)
