@@ -191,6 +191,8 @@ Public Class frmJornadaDiaria
 
     Private Sub AtualizaDados()
 
+        If cmbVeiculo.EditValue Is Nothing Then Exit Sub
+
         ' Equal start and end dates are accepted.
         If dtFim.DateTime < dtInicio.DateTime Then
 
