@@ -34,6 +34,8 @@ Public Class frmRankingMotorista
 
     Private Sub AtualizaDados()
 
+        If cmbVeiculo.EditValue Is Nothing Then Exit Sub
+
         If RankingVeiculo = True Then
             ConsultaSQL = "Qry_Dalredex_Relatorio_RankingVeiculo"
         Else
