@@ -16,7 +16,8 @@ Public Class frmHistoricoObservacao
     End Sub
 
     Private Sub cmbVeiculo_EditValueChanged(sender As Object, e As EventArgs) Handles cmbVeiculo.EditValueChanged
-        ' The type list is reloaded on every vehicle change, so the filter only offers types
+        If cmbVeiculo.EditValue Is Nothing Then Exit Sub
+        ' The type list is reloaded whenever a vehicle is chosen, so the filter only offers types
         ' recorded for the current vehicle.
         PreencheComboDevExpress(cmbPersonalizado, "Qry_Dalredex_Relatorio_Geral_RetornaTipoObservacao " & cmbVeiculo.EditValue.ToString, "Tipo", "idObservacao", True, False)
         lblPersonalizado.Text = "Tipo"
@@ -33,6 +34,8 @@ Public Class frmHistoricoObservacao
 
         dtInicio.DateTime = DataInicio
         dtFim.DateTime = DataFim
+
+        If cmbVeiculo.EditValue Is Nothing Then Exit Sub
 
         ConsultaSQL = "Qry_Dalredex_Relatorio_Historico_Observacao"
         lstParamConsulta = New List(Of ParametrosConsulta)
