@@ -82,6 +82,7 @@ Public Class frmEnvioMensagem
     End Sub
 
     Private Sub cmbVeiculo_EditValueChanged(sender As Object, e As EventArgs) Handles cmbVeiculo.EditValueChanged
+        If Me.cmbVeiculo.EditValue Is Nothing Then Exit Sub
         vDadosEquipamento = RetornaDadosEquipamento(Me.cmbVeiculo.EditValue.ToString())
 
         PreencheComboDevExpress(cmbFormaEnvio, "Qry_Dalredex_Operacao_Geral_RetornaPrioridade '" & vDadosEquipamento.blnPossuiAntenaSatelital & "', '" & vDadosEquipamento.blnEquipamentoHibrido & "'", "NomePrioridade", "Prioridade", True, False)
