@@ -28,8 +28,8 @@ Public Class frmAgendamentoRelatorio
             DataFim > Nothing Then
 
             Me.tabCadastro.SelectedTabPage = tabDadosCadastro
-            Me.pgpProgresso2.Left = (Me.grdCadastro.Width - Me.pgpProgresso.Width) / 2
-            Me.pgpProgresso2.Top = (Me.grdCadastro.Height - Me.pgpProgresso.Height) / 2
+            Me.pgpProgresso2.Left = (Me.grdCadastro.Width - Me.pgpProgresso2.Width) / 2
+            Me.pgpProgresso2.Top = (Me.grdCadastro.Height - Me.pgpProgresso2.Height) / 2
             Me.pgpProgresso2.Visible = True
             ' Lets the progress panel paint before the combo loads block the UI thread.
             Application.DoEvents()
