@@ -150,6 +150,7 @@ Public Class frmItemGrupo
     End Sub
 
     Private Sub CarregaGrid()
+        Dim emAtualizacao As Boolean = False
         Try
 
             'Passa o Datasource para o Grid
@@ -159,6 +160,7 @@ Public Class frmItemGrupo
             Me.grdRegistro.PopulateColumns()
 
             grdRegistro.BeginUpdate()
+            emAtualizacao = True
             ' A count on the first column shows "Registros: N" in the footer.
             Dim somaGrid As New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, Me.grdRegistro.Columns(0).Name, "Registros: {0}")
             grdRegistro.Columns(0).Summary.Add(somaGrid)
@@ -204,11 +206,10 @@ Public Class frmItemGrupo
             grdRegistro.BestFitMaxRowCount = 100
             grdRegistro.BestFitColumns()
 
-            grdRegistro.EndUpdate()
-
         Catch ex As Exception
             MessageBox.Show("Ocorreu um erro ao carregar o dados da consulta. Por favor verifique e tente novamente.", "Erro ao Carregar Dados", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            If emAtualizacao Then grdRegistro.EndUpdate()
             'Visibilidade
             Me.pgpProgresso.Visible = False
         End Try
