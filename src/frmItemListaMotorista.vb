@@ -130,6 +130,7 @@ Public Class frmItemListaMotorista
 
     Private Sub CarregaGrid()
 
+        Dim emAtualizacao As Boolean = False
         Try
             ' If the query failed, the DataSet has no table, so this throws and lands in the Catch
             ' below.
@@ -140,6 +141,7 @@ Public Class frmItemListaMotorista
             grdRegistro.PopulateColumns()
 
             grdRegistro.BeginUpdate()
+            emAtualizacao = True
 
             'Adiciona uma complementação na primeira coluna mostrando o total de registros
             Dim item As New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, Me.grdRegistro.Columns.Item(0).Name, "Registros: {0}")
@@ -183,11 +185,10 @@ Public Class frmItemListaMotorista
             grdRegistro.BestFitMaxRowCount = 100
             grdRegistro.BestFitColumns()
 
-            grdRegistro.EndUpdate()
-
         Catch ex As Exception
             MessageBox.Show("Ocorreu um erro ao carregar o dados da consulta. Por favor verifique e tente novamente.", "Erro ao Carregar Dados", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            If emAtualizacao Then grdRegistro.EndUpdate()
             ' Runs even on error, so the panel never stays on screen.
             pgpProgresso.Visible = False
         End Try
