@@ -665,11 +665,21 @@ Public Class AlertasTests
                                                    Programa.Espera(300)
                                                    Assert.Contains("Salvar Monitoramento Dedicado|Registro cadastrado com sucesso.", Programa.Mensagens)
                                                End Sub)
+                                           ' a saved block time comes back and is saved again unchanged
+                                           Programa.Consulta("UPDATE tbVeiculoMonitoramentoDedicado SET FlagBloquearVeiculo = 1, HorarioBloquearVeiculo = '1900-01-01 08:30:00' WHERE idVeiculo = 6 AND FakeDelete = 0")
+                                           LinkAbre(Of frmMonitoramentoDedicadoEvento)(ev, ev.navMonitoramentoDedicado,
+                                               Sub(f)
+                                                   Programa.Mensagens.Clear()
+                                                   f.cmdEnviar.PerformClick()
+                                                   Programa.Espera(300)
+                                                   Assert.Contains("Salvar Monitoramento Dedicado|Registro atualizado com sucesso.", Programa.Mensagens)
+                                               End Sub)
                                        End Sub)
-        Dim dt = Programa.Consulta("SELECT FlagMonitorarIgnicao, ObservacaoMonitoramento FROM tbVeiculoMonitoramentoDedicado WHERE idVeiculo = 6 AND FakeDelete = 0")
+        Dim dt = Programa.Consulta("SELECT FlagMonitorarIgnicao, ObservacaoMonitoramento, HorarioBloquearVeiculo FROM tbVeiculoMonitoramentoDedicado WHERE idVeiculo = 6 AND FakeDelete = 0")
         Assert.Equal(1, dt.Rows.Count)
         Assert.True(CBool(dt.Rows(0)(0)))
         Assert.Equal("Acompanhar até a chegada", CStr(dt.Rows(0)(1)))
+        Assert.Equal(New Date(1900, 1, 1, 8, 30, 0), CDate(dt.Rows(0)(2)))
         Programa.Consulta("UPDATE tbEvento SET Status = 'Concluído' WHERE idEvento = @p0", idEvento)
     End Sub
 
