@@ -532,6 +532,17 @@ Public Class Cadastros2Tests
                 Assert.Contains("Salvar PGR|Registro atualizado com sucesso.", Programa.Mensagens)
                 EsperaLista(frm)
                 Assert.Equal("1", frm.grdRegistro.GetRowCellValue(Linha(frm.grdRegistro, "Nome", "PGR Teste Embarcador"), "Veículos").ToString)
+
+                ' a new PGR saved next leaves the edited PGR's alerts as they are
+                frm.cmdNovoRegistro.PerformClick()
+                Programa.Espera(200)
+                frm.cmbCliente.EditValue = 1L
+                frm.txtNome.Text = "PGR Teste Segundo"
+                frm.cmbComportamentoCerca.EditValue = 1L
+                frm.cmdSalvar.PerformClick()
+                Programa.Espera(300)
+                Assert.Contains("Salvar PGR|Registro cadastrado com sucesso.", Programa.Mensagens)
+                EsperaLista(frm)
             End Sub)
         Dim dt = Programa.Consulta("SELECT FlagAlertaParado, FlagPerdaGPS, FlagAcaoCerca FROM tbGrupo WHERE Nome = 'PGR Teste Embarcador' AND FakeDelete = 0")
         Assert.Equal(90, CInt(dt.Rows(0)("FlagAlertaParado")))
