@@ -71,14 +71,12 @@ Public Class frmComandoLote
             ' time.
             Select Case cmbComando.Text
                 Case "Bloqueio Agendado", "Bloqueio e Desbloqueio Agendado"
-                    ' CStr formats the date with the current culture, so the procedure receives
-                    ' the date as text in that culture's format.
-                    strSQL &= "', '" & CStr(dtAgendBloqueio.DateTime) & "', '"
+                    strSQL &= "', '" & dtAgendBloqueio.DateTime.ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "', '"
                 Case Else
                     strSQL &= "', NULL,'"
             End Select
 
-            strSQL &= CStr(dtAgendDesbloqueio.DateTime) & "', '"
+            strSQL &= dtAgendDesbloqueio.DateTime.ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "', '"
 
             Dim strSelecionado As String = ""
             For intI As Integer = 0 To grdViewVeiculoCadComandoAgendado.GetSelectedRows.Length - 1
