@@ -628,6 +628,11 @@ Public Class PrincipalTests
             Sub(frmPref)
                 AoAbrir(Of frmUserProxy)(Sub() frmPref.cmdProxy.PerformClick(),
                     Sub(f)
+                        ' a server with no port: refused with a message, the dialog stays open
+                        f.txtServidor.Text = "127.0.0.1" : f.txtPorta.Text = ""
+                        f.cmdConfirmar.PerformClick()
+                        Assert.Contains("Proxy|Porta inválida.", Programa.Mensagens)
+                        Assert.False(f.IsDisposed)
                         ' nothing listens on 127.0.0.1:9: the check fails and "No" keeps the dialog open, nothing saved
                         f.txtServidor.Text = "127.0.0.1" : f.txtPorta.Text = "9"
                         Programa.Respostas.Enqueue(DialogResult.No)
