@@ -801,6 +801,10 @@ Public Class RelatoriosTests
         Try
             Abre(Of frmVelocidadeMaxima)("Rel_Vel_Max",
                 Sub(frm)
+                    ' the vehicle field cleared: a warning instead of a report
+                    frm.cmbVeiculo.EditValue = Nothing
+                    frm.cmdAtualizar.PerformClick()
+                    Assert.Contains(Programa.Mensagens, Function(m) m.EndsWith("|Selecione um veículo."))
                     EscolheValor(frm.cmbVeiculo, 3)
                     Escolhe(frm.cmbPersonalizado, "80 Km/h")
                     Atualiza(frm, Dia(21), Dia(21, 23, 59))
