@@ -411,6 +411,11 @@ Public Class AlertasTests
                                         Sub() ev.GetType.GetMethod("btnResponder_ButtonClick", Flags).Invoke(ev, New Object() {Nothing, Nothing}),
                                         Sub(resp)
                                             Assert.Equal("Confirmar com o motorista se o desengate foi programado", resp.lblPergunta.Text)
+                                            ' spaces alone are a blank answer: nothing saved, the dialog stays open
+                                            resp.txtResposta.Text = "   "
+                                            resp.cmdSalvar.PerformClick()
+                                            Assert.False(resp.IsDisposed)
+                                            Assert.Equal("O campo RESPOSTA não pode estar em branco!", resp.txtResposta.ErrorText)
                                             resp.txtResposta.Text = "Desengate programado no cliente"
                                             resp.cmdSalvar.PerformClick()
                                         End Sub)
