@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Reflection
 
 ''' <summary>
-''' Cadastros, part 1 (issue 9): users, drivers, vehicles, GPS telemetry, sensor/speed/temperature/no-driver
+''' Cadastros, part 1: users, drivers, vehicles, GPS telemetry, sensor/speed/temperature/no-driver
 ''' alerts, driver lists, groups, risk managers, associations and user preferences, each opened from its
 ''' menu item of frmPrincipal behind the licence check, against the SQL Server stand-in. Signed in as the administrator cad1adm
 ''' the tests create (organisation 1, client 1 "Transportadora Exemplo": vehicles 1 to 4, drivers 1 and 2). Rows the tests

@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Reflection
 
 ''' <summary>
-''' Cadastros, part 2 (issue 10): fences, points of interest, PGR plans, command lists, report scheduling
+''' Cadastros, part 2: fences, points of interest, PGR plans, command lists, report scheduling
 ''' and automatic mirroring, each opened from its menu item of frmPrincipal behind the licence check,
 ''' against the SQL Server stand-in. Logged in as admin (organisation 1, client 1 "Transportadora Exemplo":
 ''' vehicles 1 to 4). The map pages are answered as the page would: each script the screen runs on the

@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' The Operação menu (issue 11): each screen opened from its menu item of frmPrincipal behind the
+''' The Operação menu: each screen opened from its menu item of frmPrincipal behind the
 ''' licence check, against the SQL Server and Command_Manager stand-ins. Signed in as the administrator
 ''' operadm the tests create (organisation 1, client 1: vehicles 1 to 4; vehicle 1 has a keypad and no
 ''' financial pending, vehicle 2 has a financial pending), or, for the items only internal users see, as

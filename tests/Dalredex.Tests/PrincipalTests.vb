@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' The main window (issue 8): frmPrincipal opened as Sub Main opens it, behind the licence check, against the
+''' The main window: frmPrincipal opened as Sub Main opens it, behind the licence check, against the
 ''' SQL Server stand-in (MariaDB) and the WebView2 stand-in. Logged in as admin (organisation 1, client 1:
 ''' vehicles 1 to 4; vehicle 2 has a financial pending; vehicles 1 and 2 have open alerts).
 ''' </summary>
