@@ -66,11 +66,11 @@ Public Class RelatorioTelemetria
         Dim IdsVeiculosSelecionados As String = ""
         ' Every vehicle row picked in the lookup is collected. With none picked, an empty string
         ' is sent as @idVeiculo.
-        Dim linhasSelecionadasCmbVeiculos() As Integer = CType(Me.cmbVeiculo.Properties.View, DevExpress.XtraGrid.Views.Grid.GridView).GetSelectedRows()
+        Dim linhasSelecionadasCmbVeiculos() As Integer = Me.cmbVeiculo.Properties.View.GetSelectedRows()
 
         For Each linhaSelecionadaCmb As Integer In linhasSelecionadasCmbVeiculos
             Dim linha As DataRow
-            linha = CType(Me.cmbVeiculo.Properties.View, DevExpress.XtraGrid.Views.Grid.GridView).GetDataRow(linhaSelecionadaCmb)
+            linha = Me.cmbVeiculo.Properties.View.GetDataRow(linhaSelecionadaCmb)
             'Monto a stringIds com os id's separados por virgula
             If IdsVeiculosSelecionados.Length > 0 Then
                 ' Takes the second field of each row and joins them with commas, so picking rows
