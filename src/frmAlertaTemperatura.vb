@@ -12,7 +12,7 @@ Public Class frmAlertaTemperatura
 
 #Region " Rotinas Herdadas "
 
-    Private Sub frmAlertaSensor_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
+    Private Sub frmAlertaTemperatura_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
         Atualizar()
     End Sub
 

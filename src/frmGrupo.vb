@@ -6,7 +6,7 @@ Public Class frmGrupo
     Private blnEditar As Boolean
     Private idGrupo As Long = 0
 
-    Private Sub frmAlertaSensor_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub frmGrupo_Shown(sender As Object, e As EventArgs) Handles Me.Shown
 
         'Carrega a grid
         Atualizar()

@@ -2,7 +2,7 @@ Public Class frmHistoricoCarretaEngatada
 
 #Region "Eventos"
 
-    Private Sub frmHistoricoTelemetriaCAN_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmHistoricoCarretaEngatada_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         PosicionaControlesSemPersonalizado()
 
         '--- Correção para o problema: Ao abrir as telas, mesmo depois de determinar o periodo, o mesmo retorna sem formatação
@@ -14,7 +14,7 @@ Public Class frmHistoricoCarretaEngatada
         dtFim.Visible = True
     End Sub
 
-    Private Sub frmHistoricoPosicao_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmHistoricoCarretaEngatada_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F5 Then
             Call AtualizaDados()
         End If

@@ -5,7 +5,7 @@ Public Class frmHistoricoEspelhamento
     ''' Shown runs after Load, so the combo is filled and relabelled after the controls are
     ''' positioned.
     ''' </summary>
-    Private Sub frmHistoricoPosicao_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+    Private Sub frmHistoricoEspelhamento_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
 
         Call Main.PreencheComboDevExpress(Me.cmbPersonalizado, "Qry_Dalredex_Relatorio_Geral_RetornaTipoHistoricoEspelhamento", "ItemLista", "idConteudoAuxiliar", True, False)
 

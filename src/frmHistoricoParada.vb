@@ -1,7 +1,7 @@
 Public Class frmHistoricoParada
 
 
-    Private Sub frmHistoricoPosicao_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub frmHistoricoParada_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' This fills the report-type combo every time the form is shown, then relabels it for this
         ' screen.
         Call Main.PreencheComboDevExpress(cmbPersonalizado, "Qry_Dalredex_Relatorio_Geral_RetornaTipoHistoricoEspelhamento", "ItemLista", "idConteudoAuxiliar", True, False)

@@ -10,7 +10,7 @@ Public Class frmHistoricoTelemetriaCAN
         dtFim.Visible = True
     End Sub
 
-    Private Sub frmHistoricoPosicao_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmHistoricoTelemetriaCAN_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F5 Then
             AtualizaDados()
         End If

@@ -16,7 +16,7 @@ Public Class frmItemListaMotorista
     Dim lstCampoAgrupamento As List(Of CamposAgrupamento)
     Dim lstCampoOcultar As List(Of CamposOcultar)
 
-    Private Sub frmItemGrupo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmItemListaMotorista_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ControleAcesso(Me.Text, strIPExterno, idUsuario)
 
@@ -25,7 +25,7 @@ Public Class frmItemListaMotorista
 
     End Sub
 
-    Private Sub frmItemGrupo_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+    Private Sub frmItemListaMotorista_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
 
         Dim mdtCampo As New ParametrosConsulta
         Dim mdtCampoOcultar As New CamposOcultar

@@ -9,7 +9,7 @@ Public Class frmListaMotorista
 
 #Region " Métodos e Formulário "
 
-    Private Sub frmAlertaSensor_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
+    Private Sub frmListaMotorista_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
         Me.Atualizar()
     End Sub
 

@@ -1,7 +1,7 @@
 Public Class frmMonitoramentoDedicadoEvento
     Dim IdVeiculo As String
     Dim IdVeiculoMonitoramentoDedicado As String = "0"
-    Private Sub frmMonitoramentoDedicado_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmMonitoramentoDedicadoEvento_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Call ControleAcesso(Me.Text, Main.strIPExterno, idUsuario)
 

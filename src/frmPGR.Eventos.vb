@@ -9,7 +9,7 @@ Partial Public Class frmPGR
 
 #Region "EVENTOS"
 
-    Private Sub frmAlertaSensor_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+    Private Sub frmPGR_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         If FlagUsuarioInterno Then
             tbAlertasPGR.PageVisible = True
         Else
