@@ -409,7 +409,7 @@ Public Class frmCercaAlvo
                             If .HasRows Then
                                 .Read()
 
-                                idOrganizacaoRegistro = CType(!idOrganizacao.ToString, String)
+                                idOrganizacaoRegistro = !idOrganizacao.ToString
                                 If IsDBNull(!idCliente) Then
                                     cmbCliente.EditValue = Nothing
                                 Else
