@@ -149,9 +149,9 @@ Public Class frmCadListaComandos
         With grdViewComandos
             .GridControl.Focus()
             Dim intRowIndex As Integer = .FocusedRowHandle
-            If CType(intRowIndex, Integer) > 0 Then
+            If intRowIndex > 0 Then
                 Dim drLinhaAtual As DataRow = .GetDataRow(intRowIndex)
-                Dim drLinhaAcima As DataRow = .GetDataRow(CType(intRowIndex - 1, Integer))
+                Dim drLinhaAcima As DataRow = .GetDataRow(intRowIndex - 1)
                 Dim vlrLinhaAtual As Object = drLinhaAtual.Item("Indice")
                 Dim vlrLinhaAcima As Object = drLinhaAcima.Item("Indice")
 
@@ -174,7 +174,7 @@ Public Class frmCadListaComandos
 
                 ' After the rebind, the moved row sits one position higher; focusing it lets
                 ' repeated clicks keep moving the same item.
-                .FocusedRowHandle = CType(intRowIndex - 1, Integer)
+                .FocusedRowHandle = intRowIndex - 1
 
             End If
         End With
@@ -189,7 +189,7 @@ Public Class frmCadListaComandos
             If intRowIndex >= 0 AndAlso CType(intRowIndex, Integer) < .DataRowCount - 1 Then
 
                 Dim drLinhaAtual As DataRow = .GetDataRow(intRowIndex)
-                Dim drLinhaAbaixo As DataRow = .GetDataRow(CType(intRowIndex + 1, Integer))
+                Dim drLinhaAbaixo As DataRow = .GetDataRow(intRowIndex + 1)
                 Dim vlrLinhaAtual As Object = drLinhaAtual.Item("Indice")
                 Dim vlrLinhaAbaixo As Object = drLinhaAbaixo.Item("Indice")
 
@@ -206,7 +206,7 @@ Public Class frmCadListaComandos
 
                 FormataGrid()
 
-                .FocusedRowHandle = CType(intRowIndex + 1, Integer)
+                .FocusedRowHandle = intRowIndex + 1
             End If
         End With
     End Sub
