@@ -293,8 +293,8 @@ Public Class ConsultasTests
     ''' <summary>A driver of client 1 of this class's own (other classes link and unlink the seeded ones meanwhile).</summary>
     Private Shared Function NovoMotorista() As Long
         Programa.AbrePrincipal("comum", "comum")
-        Programa.Consulta("INSERT INTO tbMotorista (idCliente, Nome) VALUES (1, 'Consultas12 Motorista')")
-        Return CLng(Escalar("SELECT MAX(idMotorista) FROM tbMotorista WHERE Nome = 'Consultas12 Motorista'"))
+        Programa.Consulta("INSERT INTO tbMotorista (idCliente, Nome) VALUES (1, 'Consultas Motorista')")
+        Return CLng(Escalar("SELECT MAX(idMotorista) FROM tbMotorista WHERE Nome = 'Consultas Motorista'"))
     End Function
 
     Private Shared Sub ApagaMotorista(idMotorista As Long)
@@ -309,7 +309,7 @@ Public Class ConsultasTests
         Programa.Consulta("INSERT INTO tbMotoristaVeiculo (idMotorista, idVeiculo, DataInicio, DataFim) VALUES (@p0, 3, NOW() - INTERVAL 2 DAY, NOW() - INTERVAL 1 DAY), (@p0, 4, NOW() - INTERVAL 1 HOUR, NULL)", idMotorista)
         Try
             Abre(Of frmVeiculoComMotorista)("Con_Veiculo_Com_Motorista",
-                Sub(frm) Assert.Equal({"JKL0M12"}, Coluna(frm, "Placa", "Motorista", "Consultas12 Motorista").ToArray))
+                Sub(frm) Assert.Equal({"JKL0M12"}, Coluna(frm, "Placa", "Motorista", "Consultas Motorista").ToArray))
         Finally
             ApagaMotorista(idMotorista)
         End Try
