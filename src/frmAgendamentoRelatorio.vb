@@ -28,8 +28,8 @@ Public Class frmAgendamentoRelatorio
             DataFim > Nothing Then
 
             Me.tabCadastro.SelectedTabPage = tabDadosCadastro
-            Me.pgpProgresso2.Left = (Me.grdCadastro.Width - Me.pgpProgresso.Width) / 2
-            Me.pgpProgresso2.Top = (Me.grdCadastro.Height - Me.pgpProgresso.Height) / 2
+            Me.pgpProgresso2.Left = (Me.grdCadastro.Width - Me.pgpProgresso2.Width) / 2
+            Me.pgpProgresso2.Top = (Me.grdCadastro.Height - Me.pgpProgresso2.Height) / 2
             Me.pgpProgresso2.Visible = True
             ' Lets the progress panel paint before the combo loads block the UI thread.
             Application.DoEvents()
@@ -77,6 +77,11 @@ ProximaLinha:
     End Sub
 
     Private Sub bgwGrid_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Erro ao carregar os registros: " & e.Error.Message, "Agendamento de Relatório", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Me.pgpProgresso.Visible = False
+            Exit Sub
+        End If
 
         Me.CarregaGrid(dTable)
 
@@ -174,7 +179,7 @@ ProximaLinha:
         Dim blnRetorno As Boolean = False
 
         ' "-" is the NullText the lookups show when nothing is chosen.
-        If Me.cmbCliente.SelectedText = "-" Then
+        If String.IsNullOrEmpty(Convert.ToString(Me.cmbCliente.EditValue)) Then
 
             MessageBox.Show("Selecione um cliente.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             cmbCliente.Focus()
@@ -186,7 +191,7 @@ ProximaLinha:
             cmbTipoVeiculo.Focus()
             blnRetorno = False
 
-        ElseIf Me.cmbTipoRelatorio.SelectedText = "-" Then
+        ElseIf String.IsNullOrEmpty(Convert.ToString(Me.cmbTipoRelatorio.EditValue)) Then
 
             MessageBox.Show("Selecione um tipo de relatório.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             cmbTipoRelatorio.Focus()
@@ -421,6 +426,7 @@ ProximaLinha:
 
         Catch ex As Exception
             Dim strMensagem As String = "Erro: " & ex.Message
+            MessageBox.Show(strMensagem, "Erro ao Carregar Agendamento de Relatório", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub

@@ -20,6 +20,11 @@ Public Class frmComandoLote
         Qry_Dalredex_Operacao_ComandoLote_RetornaGridTableAdapter.Fill(dTable, CLng(idUsuario))
     End Sub
     Private Sub BgwGrid_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGrid.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Erro ao carregar os registros: " & e.Error.Message, "Comando em Lote", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            pgpProgresso.Visible = False
+            Exit Sub
+        End If
         CarregaGrid(dTable)
     End Sub
 
@@ -66,14 +71,12 @@ Public Class frmComandoLote
             ' time.
             Select Case cmbComando.Text
                 Case "Bloqueio Agendado", "Bloqueio e Desbloqueio Agendado"
-                    ' CStr formats the date with the current culture, so the procedure receives
-                    ' the date as text in that culture's format.
-                    strSQL &= "', '" & CStr(dtAgendBloqueio.DateTime) & "', '"
+                    strSQL &= "', '" & dtAgendBloqueio.DateTime.ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "', '"
                 Case Else
                     strSQL &= "', NULL,'"
             End Select
 
-            strSQL &= CStr(dtAgendDesbloqueio.DateTime) & "', '"
+            strSQL &= dtAgendDesbloqueio.DateTime.ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "', '"
 
             Dim strSelecionado As String = ""
             For intI As Integer = 0 To grdViewVeiculoCadComandoAgendado.GetSelectedRows.Length - 1

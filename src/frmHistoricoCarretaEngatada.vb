@@ -2,7 +2,7 @@ Public Class frmHistoricoCarretaEngatada
 
 #Region "Eventos"
 
-    Private Sub frmHistoricoTelemetriaCAN_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmHistoricoCarretaEngatada_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         PosicionaControlesSemPersonalizado()
 
         '--- Correção para o problema: Ao abrir as telas, mesmo depois de determinar o periodo, o mesmo retorna sem formatação
@@ -14,7 +14,7 @@ Public Class frmHistoricoCarretaEngatada
         dtFim.Visible = True
     End Sub
 
-    Private Sub frmHistoricoPosicao_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmHistoricoCarretaEngatada_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F5 Then
             Call AtualizaDados()
         End If
@@ -37,7 +37,8 @@ Public Class frmHistoricoCarretaEngatada
 
         objParam = New ParametrosConsulta
         objParam.Nome = "@idVeiculo"
-        ' A vehicle must be selected; when EditValue is Nothing, ToString throws.
+        ' A vehicle must be selected; without one there is nothing to load.
+        If cmbVeiculo.EditValue Is Nothing Then Exit Sub
         objParam.Valor = cmbVeiculo.EditValue.ToString
         lstParamConsulta.Add(objParam)
 

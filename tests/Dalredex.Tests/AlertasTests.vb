@@ -411,6 +411,11 @@ Public Class AlertasTests
                                         Sub() ev.GetType.GetMethod("btnResponder_ButtonClick", Flags).Invoke(ev, New Object() {Nothing, Nothing}),
                                         Sub(resp)
                                             Assert.Equal("Confirmar com o motorista se o desengate foi programado", resp.lblPergunta.Text)
+                                            ' spaces alone are a blank answer: nothing saved, the dialog stays open
+                                            resp.txtResposta.Text = "   "
+                                            resp.cmdSalvar.PerformClick()
+                                            Assert.False(resp.IsDisposed)
+                                            Assert.Equal("O campo RESPOSTA não pode estar em branco!", resp.txtResposta.ErrorText)
                                             resp.txtResposta.Text = "Desengate programado no cliente"
                                             resp.cmdSalvar.PerformClick()
                                         End Sub)
@@ -450,6 +455,24 @@ Public Class AlertasTests
                                       Assert.StartsWith("Tratamento de Alerta N° " & idSegundo & " - Placa: DEF4G56", ev.Text)
                                   End Sub)
         Programa.Consulta("UPDATE tbEvento SET Status = 'Concluído' WHERE idEvento IN (@p0, @p1)", idPrimeiro, idSegundo)
+        ' From a vehicle with a risk manager to one without: the manager's name goes
+        Programa.Consulta("INSERT INTO tbVeiculoGerenciadoraRiscoSeguradora (idVeiculo, idGerenciadoraRisco, Status, FlagEnviaComando, Seguradora, DataSolicitacao, DataInicio, idUsuarioSolicitacao) " &
+                          "VALUES (1, 1, 'Aceito', 1, 'Seguradora Exemplo', NOW(), NOW(), 1)")
+        strAlerta = Unico("Alerta Próximo GR")
+        Dim idComGR = NovoAlerta(1, strAlerta)
+        Dim idSemGR = NovoAlerta(2, strAlerta)
+        Try
+            AbreAlerta(1, idComGR, Sub(ev)
+                                       Assert.Equal("GR: GR Alfa", ev.lblAssociacaoGR.Text)
+                                       ev.cmdProximoAlerta.PerformClick()
+                                       EsperaEvento(ev)
+                                       Assert.StartsWith("Tratamento de Alerta N° " & idSemGR & " ", ev.Text)
+                                       Assert.False(ev.lblAssociacaoGR.Visible)
+                                   End Sub)
+        Finally
+            Programa.Consulta("DELETE FROM tbVeiculoGerenciadoraRiscoSeguradora WHERE idVeiculo = 1")
+            Programa.Consulta("UPDATE tbEvento SET Status = 'Concluído' WHERE idEvento IN (@p0, @p1)", idComGR, idSemGR)
+        End Try
     End Sub
 
     <Fact>
@@ -647,11 +670,21 @@ Public Class AlertasTests
                                                    Programa.Espera(300)
                                                    Assert.Contains("Salvar Monitoramento Dedicado|Registro cadastrado com sucesso.", Programa.Mensagens)
                                                End Sub)
+                                           ' a saved block time comes back and is saved again unchanged
+                                           Programa.Consulta("UPDATE tbVeiculoMonitoramentoDedicado SET FlagBloquearVeiculo = 1, HorarioBloquearVeiculo = '1900-01-01 08:30:00' WHERE idVeiculo = 6 AND FakeDelete = 0")
+                                           LinkAbre(Of frmMonitoramentoDedicadoEvento)(ev, ev.navMonitoramentoDedicado,
+                                               Sub(f)
+                                                   Programa.Mensagens.Clear()
+                                                   f.cmdEnviar.PerformClick()
+                                                   Programa.Espera(300)
+                                                   Assert.Contains("Salvar Monitoramento Dedicado|Registro atualizado com sucesso.", Programa.Mensagens)
+                                               End Sub)
                                        End Sub)
-        Dim dt = Programa.Consulta("SELECT FlagMonitorarIgnicao, ObservacaoMonitoramento FROM tbVeiculoMonitoramentoDedicado WHERE idVeiculo = 6 AND FakeDelete = 0")
+        Dim dt = Programa.Consulta("SELECT FlagMonitorarIgnicao, ObservacaoMonitoramento, HorarioBloquearVeiculo FROM tbVeiculoMonitoramentoDedicado WHERE idVeiculo = 6 AND FakeDelete = 0")
         Assert.Equal(1, dt.Rows.Count)
         Assert.True(CBool(dt.Rows(0)(0)))
         Assert.Equal("Acompanhar até a chegada", CStr(dt.Rows(0)(1)))
+        Assert.Equal(New Date(1900, 1, 1, 8, 30, 0), CDate(dt.Rows(0)(2)))
         Programa.Consulta("UPDATE tbEvento SET Status = 'Concluído' WHERE idEvento = @p0", idEvento)
     End Sub
 

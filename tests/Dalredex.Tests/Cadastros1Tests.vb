@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Reflection
 
 ''' <summary>
-''' Cadastros, part 1 (issue 9): users, drivers, vehicles, GPS telemetry, sensor/speed/temperature/no-driver
+''' Cadastros, part 1: users, drivers, vehicles, GPS telemetry, sensor/speed/temperature/no-driver
 ''' alerts, driver lists, groups, risk managers, associations and user preferences, each opened from its
 ''' menu item of frmPrincipal behind the licence check, against the SQL Server stand-in. Signed in as the administrator cad1adm
 ''' the tests create (organisation 1, client 1 "Transportadora Exemplo": vehicles 1 to 4, drivers 1 and 2). Rows the tests
@@ -230,6 +230,16 @@ Public Class Cadastros1Tests
                 frm.cmdSalvar.PerformClick()
                 Programa.Espera(200)
                 Assert.Equal("Os campos SENHA e CONFERE SENHA devem ser iguais!", frm.txtConfSenha.ErrorText)
+
+                ' a CPF of the right length with a letter is refused, an e-mail in capitals is accepted
+                frm.txtCPF.ErrorText = ""
+                frm.txtEmail.ErrorText = ""
+                frm.txtCPF.Text = "529.982.247-2A"
+                frm.txtEmail.Text = "Cad1.Novo@Teste.Example"
+                frm.cmdSalvar.PerformClick()
+                Programa.Espera(200)
+                Assert.Equal("O campo CPF possui um valor inválido!", frm.txtCPF.ErrorText)
+                Assert.Equal("", frm.txtEmail.ErrorText)
                 Assert.DoesNotContain(Programa.Mensagens, Function(m) m.StartsWith("Salvar Usuário|"))
             End Sub)
         Assert.Equal(intAntes, CInt(Valor("SELECT COUNT(*) FROM tbUsuario")))

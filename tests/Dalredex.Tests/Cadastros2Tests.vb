@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Reflection
 
 ''' <summary>
-''' Cadastros, part 2 (issue 10): fences, points of interest, PGR plans, command lists, report scheduling
+''' Cadastros, part 2: fences, points of interest, PGR plans, command lists, report scheduling
 ''' and automatic mirroring, each opened from its menu item of frmPrincipal behind the licence check,
 ''' against the SQL Server stand-in. Logged in as admin (organisation 1, client 1 "Transportadora Exemplo":
 ''' vehicles 1 to 4). The map pages are answered as the page would: each script the screen runs on the
@@ -145,6 +145,11 @@ Public Class Cadastros2Tests
                 Edita(frm, "Descrição", "Alvo Teste Base")
                 Assert.Equal("Alvo Teste Base", frm.txtDescricao.Text)
                 Assert.True(frm.chkEntrar.Checked)
+                ' The map reports the radius the fence already has; a radius typed next still goes to the map
+                frm.wvMapa.SimulateWebMessage("Raio|" & frm.speRaio.Value.ToString)
+                Programa.Espera(100)
+                frm.speRaio.Value = 800
+                Assert.True(Ate(Function() frm.wvMapa.ExecutedScripts.ToArray.Any(Function(s) s.StartsWith("CarregaEndereco(") AndAlso s.EndsWith(", 800);"))), "o novo raio não foi ao mapa")
                 frm.txtDescricao.Text = "Alvo Teste Base 2"
                 frm.chkSair.Checked = True
                 frm.cmdSalvar.PerformClick()
@@ -527,6 +532,17 @@ Public Class Cadastros2Tests
                 Assert.Contains("Salvar PGR|Registro atualizado com sucesso.", Programa.Mensagens)
                 EsperaLista(frm)
                 Assert.Equal("1", frm.grdRegistro.GetRowCellValue(Linha(frm.grdRegistro, "Nome", "PGR Teste Embarcador"), "Veículos").ToString)
+
+                ' a new PGR saved next leaves the edited PGR's alerts as they are
+                frm.cmdNovoRegistro.PerformClick()
+                Programa.Espera(200)
+                frm.cmbCliente.EditValue = 1L
+                frm.txtNome.Text = "PGR Teste Segundo"
+                frm.cmbComportamentoCerca.EditValue = 1L
+                frm.cmdSalvar.PerformClick()
+                Programa.Espera(300)
+                Assert.Contains("Salvar PGR|Registro cadastrado com sucesso.", Programa.Mensagens)
+                EsperaLista(frm)
             End Sub)
         Dim dt = Programa.Consulta("SELECT FlagAlertaParado, FlagPerdaGPS, FlagAcaoCerca FROM tbGrupo WHERE Nome = 'PGR Teste Embarcador' AND FakeDelete = 0")
         Assert.Equal(90, CInt(dt.Rows(0)("FlagAlertaParado")))
@@ -643,6 +659,38 @@ Public Class Cadastros2Tests
         Assert.Equal(2, dt.Rows.Count)
         Assert.Equal("Bloquear", dt.Rows(0)("Acao").ToString)
         Assert.Equal("Ligar", dt.Rows(1)("Acao").ToString)
+
+        ' An item added after a middle one was removed goes after the last, not onto its order
+        AbreMenu(Of frmCadListaComandos)("Cad_Lista_Comandos",
+            Sub(frm)
+                EsperaLista(frm)
+                frm.cmdNovoRegistro.PerformClick()
+                Programa.Espera(200)
+                frm.txtNome.Text = "Lista Teste Ordem"
+                frm.cmbCliente.EditValue = 1L
+                Programa.Espera(200)
+                frm.cmbVeiculo.EditValue = 1L
+                Assert.True(Ate(Function() frm.cmbSaida.Properties.DataSource IsNot Nothing), "as saídas não carregaram")
+                frm.cmbFormaEnvio.EditValue = 3L
+                Dim Adiciona = Sub(idSaida As Long, blnLigar As Boolean)
+                                   frm.cmbSaida.EditValue = idSaida
+                                   Programa.Espera(200)
+                                   frm.cmdLigar.Checked = blnLigar
+                                   frm.cmdAdicionar.PerformClick()
+                                   Programa.Espera(200)
+                               End Sub
+                Adiciona(5L, True)
+                Adiciona(46L, True)
+                Adiciona(5L, False)
+                frm.grdViewComandos.FocusedRowHandle = 1
+                frm.cmdExcluir.PerformClick()
+                Adiciona(46L, False)
+                Assert.Equal(3, frm.grdViewComandos.RowCount)
+                frm.cmdSalvar.PerformClick()
+                Programa.Espera(300)
+            End Sub)
+        dt = Programa.Consulta("SELECT i.Indice FROM tbItemListaComando i JOIN tbListaComando l ON l.idComando = i.idComando WHERE l.Nome = 'Lista Teste Ordem' AND l.FakeDelete = 0")
+        Assert.Equal(3, dt.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("Indice"))).Distinct.Count)
     End Sub
 
     <Fact>
@@ -776,7 +824,7 @@ Public Class Cadastros2Tests
                 Dim i = Linha(frm.grdRegistro, "GR_ASsoc", "Associação Beta")
                 Assert.True(i >= 0)
                 Assert.Equal("Sim", frm.grdRegistro.GetRowCellValue(i, "EnviaComando").ToString)
-                Assert.Equal("Indeterminado", frm.grdRegistro.GetRowCellValue(i, "Duracao").ToString)
+                Assert.Equal("Permanente", frm.grdRegistro.GetRowCellValue(i, "Duracao").ToString)
 
                 Edita(frm, "GR_ASsoc", "Associação Beta")
                 Assert.Equal(2L, CLng(frm.cmbGRAssoc.EditValue))
@@ -789,7 +837,7 @@ Public Class Cadastros2Tests
                 EsperaLista(frm)
                 i = Linha(frm.grdRegistro, "GR_ASsoc", "Associação Beta")
                 Assert.Equal("Sim", frm.grdRegistro.GetRowCellValue(i, "PermiteControle").ToString)
-                Assert.Equal("Até a Data de Fim", frm.grdRegistro.GetRowCellValue(i, "Duracao").ToString)
+                Assert.Equal("Temporário", frm.grdRegistro.GetRowCellValue(i, "Duracao").ToString)
             End Sub)
     End Sub
 

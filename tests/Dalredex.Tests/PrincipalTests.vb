@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' The main window (issue 8): frmPrincipal opened as Sub Main opens it, behind the licence check, against the
+''' The main window: frmPrincipal opened as Sub Main opens it, behind the licence check, against the
 ''' SQL Server stand-in (MariaDB) and the WebView2 stand-in. Logged in as admin (organisation 1, client 1:
 ''' vehicles 1 to 4; vehicle 2 has a financial pending; vehicles 1 and 2 have open alerts).
 ''' </summary>
@@ -628,6 +628,11 @@ Public Class PrincipalTests
             Sub(frmPref)
                 AoAbrir(Of frmUserProxy)(Sub() frmPref.cmdProxy.PerformClick(),
                     Sub(f)
+                        ' a server with no port: refused with a message, the dialog stays open
+                        f.txtServidor.Text = "127.0.0.1" : f.txtPorta.Text = ""
+                        f.cmdConfirmar.PerformClick()
+                        Assert.Contains("Proxy|Porta inválida.", Programa.Mensagens)
+                        Assert.False(f.IsDisposed)
                         ' nothing listens on 127.0.0.1:9: the check fails and "No" keeps the dialog open, nothing saved
                         f.txtServidor.Text = "127.0.0.1" : f.txtPorta.Text = "9"
                         Programa.Respostas.Enqueue(DialogResult.No)

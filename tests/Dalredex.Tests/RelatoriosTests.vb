@@ -454,6 +454,9 @@ Public Class RelatoriosTests
         Try
             Abre(Of frmHistoricoMensagem)("Rel_Mensagem",
                 Sub(frm)
+                    frm.cmbVeiculo.EditValue = Nothing    ' no vehicle chosen: Atualizar asks for one
+                    frm.cmdAtualizar.PerformClick()
+                    Assert.Contains(Programa.Mensagens, Function(m) m.EndsWith("|Selecione um veículo."))
                     EscolheValor(frm.cmbVeiculo, 3)
                     Escolhe(frm.cmbPersonalizado, "Recebidas")
                     Atualiza(frm, Dia(11), Dia(11, 23, 59))
@@ -734,6 +737,9 @@ Public Class RelatoriosTests
             Abre(Of AlertadeVelocidade)("Rel_Alerta_Velocidade",
                 Sub(frm)
                     Escolhe(frm.cmbPersonalizado, "Consolidado")
+                    ' a double-click on the grid before any query ran does nothing
+                    frm.GetType.GetMethods(BindingFlags.NonPublic Or BindingFlags.Instance).First(Function(mi) mi.Name.EndsWith("_DoubleClick")).Invoke(frm, New Object() {frm.grdRegistro, EventArgs.Empty})
+                    Assert.Equal("Consolidado", frm.cmbPersonalizado.Text)
                     Atualiza(frm, Dia(18), Dia(18, 23, 59))
                     Assert.Equal("2", Valor(frm, "Placa", "JKL0M12", "Quantidade"))
                     Assert.Equal("1", Valor(frm, "Placa", "DEF4G56", "Quantidade"))
@@ -795,6 +801,10 @@ Public Class RelatoriosTests
         Try
             Abre(Of frmVelocidadeMaxima)("Rel_Vel_Max",
                 Sub(frm)
+                    ' the vehicle field cleared: a warning instead of a report
+                    frm.cmbVeiculo.EditValue = Nothing
+                    frm.cmdAtualizar.PerformClick()
+                    Assert.Contains(Programa.Mensagens, Function(m) m.EndsWith("|Selecione um veículo."))
                     EscolheValor(frm.cmbVeiculo, 3)
                     Escolhe(frm.cmbPersonalizado, "80 Km/h")
                     Atualiza(frm, Dia(21), Dia(21, 23, 59))
@@ -834,6 +844,10 @@ Public Class RelatoriosTests
                             Assert.Equal("Relatório Agendado de Posição", rel.Text)
                             Assert.Equal("Agendada", Convert.ToString(rel.grdRegistro.GetDataRow(0)("Endereço")))
                         End Sub)
+                    ' Another type chosen without Atualizar: the rows listed are still shown as the type they were loaded with.
+                    EscolheValor(frm.cmbPersonalizado, 3)
+                    Programa.AoAbrir(Of frmRelatorioAgendado)(Sub() frm.cmdVisualizar.PerformClick(),
+                        Sub(rel) Assert.Equal("Relatório Agendado de Posição", rel.Text))
                 End Sub)
         Finally
             LimpaDia(22)
