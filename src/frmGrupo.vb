@@ -320,20 +320,14 @@ Public Class frmGrupo
     'Processamento paralelo para carregar os dados do grid
     Private Sub bgwGridVeiculo_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgwGridVeiculo.DoWork
 
-        Try
+        'Monta o DataTable
+        Dim dTempTable As New dsCadGrupoRetornaVeiculos.Qry_Dalredex_Cadastro_Grupo_RetornaVeiculosDataTable
+        ' The group id is the one stored by EditarRegistro, so the worker does not read the
+        ' main grid.
+        Qry_Dalredex_Cadastro_Grupo_RetornaVeiculosTableAdapter.Fill(dTempTable, New System.Nullable(Of Long)(idGrupo))
 
-            'Monta o DataTable
-            Dim dTempTable As New dsCadGrupoRetornaVeiculos.Qry_Dalredex_Cadastro_Grupo_RetornaVeiculosDataTable
-            ' The group id is the one stored by EditarRegistro, so the worker does not read the
-            ' main grid.
-            Qry_Dalredex_Cadastro_Grupo_RetornaVeiculosTableAdapter.Fill(dTempTable, New System.Nullable(Of Long)(idGrupo))
-
-            'Atualiza o objeto global
-            dTableVeiculo = dTempTable
-
-        Catch ex As Exception
-            Throw
-        End Try
+        'Atualiza o objeto global
+        dTableVeiculo = dTempTable
 
     End Sub
 
@@ -349,18 +343,12 @@ Public Class frmGrupo
 
     Private Sub bgwGridUsuario_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwGridUsuario.DoWork
 
-        Try
+        'Monta o DataTable
+        Dim dTempTable As New dsCadGrupoRetornaUsuarios.Qry_Dalredex_Cadastro_Grupo_RetornaUsuariosDataTable
+        Qry_Dalredex_Cadastro_Grupo_RetornaUsuariosTableAdapter.Fill(dTempTable, New System.Nullable(Of Long)(idGrupo))
 
-            'Monta o DataTable
-            Dim dTempTable As New dsCadGrupoRetornaUsuarios.Qry_Dalredex_Cadastro_Grupo_RetornaUsuariosDataTable
-            Qry_Dalredex_Cadastro_Grupo_RetornaUsuariosTableAdapter.Fill(dTempTable, New System.Nullable(Of Long)(idGrupo))
-
-            'Atualiza o objeto global
-            dTableUsuario = dTempTable
-
-        Catch ex As Exception
-            Throw
-        End Try
+        'Atualiza o objeto global
+        dTableUsuario = dTempTable
 
     End Sub
 

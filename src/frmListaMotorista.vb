@@ -215,16 +215,12 @@ Public Class frmListaMotorista
     End Sub
 
     Private Sub bgwGridVeiculo_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwGridVeiculo.DoWork
-        Try
-            Dim dTable As New dsCadListaMotoristaRetornaVeiculo.Qry_Dalredex_Cadastro_ListaMotorista_RetornaVeiculosDataTable
-            Me.Qry_Dalredex_Cadastro_ListaMotorista_RetornaVeiculosTableAdapter.Fill(dTable, idGrupo)
+        Dim dTable As New dsCadListaMotoristaRetornaVeiculo.Qry_Dalredex_Cadastro_ListaMotorista_RetornaVeiculosDataTable
+        Me.Qry_Dalredex_Cadastro_ListaMotorista_RetornaVeiculosTableAdapter.Fill(dTable, idGrupo)
 
-            ' Assigned only after Fill succeeds. On an exception dTableVeiculo keeps its previous
-            ' table.
-            dTableVeiculo = dTable
-        Catch ex As Exception
-            Throw
-        End Try
+        ' Assigned only after Fill succeeds. On an exception dTableVeiculo keeps its previous
+        ' table.
+        dTableVeiculo = dTable
     End Sub
 
     Private Sub bgwGridVeiculo_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGridVeiculo.RunWorkerCompleted
@@ -240,14 +236,10 @@ Public Class frmListaMotorista
     End Sub
 
     Private Sub bgwGridMotorista_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwGridMotorista.DoWork
-        Try
-            Dim dTable As New dsCadListaMotoristaRetornaMotorista.Qry_Dalredex_Cadastro_ListaMotorista_RetornaMotoristasDataTable
-            Me.Qry_Dalredex_Cadastro_ListaMotorista_RetornaMotoristasTableAdapter.Fill(dTable, idGrupo)
+        Dim dTable As New dsCadListaMotoristaRetornaMotorista.Qry_Dalredex_Cadastro_ListaMotorista_RetornaMotoristasDataTable
+        Me.Qry_Dalredex_Cadastro_ListaMotorista_RetornaMotoristasTableAdapter.Fill(dTable, idGrupo)
 
-            dTableMotorista = dTable
-        Catch ex As Exception
-            Throw
-        End Try
+        dTableMotorista = dTable
     End Sub
 
     Private Sub bgwGridMotorista_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwGridMotorista.RunWorkerCompleted

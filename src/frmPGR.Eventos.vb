@@ -243,27 +243,23 @@ Partial Public Class frmPGR
 
     Private Sub SalvarAlertaPGR()
         Dim vMinutos As Integer = 0
-        Try
-            Call DB.ExecutaSQL("Qry_Dalredex_Cadastro_PGR_AlertaPerdaGPS " & idGrupoPGR & "," & idUsuario & "," & Math.Abs(CInt(tsPerdaGPS.IsOn)), Nothing)
-            Call DB.ExecutaSQL("Qry_Dalredex_Cadastro_PGR_AlertaBloqueio " & idGrupoPGR & "," & idUsuario & "," & Math.Abs(CInt(tsBloqueioMotivo.IsOn)), Nothing)
+        Call DB.ExecutaSQL("Qry_Dalredex_Cadastro_PGR_AlertaPerdaGPS " & idGrupoPGR & "," & idUsuario & "," & Math.Abs(CInt(tsPerdaGPS.IsOn)), Nothing)
+        Call DB.ExecutaSQL("Qry_Dalredex_Cadastro_PGR_AlertaBloqueio " & idGrupoPGR & "," & idUsuario & "," & Math.Abs(CInt(tsBloqueioMotivo.IsOn)), Nothing)
 
-            'SALVA OS DADOS DO TEMPO PARADO
-            vMinutos = 0
-            vMinutos = tedTempoParado.Time.Hour * 60
-            vMinutos += tedTempoParado.Time.Minute
-            vMinutos += CInt(tedTempoParado.Time.Second / 60)
-            Call DB.ExecutaSQL("Qry_Dalredex_Cadastro_PGR_AlertaTempoParado " & idGrupoPGR & "," & idUsuario & "," & Math.Abs(CInt(tsAlertaParado.IsOn)) & "," & vMinutos, Nothing)
+        'SALVA OS DADOS DO TEMPO PARADO
+        vMinutos = 0
+        vMinutos = tedTempoParado.Time.Hour * 60
+        vMinutos += tedTempoParado.Time.Minute
+        vMinutos += CInt(tedTempoParado.Time.Second / 60)
+        Call DB.ExecutaSQL("Qry_Dalredex_Cadastro_PGR_AlertaTempoParado " & idGrupoPGR & "," & idUsuario & "," & Math.Abs(CInt(tsAlertaParado.IsOn)) & "," & vMinutos, Nothing)
 
-            'SALVA OS DADOS DO TEMPO OCIOSO
-            vMinutos = 0
-            vMinutos = tedTempoOcioso.Time.Hour * 60
-            vMinutos += tedTempoOcioso.Time.Minute
-            vMinutos += CInt(tedTempoOcioso.Time.Second / 60)
-            Call DB.ExecutaSQL("Qry_Dalredex_Cadastro_PGR_AlertaTempoOcioso " & idGrupoPGR & "," & idUsuario & "," & Math.Abs(CInt(tsAlertaOcioso.IsOn)) & "," & vMinutos, Nothing)
+        'SALVA OS DADOS DO TEMPO OCIOSO
+        vMinutos = 0
+        vMinutos = tedTempoOcioso.Time.Hour * 60
+        vMinutos += tedTempoOcioso.Time.Minute
+        vMinutos += CInt(tedTempoOcioso.Time.Second / 60)
+        Call DB.ExecutaSQL("Qry_Dalredex_Cadastro_PGR_AlertaTempoOcioso " & idGrupoPGR & "," & idUsuario & "," & Math.Abs(CInt(tsAlertaOcioso.IsOn)) & "," & vMinutos, Nothing)
 
-        Catch ex As Exception
-            Throw
-        End Try
     End Sub
 
 #End Region
@@ -271,14 +267,10 @@ Partial Public Class frmPGR
 #Region "GRIDS"
 
     Private Sub bgwGridVeiculo_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwGridVeiculo.DoWork
-        Try
-            Dim dtRegistro As dsCadPGRRetornaVeiculos.Qry_Dalredex_Cadastro_PGR_RetornaVeiculosDataTable
-            dtRegistro = New dsCadPGRRetornaVeiculos.Qry_Dalredex_Cadastro_PGR_RetornaVeiculosDataTable
-            Me.Qry_Dalredex_Cadastro_PGR_RetornaVeiculosTableAdapter.Fill(dtRegistro, idGrupoPGR)
-            dTableVeiculo = dtRegistro
-        Catch ex As Exception
-            Throw
-        End Try
+        Dim dtRegistro As dsCadPGRRetornaVeiculos.Qry_Dalredex_Cadastro_PGR_RetornaVeiculosDataTable
+        dtRegistro = New dsCadPGRRetornaVeiculos.Qry_Dalredex_Cadastro_PGR_RetornaVeiculosDataTable
+        Me.Qry_Dalredex_Cadastro_PGR_RetornaVeiculosTableAdapter.Fill(dtRegistro, idGrupoPGR)
+        dTableVeiculo = dtRegistro
     End Sub
 
     Private Sub bgwGridVeiculo_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwGridVeiculo.RunWorkerCompleted
@@ -289,14 +281,10 @@ Partial Public Class frmPGR
     End Sub
 
     Private Sub bgwGridMotorista_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwGridMotorista.DoWork
-        Try
-            Dim dtRegistro As dsCadPGRRetornaMotoristas.Qry_Dalredex_Cadastro_PGR_RetornaMotoristasDataTable
-            dtRegistro = New dsCadPGRRetornaMotoristas.Qry_Dalredex_Cadastro_PGR_RetornaMotoristasDataTable
-            Me.Qry_Dalredex_Cadastro_PGR_RetornaMotoristasTableAdapter.Fill(dtRegistro, idGrupoPGR)
-            dTableMotorista = dtRegistro
-        Catch ex As Exception
-            Throw
-        End Try
+        Dim dtRegistro As dsCadPGRRetornaMotoristas.Qry_Dalredex_Cadastro_PGR_RetornaMotoristasDataTable
+        dtRegistro = New dsCadPGRRetornaMotoristas.Qry_Dalredex_Cadastro_PGR_RetornaMotoristasDataTable
+        Me.Qry_Dalredex_Cadastro_PGR_RetornaMotoristasTableAdapter.Fill(dtRegistro, idGrupoPGR)
+        dTableMotorista = dtRegistro
     End Sub
 
     Private Sub bgwGridMotorista_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwGridMotorista.RunWorkerCompleted
@@ -307,14 +295,10 @@ Partial Public Class frmPGR
     End Sub
 
     Private Sub bgwGridMensagem_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwGridMensagem.DoWork
-        Try
-            Dim dtRegistro As dsCadPGRRetornaMensagens.Qry_Dalredex_Cadastro_PGR_RetornaMensagensDataTable
-            dtRegistro = New dsCadPGRRetornaMensagens.Qry_Dalredex_Cadastro_PGR_RetornaMensagensDataTable
-            Me.Qry_Dalredex_Cadastro_PGR_RetornaMensagensTableAdapter.Fill(dtRegistro, idGrupoPGR)
-            dTableMensagem = dtRegistro
-        Catch ex As Exception
-            Throw
-        End Try
+        Dim dtRegistro As dsCadPGRRetornaMensagens.Qry_Dalredex_Cadastro_PGR_RetornaMensagensDataTable
+        dtRegistro = New dsCadPGRRetornaMensagens.Qry_Dalredex_Cadastro_PGR_RetornaMensagensDataTable
+        Me.Qry_Dalredex_Cadastro_PGR_RetornaMensagensTableAdapter.Fill(dtRegistro, idGrupoPGR)
+        dTableMensagem = dtRegistro
     End Sub
 
     Private Sub bgwGridMensagem_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwGridMensagem.RunWorkerCompleted
@@ -331,14 +315,10 @@ Partial Public Class frmPGR
     End Sub
 
     Private Sub bgwGridCerca_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwGridCerca.DoWork
-        Try
-            Dim dtRegistro As dsCadPGRRetornaCercas.Qry_Dalredex_Cadastro_PGR_RetornaCercasDataTable
-            dtRegistro = New dsCadPGRRetornaCercas.Qry_Dalredex_Cadastro_PGR_RetornaCercasDataTable
-            Me.Qry_Dalredex_Cadastro_PGR_RetornaCercasTableAdapter.Fill(dtRegistro, idGrupoPGR)
-            dTableCerca = dtRegistro
-        Catch ex As Exception
-            Throw
-        End Try
+        Dim dtRegistro As dsCadPGRRetornaCercas.Qry_Dalredex_Cadastro_PGR_RetornaCercasDataTable
+        dtRegistro = New dsCadPGRRetornaCercas.Qry_Dalredex_Cadastro_PGR_RetornaCercasDataTable
+        Me.Qry_Dalredex_Cadastro_PGR_RetornaCercasTableAdapter.Fill(dtRegistro, idGrupoPGR)
+        dTableCerca = dtRegistro
     End Sub
 
     Private Sub bgwGridCerca_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwGridCerca.RunWorkerCompleted
@@ -349,14 +329,10 @@ Partial Public Class frmPGR
     End Sub
 
     Private Sub bgwGridSensor_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwGridSensor.DoWork
-        Try
-            Dim dtRegistro As dsCadPGRRetornaSensor.Qry_Dalredex_Cadastro_PGR_RetornaSensoresDataTable
-            dtRegistro = New dsCadPGRRetornaSensor.Qry_Dalredex_Cadastro_PGR_RetornaSensoresDataTable
-            Me.Qry_Dalredex_Cadastro_PGR_RetornaSensoresTableAdapter.Fill(dtRegistro, idGrupoPGR)
-            dTableSensores = dtRegistro
-        Catch ex As Exception
-            Throw
-        End Try
+        Dim dtRegistro As dsCadPGRRetornaSensor.Qry_Dalredex_Cadastro_PGR_RetornaSensoresDataTable
+        dtRegistro = New dsCadPGRRetornaSensor.Qry_Dalredex_Cadastro_PGR_RetornaSensoresDataTable
+        Me.Qry_Dalredex_Cadastro_PGR_RetornaSensoresTableAdapter.Fill(dtRegistro, idGrupoPGR)
+        dTableSensores = dtRegistro
     End Sub
 
     Private Sub bgwGridSensor_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwGridSensor.RunWorkerCompleted
@@ -367,14 +343,10 @@ Partial Public Class frmPGR
     End Sub
 
     Private Sub bgwGridVelocidade_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwGridVelocidade.DoWork
-        Try
-            Dim dtRegistro As dsCadPGRRetornaVelocidades.Qry_Dalredex_Cadastro_PGR_RetornaVelocidadesDataTable
-            dtRegistro = New dsCadPGRRetornaVelocidades.Qry_Dalredex_Cadastro_PGR_RetornaVelocidadesDataTable
-            Me.Qry_Dalredex_Cadastro_PGR_RetornaVelocidadesTableAdapter.Fill(dtRegistro, idGrupoPGR)
-            dTableVelocidade = dtRegistro
-        Catch ex As Exception
-            Throw
-        End Try
+        Dim dtRegistro As dsCadPGRRetornaVelocidades.Qry_Dalredex_Cadastro_PGR_RetornaVelocidadesDataTable
+        dtRegistro = New dsCadPGRRetornaVelocidades.Qry_Dalredex_Cadastro_PGR_RetornaVelocidadesDataTable
+        Me.Qry_Dalredex_Cadastro_PGR_RetornaVelocidadesTableAdapter.Fill(dtRegistro, idGrupoPGR)
+        dTableVelocidade = dtRegistro
     End Sub
 
     Private Sub bgwGridVelocidade_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwGridVelocidade.RunWorkerCompleted
@@ -385,14 +357,10 @@ Partial Public Class frmPGR
     End Sub
 
     Private Sub bgwGridTemperatura_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwGridTemperatura.DoWork
-        Try
-            Dim dtRegistro As DsCadPGRRetornaTemperaturas.Qry_Dalredex_Cadastro_PGR_RetornaTemperaturasDataTable
-            dtRegistro = New DsCadPGRRetornaTemperaturas.Qry_Dalredex_Cadastro_PGR_RetornaTemperaturasDataTable
-            Me.Qry_Dalredex_Cadastro_PGR_RetornaTemperaturasTableAdapter.Fill(dtRegistro, idGrupoPGR)
-            dTableTemperatura = dtRegistro
-        Catch ex As Exception
-            Throw
-        End Try
+        Dim dtRegistro As DsCadPGRRetornaTemperaturas.Qry_Dalredex_Cadastro_PGR_RetornaTemperaturasDataTable
+        dtRegistro = New DsCadPGRRetornaTemperaturas.Qry_Dalredex_Cadastro_PGR_RetornaTemperaturasDataTable
+        Me.Qry_Dalredex_Cadastro_PGR_RetornaTemperaturasTableAdapter.Fill(dtRegistro, idGrupoPGR)
+        dTableTemperatura = dtRegistro
     End Sub
 
     Private Sub bgwGridTemperatura_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwGridTemperatura.RunWorkerCompleted

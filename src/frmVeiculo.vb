@@ -35,14 +35,10 @@ Public Class frmVeiculo
             lCodOrg = Main.idOrganizacao
         End If
 
-        Try
-            ' A new table is built on each load, so the one already passed to CarregaGrid is never
-            ' refilled.
-            dTable = New dsCadVeiculoGridPrincipal.Qry_Dalredex_Cadastro_Veiculo_RetornaGridDataTable
-            Me.Qry_Dalredex_Cadastro_Veiculo_RetornaGridTableAdapter.Fill(dTable, lCodOrg, Main.idUsuario, 0)
-        Catch ex As Exception
-            Throw
-        End Try
+        ' A new table is built on each load, so the one already passed to CarregaGrid is never
+        ' refilled.
+        dTable = New dsCadVeiculoGridPrincipal.Qry_Dalredex_Cadastro_Veiculo_RetornaGridDataTable
+        Me.Qry_Dalredex_Cadastro_Veiculo_RetornaGridTableAdapter.Fill(dTable, lCodOrg, Main.idUsuario, 0)
 
     End Sub
 
