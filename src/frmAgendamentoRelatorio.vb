@@ -406,10 +406,16 @@ ProximaLinha:
                             'Posiciona no primeiro registro do leitor
                             drTApItem.Read()
 
-                            Me.cmbTipoVeiculo.EditValue = CLng(drTApItem.Item("idVeiculo"))
                             Me.cmbCliente.EditValue = CLng(drTApItem.Item("idCliente"))
                             ' The report type is matched by display text, not by id.
                             Me.cmbTipoRelatorio.Text = drTApItem.Item("TipoRelatorio").ToString
+                            ' Setting the client or the report type reloads the vehicles and clears
+                            ' the vehicle type, so the type is set after them and the schedule's
+                            ' vehicle is ticked last.
+                            Me.cmbTipoVeiculo.EditValue = CLng(drTApItem.Item("idTipoVeiculo"))
+                            For i As Integer = 0 To grdViewVeiculoCadRelatorio.DataRowCount - 1
+                                If grdViewVeiculoCadRelatorio.GetRowCellValue(i, "idVeiculo").ToString = drTApItem.Item("idVeiculo").ToString Then grdViewVeiculoCadRelatorio.SelectRow(i)
+                            Next
                             Me.dtInicio.DateTime = CDate(drTApItem.Item("dtInicio").ToString)
                             Me.dtFim.DateTime = CDate(drTApItem.Item("dtFim").ToString)
                             Me.txtEmail.Text = drTApItem.Item("Email").ToString

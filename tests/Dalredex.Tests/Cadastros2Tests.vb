@@ -748,6 +748,11 @@ Public Class Cadastros2Tests
                 Assert.Equal("ABC1D23", frm.grdRegistro.GetRowCellValue(i, "Placa").ToString)
                 Assert.Equal("Pendente", frm.grdRegistro.GetRowCellValue(i, "Status").ToString)
                 Assert.Equal("Distância Percorrida", frm.grdRegistro.GetRowCellValue(i, "Relatório").ToString)
+                ' editing it shows its vehicle type and its vehicle ticked
+                Edita(frm, "Email", "agenda@teste.example")
+                Assert.Equal("0", Convert.ToString(frm.cmbTipoVeiculo.EditValue))
+                Assert.Equal({"ABC1D23"}, frm.grdViewVeiculoCadRelatorio.GetSelectedRows.Select(Function(h) frm.grdViewVeiculoCadRelatorio.GetRowCellValue(h, "Placa").ToString).ToArray)
+                frm.cmdCancelar.PerformClick()
                 Exclui(frm, "Email", "agenda@teste.example")
                 Assert.Contains("Excluir Agendamento|Registro excluído com sucesso.", Programa.Mensagens)
                 EsperaLista(frm)

@@ -1340,7 +1340,7 @@ END $$
 DROP PROCEDURE IF EXISTS Qry_Dalredex_Cadastro_AgendamentoRelatorio_RetornaDados $$
 CREATE PROCEDURE Qry_Dalredex_Cadastro_AgendamentoRelatorio_RetornaDados(p_idAgendamento BIGINT)
 BEGIN
-    SELECT a.idVeiculo, a.idCliente, t.Nome AS TipoRelatorio, a.DataInicio AS dtInicio, a.DataFim AS dtFim, a.EmailAviso AS Email
+    SELECT a.idVeiculo, a.idTipoVeiculo, a.idCliente, t.Nome AS TipoRelatorio, a.DataInicio AS dtInicio, a.DataFim AS dtFim, a.EmailAviso AS Email
       FROM tbAgendamentoRelatorio a
       LEFT JOIN tbTipoRelatorioAgendado t ON t.idTipoRelatorioAgendado = a.idRelatorio
      WHERE a.idAgendamentoRelatorio = p_idAgendamento;
