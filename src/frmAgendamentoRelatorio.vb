@@ -217,8 +217,9 @@ ProximaLinha:
     End Function
 
     ''' <summary>
-    ''' Each selected vehicle gets its own connection and insert, with no shared transaction. If one
-    ''' insert fails, rows already inserted stay and the error message is shown.
+    ''' Each selected vehicle gets its own connection and insert (an update when editing), with no
+    ''' shared transaction. If one insert fails, rows already inserted stay and the error message is
+    ''' shown.
     ''' </summary>
     Public Overrides Function SalvarRegistro() As Boolean
 
@@ -246,29 +247,33 @@ ProximaLinha:
 
                 Dim drVeiculoSelecionados As DataRow = Me.grdViewVeiculoCadRelatorio.GetDataRow(Me.grdViewVeiculoCadRelatorio.GetSelectedRows(i))
 
-                ' Only inserts are issued. With blnEditar set, nothing is written and strMensagem
-                ' stays empty.
+                ' A new schedule inserts one row per selected vehicle; an edited one updates the
+                ' focused schedule's row.
                 If Me.blnEditar = False Then
                     strComando = "Ins_Dalredex_AgendamentoRelatorio"
                     strMensagem = "Registro cadastrado com sucesso."
-
-                    'Para cada veículo selecionado executa a Procedure de gravação
-                    Using cnConexao As New SqlClient.SqlConnection(strConexao)
-                        cnConexao.Open()
-                        Using cmdGravacao As New SqlClient.SqlCommand(strComando, cnConexao)
-                            cmdGravacao.CommandType = CommandType.StoredProcedure
-                            cmdGravacao.Parameters.AddWithValue("@idUsuario", idUsuario)
-                            cmdGravacao.Parameters.AddWithValue("@idCliente", Me.cmbCliente.EditValue.ToString)
-                            cmdGravacao.Parameters.AddWithValue("@IdVeiculo", drVeiculoSelecionados.Item("idVeiculo").ToString)
-                            cmdGravacao.Parameters.AddWithValue("@idTipoVeiculo", strIdTipoVeiculo)
-                            cmdGravacao.Parameters.AddWithValue("@datainicio", Me.dtInicio.DateTime)
-                            cmdGravacao.Parameters.AddWithValue("@dataFim", Me.dtFim.DateTime)
-                            cmdGravacao.Parameters.AddWithValue("@EmailAviso", Me.txtEmail.Text)
-                            cmdGravacao.Parameters.AddWithValue("@idRelatorio", Me.cmbTipoRelatorio.EditValue.ToString)
-                            cmdGravacao.ExecuteNonQuery()
-                        End Using
-                    End Using
+                Else
+                    strComando = "Upd_Dalredex_Cadastro_AgendamentoRelatorio_AtualizaRegistro"
+                    strMensagem = "Registro atualizado com sucesso."
                 End If
+
+                'Para cada veículo selecionado executa a Procedure de gravação
+                Using cnConexao As New SqlClient.SqlConnection(strConexao)
+                    cnConexao.Open()
+                    Using cmdGravacao As New SqlClient.SqlCommand(strComando, cnConexao)
+                        cmdGravacao.CommandType = CommandType.StoredProcedure
+                        cmdGravacao.Parameters.AddWithValue("@idUsuario", idUsuario)
+                        cmdGravacao.Parameters.AddWithValue("@idCliente", Me.cmbCliente.EditValue.ToString)
+                        cmdGravacao.Parameters.AddWithValue("@IdVeiculo", drVeiculoSelecionados.Item("idVeiculo").ToString)
+                        cmdGravacao.Parameters.AddWithValue("@idTipoVeiculo", strIdTipoVeiculo)
+                        cmdGravacao.Parameters.AddWithValue("@datainicio", Me.dtInicio.DateTime)
+                        cmdGravacao.Parameters.AddWithValue("@dataFim", Me.dtFim.DateTime)
+                        cmdGravacao.Parameters.AddWithValue("@EmailAviso", Me.txtEmail.Text)
+                        cmdGravacao.Parameters.AddWithValue("@idRelatorio", Me.cmbTipoRelatorio.EditValue.ToString)
+                        If Me.blnEditar Then cmdGravacao.Parameters.AddWithValue("@idAgendamento", Me.grdRegistro.GetFocusedDataRow.Item("IdAgendamentoRelatorio").ToString)
+                        cmdGravacao.ExecuteNonQuery()
+                    End Using
+                End Using
 
                 'Mover para a linha seguinte
                 i = i + 1
@@ -302,7 +307,7 @@ ProximaLinha:
             Me.tabCadastro.SelectedTabPageIndex = 1
             MessageBox.Show("Relatório já foi gerado. Solicitação não pode ser alterada.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
-        ' Set after loading, so the next save writes nothing for this record.
+        ' Set after loading, so the next save updates this record.
         Me.blnEditar = True
 
     End Sub

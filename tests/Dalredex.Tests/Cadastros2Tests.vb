@@ -748,11 +748,16 @@ Public Class Cadastros2Tests
                 Assert.Equal("ABC1D23", frm.grdRegistro.GetRowCellValue(i, "Placa").ToString)
                 Assert.Equal("Pendente", frm.grdRegistro.GetRowCellValue(i, "Status").ToString)
                 Assert.Equal("Distância Percorrida", frm.grdRegistro.GetRowCellValue(i, "Relatório").ToString)
-                ' editing it shows its vehicle type and its vehicle ticked
+                ' editing it shows its vehicle type and its vehicle ticked, and saves the new end date
                 Edita(frm, "Email", "agenda@teste.example")
                 Assert.Equal("0", Convert.ToString(frm.cmbTipoVeiculo.EditValue))
                 Assert.Equal({"ABC1D23"}, frm.grdViewVeiculoCadRelatorio.GetSelectedRows.Select(Function(h) frm.grdViewVeiculoCadRelatorio.GetRowCellValue(h, "Placa").ToString).ToArray)
-                frm.cmdCancelar.PerformClick()
+                frm.dtFim.DateTime = Today.AddDays(2)
+                frm.cmdSalvar.PerformClick()
+                Programa.Espera(300)
+                Assert.Contains("Salvar Comando|Registro atualizado com sucesso.", Programa.Mensagens)
+                Assert.Equal({Today.AddDays(2)}, Programa.Consulta("SELECT DataFim FROM tbAgendamentoRelatorio WHERE EmailAviso = 'agenda@teste.example' AND FakeDelete = 0").Rows.Cast(Of DataRow).Select(Function(r) CDate(r(0))).ToArray)
+                EsperaLista(frm)
                 Exclui(frm, "Email", "agenda@teste.example")
                 Assert.Contains("Excluir Agendamento|Registro excluído com sucesso.", Programa.Mensagens)
                 EsperaLista(frm)

@@ -1357,6 +1357,21 @@ BEGIN
     VALUES (p_idUsuario, p_idCliente, p_IdVeiculo, COALESCE(p_idTipoVeiculo, 0), p_idRelatorio, p_datainicio, p_dataFim, COALESCE(p_EmailAviso, ''));
 END $$
 
+-- An edited schedule: the form sends the insert's values and the schedule id; only the period and the
+-- e-mail are editable (the form locks the client, report and vehicle type)
+DROP PROCEDURE IF EXISTS Upd_Dalredex_Cadastro_AgendamentoRelatorio_AtualizaRegistro $$
+CREATE PROCEDURE Upd_Dalredex_Cadastro_AgendamentoRelatorio_AtualizaRegistro(p_idUsuario BIGINT, p_idCliente BIGINT, p_IdVeiculo BIGINT,
+                                                   p_idTipoVeiculo BIGINT, p_datainicio DATETIME, p_dataFim DATETIME, p_EmailAviso VARCHAR(200),
+                                                   p_idRelatorio INT, p_idAgendamento BIGINT)
+BEGIN
+    IF p_dataFim < p_datainicio THEN
+        SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'A data final não pode ser menor que a data inicial.';
+    END IF;
+    UPDATE tbAgendamentoRelatorio SET DataInicio = p_datainicio, DataFim = p_dataFim, EmailAviso = COALESCE(p_EmailAviso, ''),
+                                      idUsuarioAlteracao = p_idUsuario, DataAlteracao = NOW()
+     WHERE idAgendamentoRelatorio = p_idAgendamento;
+END $$
+
 DROP PROCEDURE IF EXISTS Del_Dalredex_Cadastro_AgendamentoRelatorio $$
 CREATE PROCEDURE Del_Dalredex_Cadastro_AgendamentoRelatorio(p_idAgendamento BIGINT, p_idUsuario BIGINT)
 BEGIN
