@@ -363,11 +363,11 @@ Public Class frmMatrizRelatorio
 
                 If lstCampoTotalizador IsNot Nothing Then
                     For count As Integer = 0 To lstCampoTotalizador.Count - 1
-                        ' Only the names "Hora" and "" get a sum footer; any other name in the list
-                        ' adds nothing.
+                        ' Every named field in the list gets a sum footer; an empty name adds
+                        ' nothing.
                         If lstCampoTotalizador(count).Nome = "Hora" Then
                             grdRegistro.Columns(lstCampoTotalizador(count).Nome).Summary.Add(DevExpress.Data.SummaryItemType.Sum, lstCampoTotalizador(count).Nome, "Total: {0} Km")
-                        ElseIf lstCampoTotalizador(count).Nome = "" Then
+                        ElseIf lstCampoTotalizador(count).Nome <> "" Then
                             grdRegistro.Columns(lstCampoTotalizador(count).Nome).Summary.Add(DevExpress.Data.SummaryItemType.Sum, lstCampoTotalizador(count).Nome, "Total: {0} Km")
                         End If
                     Next

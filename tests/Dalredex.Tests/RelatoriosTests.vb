@@ -786,6 +786,7 @@ Public Class RelatoriosTests
                     Atualiza(frm, Dia(20), Dia(20, 23, 59))
                     Assert.Equal({"104 - JKL0M12"}, Coluna(frm, "Veículo").ToArray)
                     Assert.InRange(CDec(Valor(frm, "Placa", "JKL0M12", "KMTotal(Km)")), 2.1D, 2.3D)
+                    Assert.Equal({"Sum|Total: {0} Km"}, frm.grdRegistro.Columns("KMTotal(Km)").Summary.Select(Function(s) s.SummaryType.ToString & "|" & s.DisplayFormat).ToArray)
                     Assert.Equal("1", Valor(frm, "Placa", "JKL0M12", "Aceleração Brusca"))
                     Assert.False(frm.grdRegistro.Columns("QtdeAlertasVelocidade").Visible)
                 End Sub)
