@@ -217,8 +217,9 @@ ProximaLinha:
     End Function
 
     ''' <summary>
-    ''' Each selected vehicle gets its own connection and insert, with no shared transaction. If one
-    ''' insert fails, rows already inserted stay and the error message is shown.
+    ''' Each selected vehicle gets its own connection and insert (an update when editing), with no
+    ''' shared transaction. If one insert fails, rows already inserted stay and the error message is
+    ''' shown.
     ''' </summary>
     Public Overrides Function SalvarRegistro() As Boolean
 
@@ -246,29 +247,33 @@ ProximaLinha:
 
                 Dim drVeiculoSelecionados As DataRow = Me.grdViewVeiculoCadRelatorio.GetDataRow(Me.grdViewVeiculoCadRelatorio.GetSelectedRows(i))
 
-                ' Only inserts are issued. With blnEditar set, nothing is written and strMensagem
-                ' stays empty.
+                ' A new schedule inserts one row per selected vehicle; an edited one updates the
+                ' focused schedule's row.
                 If Me.blnEditar = False Then
                     strComando = "Ins_Dalredex_AgendamentoRelatorio"
                     strMensagem = "Registro cadastrado com sucesso."
-
-                    'Para cada veículo selecionado executa a Procedure de gravação
-                    Using cnConexao As New SqlClient.SqlConnection(strConexao)
-                        cnConexao.Open()
-                        Using cmdGravacao As New SqlClient.SqlCommand(strComando, cnConexao)
-                            cmdGravacao.CommandType = CommandType.StoredProcedure
-                            cmdGravacao.Parameters.AddWithValue("@idUsuario", idUsuario)
-                            cmdGravacao.Parameters.AddWithValue("@idCliente", Me.cmbCliente.EditValue.ToString)
-                            cmdGravacao.Parameters.AddWithValue("@IdVeiculo", drVeiculoSelecionados.Item("idVeiculo").ToString)
-                            cmdGravacao.Parameters.AddWithValue("@idTipoVeiculo", strIdTipoVeiculo)
-                            cmdGravacao.Parameters.AddWithValue("@datainicio", Me.dtInicio.DateTime)
-                            cmdGravacao.Parameters.AddWithValue("@dataFim", Me.dtFim.DateTime)
-                            cmdGravacao.Parameters.AddWithValue("@EmailAviso", Me.txtEmail.Text)
-                            cmdGravacao.Parameters.AddWithValue("@idRelatorio", Me.cmbTipoRelatorio.EditValue.ToString)
-                            cmdGravacao.ExecuteNonQuery()
-                        End Using
-                    End Using
+                Else
+                    strComando = "Upd_Dalredex_Cadastro_AgendamentoRelatorio_AtualizaRegistro"
+                    strMensagem = "Registro atualizado com sucesso."
                 End If
+
+                'Para cada veículo selecionado executa a Procedure de gravação
+                Using cnConexao As New SqlClient.SqlConnection(strConexao)
+                    cnConexao.Open()
+                    Using cmdGravacao As New SqlClient.SqlCommand(strComando, cnConexao)
+                        cmdGravacao.CommandType = CommandType.StoredProcedure
+                        cmdGravacao.Parameters.AddWithValue("@idUsuario", idUsuario)
+                        cmdGravacao.Parameters.AddWithValue("@idCliente", Me.cmbCliente.EditValue.ToString)
+                        cmdGravacao.Parameters.AddWithValue("@IdVeiculo", drVeiculoSelecionados.Item("idVeiculo").ToString)
+                        cmdGravacao.Parameters.AddWithValue("@idTipoVeiculo", strIdTipoVeiculo)
+                        cmdGravacao.Parameters.AddWithValue("@datainicio", Me.dtInicio.DateTime)
+                        cmdGravacao.Parameters.AddWithValue("@dataFim", Me.dtFim.DateTime)
+                        cmdGravacao.Parameters.AddWithValue("@EmailAviso", Me.txtEmail.Text)
+                        cmdGravacao.Parameters.AddWithValue("@idRelatorio", Me.cmbTipoRelatorio.EditValue.ToString)
+                        If Me.blnEditar Then cmdGravacao.Parameters.AddWithValue("@idAgendamento", Me.grdRegistro.GetFocusedDataRow.Item("IdAgendamentoRelatorio").ToString)
+                        cmdGravacao.ExecuteNonQuery()
+                    End Using
+                End Using
 
                 'Mover para a linha seguinte
                 i = i + 1
@@ -302,7 +307,7 @@ ProximaLinha:
             Me.tabCadastro.SelectedTabPageIndex = 1
             MessageBox.Show("Relatório já foi gerado. Solicitação não pode ser alterada.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
-        ' Set after loading, so the next save writes nothing for this record.
+        ' Set after loading, so the next save updates this record.
         Me.blnEditar = True
 
     End Sub
@@ -406,10 +411,16 @@ ProximaLinha:
                             'Posiciona no primeiro registro do leitor
                             drTApItem.Read()
 
-                            Me.cmbTipoVeiculo.EditValue = CLng(drTApItem.Item("idVeiculo"))
                             Me.cmbCliente.EditValue = CLng(drTApItem.Item("idCliente"))
                             ' The report type is matched by display text, not by id.
                             Me.cmbTipoRelatorio.Text = drTApItem.Item("TipoRelatorio").ToString
+                            ' Setting the client or the report type reloads the vehicles and clears
+                            ' the vehicle type, so the type is set after them and the schedule's
+                            ' vehicle is ticked last.
+                            Me.cmbTipoVeiculo.EditValue = CLng(drTApItem.Item("idTipoVeiculo"))
+                            For i As Integer = 0 To grdViewVeiculoCadRelatorio.DataRowCount - 1
+                                If grdViewVeiculoCadRelatorio.GetRowCellValue(i, "idVeiculo").ToString = drTApItem.Item("idVeiculo").ToString Then grdViewVeiculoCadRelatorio.SelectRow(i)
+                            Next
                             Me.dtInicio.DateTime = CDate(drTApItem.Item("dtInicio").ToString)
                             Me.dtFim.DateTime = CDate(drTApItem.Item("dtFim").ToString)
                             Me.txtEmail.Text = drTApItem.Item("Email").ToString
