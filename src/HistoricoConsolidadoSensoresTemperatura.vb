@@ -81,6 +81,11 @@ Public Class HistoricoConsolidadoSensoresTemperatura
         Param5.Valor = "Consolidado"
         Me.lstParamConsulta.Add(Param5)
 
+        Dim Param6 As New Estrutura_Dados.ParametrosConsulta
+        Param6.Nome = "@idSensor"
+        Param6.Valor = Me.cmbPersonalizado.EditValue.ToString
+        Me.lstParamConsulta.Add(Param6)
+
         Me.lstCampoAgrupamento = New List(Of Estrutura_Dados.CamposAgrupamento)
         Dim Campos As New Estrutura_Dados.CamposAgrupamento
         Campos.Nome = "Placa"

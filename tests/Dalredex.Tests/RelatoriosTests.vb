@@ -702,6 +702,11 @@ Public Class RelatoriosTests
                             Assert.False(det.cmbVeiculo.Enabled)
                             Assert.Equal("4", det.cmbVeiculo.EditValue.ToString)
                         End Sub)
+                    Programa.Consulta("INSERT INTO tbHistoricoTemperatura (idVeiculo, Data, Sensor, Temperatura) VALUES (4, @p0, 2, 3.0)", Sql(Dia(16, 10)))
+                    Escolhe(frm.cmbPersonalizado, "Sensor 2")
+                    Atualiza(frm, Dia(16), Dia(16, 23, 59))
+                    Assert.Equal({"Sensor 2"}, Coluna(frm, "Sensor").ToArray)
+                    Assert.Equal("3,00", Valor(frm, "Placa", "JKL0M12", "Máxima (°C)"))
                 End Sub)
         Finally
             LimpaDia(16)

@@ -594,11 +594,14 @@ END $$
 -- Temperatures
 -- ---------------------------------------------------------------------------------------------
 -- p_Tipo 'Detalhado': every reading; 'Consolidado': per vehicle, day and sensor. idVeiculo 0: every
--- vehicle of the group (group 0: any)
+-- vehicle of the group (group 0: any). idSensor: the item of the sensor list picked (its ValorLista is
+-- the sensor; 'Todos', 0, or none: every sensor)
 DROP PROCEDURE IF EXISTS Qry_Dalredex_Carrega_Historico_Sensores_Temperatura $$
 CREATE PROCEDURE Qry_Dalredex_Carrega_Historico_Sensores_Temperatura(IN p_idGrupo VARCHAR(20), IN p_idVeiculo VARCHAR(20),
-    IN p_DataInicio DATETIME, IN p_DataFim DATETIME, IN p_Tipo VARCHAR(20))
+    IN p_DataInicio DATETIME, IN p_DataFim DATETIME, IN p_Tipo VARCHAR(20), IN p_idSensor VARCHAR(20))
 BEGIN
+    DECLARE v_Sensor VARCHAR(100);
+    SET v_Sensor = IFNULL((SELECT ValorLista FROM tbConteudoAuxiliar WHERE idConteudoAuxiliar = p_idSensor), '0');
     IF p_Tipo = 'Consolidado' THEN
         SELECT v.idCliente, v.idVeiculo, v.Placa, CAST(DATE(t.Data) AS DATETIME) AS Data, CONCAT('Sensor ', t.Sensor) AS Sensor,
                MIN(t.Temperatura) AS `Mínima (°C)`, MAX(t.Temperatura) AS `Máxima (°C)`, ROUND(AVG(t.Temperatura), 2) AS `Média (°C)`,
@@ -606,6 +609,7 @@ BEGIN
         FROM tbHistoricoTemperatura t JOIN tbVeiculo v ON v.idVeiculo = t.idVeiculo
         WHERE t.Data BETWEEN p_DataInicio AND p_DataFim
           AND fn70_VeiculoNoFiltro(NULL, NULL, p_idGrupo, p_idVeiculo, v.idVeiculo) = 1
+          AND (v_Sensor = '0' OR t.Sensor = v_Sensor)
         GROUP BY v.idCliente, v.idVeiculo, v.Placa, DATE(t.Data), t.Sensor
         ORDER BY v.Placa, 4 DESC, t.Sensor;
     ELSE
@@ -613,6 +617,7 @@ BEGIN
         FROM tbHistoricoTemperatura t JOIN tbVeiculo v ON v.idVeiculo = t.idVeiculo
         WHERE t.Data BETWEEN p_DataInicio AND p_DataFim
           AND fn70_VeiculoNoFiltro(NULL, NULL, p_idGrupo, p_idVeiculo, v.idVeiculo) = 1
+          AND (v_Sensor = '0' OR t.Sensor = v_Sensor)
         ORDER BY t.Data DESC, t.Sensor;
     END IF;
 END $$
