@@ -86,6 +86,12 @@ Public Class frmHistoricoSensoresTemperatura
         Parametros5.Valor = "Detalhado"
         lstParamConsulta.Add(Parametros5)
 
+        'Sensor
+        Dim Parametros6 = New Estrutura_Dados.ParametrosConsulta
+        Parametros6.Nome = "@idSensor"
+        Parametros6.Valor = cmbPersonalizado.EditValue.ToString
+        lstParamConsulta.Add(Parametros6)
+
         'Preenche a lista com o nome dos campos que serão usados para agrupar)       
         lstCampoAgrupamento = New List(Of Estrutura_Dados.CamposAgrupamento)
 

@@ -680,6 +680,10 @@ Public Class RelatoriosTests
                     EscolheValor(frm.cmbVeiculo, 4)
                     Atualiza(frm, Dia(15), Dia(15, 23, 59))
                     Assert.Equal({"-17,00", "-18,50"}, Coluna(frm, "Temperatura (°C)").ToArray)
+                    Programa.Consulta("INSERT INTO tbHistoricoTemperatura (idVeiculo, Data, Sensor, Temperatura) VALUES (4, @p0, 2, 5.5)", Sql(Dia(15, 10)))
+                    Escolhe(frm.cmbPersonalizado, "Sensor 2")
+                    Atualiza(frm, Dia(15), Dia(15, 23, 59))
+                    Assert.Equal({"5,50"}, Coluna(frm, "Temperatura (°C)").ToArray)
                 End Sub)
         Finally
             LimpaDia(15)
