@@ -167,8 +167,14 @@ Public Class frmPontoInteresse
             blnRetorno = False
         End If
 
-        If Not wbMapa.Document Is Nothing Then
-            If CStr(Me.wbMapa.Document.InvokeScript("RetornaLatLong")) = "" Then
+        If blnControleCriado AndAlso blnPaginaCarregada Then
+            RetornaCoordenadas()
+            Dim dtLimite As Date = Now.AddSeconds(10)
+            Do While strRetCoordenada = "" AndAlso Now < dtLimite
+                Application.DoEvents()
+                Threading.Thread.Sleep(10)
+            Loop
+            If strRetCoordenada = "" Then
                 txtDescricao.ErrorIconAlignment = ErrorIconAlignment.MiddleRight
                 txtDescricao.ErrorText = "O ENDEREÇO não pode estar em branco!"
                 blnRetorno = False

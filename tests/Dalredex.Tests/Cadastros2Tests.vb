@@ -471,6 +471,17 @@ Public Class Cadastros2Tests
                 Exclui(frm, "Descrição", "POI Teste Paulista")
                 Assert.Contains("Excluir Ponto de Interesse|Registro excluído com sucesso.", Programa.Mensagens)
                 pag.Stop()
+
+                ' No point picked on the map: the page answers an empty coordinate.
+                Dim pagVazia = Pagina(frm.wvMapa, New Dictionary(Of String, String) From {{"RetornaLatLong();", "Coordenada|"}})
+                frm.cmdNovoRegistro.PerformClick()
+                Programa.Espera(200)
+                frm.txtDescricao.Text = "POI Teste Sem Ponto"
+                frm.cmdSalvar.PerformClick()
+                Programa.Espera(300)
+                Assert.Equal("O ENDEREÇO não pode estar em branco!", frm.txtDescricao.ErrorText)
+                Assert.DoesNotContain(Programa.Mensagens, Function(m) m.StartsWith("Erro ao Salvar Ponto de Interesse|"))
+                pagVazia.Stop()
             End Sub)
     End Sub
 
