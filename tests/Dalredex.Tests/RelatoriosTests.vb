@@ -680,6 +680,10 @@ Public Class RelatoriosTests
                     EscolheValor(frm.cmbVeiculo, 4)
                     Atualiza(frm, Dia(15), Dia(15, 23, 59))
                     Assert.Equal({"-17,00", "-18,50"}, Coluna(frm, "Temperatura (°C)").ToArray)
+                    Programa.Consulta("INSERT INTO tbHistoricoTemperatura (idVeiculo, Data, Sensor, Temperatura) VALUES (4, @p0, 2, 5.5)", Sql(Dia(15, 10)))
+                    Escolhe(frm.cmbPersonalizado, "Sensor 2")
+                    Atualiza(frm, Dia(15), Dia(15, 23, 59))
+                    Assert.Equal({"5,50"}, Coluna(frm, "Temperatura (°C)").ToArray)
                 End Sub)
         Finally
             LimpaDia(15)
@@ -702,6 +706,11 @@ Public Class RelatoriosTests
                             Assert.False(det.cmbVeiculo.Enabled)
                             Assert.Equal("4", det.cmbVeiculo.EditValue.ToString)
                         End Sub)
+                    Programa.Consulta("INSERT INTO tbHistoricoTemperatura (idVeiculo, Data, Sensor, Temperatura) VALUES (4, @p0, 2, 3.0)", Sql(Dia(16, 10)))
+                    Escolhe(frm.cmbPersonalizado, "Sensor 2")
+                    Atualiza(frm, Dia(16), Dia(16, 23, 59))
+                    Assert.Equal({"Sensor 2"}, Coluna(frm, "Sensor").ToArray)
+                    Assert.Equal("3,00", Valor(frm, "Placa", "JKL0M12", "Máxima (°C)"))
                 End Sub)
         Finally
             LimpaDia(16)
