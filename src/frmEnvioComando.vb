@@ -233,9 +233,10 @@ Public Class frmEnvioComando
                 ' Code "178" goes through a stored procedure instead of the web service. All other
                 ' codes use EnviaComando.
                 If strCodigoTipoSaida <> "178" Then
-                    ' The default transmission is "3". It changes only when the operator accepts
-                    ' the satellite prompt: "8" for hybrid equipment, "-1" for the rest.
-                    Dim strTipoTransmissao As String = "3"
+                    ' The transmission is the send method chosen in Forma de Envio. With "3" it
+                    ' changes only when the operator accepts the satellite prompt: "8" for hybrid
+                    ' equipment, "-1" for the rest.
+                    Dim strTipoTransmissao As String = cmbFormaEnvio.EditValue.ToString
 
                     ' The satellite prompt appears only when the chosen form is "3" and the last
                     ' position did not arrive via GPRS.

@@ -139,6 +139,23 @@ Public Class OperacaoTests
             End Sub)
         Assert.True(Mensagem("Envio de Comando|A velocidade do veículo é maior que 40Km/h."), String.Join(" / ", Programa.Mensagens))
         Assert.Equal(idAntes, UltimoComando())
+
+        ' The send method chosen for a hybrid unit with a satellite antenna (vehicle 6, at 45 km/h) is the one sent
+        Inicia(INTERNO)
+        idAntes = UltimoComando()
+        AbreMenu(Of frmEnvioComando)("Ope_Enviar_Comando",
+            Sub(frm)
+                Assert.True(Ate(Function() frm.cmbVeiculo.EditValue IsNot Nothing), "os veículos não carregaram")
+                frm.cmbCliente.EditValue = 2L
+                frm.cmbVeiculo.EditValue = 6L
+                Assert.True(Ate(Function() frm.pnlComando.Enabled AndAlso frm.cmbFormaEnvio.Visible), "o veículo 6 não carregou")
+                frm.cmbFormaEnvio.EditValue = 8L
+                frm.cmdLigar.Checked = True
+                Programa.Respostas.Enqueue(DialogResult.Yes)
+                frm.cmdEnviar.PerformClick()
+                Programa.Espera(300)
+            End Sub)
+        Assert.Equal("8", CStr(Valor("SELECT idPrioridade FROM Comunicacao.tbOutboxStatus WHERE idOutboxStatus > @p0 AND NumSerie = '100006'", idAntes)))
     End Sub
 
     <Fact>
