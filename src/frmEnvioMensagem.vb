@@ -142,10 +142,10 @@ Public Class frmEnvioMensagem
                 If strModelo = "MTC 500" Then
                     strRetorno = objGateway.EnviaDadosFormularios(Usuario, strSenhaGateway, vDadosEquipamento.strIdEquipamento, strIdFormularioEnvio, strCodigoAtributo, strValorAtributo)
                 Else
-                    ' "3" is the default. The satellite prompt appears only when delivery "3" is
-                    ' chosen and the last position did not arrive via GPRS. Yes gives "8" for
-                    ' hybrid units and "-1" otherwise.
-                    Dim strPrioridade As String = "3"
+                    ' The priority is the send method chosen in Forma de Envio. The satellite prompt
+                    ' appears only when delivery "3" is chosen and the last position did not arrive
+                    ' via GPRS. Yes gives "8" for hybrid units and "-1" otherwise.
+                    Dim strPrioridade As String = Me.cmbFormaEnvio.EditValue.ToString()
                     ' a transmissão via satélite ainda não implementada para o equipamento MTC 500
                     If Me.cmbFormaEnvio.EditValue.ToString() = "3" AndAlso vDadosEquipamento.strTipoTransmissaoUltimaPosicao <> "GPRS" Then
                         If MessageBox.Show("A última comunicação do veículo foi enviada via satélite." & vbCr & vbCr & "Deseja enviar o comando via satélite ao invés de GPRS?", "Transmissão Via Satélite", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then

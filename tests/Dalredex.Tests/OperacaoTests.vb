@@ -172,6 +172,22 @@ Public Class OperacaoTests
         Assert.Contains("Comando Enviado|Mensagem Enviada com Sucesso!", Programa.Mensagens)
         Assert.Contains(ComandosDepois(idAntes), Function(c) c.StartsWith("EnviaDadosFormularios|100001"))
         Assert.True(PendentesComPlaca("Mensagem", "ABC1D23"))
+
+        ' The send method chosen for a hybrid unit with a satellite antenna (vehicle 6) is the one sent
+        Inicia(INTERNO)
+        idAntes = UltimoComando()
+        AbreMenu(Of frmEnvioMensagem)("Ope_Enviar_Mensagem",
+            Sub(frm)
+                Assert.True(Ate(Function() frm.cmbVeiculo.EditValue IsNot Nothing), "os veículos não carregaram")
+                frm.cmbCliente.EditValue = 2L
+                frm.cmbVeiculo.EditValue = 6L
+                Assert.True(Ate(Function() frm.cmdEnviar.Enabled AndAlso frm.cmbFormaEnvio.Visible), "o veículo 6 não carregou")
+                frm.cmbFormaEnvio.EditValue = 8L
+                frm.txtMensagem.Text = "Passar na base"
+                frm.cmdEnviar.PerformClick()
+                Programa.Espera(300)
+            End Sub)
+        Assert.Equal("8", CStr(Valor("SELECT idPrioridade FROM Comunicacao.tbOutboxStatus WHERE idOutboxStatus > @p0 AND NumSerie = '100006'", idAntes)))
     End Sub
 
     <Fact>
