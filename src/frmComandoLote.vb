@@ -133,8 +133,8 @@ Public Class frmComandoLote
                 End If
             Case Else
                 ' For every other command only the unblock time is checked, and only while its
-                ' editor is visible.
-                If dtAgendDesbloqueio.Visible = True Then
+                ' editor is enabled or no command is chosen.
+                If dtAgendDesbloqueio.Enabled = True OrElse cmbComando.EditValue Is Nothing Then
                     If dtAgendDesbloqueio.DateTime.Subtract(Date.Now).TotalSeconds < 0 Then
                         dtAgendDesbloqueio.ErrorIconAlignment = Windows.Forms.ErrorIconAlignment.MiddleRight
                         dtAgendDesbloqueio.ErrorText = "O campo DESBLOUEAR APÓS deve conter uma data superior a data atual!"

@@ -161,6 +161,9 @@ Public Class OperacaoTests
     Public Sub ComandoLoteAgendaBloqueioELista()
         Inicia()
         Programa.Consulta("UPDATE tbComandoLote SET FakeDelete = 1")
+        ' A command of the list that needs no scheduling
+        Programa.Consulta("INSERT INTO tbConteudoAuxiliar (NomeLista, ItemLista, ValorLista, Ordem) SELECT 'ComandoLote', 'Desbloqueio', '4', 4 FROM DUAL " &
+                          "WHERE NOT EXISTS (SELECT 1 FROM tbConteudoAuxiliar WHERE NomeLista = 'ComandoLote' AND ItemLista = 'Desbloqueio')")
         AbreMenu(Of frmComandoLote)("Ope_Comando_Lote",
             Sub(frm)
                 frm.cmdNovoRegistro.PerformClick()
@@ -177,8 +180,16 @@ Public Class OperacaoTests
                 Programa.Respostas.Enqueue(DialogResult.Yes)
                 frm.ExcluirRegistro()
                 Assert.True(Ate(Function() Linha(frm.grdRegistro, "Placa", "GHI7J89") < 0), "o comando excluído continua na lista")
+
+                ' A command that needs no scheduling leaves both dates disabled and empty, and is saved
+                frm.cmdNovoRegistro.PerformClick()
+                frm.cmbComando.EditValue = CLng(Valor("SELECT idConteudoAuxiliar FROM tbConteudoAuxiliar WHERE NomeLista = 'ComandoLote' AND ItemLista = 'Desbloqueio'"))
+                frm.grdViewVeiculoCadComandoAgendado.ClearSelection()
+                frm.grdViewVeiculoCadComandoAgendado.SelectRow(Linha(frm.grdViewVeiculoCadComandoAgendado, "idVeiculo", 3))
+                frm.cmdSalvar.PerformClick()
+                Assert.True(Ate(Function() Linha(frm.grdRegistro, "Comando", "Desbloqueio") >= 0), "o comando sem agendamento não foi salvo")
             End Sub)
-        Assert.Contains("Salvar Comando em Lote|Registro cadastrado com sucesso.", Programa.Mensagens)
+        Assert.Equal(2, Programa.Mensagens.Where(Function(m) m = "Salvar Comando em Lote|Registro cadastrado com sucesso.").Count)
         Assert.Contains("Excluir Comando em Lote|Registro excluído com sucesso.", Programa.Mensagens)
     End Sub
 
@@ -795,6 +806,11 @@ Public Class OperacaoTests
                 frm.grdViewVeiculoCadComandoAgendado.SelectRow(0)
                 frm.cmdSalvar.PerformClick()
                 Assert.Equal("O campo BLOQUEAR APÓS deve conter uma data superior a data atual!", frm.dtAgendBloqueio.ErrorText)
+
+                ' Nor is a batch saved with no command chosen
+                frm.cmbComando.EditValue = Nothing
+                frm.cmdSalvar.PerformClick()
+                frm.cmbComando.EditValue = CLng(Valor("SELECT idConteudoAuxiliar FROM tbConteudoAuxiliar WHERE NomeLista = 'ComandoLote' AND ItemLista = 'Bloqueio Agendado'"))
 
                 frm.dtAgendBloqueio.DateTime = Now.AddHours(1)
                 frm.grdViewVeiculoCadComandoAgendado.ClearSelection()
