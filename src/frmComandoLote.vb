@@ -174,7 +174,9 @@ Public Class frmComandoLote
             grdViewVeiculoCadComandoAgendado.Columns(0).Summary.Clear()
             grdViewVeiculoCadComandoAgendado.Columns(0).Summary.Add(item)
         Catch ex As Exception
-
+            ' The grid is emptied so the previous client's vehicles cannot be saved for this client.
+            grdGridVeiculoCadComandoAgendado.DataSource = Nothing
+            MessageBox.Show("Erro ao carregar os veículos: " & ex.Message, "Comando em Lote", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

@@ -792,7 +792,10 @@ Public Class OperacaoTests
         Assert.Empty(Programa.Mensagens)
     End Sub
 
-    ''' <summary>Batch commands: a past block time and an empty vehicle selection save nothing.</summary>
+    ''' <summary>
+    ''' Batch commands: a past block time and an empty vehicle selection save nothing; a vehicle list that fails to
+    ''' load leaves no vehicle of the previous client listed.
+    ''' </summary>
     <Fact>
     Public Sub ComandoLoteRecusaDataPassadaESemVeiculo()
         Inicia()
@@ -819,6 +822,24 @@ Public Class OperacaoTests
             End Sub)
         Assert.Equal({"Erro ao Salvar Comando em Lote|É necessário selecionar pelo menos 1 veículo!"}, Programa.Mensagens.ToArray)
         Assert.Equal(qtd, CLng(Valor("SELECT COUNT(*) FROM tbComandoLote")))
+
+        ' With the database out of reach, another client's vehicles fail to load: the previous client's
+        ' vehicles are not left to be saved for it, and the failure is shown
+        Inicia(INTERNO)
+        AbreMenu(Of frmComandoLote)("Ope_Comando_Lote",
+            Sub(frm)
+                frm.cmdNovoRegistro.PerformClick()
+                Assert.True(Ate(Function() frm.grdViewVeiculoCadComandoAgendado.RowCount > 0))
+                Dim idOutro = If(CLng(frm.cmbCliente.EditValue) = 1L, 2L, 1L)
+                Global.Dalredex.My.MySettings.Default.SetUserOverride("_3SConnectionString", "Data Source=127.0.0.1,1;Initial Catalog=Dalredex;User ID=dalredex;Password=dalredex;Connect Timeout=2")
+                Try
+                    frm.cmbCliente.EditValue = idOutro
+                    Assert.Equal(0, frm.grdViewVeiculoCadComandoAgendado.RowCount)
+                Finally
+                    Global.Dalredex.My.MySettings.Default.SetUserOverride("_3SConnectionString", strConexao)
+                End Try
+            End Sub)
+        Assert.True(Mensagem("Comando em Lote|Erro ao carregar os veículos"), "o erro dos veículos não foi mostrado")
     End Sub
 
     ''' <summary>Equipment without support: frmAtivaDesativaEntrada answers "not supported" and sends nothing.</summary>
