@@ -794,7 +794,7 @@ Public Class OperacaoTests
 
     ''' <summary>
     ''' Batch commands: a past block time and an empty vehicle selection save nothing; a vehicle list that fails to
-    ''' load leaves no vehicle of the previous client listed.
+    ''' load leaves no vehicle of the previous client listed; a record list that fails to load is reported.
     ''' </summary>
     <Fact>
     Public Sub ComandoLoteRecusaDataPassadaESemVeiculo()
@@ -823,18 +823,20 @@ Public Class OperacaoTests
         Assert.Equal({"Erro ao Salvar Comando em Lote|É necessário selecionar pelo menos 1 veículo!"}, Programa.Mensagens.ToArray)
         Assert.Equal(qtd, CLng(Valor("SELECT COUNT(*) FROM tbComandoLote")))
 
-        ' With the database out of reach, another client's vehicles fail to load: the previous client's
-        ' vehicles are not left to be saved for it, and the failure is shown
+        ' With the database out of reach, another client's vehicles and the list fail to load: the previous
+        ' client's vehicles are not left to be saved for it, and both failures are shown
         Inicia(INTERNO)
         AbreMenu(Of frmComandoLote)("Ope_Comando_Lote",
             Sub(frm)
                 frm.cmdNovoRegistro.PerformClick()
-                Assert.True(Ate(Function() frm.grdViewVeiculoCadComandoAgendado.RowCount > 0))
+                Assert.True(Ate(Function() frm.grdViewVeiculoCadComandoAgendado.RowCount > 0 AndAlso Not frm.bgwGrid.IsBusy))
                 Dim idOutro = If(CLng(frm.cmbCliente.EditValue) = 1L, 2L, 1L)
                 Global.Dalredex.My.MySettings.Default.SetUserOverride("_3SConnectionString", "Data Source=127.0.0.1,1;Initial Catalog=Dalredex;User ID=dalredex;Password=dalredex;Connect Timeout=2")
                 Try
                     frm.cmbCliente.EditValue = idOutro
                     Assert.Equal(0, frm.grdViewVeiculoCadComandoAgendado.RowCount)
+                    frm.Atualizar()
+                    Assert.True(Ate(Function() Mensagem("Comando em Lote|Erro ao carregar os registros")), "o erro da lista não foi mostrado")
                 Finally
                     Global.Dalredex.My.MySettings.Default.SetUserOverride("_3SConnectionString", strConexao)
                 End Try
