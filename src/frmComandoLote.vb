@@ -153,8 +153,8 @@ Public Class frmComandoLote
     End Function
 
     Private Sub CmbCliente_EditValueChanged(sender As Object, e As EventArgs) Handles cmbCliente.EditValueChanged
-        ' When the value is the text "Selecione", the vehicle grid is not reloaded.
-        If cmbCliente.EditValue.ToString <> "Selecione" Then CarregaGridVeiculoRelatorio()
+        ' When the value is empty or the text "Selecione", the vehicle grid is not reloaded.
+        If cmbCliente.EditValue IsNot Nothing AndAlso cmbCliente.EditValue.ToString <> "Selecione" Then CarregaGridVeiculoRelatorio()
     End Sub
 
     Dim dTableCad As dsOperComandoLoteRetornaVeiculoSemComando.Qry_Dalredex_Operacao_ComandoLote_RetornaVeiculosSemComandoDataTable

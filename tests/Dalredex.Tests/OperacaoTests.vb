@@ -815,6 +815,11 @@ Public Class OperacaoTests
                 frm.cmdSalvar.PerformClick()
                 frm.cmbComando.EditValue = CLng(Valor("SELECT idConteudoAuxiliar FROM tbConteudoAuxiliar WHERE NomeLista = 'ComandoLote' AND ItemLista = 'Bloqueio Agendado'"))
 
+                ' Clearing the client and choosing it again
+                frm.cmbCliente.EditValue = Nothing
+                frm.cmbCliente.EditValue = 1L
+                Assert.True(frm.grdViewVeiculoCadComandoAgendado.RowCount > 0)
+
                 frm.dtAgendBloqueio.DateTime = Now.AddHours(1)
                 frm.grdViewVeiculoCadComandoAgendado.ClearSelection()
                 frm.cmdSalvar.PerformClick()
