@@ -133,8 +133,8 @@ Public Class frmComandoLote
                 End If
             Case Else
                 ' For every other command only the unblock time is checked, and only while its
-                ' editor is visible.
-                If dtAgendDesbloqueio.Visible = True Then
+                ' editor is enabled or no command is chosen.
+                If dtAgendDesbloqueio.Enabled = True OrElse cmbComando.EditValue Is Nothing Then
                     If dtAgendDesbloqueio.DateTime.Subtract(Date.Now).TotalSeconds < 0 Then
                         dtAgendDesbloqueio.ErrorIconAlignment = Windows.Forms.ErrorIconAlignment.MiddleRight
                         dtAgendDesbloqueio.ErrorText = "O campo DESBLOUEAR APÓS deve conter uma data superior a data atual!"
@@ -153,8 +153,8 @@ Public Class frmComandoLote
     End Function
 
     Private Sub CmbCliente_EditValueChanged(sender As Object, e As EventArgs) Handles cmbCliente.EditValueChanged
-        ' When the value is the text "Selecione", the vehicle grid is not reloaded.
-        If cmbCliente.EditValue.ToString <> "Selecione" Then CarregaGridVeiculoRelatorio()
+        ' When the value is empty or the text "Selecione", the vehicle grid is not reloaded.
+        If cmbCliente.EditValue IsNot Nothing AndAlso cmbCliente.EditValue.ToString <> "Selecione" Then CarregaGridVeiculoRelatorio()
     End Sub
 
     Dim dTableCad As dsOperComandoLoteRetornaVeiculoSemComando.Qry_Dalredex_Operacao_ComandoLote_RetornaVeiculosSemComandoDataTable
@@ -174,7 +174,9 @@ Public Class frmComandoLote
             grdViewVeiculoCadComandoAgendado.Columns(0).Summary.Clear()
             grdViewVeiculoCadComandoAgendado.Columns(0).Summary.Add(item)
         Catch ex As Exception
-
+            ' The grid is emptied so the previous client's vehicles cannot be saved for this client.
+            grdGridVeiculoCadComandoAgendado.DataSource = Nothing
+            MessageBox.Show("Erro ao carregar os veículos: " & ex.Message, "Comando em Lote", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

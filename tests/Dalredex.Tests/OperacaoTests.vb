@@ -194,6 +194,9 @@ Public Class OperacaoTests
     Public Sub ComandoLoteAgendaBloqueioELista()
         Inicia()
         Programa.Consulta("UPDATE tbComandoLote SET FakeDelete = 1")
+        ' A command of the list that needs no scheduling
+        Programa.Consulta("INSERT INTO tbConteudoAuxiliar (NomeLista, ItemLista, ValorLista, Ordem) SELECT 'ComandoLote', 'Desbloqueio', '4', 4 FROM DUAL " &
+                          "WHERE NOT EXISTS (SELECT 1 FROM tbConteudoAuxiliar WHERE NomeLista = 'ComandoLote' AND ItemLista = 'Desbloqueio')")
         AbreMenu(Of frmComandoLote)("Ope_Comando_Lote",
             Sub(frm)
                 frm.cmdNovoRegistro.PerformClick()
@@ -210,8 +213,16 @@ Public Class OperacaoTests
                 Programa.Respostas.Enqueue(DialogResult.Yes)
                 frm.ExcluirRegistro()
                 Assert.True(Ate(Function() Linha(frm.grdRegistro, "Placa", "GHI7J89") < 0), "o comando excluído continua na lista")
+
+                ' A command that needs no scheduling leaves both dates disabled and empty, and is saved
+                frm.cmdNovoRegistro.PerformClick()
+                frm.cmbComando.EditValue = CLng(Valor("SELECT idConteudoAuxiliar FROM tbConteudoAuxiliar WHERE NomeLista = 'ComandoLote' AND ItemLista = 'Desbloqueio'"))
+                frm.grdViewVeiculoCadComandoAgendado.ClearSelection()
+                frm.grdViewVeiculoCadComandoAgendado.SelectRow(Linha(frm.grdViewVeiculoCadComandoAgendado, "idVeiculo", 3))
+                frm.cmdSalvar.PerformClick()
+                Assert.True(Ate(Function() Linha(frm.grdRegistro, "Comando", "Desbloqueio") >= 0), "o comando sem agendamento não foi salvo")
             End Sub)
-        Assert.Contains("Salvar Comando em Lote|Registro cadastrado com sucesso.", Programa.Mensagens)
+        Assert.Equal(2, Programa.Mensagens.Where(Function(m) m = "Salvar Comando em Lote|Registro cadastrado com sucesso.").Count)
         Assert.Contains("Excluir Comando em Lote|Registro excluído com sucesso.", Programa.Mensagens)
     End Sub
 
@@ -814,7 +825,10 @@ Public Class OperacaoTests
         Assert.Empty(Programa.Mensagens)
     End Sub
 
-    ''' <summary>Batch commands: a past block time and an empty vehicle selection save nothing.</summary>
+    ''' <summary>
+    ''' Batch commands: a past block time and an empty vehicle selection save nothing; a vehicle list that fails to
+    ''' load leaves no vehicle of the previous client listed; a record list that fails to load is reported.
+    ''' </summary>
     <Fact>
     Public Sub ComandoLoteRecusaDataPassadaESemVeiculo()
         Inicia()
@@ -829,6 +843,16 @@ Public Class OperacaoTests
                 frm.cmdSalvar.PerformClick()
                 Assert.Equal("O campo BLOQUEAR APÓS deve conter uma data superior a data atual!", frm.dtAgendBloqueio.ErrorText)
 
+                ' Nor is a batch saved with no command chosen
+                frm.cmbComando.EditValue = Nothing
+                frm.cmdSalvar.PerformClick()
+                frm.cmbComando.EditValue = CLng(Valor("SELECT idConteudoAuxiliar FROM tbConteudoAuxiliar WHERE NomeLista = 'ComandoLote' AND ItemLista = 'Bloqueio Agendado'"))
+
+                ' Clearing the client and choosing it again
+                frm.cmbCliente.EditValue = Nothing
+                frm.cmbCliente.EditValue = 1L
+                Assert.True(frm.grdViewVeiculoCadComandoAgendado.RowCount > 0)
+
                 frm.dtAgendBloqueio.DateTime = Now.AddHours(1)
                 frm.grdViewVeiculoCadComandoAgendado.ClearSelection()
                 frm.cmdSalvar.PerformClick()
@@ -836,6 +860,26 @@ Public Class OperacaoTests
             End Sub)
         Assert.Equal({"Erro ao Salvar Comando em Lote|É necessário selecionar pelo menos 1 veículo!"}, Programa.Mensagens.ToArray)
         Assert.Equal(qtd, CLng(Valor("SELECT COUNT(*) FROM tbComandoLote")))
+
+        ' With the database out of reach, another client's vehicles and the list fail to load: the previous
+        ' client's vehicles are not left to be saved for it, and both failures are shown
+        Inicia(INTERNO)
+        AbreMenu(Of frmComandoLote)("Ope_Comando_Lote",
+            Sub(frm)
+                frm.cmdNovoRegistro.PerformClick()
+                Assert.True(Ate(Function() frm.grdViewVeiculoCadComandoAgendado.RowCount > 0 AndAlso Not frm.bgwGrid.IsBusy))
+                Dim idOutro = If(CLng(frm.cmbCliente.EditValue) = 1L, 2L, 1L)
+                Global.Dalredex.My.MySettings.Default.SetUserOverride("_3SConnectionString", "Data Source=127.0.0.1,1;Initial Catalog=Dalredex;User ID=dalredex;Password=dalredex;Connect Timeout=2")
+                Try
+                    frm.cmbCliente.EditValue = idOutro
+                    Assert.Equal(0, frm.grdViewVeiculoCadComandoAgendado.RowCount)
+                    frm.Atualizar()
+                    Assert.True(Ate(Function() Mensagem("Comando em Lote|Erro ao carregar os registros")), "o erro da lista não foi mostrado")
+                Finally
+                    Global.Dalredex.My.MySettings.Default.SetUserOverride("_3SConnectionString", strConexao)
+                End Try
+            End Sub)
+        Assert.True(Mensagem("Comando em Lote|Erro ao carregar os veículos"), "o erro dos veículos não foi mostrado")
     End Sub
 
     ''' <summary>Equipment without support: frmAtivaDesativaEntrada answers "not supported" and sends nothing.</summary>
