@@ -551,10 +551,7 @@ Partial Public Class frmPrincipal
                     lstParametros.Add(strParametro)
 
                     strParametro.Nome = "@CategoriaComando"
-                    ' This sends the same "Mensagem" category as Con_Mensagem_Pendente, with
-                    ' identical parameters and sort fields. Only the caption set below differs
-                    ' between the two windows.
-                    strParametro.Valor = "Mensagem"
+                    strParametro.Valor = "TrocaGrupoMensagem"
                     lstParametros.Add(strParametro)
 
                     Dim CamposOrdenacao As New List(Of CamposAgrupamento)

@@ -206,6 +206,7 @@ Public Class ConsultasTests
     <Fact>
     Public Sub TrocasDeGrupoPendentesListamAsMensagensPendentes()
         Pendente(4, 133, "AlteraGrupoFormularios", "Mensagem")
+        Pendente(1, 110, "EnviaDadosFormularios", "Mensagem")     ' a message, not a group change
         Try
             Abre(Of frmComandoPendente)("Con_Troca_Grupo_Mensagem_Pendente",
                 Sub(frm)

@@ -148,6 +148,7 @@ END $$
 -- Con_Troca_Grupo_Mensagem_Pendente, Con_Envio_Cerca_Pendente: pending commands of one category.
 -- Fences reach the vehicles as batch uploads of a PGR's fences (frmEmbarcarItensPGR writes
 -- tbEmbarqueCercaAlvoLote): for EnvioCerca the uploads not yet confirmed are listed too.
+-- TrocaGrupoMensagem lists the group changes (AlteraGrupoFormularios, command 133).
 -- ---------------------------------------------------------------------------------------------
 DROP PROCEDURE IF EXISTS Qry_Dalredex_Consulta_RetornaComunicacaoEnvioVeiculos $$
 CREATE PROCEDURE Qry_Dalredex_Consulta_RetornaComunicacaoEnvioVeiculos(p_idUsuario BIGINT, p_CategoriaComando VARCHAR(30))
@@ -162,7 +163,7 @@ BEGIN
         JOIN tbVeiculo v ON v.idVeiculo = o.idVeiculo OR (o.idVeiculo IS NULL AND v.idEquipamento = o.idEquipamento AND v.FakeDelete = 0)
         JOIN tbCliente c ON c.idCliente = v.idCliente
         WHERE o.Status = 0
-          AND o.CategoriaComando = p_CategoriaComando
+          AND (o.CategoriaComando = p_CategoriaComando OR (p_CategoriaComando = 'TrocaGrupoMensagem' AND o.idComando = 133))
           AND fn_Dalredex_VeiculoVisivel(p_idUsuario, v.idVeiculo)
         UNION ALL
         SELECT c.Nome, v.Frota, v.Placa, e.NumSerie, 'Embarque de Cercas do PGR', CONCAT('idPGR=', l.idPGR),
