@@ -420,7 +420,7 @@ Partial Public Class frmPrincipal
                                     strBalao = strBalao & "<B>Frota:</B> " & rowVeiculoGrid.Item("Frota").ToString & "<BR/><B>Placa:</B> " & rowVeiculoGrid.Item("Placa").ToString
                                 End If
                                 strBalao = strBalao & "<BR/><B>Data:</B> " & rowVeiculoGrid.Item("Última Comunicação").ToString
-                                strBalao = strBalao & "<BR/><B>Ignição:</B> " & IIf(rowVeiculoGrid.Item("I").ToString = "1", "Ligada", "Desligada").ToString
+                                strBalao = strBalao & "<BR/><B>Ignição:</B> " & IIf(rowVeiculoGrid.Item("I").ToString.Split("|"c)(0) = "1" Or rowVeiculoGrid.Item("I").ToString.Split("|"c)(0) = "11", "Ligada", "Desligada").ToString
                                 strBalao = strBalao & "<BR/><B>Velocidade:</B> " & rowVeiculoGrid.Item("Km/h").ToString & " Km/h"
                                 strBalao = strBalao & "<BR/><B>Endereço:</B> " & rowVeiculoGrid.Item("Endereço").ToString & " - " & rowVeiculoGrid.Item("Cidade").ToString & "/" & rowVeiculoGrid.Item("UF").ToString
 

@@ -152,6 +152,18 @@ Public Class PrincipalTests
         Programa.Espera(200)
     End Sub
 
+    ''' <summary>
+    ''' GHI7J89's tracker as a portable one charging (column I "11|40", which the map icon shows as on) and the grid
+    ''' reloaded (F5); with Nothing, back to the seed data.
+    ''' </summary>
+    Private Shared Sub PortatilCarregando(frm As frmPrincipal)
+        Programa.Consulta("UPDATE Dalredex.tbEquipamento SET FlagPortatil = @p0 WHERE idEquipamento = 3", If(frm Is Nothing, 0, 1))
+        Programa.Consulta("UPDATE Dalredex.tbUltimaPosicao SET Carregando = @p0, NivelBateria = @p1 WHERE idVeiculo = 3", If(frm Is Nothing, 0, 1), If(frm Is Nothing, CObj(DBNull.Value), 40))
+        If frm Is Nothing Then Return
+        Tecla(frm, Keys.F5)
+        Carregado(frm)
+    End Sub
+
     ''' <summary>What a command prints.</summary>
     Private Shared Function Saida(strPrograma As String, strArgs As String) As String
         Using p = Process.Start(New ProcessStartInfo(strPrograma, strArgs) With {.UseShellExecute = False, .RedirectStandardOutput = True})
@@ -378,6 +390,7 @@ Public Class PrincipalTests
         Dim strKml = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Vendor Software\Dalredex\GHI7J89.kml"
         If IO.File.Exists(strKml) Then IO.File.Delete(strKml)
         Try
+            PortatilCarregando(frm)
             ' the balloon's link on the map (messages come once the map is loaded)
             Clica(frm.pnlMostraMapa)
             Assert.True(Ate(Function() frm.wvMapaPrincipal.CoreWebView2 IsNot Nothing AndAlso frm.wvMapaPrincipal.CoreWebView2.Source IsNot Nothing))
@@ -390,6 +403,8 @@ Public Class PrincipalTests
             End Try
             Assert.True(IO.File.Exists(strKml))
             Assert.Contains("<coordinates>-43.172897,-22.906847</coordinates>", IO.File.ReadAllText(strKml))
+            Assert.Contains("CarretaOn.png", IO.File.ReadAllText(strKml))
+            Assert.Contains("<B>Ignição:</B> Ligada", IO.File.ReadAllText(strKml))
             IO.File.Delete(strKml)
             ' the grid's cell button
             Try
@@ -400,6 +415,7 @@ Public Class PrincipalTests
             Assert.Contains("<name>GHI7J89</name>", IO.File.ReadAllText(strKml))
         Finally
             FechaPrincipalDoMapa(frm)
+            PortatilCarregando(Nothing)
         End Try
     End Sub
 
