@@ -415,8 +415,9 @@ Partial Public Class frmPrincipal
         End If
         strResult = strResult.Replace("[PLACA]", dtRow("Placa").ToString)
         strResult = strResult.Replace("[DATA]", dtRow("Última Comunicação").ToString)
-        ' Only "1" shows Ligada. Any other value, including an empty one, shows Desligada.
-        strResult = strResult.Replace("[IGNICAO]", IIf(dtRow("I").ToString = "1", "Ligada", "Desligada").ToString)
+        ' As for the marker's icon, only the part before the first "|" counts: "1" or "11" shows
+        ' Ligada. Any other value, including an empty one, shows Desligada.
+        strResult = strResult.Replace("[IGNICAO]", IIf(dtRow("I").ToString.Split("|"c)(0) = "1" Or dtRow("I").ToString.Split("|"c)(0) = "11", "Ligada", "Desligada").ToString)
         strResult = strResult.Replace("[VELOCIDADE]", dtRow("Km/h").ToString & " Km/h")
         ' Apostrophes in address, city and UF become spaces. The other values are inserted
         ' unchanged.

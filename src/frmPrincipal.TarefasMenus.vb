@@ -34,7 +34,7 @@ Partial Public Class frmPrincipal
 
 
             strTooltip = strTooltip & "<BR/><B>Data:</B> " & dr("Última Comunicação").ToString
-            strTooltip = strTooltip & "<BR/><B>Ignição:</B> " & IIf(dr("I").ToString = "1", "Ligada", "Desligada").ToString
+            strTooltip = strTooltip & "<BR/><B>Ignição:</B> " & IIf(dr("I").ToString.Split("|"c)(0) = "1" Or dr("I").ToString.Split("|"c)(0) = "11", "Ligada", "Desligada").ToString
             strTooltip = strTooltip & "<BR/><B>Velocidade:</B> " & dr("Km/h").ToString & " Km/h"
             strTooltip = strTooltip & "<BR/><B>Endereço:</B> " & dr("Endereço").ToString & " - " & dr("Cidade").ToString & "/" & dr("UF").ToString
             ' Only the part of "I" before the first "|" picks the icon. "1" or "11" gives the "On"

@@ -336,6 +336,7 @@ Public Class PrincipalTests
     Public Sub GradeMaisMapaCarregaOMapaEMandaOsVeiculosMarcados()
         Dim frm = Inicia()
         Try
+            PortatilCarregando(frm)
             Clica(frm.pnlMostraGridMapa)
             Assert.True(Ate(Function() frm.wvMapaPrincipal.CoreWebView2 IsNot Nothing AndAlso frm.wvMapaPrincipal.CoreWebView2.Source = RetornaCaminhoMapas() & "MapaPrincipal.html"))
             Assert.Equal(1, Global.Dalredex.My.MySettings.Default.ExibicaoTelaPrincipal)
@@ -353,6 +354,7 @@ Public Class PrincipalTests
             Dim strMarcadores = frm.wvMapaPrincipal.ExecutedScripts.Last(Function(s) s.StartsWith("AtualizaMarcadores('"))
             Assert.Contains("1|-23.55052|-46.633308|ABC1D23|", strMarcadores)
             Assert.Contains("|GHI7J89|", strMarcadores)
+            Assert.Matches("\|GHI7J89\|[01]\|[^|]*CarretaOn\.png\|[^#]*>Ligada<", strMarcadores)
             Assert.DoesNotContain("DEF4G56", strMarcadores)
             Assert.Contains(frm.wvMapaPrincipal.ExecutedScripts, Function(s) s.StartsWith("IncluirPOIs('"))
             ' the info balloons: the choice is kept and the markers are sent again with the flag
@@ -381,6 +383,7 @@ Public Class PrincipalTests
         Finally
             frm.grdVeiculo.ClearSelection()
             FechaPrincipalDoMapa(frm)
+            PortatilCarregando(Nothing)
         End Try
     End Sub
 
@@ -413,6 +416,8 @@ Public Class PrincipalTests
             End Try
             Assert.True(IO.File.Exists(strKml))
             Assert.Contains("<name>GHI7J89</name>", IO.File.ReadAllText(strKml))
+            Assert.Contains("CarretaOn.png", IO.File.ReadAllText(strKml))
+            Assert.Contains("<B>Ignição:</B> Ligada", IO.File.ReadAllText(strKml))
         Finally
             FechaPrincipalDoMapa(frm)
             PortatilCarregando(Nothing)
