@@ -152,6 +152,18 @@ Public Class PrincipalTests
         Programa.Espera(200)
     End Sub
 
+    ''' <summary>
+    ''' GHI7J89's tracker as a portable one charging (column I "11|40", which the map icon shows as on) and the grid
+    ''' reloaded (F5); with Nothing, back to the seed data.
+    ''' </summary>
+    Private Shared Sub PortatilCarregando(frm As frmPrincipal)
+        Programa.Consulta("UPDATE Dalredex.tbEquipamento SET FlagPortatil = @p0 WHERE idEquipamento = 3", If(frm Is Nothing, 0, 1))
+        Programa.Consulta("UPDATE Dalredex.tbUltimaPosicao SET Carregando = @p0, NivelBateria = @p1 WHERE idVeiculo = 3", If(frm Is Nothing, 0, 1), If(frm Is Nothing, CObj(DBNull.Value), 40))
+        If frm Is Nothing Then Return
+        Tecla(frm, Keys.F5)
+        Carregado(frm)
+    End Sub
+
     ''' <summary>What a command prints.</summary>
     Private Shared Function Saida(strPrograma As String, strArgs As String) As String
         Using p = Process.Start(New ProcessStartInfo(strPrograma, strArgs) With {.UseShellExecute = False, .RedirectStandardOutput = True})
@@ -324,6 +336,7 @@ Public Class PrincipalTests
     Public Sub GradeMaisMapaCarregaOMapaEMandaOsVeiculosMarcados()
         Dim frm = Inicia()
         Try
+            PortatilCarregando(frm)
             Clica(frm.pnlMostraGridMapa)
             Assert.True(Ate(Function() frm.wvMapaPrincipal.CoreWebView2 IsNot Nothing AndAlso frm.wvMapaPrincipal.CoreWebView2.Source = RetornaCaminhoMapas() & "MapaPrincipal.html"))
             Assert.Equal(1, Global.Dalredex.My.MySettings.Default.ExibicaoTelaPrincipal)
@@ -341,6 +354,7 @@ Public Class PrincipalTests
             Dim strMarcadores = frm.wvMapaPrincipal.ExecutedScripts.Last(Function(s) s.StartsWith("AtualizaMarcadores('"))
             Assert.Contains("1|-23.55052|-46.633308|ABC1D23|", strMarcadores)
             Assert.Contains("|GHI7J89|", strMarcadores)
+            Assert.Matches("\|GHI7J89\|[01]\|[^|]*CarretaOn\.png\|[^#]*>Ligada<", strMarcadores)
             Assert.DoesNotContain("DEF4G56", strMarcadores)
             Assert.Contains(frm.wvMapaPrincipal.ExecutedScripts, Function(s) s.StartsWith("IncluirPOIs('"))
             ' the info balloons: the choice is kept and the markers are sent again with the flag
@@ -369,6 +383,7 @@ Public Class PrincipalTests
         Finally
             frm.grdVeiculo.ClearSelection()
             FechaPrincipalDoMapa(frm)
+            PortatilCarregando(Nothing)
         End Try
     End Sub
 
@@ -378,6 +393,7 @@ Public Class PrincipalTests
         Dim strKml = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Vendor Software\Dalredex\GHI7J89.kml"
         If IO.File.Exists(strKml) Then IO.File.Delete(strKml)
         Try
+            PortatilCarregando(frm)
             ' the balloon's link on the map (messages come once the map is loaded)
             Clica(frm.pnlMostraMapa)
             Assert.True(Ate(Function() frm.wvMapaPrincipal.CoreWebView2 IsNot Nothing AndAlso frm.wvMapaPrincipal.CoreWebView2.Source IsNot Nothing))
@@ -390,6 +406,8 @@ Public Class PrincipalTests
             End Try
             Assert.True(IO.File.Exists(strKml))
             Assert.Contains("<coordinates>-43.172897,-22.906847</coordinates>", IO.File.ReadAllText(strKml))
+            Assert.Contains("CarretaOn.png", IO.File.ReadAllText(strKml))
+            Assert.Contains("<B>Ignição:</B> Ligada", IO.File.ReadAllText(strKml))
             IO.File.Delete(strKml)
             ' the grid's cell button
             Try
@@ -398,8 +416,11 @@ Public Class PrincipalTests
             End Try
             Assert.True(IO.File.Exists(strKml))
             Assert.Contains("<name>GHI7J89</name>", IO.File.ReadAllText(strKml))
+            Assert.Contains("CarretaOn.png", IO.File.ReadAllText(strKml))
+            Assert.Contains("<B>Ignição:</B> Ligada", IO.File.ReadAllText(strKml))
         Finally
             FechaPrincipalDoMapa(frm)
+            PortatilCarregando(Nothing)
         End Try
     End Sub
 
