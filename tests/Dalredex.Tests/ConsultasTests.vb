@@ -204,7 +204,7 @@ Public Class ConsultasTests
     End Sub
 
     <Fact>
-    Public Sub TrocasDeGrupoPendentesListamAsMensagensPendentes()
+    Public Sub TrocasDeGrupoPendentesListamSoAsTrocasDeGrupo()
         Pendente(4, 133, "AlteraGrupoFormularios", "Mensagem")
         Pendente(1, 110, "EnviaDadosFormularios", "Mensagem")     ' a message, not a group change
         Try
