@@ -369,7 +369,8 @@ Public Class frmUsuario
                             dtValidade.DateTime = CType(sDr("DataValidade"), Date)
 
                             txtUsuario.Text = sDr("Usuario").ToString
-                            txtSenha.Text = sDr("Senha").ToString
+                            ' The password is not shown: left empty on edit, the save keeps the current one.
+                            txtSenha.Text = ""
                             txtConfSenha.Text = txtSenha.Text
                             txtEmail.Text = sDr("E-mail").ToString
                             optSim.Checked = CBool(sDr("FlagEmail"))

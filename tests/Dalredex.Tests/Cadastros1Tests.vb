@@ -172,6 +172,9 @@ Public Class Cadastros1Tests
                 Edita(frm, "Usuário", "cad1user")
                 Assert.Equal("Cad1 Usuário", frm.txtNome.Text)
                 Assert.Equal(EMAIL, frm.txtEmail.Text)
+                ' the password is not shown to whoever edits the user
+                Assert.Equal("", frm.txtSenha.Text)
+                Assert.Equal("", frm.txtConfSenha.Text)
                 frm.txtNome.Text = "Cad1 Usuário Dois"
                 frm.txtSenha.Text = "outra34"
                 frm.txtConfSenha.Text = "outra34"
@@ -180,6 +183,12 @@ Public Class Cadastros1Tests
                 Assert.Equal("Cad1 Usuário Dois", Celula(frm, "Usuário", "cad1user", "Nome"))
                 Assert.Equal("Cad1 Usuário Dois", NomeNoLogin("cad1user", "outra34"))
                 Assert.Null(NomeNoLogin("cad1user", "senha12"))
+                ' saved again with the password left empty: the current one stays
+                Programa.Mensagens.Clear()
+                Edita(frm, "Usuário", "cad1user")
+                Salva(frm)
+                Assert.True(Mensagem("Salvar Usuário|Registro atualizado com sucesso."))
+                Assert.Equal("Cad1 Usuário Dois", NomeNoLogin("cad1user", "outra34"))
 
                 Exclui(frm, "Usuário", "cad1user")
                 EsperaLista(frm)
