@@ -167,9 +167,11 @@ Public Class frmUserProxy
             prbTesteNet.Position = 35
             Application.DoEvents()
             Try
-                ' Parse accepts only a literal IP address. For a host name it throws, the empty
-                ' Catch leaves the socket unconnected, and the user gets the question below.
-                Dim addr As IPAddress = IPAddress.Parse(Me.txtServidor.Text)
+                ' A literal IP address is used as it is; a host name is resolved to its first IPv4
+                ' address (the socket above is IPv4). A failure leaves the socket unconnected, and the
+                ' user gets the question below.
+                Dim addr As IPAddress = Nothing
+                If Not IPAddress.TryParse(Me.txtServidor.Text.Trim, addr) Then addr = Array.Find(Dns.GetHostAddresses(Me.txtServidor.Text.Trim), Function(a) a.AddressFamily = AddressFamily.InterNetwork)
 
                 prbTesteNet.Position = 37
                 Application.DoEvents()

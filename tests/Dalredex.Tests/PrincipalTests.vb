@@ -640,6 +640,13 @@ Public Class PrincipalTests
                         Assert.Contains("Proxy|Não foi possível conectar no endereço '127.0.0.1:9', deseja manter esta configuração?", Programa.Mensagens)
                         Assert.False(f.IsDisposed)
                         Assert.Equal(blnAntes, Global.Dalredex.My.MySettings.Default.UtilizarProxy)
+                        ' a server given by host name (the Command_Manager stand-in listens on localhost:5080) is
+                        ' connected to; the check goes on to the internet test, whose question "No" answers
+                        f.txtServidor.Text = "localhost" : f.txtPorta.Text = "5080"
+                        Programa.Respostas.Enqueue(DialogResult.No)
+                        f.cmdConfirmar.PerformClick()
+                        Assert.DoesNotContain("Proxy|Não foi possível conectar no endereço 'localhost:5080', deseja manter esta configuração?", Programa.Mensagens)
+                        Assert.False(f.IsDisposed)
                         ' a blank server saves "no proxy" and closes
                         f.txtServidor.Text = "" : f.txtPorta.Text = ""
                         f.cmdConfirmar.PerformClick()
