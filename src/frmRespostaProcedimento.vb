@@ -1,3 +1,5 @@
+Imports System.Data.SqlClient
+
 Public Class frmRespostaProcedimento
 
     Dim idEvento As String
@@ -54,8 +56,17 @@ Public Class frmRespostaProcedimento
                 Dim lngIdEvento As Long = Long.Parse(idEvento, Globalization.NumberStyles.Integer, Globalization.CultureInfo.InvariantCulture)
                 Dim lngIdPergunta As Long = Long.Parse(idPergunta, Globalization.NumberStyles.Integer, Globalization.CultureInfo.InvariantCulture)
 
-                ExecutaSQL("UPDATE tbEvento SET Status = 'Em Andamento', Observacao = Observacao + '" & strObservacaoSQL & "' WHERE idEvento = " & lngIdEvento.ToString(Globalization.CultureInfo.InvariantCulture) & " ", Nothing)
-                ExecutaSQL("InsScriptEvento 0, " & lngIdEvento.ToString(Globalization.CultureInfo.InvariantCulture) & ", " & lngIdPergunta.ToString(Globalization.CultureInfo.InvariantCulture) & ", 1, '" & strObservacaoSQL & "', '" & Date.Now.ToString("yyyyMMdd HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "', 0", Nothing)
+                ' Both statements in one transaction: when the second fails, the note the first
+                ' appended is rolled back, so saving again does not append it twice.
+                Using conn As New SqlConnection(strConexao)
+                    conn.Open()
+                    Using trans As SqlTransaction = conn.BeginTransaction(), cmd As New SqlCommand("UPDATE tbEvento SET Status = 'Em Andamento', Observacao = Observacao + '" & strObservacaoSQL & "' WHERE idEvento = " & lngIdEvento.ToString(Globalization.CultureInfo.InvariantCulture) & " ", conn, trans)
+                        cmd.ExecuteNonQuery()
+                        cmd.CommandText = "InsScriptEvento 0, " & lngIdEvento.ToString(Globalization.CultureInfo.InvariantCulture) & ", " & lngIdPergunta.ToString(Globalization.CultureInfo.InvariantCulture) & ", 1, '" & strObservacaoSQL & "', '" & Date.Now.ToString("yyyyMMdd HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "', 0"
+                        cmd.ExecuteNonQuery()
+                        trans.Commit()
+                    End Using
+                End Using
 
                 ' Yes tells the caller an answer was saved; Cancel closes with Cancel.
                 Me.DialogResult = DialogResult.Yes
