@@ -70,14 +70,7 @@ Public Class frmPontoInteresse
                 Exit Function
             End If
 
-            RetornaCoordenadas()
-
-            Dim dtLimite As Date = Now.AddSeconds(10)
-            Do While strRetCoordenada = "" AndAlso Now < dtLimite
-                Application.DoEvents()
-                Threading.Thread.Sleep(10)
-            Loop
-
+            ' ValidaDados has asked the map for the point.
             Coordenada = strRetCoordenada
 
             If Not blnEditar Then
@@ -167,18 +160,17 @@ Public Class frmPontoInteresse
             blnRetorno = False
         End If
 
-        If blnControleCriado AndAlso blnPaginaCarregada Then
-            RetornaCoordenadas()
-            Dim dtLimite As Date = Now.AddSeconds(10)
-            Do While strRetCoordenada = "" AndAlso Now < dtLimite
-                Application.DoEvents()
-                Threading.Thread.Sleep(10)
-            Loop
-            If strRetCoordenada = "" Then
-                txtDescricao.ErrorIconAlignment = ErrorIconAlignment.MiddleRight
-                txtDescricao.ErrorText = "O ENDEREÇO não pode estar em branco!"
-                blnRetorno = False
-            End If
+        ' The point picked on the map, which SalvarRegistro saves ("-1" while the map is not loaded).
+        RetornaCoordenadas()
+        Dim dtLimite As Date = Now.AddSeconds(10)
+        Do While strRetCoordenada = "" AndAlso Now < dtLimite
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        If strRetCoordenada = "" Then
+            txtDescricao.ErrorIconAlignment = ErrorIconAlignment.MiddleRight
+            txtDescricao.ErrorText = "O ENDEREÇO não pode estar em branco!"
+            blnRetorno = False
         End If
 
         ValidaDados = blnRetorno
