@@ -365,9 +365,7 @@ Public Class frmMatrizRelatorio
                     For count As Integer = 0 To lstCampoTotalizador.Count - 1
                         ' Every named field in the list gets a sum footer; an empty name adds
                         ' nothing.
-                        If lstCampoTotalizador(count).Nome = "Hora" Then
-                            grdRegistro.Columns(lstCampoTotalizador(count).Nome).Summary.Add(DevExpress.Data.SummaryItemType.Sum, lstCampoTotalizador(count).Nome, "Total: {0} Km")
-                        ElseIf lstCampoTotalizador(count).Nome <> "" Then
+                        If lstCampoTotalizador(count).Nome <> "" Then
                             grdRegistro.Columns(lstCampoTotalizador(count).Nome).Summary.Add(DevExpress.Data.SummaryItemType.Sum, lstCampoTotalizador(count).Nome, "Total: {0} Km")
                         End If
                     Next
