@@ -420,12 +420,12 @@ Partial Public Class frmPrincipal
                                     strBalao = strBalao & "<B>Frota:</B> " & rowVeiculoGrid.Item("Frota").ToString & "<BR/><B>Placa:</B> " & rowVeiculoGrid.Item("Placa").ToString
                                 End If
                                 strBalao = strBalao & "<BR/><B>Data:</B> " & rowVeiculoGrid.Item("Última Comunicação").ToString
-                                strBalao = strBalao & "<BR/><B>Ignição:</B> " & IIf(rowVeiculoGrid.Item("I").ToString.Split("|"c)(0) = "1" Or rowVeiculoGrid.Item("I").ToString.Split("|"c)(0) = "11", "Ligada", "Desligada").ToString
+                                Dim strDadosIgnicao() As String = rowVeiculoGrid.Item("I").ToString.Split("|"c)
+                                strBalao = strBalao & "<BR/><B>Ignição:</B> " & IIf(strDadosIgnicao(0) = "1" Or strDadosIgnicao(0) = "11", "Ligada", "Desligada").ToString
                                 strBalao = strBalao & "<BR/><B>Velocidade:</B> " & rowVeiculoGrid.Item("Km/h").ToString & " Km/h"
                                 strBalao = strBalao & "<BR/><B>Endereço:</B> " & rowVeiculoGrid.Item("Endereço").ToString & " - " & rowVeiculoGrid.Item("Cidade").ToString & "/" & rowVeiculoGrid.Item("UF").ToString
 
                                 ' Pega o ícone do veículo
-                                Dim strDadosIgnicao() As String = rowVeiculoGrid.Item("I").ToString.Split("|"c)
                                 ' The icon counts as On for "1" (ignition on) and "11" (charging),
                                 ' matching the grid's encoding. A leading "../" in the returned
                                 ' path becomes "/".

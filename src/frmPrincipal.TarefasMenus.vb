@@ -34,12 +34,12 @@ Partial Public Class frmPrincipal
 
 
             strTooltip = strTooltip & "<BR/><B>Data:</B> " & dr("Última Comunicação").ToString
-            strTooltip = strTooltip & "<BR/><B>Ignição:</B> " & IIf(dr("I").ToString.Split("|"c)(0) = "1" Or dr("I").ToString.Split("|"c)(0) = "11", "Ligada", "Desligada").ToString
+            ' Only the part of "I" before the first "|" gives the ignition and picks the icon. "1" or
+            ' "11" gives Ligada and the "On" icon and anything else gives "Off", so "11|x" gives "On".
+            strClasse = dr("I").ToString.Split(New Char() {"|"c})(0)
+            strTooltip = strTooltip & "<BR/><B>Ignição:</B> " & IIf((strClasse = "1") Or (strClasse = "11"), "Ligada", "Desligada").ToString
             strTooltip = strTooltip & "<BR/><B>Velocidade:</B> " & dr("Km/h").ToString & " Km/h"
             strTooltip = strTooltip & "<BR/><B>Endereço:</B> " & dr("Endereço").ToString & " - " & dr("Cidade").ToString & "/" & dr("UF").ToString
-            ' Only the part of "I" before the first "|" picks the icon. "1" or "11" gives the "On"
-            ' icon and anything else gives "Off", so "11|x" gives "On".
-            strClasse = dr("I").ToString.Split(New Char() {"|"c})(0)
             ' A leading "../" in the icon path becomes "/", so "../img/a.png" is passed on as
             ' "/img/a.png".
             strClasse = RetornaIconeMapa(dr("Tipo").ToString, IIf((strClasse = "1") Or (strClasse = "11"), "On", "Off").ToString).Replace("../", "/")
